@@ -1,0 +1,102 @@
+Partial Public Class ComponentSalvataggioDataLayer
+    Inherits System.ComponentModel.Component
+
+#Region " Component Designer generated code "
+
+    Friend WithEvents OleDbInsertCommand14 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand14 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand14 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daArValutazioneAssistita As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daArValutazioneAssistitaComCodice As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand21 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand20 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand20 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand20 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daArVAElementi As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daArVAElementiComCodice As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand23 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand22 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand22 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand22 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand22 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand21 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand21 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand21 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daArVARisposte As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daArVARisposteComCodice As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daArVASequenza As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand26 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand25 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand25 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand25 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daArVASequenzaComCodice As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand27 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand26 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand26 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand26 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand24 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand23 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand23 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand23 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand25 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand24 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand24 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand24 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daCopertine As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daIntestazioni As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daRevisioni As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daNorme As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand30 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand29 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand29 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand29 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand31 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand30 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand30 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand30 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand29 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand28 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand28 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand28 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daDirettive As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daDisposizioni As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand32 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand31 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand31 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand31 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand33 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand32 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand32 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand32 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand36 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand35 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand35 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand35 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand37 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand36 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand36 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand36 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daArCriticita As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daArCriticitaComCodice As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daArCriticitaTipologia As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daArCriticitaTipologiaComCodice As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daDocumentiAllegati As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand38 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand37 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand37 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand37 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daToDo As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand39 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand38 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand38 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand38 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents daGestioneZone As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents daModelli As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand40 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand39 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand39 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand39 As System.Data.OleDb.OleDbCommand
+
+#End Region
+
+End Class

@@ -1,0 +1,8 @@
+Partial Class XSalvataggio
+
+
+    Partial Class CopertineDataTable
+
+    End Class
+
+End Class
