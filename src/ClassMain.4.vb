@@ -460,7 +460,7 @@ Partial Public Class ClassMain
         Dim eseguibili As String = System.Reflection.Assembly.GetExecutingAssembly.Location
         ' Returns the executable's folder without a trailing backslash, so C:\App\vf.exe gives
         ' C:\App.
-        eseguibili = eseguibili.Substring(0, eseguibili.LastIndexOf("\"))
+        eseguibili = System.IO.Path.GetDirectoryName(eseguibili)
 
         Return eseguibili
 

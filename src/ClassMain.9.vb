@@ -415,6 +415,19 @@ Partial Public Class ClassMain
         Dim Stato As Integer
         Dim Risultato As Integer
     End Structure
+    ' Result codes of a requirement's analysis (reqArRisultato), as decoded in FrmStampa.3.vb
+    ' and FrmIndiceValutazione.vb.
+    Friend Enum IntRevisioneAnalisi
+        ActRisultato_NonApplicabile = 1
+        ActRisultato_Conforme = 2
+        ActRisultato_NonConforme = 3
+    End Enum
+    ' Typology codes of ArCriticitaTipologia.actTipo (1-3).
+    Friend Enum IntActTipoId
+        Correttiva = 1
+        Facoltativa = 2
+        NonPrevista = 3
+    End Enum
 
 #End Region
 

@@ -1,3 +1,5 @@
+Imports Hashing
+
 Public Class ReadSw
 
     Private lRegName As String = ""

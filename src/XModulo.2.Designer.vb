@@ -153,4 +153,11 @@ Partial Public Class XModulo
         Me.relationCommiEsempi = Me.Relations("CommiEsempi")
     End Sub
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
 End Class

@@ -4,6 +4,12 @@ Option Explicit On
 Partial Public Class XModulo
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class CapitoliCompilativiDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
@@ -21,6 +27,138 @@ Partial Public Class XModulo
         Private columnccTitolo As Global.System.Data.DataColumn
         
         Private columnsezNumero As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CapitoliCompilativi"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ccDescrizioneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnccDescrizione
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ccNoteUtenteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnccNoteUtente
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ccNumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnccNumero
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ccOrdineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnccOrdine
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ccStampabileColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnccStampabile
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ccTitoloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnccTitolo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property sezNumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsezNumero
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CapitoliCompilativiRow
+            Get
+                Return CType(Me.Rows(index),CapitoliCompilativiRow)
+            End Get
+        End Property
+        
+        Public Event CapitoliCompilativiRowChanging As CapitoliCompilativiRowChangeEventHandler
+        
+        Public Event CapitoliCompilativiRowChanged As CapitoliCompilativiRowChangeEventHandler
+        
+        Public Event CapitoliCompilativiRowDeleting As CapitoliCompilativiRowChangeEventHandler
+        
+        Public Event CapitoliCompilativiRowDeleted As CapitoliCompilativiRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As CapitoliCompilativiDataTable = CType(MyBase.Clone,CapitoliCompilativiDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CapitoliCompilativiDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnccDescrizione = MyBase.Columns("ccDescrizione")
+            Me.columnccNoteUtente = MyBase.Columns("ccNoteUtente")
+            Me.columnccNumero = MyBase.Columns("ccNumero")
+            Me.columnccOrdine = MyBase.Columns("ccOrdine")
+            Me.columnccStampabile = MyBase.Columns("ccStampabile")
+            Me.columnccTitolo = MyBase.Columns("ccTitolo")
+            Me.columnsezNumero = MyBase.Columns("sezNumero")
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()

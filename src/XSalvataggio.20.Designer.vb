@@ -65,7 +65,6 @@ Partial Public Class XSalvataggio
     
     Public Delegate Sub IntestazioniRowChangeEventHandler(ByVal sender As Object, ByVal e As IntestazioniRowChangeEvent)
     
-    <System.CodeDom.Compiler.GeneratedCode("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class ToDoRowChangeEvent
         Inherits EventArgs
         

@@ -614,6 +614,97 @@ Partial Public Class XSalvataggio
             Return CType(Me.Rows.Find(New Object() {norId}),NormeRow)
         End Function
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As NormeDataTable = CType(MyBase.Clone,NormeDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New NormeDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnnorId = MyBase.Columns("norId")
+            Me.columnnorOrdine = MyBase.Columns("norOrdine")
+            Me.columnnorRiferimento = MyBase.Columns("norRiferimento")
+            Me.columnnorTipo = MyBase.Columns("norTipo")
+            Me.columnnorTitolo = MyBase.Columns("norTitolo")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnnorId = New Global.System.Data.DataColumn("norId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnorId)
+            Me.columnnorOrdine = New Global.System.Data.DataColumn("norOrdine", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnorOrdine)
+            Me.columnnorRiferimento = New Global.System.Data.DataColumn("norRiferimento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnorRiferimento)
+            Me.columnnorTipo = New Global.System.Data.DataColumn("norTipo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnorTipo)
+            Me.columnnorTitolo = New Global.System.Data.DataColumn("norTitolo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnorTitolo)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnnorId}, true))
+            Me.columnnorId.AutoIncrement = true
+            Me.columnnorId.AllowDBNull = false
+            Me.columnnorId.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewNormeRow() As NormeRow
+            Return CType(Me.NewRow,NormeRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New NormeRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(NormeRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.NormeRowChangedEvent) Is Nothing) Then
+                RaiseEvent NormeRowChanged(Me, New NormeRowChangeEvent(CType(e.Row,NormeRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.NormeRowChangingEvent) Is Nothing) Then
+                RaiseEvent NormeRowChanging(Me, New NormeRowChangeEvent(CType(e.Row,NormeRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.NormeRowDeletedEvent) Is Nothing) Then
+                RaiseEvent NormeRowDeleted(Me, New NormeRowChangeEvent(CType(e.Row,NormeRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.NormeRowDeletingEvent) Is Nothing) Then
+                RaiseEvent NormeRowDeleting(Me, New NormeRowChangeEvent(CType(e.Row,NormeRow), e.Action))
+            End If
+        End Sub
+        
     End Class
     
 End Class

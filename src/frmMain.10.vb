@@ -20,8 +20,8 @@ Partial Public Class frmMain
 
     'mostra il riepilogo per l'AR
     Private Sub MostraRiepilogoAr()
-        Dim ar As VFSalvataggio.XSalvataggio.ArRiepilogoRow
-        Dim arv As VFSalvataggio.XSalvataggio.ArValutazioneAssistitaRow
+        Dim ar As XSalvataggio.ArRiepilogoRow
+        Dim arv As XSalvataggio.ArValutazioneAssistitaRow
         Dim stm As String
         Dim stmVA As String
 
