@@ -5,6 +5,8 @@
 -- The rows are written here in plain text; the build stores the text columns in the form
 -- ClassMain.DecryptaModuloValutativo reads (tool Codifica) and the four ev... numbers of
 -- ElementiValutativi as value + evId (last statement of this file).
+-- Codifica refuses a text whose stored form would hold a NUL character (SQLite hands text back
+-- only up to it) and names it: reword such a text.
 
 CREATE TABLE DatiModulo (dmId INTEGER PRIMARY KEY, dmData TEXT COLLATE NOCASE, dmLingua TEXT COLLATE NOCASE, dmNote TEXT COLLATE NOCASE, dmSchema INT, dmSoftware TEXT COLLATE NOCASE, dmTipo TEXT COLLATE NOCASE, dmVersione INT, dmSottoversione INT);
 CREATE TABLE Sezioni (sezNumero TEXT COLLATE NOCASE PRIMARY KEY, sezDescrizione TEXT COLLATE NOCASE, sezNoteUtente TEXT COLLATE NOCASE, sezOrdine INT, sezStampabile YESNO, sezTipo TEXT COLLATE NOCASE, sezTitolo TEXT COLLATE NOCASE);
@@ -34,17 +36,17 @@ INSERT INTO DatiModulo (dmId, dmData, dmLingua, dmNote, dmSchema, dmSoftware, dm
 
 -- Sections: sezTipo 'C' is a compilative section (technical file), any other value an evaluative one.
 INSERT INTO Sezioni (sezNumero, sezDescrizione, sezNoteUtente, sezOrdine, sezStampabile, sezTipo, sezTitolo) VALUES
-('A', 'Dati che identificano e descrivono la macchina nel fascicolo tecnico.', '', 1, 1, 'C', 'Fascicolo tecnico della macchina'),
+('A', 'Dati che descrivono e identificano la macchina nella documentazione tecnica.', '', 1, 1, 'C', 'Fascicolo tecnico della macchina'),
 ('1', 'Requisiti essenziali di sicurezza e di tutela della salute relativi alla progettazione e alla costruzione delle macchine.', '', 2, 1, 'V', 'Requisiti essenziali di sicurezza');
 
 INSERT INTO CapitoliCompilativi (ccNumero, sezNumero, ccDescrizione, ccNoteUtente, ccOrdine, ccStampabile, ccTitolo) VALUES
-('A.1', 'A', 'Chi costruisce la macchina e come la si riconosce.', '', 1, 1, 'Identificazione della macchina'),
-('A.2', 'A', 'A cosa serve la macchina e come funziona.', '', 2, 1, 'Descrizione e funzionamento');
+('A.1', 'A', 'Chi costruisce la macchina e come la si riconosce.', '', 1, 1, 'Identificativi della macchina'),
+('A.2', 'A', 'Lo scopo della macchina e come funziona.', '', 2, 1, 'Descrizione e funzionamento');
 
 -- Demo mode opens requirements and commas only in the evaluative chapter numbered 1.1.
 INSERT INTO CapitoliValutativi (cvNumero, sezNumero, cvDescrizione, cvNoteUtente, cvOrdine, cvStampabile, cvTitolo) VALUES
-('1.1', '1', 'Principi che valgono per tutta la progettazione della macchina.', '', 1, 1, 'Considerazioni generali'),
-('1.2', '1', 'Comandi e circuiti che governano la macchina.', '', 2, 1, 'Sistemi di comando'),
+('1.1', '1', 'Principi validi per tutta la progettazione della macchina.', '', 1, 1, 'Considerazioni generali'),
+('1.2', '1', 'Comandi e circuiti che governano la macchina.', '', 2, 1, 'Circuiti di comando'),
 ('1.3', '1', 'Protezione delle persone dai pericoli di natura meccanica.', '', 3, 1, 'Misure di protezione contro i rischi meccanici');
 
 INSERT INTO RequisitiCompilativi (ccNumero, rcNumero, sezNumero, rcDescrizione, rcNoteUtente, rcOrdine, rcTesto, rcTitolo) VALUES
@@ -53,103 +55,103 @@ INSERT INTO RequisitiCompilativi (ccNumero, rcNumero, sezNumero, rcDescrizione, 
 ('A.2', 'A.2.1', 'A', 'Descrizione generale', '', 1, 'Descrivere l''uso previsto, i limiti e le principali parti della macchina.', 'Descrizione generale');
 
 INSERT INTO Paragrafi (ccNumero, parNumero, rcNumero, sezNumero, parAiuto, parDescrizione, parEsempio, parNoteUtente, parOrdine, parTesto, parTitolo) VALUES
-('A.1', 'A.1.1.1', 'A.1.1', 'A', 'Riportare i dati come compaiono sulla targa della macchina.', 'Ragione sociale e indirizzo', 'Officine Rossi S.r.l., via Roma 1, 20100 Milano', '', 1, 'Nome e indirizzo del fabbricante.', 'Ragione sociale e indirizzo'),
-('A.1', 'A.1.2.1', 'A.1.2', 'A', 'Usare la denominazione commerciale della macchina.', 'Designazione e modello', 'Pressa idraulica PR 40', '', 1, 'Denominazione, tipo e modello della macchina.', 'Designazione e modello'),
-('A.1', 'A.1.2.2', 'A.1.2', 'A', 'Il numero di serie identifica il singolo esemplare.', 'Numero di serie e anno', 'Matricola 1234, anno 2024', '', 2, 'Numero di serie e anno di costruzione.', 'Numero di serie e anno di costruzione'),
-('A.2', 'A.2.1.1', 'A.2.1', 'A', 'Descrivere le lavorazioni per cui la macchina è stata progettata.', 'Uso previsto', 'Piegatura a freddo di lamiere in acciaio fino a 3 mm', '', 1, 'Uso previsto della macchina.', 'Uso previsto'),
-('A.2', 'A.2.1.2', 'A.2.1', 'A', 'Indicare i limiti di spazio, di tempo e di utilizzo.', 'Limiti della macchina', 'Un solo operatore, ambiente chiuso, temperatura da 5 a 40 gradi', '', 2, 'Limiti di utilizzo della macchina.', 'Limiti della macchina');
+('A.1', 'A.1.1.1', 'A.1.1', 'A', 'Riportare i dati come compaiono sulla targa della macchina.', 'Ragione sociale e indirizzo', 'Officine Rossi S.r.l., via Roma 1, 20121 Milano', '', 1, 'Nome e indirizzo del fabbricante.', 'Ragione sociale e indirizzo'),
+('A.1', 'A.1.2.1', 'A.1.2', 'A', 'Riportare la denominazione commerciale della macchina.', 'Designazione e modello', 'Pressa oleodinamica PR 40', '', 1, 'Nome, tipo e modello della macchina.', 'Designazione e modello'),
+('A.1', 'A.1.2.2', 'A.1.2', 'A', 'Il numero di serie identifica ogni esemplare.', 'Numero di serie e anno', 'Matricola 1234, costruita nel 2024', '', 2, 'Numero di serie e anno di costruzione.', 'Numero di serie e anno di costruzione'),
+('A.2', 'A.2.1.1', 'A.2.1', 'A', 'Descrivere le lavorazioni per cui la macchina è stata progettata.', 'Impiego previsto', 'Piegatura di lamiere in acciaio fino a 3 mm', '', 1, 'Impiego previsto della macchina.', 'Impiego previsto'),
+('A.2', 'A.2.1.2', 'A.2.1', 'A', 'Indicare i limiti di spazio, tempo e di utilizzo.', 'Limiti della macchina', 'Un solo operatore, ambiente chiuso, temperatura tra 5 e 40 gradi', '', 2, 'Limiti di utilizzo della macchina.', 'Limiti della macchina');
 
 -- Compilative elements; the code DenImpianto is the one the program fills with the document description.
 INSERT INTO ElementiCompilativi (ecCodice, ccNumero, parNumero, rcNumero, sezNumero, ecAiuto, ecDescrizione, ecDimensione, ecEsempio, ecEtichetta, ecNoteUtente, ecOrdine, ecTipo) VALUES
-('FAB_RAGSOC', 'A.1', 'A.1.1.1', 'A.1.1', 'A', 'Ragione sociale completa.', 'Ragione sociale del fabbricante', 255, 'Officine Rossi S.r.l.', 'Ragione sociale', '', 1, 'T'),
-('FAB_INDIRIZZO', 'A.1', 'A.1.1.1', 'A.1.1', 'A', 'Via, numero civico, CAP, comune.', 'Indirizzo del fabbricante', 255, 'Via Roma 1, 20100 Milano', 'Indirizzo', '', 2, 'T'),
-('DenImpianto', 'A.1', 'A.1.2.1', 'A.1.2', 'A', 'Nome con cui la macchina è identificata nel documento.', 'Denominazione della macchina', 255, 'Pressa idraulica', 'Denominazione', '', 1, 'T'),
-('MAC_MODELLO', 'A.1', 'A.1.2.1', 'A.1.2', 'A', 'Modello o tipo indicato nella targa.', 'Modello della macchina', 100, 'PR 40', 'Modello', '', 2, 'T'),
+('FAB_RAGSOC', 'A.1', 'A.1.1.1', 'A.1.1', 'A', 'Ragione sociale completa.', 'Nome del fabbricante', 255, 'Officine Rossi S.r.l.', 'Ragione sociale', '', 1, 'T'),
+('FAB_INDIRIZZO', 'A.1', 'A.1.1.1', 'A.1.1', 'A', 'Via, numero civico, CAP, comune.', 'Indirizzo del fabbricante', 255, 'Viale Roma 1, 20100 Milano', 'Indirizzo', '', 2, 'T'),
+('DenImpianto', 'A.1', 'A.1.2.1', 'A.1.2', 'A', 'Nome con cui la macchina è identificata nel documento.', 'Denominazione della macchina', 255, 'Pressa oleodinamica', 'Denominazione', '', 1, 'T'),
+('MAC_MODELLO', 'A.1', 'A.1.2.1', 'A.1.2', 'A', 'Modello o tipo indicato nella targa.', 'Tipo della macchina', 100, 'PR 40', 'Modello', '', 2, 'T'),
 ('MAC_MATRICOLA', 'A.1', 'A.1.2.2', 'A.1.2', 'A', 'Numero di serie riportato in targa.', 'Numero di serie', 50, '1234', 'Numero di serie', '', 1, 'T'),
-('MAC_ANNO', 'A.1', 'A.1.2.2', 'A.1.2', 'A', 'Anno in cui la costruzione è terminata.', 'Anno di costruzione', 4, '2024', 'Anno di costruzione', '', 2, 'T'),
-('MAC_USO', 'A.2', 'A.2.1.1', 'A.2.1', 'A', 'Lavorazioni e materiali ammessi.', 'Uso previsto', 0, 'Piegatura di lamiere', 'Uso previsto', '', 1, 'T'),
+('MAC_ANNO', 'A.1', 'A.1.2.2', 'A.1.2', 'A', 'Anno in cui è stata completata la costruzione.', 'Anno di costruzione', 4, '2024', 'Anno di costruzione', '', 2, 'T'),
+('MAC_USO', 'A.2', 'A.2.1.1', 'A.2.1', 'A', 'Operazioni e materiali ammessi.', 'Impiego previsto', 0, 'Piegatura di lamiere', 'Impiego previsto', '', 1, 'T'),
 ('MAC_LIMITI', 'A.2', 'A.2.1.2', 'A.2.1', 'A', 'Limiti di spazio, tempo e uso.', 'Limiti della macchina', 0, 'Ambiente chiuso e asciutto', 'Limiti', '', 1, 'T');
 
 INSERT INTO RequisitiValutativi (cvNumero, rvNumero, sezNumero, rvDescrizione, rvNoteUtente, rvOrdine, rvTesto, rvTitolo) VALUES
-('1.1', '1.1.2', '1', 'Principi di integrazione della sicurezza', '', 1, 'La macchina deve essere progettata e costruita in modo da poter funzionare, essere regolata e mantenuta senza esporre a rischi le persone, nelle condizioni previste e anche in caso di uso scorretto ragionevolmente prevedibile.', 'Principi di integrazione della sicurezza'),
+('1.1', '1.1.2', '1', 'Principi di integrazione della sicurezza', '', 1, 'La macchina deve essere progettata e costruita in modo da poter funzionare, essere regolata e mantenuta senza esporre a rischi le persone, nelle condizioni d''uso previste e anche in caso di uso scorretto ragionevolmente prevedibile.', 'Principi di integrazione della sicurezza'),
 ('1.1', '1.1.3', '1', 'Materiali e prodotti', '', 2, 'I materiali usati per costruire la macchina e i prodotti impiegati durante il suo uso non devono mettere in pericolo la salute delle persone.', 'Materiali e prodotti'),
-('1.1', '1.1.4', '1', 'Illuminazione', '', 3, 'La macchina deve avere un''illuminazione incorporata adatta alle operazioni, quando la sua assenza può causare un rischio.', 'Illuminazione'),
-('1.2', '1.2.1', '1', 'Sicurezza e affidabilità dei sistemi di comando', '', 1, 'I sistemi di comando devono essere progettati in modo che un guasto o un errore logico non porti a situazioni pericolose.', 'Sicurezza e affidabilità dei sistemi di comando'),
-('1.2', '1.2.2', '1', 'Dispositivi di comando', '', 2, 'I dispositivi di comando devono essere visibili, identificabili e posti fuori dalle zone pericolose.', 'Dispositivi di comando'),
+('1.1', '1.1.4', '1', 'Illuminazione', '', 3, 'La macchina va dotata di un''illuminazione incorporata adatta alle operazioni, quando la sua assenza può causare un rischio.', 'Illuminazione'),
+('1.2', '1.2.1', '1', 'Affidabilità e sicurezza dei sistemi di comando', '', 1, 'I sistemi di comando devono essere progettati in modo che un guasto o un errore logico non porti a situazioni pericolose.', 'Affidabilità e sicurezza dei sistemi di comando'),
+('1.2', '1.2.2', '1', 'Dispositivi di comando', '', 2, 'I comandi devono essere visibili, identificabili e posti fuori dalle zone pericolose.', 'Dispositivi di comando'),
 ('1.3', '1.3.7', '1', 'Rischi dovuti agli elementi mobili', '', 1, 'Gli elementi mobili della macchina devono essere progettati e costruiti per evitare i rischi di contatto che possono causare infortuni.', 'Rischi dovuti agli elementi mobili');
 
 -- Commas: comTipo 'V' is evaluated (evaluation index, AR and FT tabs), 'N' is a note (those tabs hidden).
 INSERT INTO Commi (comCodice, cvNumero, rvNumero, sezNumero, comCheckSum, comDescrizione, comNoteUtente, comNumero, comOrdine, comSottoVersione, comTesto, comTipo, comTitolo, comVersione) VALUES
-('1.1.2-1', '1.1', '1.1.2', '1', '', 'Eliminazione o riduzione dei rischi', '', 1, 1, 1, 'Nella scelta delle soluzioni il fabbricante deve eliminare o ridurre i rischi già in fase di progetto, adottare le misure di protezione necessarie per i rischi che non possono essere eliminati e informare gli utilizzatori dei rischi residui.', 'V', 'Eliminazione o riduzione dei rischi', 8),
-('1.1.2-2', '1.1', '1.1.2', '1', '', 'Uso previsto e uso scorretto', '', 2, 2, 1, 'La macchina deve essere progettata tenendo conto dell''uso previsto e di ogni uso scorretto ragionevolmente prevedibile.', 'V', 'Uso previsto e uso scorretto', 8),
-('1.1.2-3', '1.1', '1.1.2', '1', '', 'Nota sulla valutazione', '', 3, 3, 1, 'Questo comma è soltanto informativo: ricorda che la valutazione dei rischi va aggiornata a ogni modifica della macchina.', 'N', 'Nota sulla valutazione dei rischi', 8),
-('1.1.3-1', '1.1', '1.1.3', '1', '', 'Materiali e fluidi', '', 1, 1, 1, 'I materiali e i fluidi usati non devono causare rischi per la salute; in particolare occorre prevenire i rischi dovuti ai fluidi in pressione.', 'V', 'Materiali e fluidi', 8),
-('1.1.4-1', '1.1', '1.1.4', '1', '', 'Illuminazione incorporata', '', 1, 1, 1, 'Le zone interne che richiedono ispezioni o regolazioni frequenti devono avere un''illuminazione adeguata.', 'V', 'Illuminazione incorporata', 8),
-('1.2.1-1', '1.2', '1.2.1', '1', '', 'Resistenza ai guasti', '', 1, 1, 1, 'Un guasto nel circuito di comando non deve provocare avviamenti intempestivi né impedire l''arresto della macchina.', 'V', 'Resistenza ai guasti', 8),
-('1.2.2-1', '1.2', '1.2.2', '1', '', 'Identificazione dei comandi', '', 1, 1, 1, 'I dispositivi di comando devono essere chiaramente identificabili e, se necessario, marcati.', 'V', 'Identificazione dei comandi', 8),
-('1.3.7-1', '1.3', '1.3.7', '1', '', 'Protezione dagli elementi mobili', '', 1, 1, 1, 'Gli elementi mobili che possono causare infortuni devono essere protetti da ripari o da dispositivi di protezione.', 'V', 'Protezione dagli elementi mobili', 8);
+('1.1.2-1', '1.1', '1.1.2', '1', '', 'Eliminazione o riduzione dei rischi', '', 1, 1, 1, 'Nella scelta delle soluzioni il fabbricante deve eliminare o ridurre i pericoli già nella fase di progetto, adottare le misure di protezione richieste per i rischi che non possono essere eliminati e informare gli utilizzatori dei rischi residui.', 'V', 'Eliminazione o riduzione dei rischi', 8),
+('1.1.2-2', '1.1', '1.1.2', '1', '', 'Impiego previsto e uso scorretto', '', 2, 2, 1, 'La macchina deve essere progettata in funzione dell''uso previsto e di ogni uso scorretto ragionevolmente prevedibile.', 'V', 'Impiego previsto e uso scorretto', 8),
+('1.1.2-3', '1.1', '1.1.2', '1', '', 'Nota sulla valutazione', '', 3, 3, 1, 'Questo comma è solo informativo: ricorda che la valutazione dei rischi va aggiornata a ogni modifica della macchina.', 'N', 'Nota sulla valutazione dei rischi', 8),
+('1.1.3-1', '1.1', '1.1.3', '1', '', 'Materiali e liquidi', '', 1, 1, 1, 'I materiali e i fluidi usati non devono causare rischi per la salute; in particolare occorre prevenire i rischi legati ai fluidi in pressione.', 'V', 'Materiali e liquidi', 8),
+('1.1.4-1', '1.1', '1.1.4', '1', '', 'Illuminazione incorporata', '', 1, 1, 1, 'Le zone interne che richiedono ispezioni o regolazioni frequenti devono avere un''illuminazione sufficiente.', 'V', 'Illuminazione incorporata', 8),
+('1.2.1-1', '1.2', '1.2.1', '1', '', 'Comportamento in caso di guasto', '', 1, 1, 1, 'Un guasto nel circuito di comando non deve provocare avvii improvvisi né impedire l''arresto della macchina.', 'V', 'Comportamento in caso di guasto', 8),
+('1.2.2-1', '1.2', '1.2.2', '1', '', 'Marcatura dei comandi', '', 1, 1, 1, 'I comandi devono essere chiaramente identificabili e, se necessario, marcati.', 'V', 'Marcatura dei comandi', 8),
+('1.3.7-1', '1.3', '1.3.7', '1', '', 'Protezione dagli elementi mobili', '', 1, 1, 1, 'Gli elementi mobili che possono causare infortuni devono essere protetti con ripari o con dispositivi di protezione.', 'V', 'Protezione dagli elementi mobili', 8);
 
 -- Guided assessment. The first step of a comma has evOrdine 10; evTipo 'S' is a yes/no question,
 -- any other value a question with multiple answers (ElementiMultipli, RisposteMultiple).
 -- evRisultatoSi/No: 0 no result, 1 compliant, 2 not compliant, 3 not applicable;
 -- evDestinazioneSi/No: evId of the next step, 0 ends. Written here as plain values.
 INSERT INTO ElementiValutativi (evId, comCodice, evCommentoNo, evCommentoSi, evDescrizione, evDestinazioneNo, evDestinazioneSi, evNoteUtente, evOrdine, evRisultatoNo, evRisultatoSi, evTesto, evTipo, evTitolo) VALUES
-(1, '1.1.2-1', 'La valutazione dei rischi non è stata eseguita.', '', 'Valutazione dei rischi', 0, 2, '', 10, 2, 0, 'È stata eseguita e documentata la valutazione dei rischi della macchina?', 'S', 'Valutazione dei rischi'),
+(1, '1.1.2-1', 'La valutazione dei rischi non è stata eseguita.', '', 'Valutazione dei rischi', 0, 2, '', 10, 2, 0, 'È stata svolta e documentata la valutazione dei rischi della macchina?', 'S', 'Valutazione dei rischi'),
 (2, '1.1.2-1', 'Le misure di protezione adottate non sono sufficienti:', 'Misure di protezione adottate:', 'Misure di protezione', 3, 3, '', 20, 0, 0, 'Quali misure di protezione sono state adottate per i rischi non eliminati in fase di progetto?', 'M', 'Misure di protezione'),
-(3, '1.1.2-1', 'Gli utilizzatori non sono informati dei rischi residui.', 'Gli utilizzatori sono informati dei rischi residui.', 'Rischi residui', 0, 0, '', 30, 2, 1, 'I rischi residui sono indicati nelle istruzioni e sulla macchina?', 'S', 'Rischi residui'),
-(4, '1.1.3-1', 'Sono presenti materiali o fluidi pericolosi senza misure di protezione.', 'Materiali e fluidi non causano rischi.', 'Materiali e fluidi', 0, 0, '', 10, 2, 1, 'I materiali e i fluidi impiegati sono privi di rischi per la salute o adeguatamente protetti?', 'S', 'Materiali e fluidi'),
-(5, '1.1.4-1', 'L''illuminazione incorporata non è necessaria.', 'L''illuminazione incorporata è adeguata.', 'Illuminazione', 0, 0, '', 10, 3, 1, 'Le zone di lavoro e di regolazione sono illuminate a sufficienza?', 'S', 'Illuminazione'),
-(6, '1.3.7-1', 'Gli elementi mobili non sono protetti.', 'Gli elementi mobili sono protetti.', 'Protezione degli elementi mobili', 0, 0, '', 10, 2, 1, 'Gli elementi mobili pericolosi sono protetti da ripari o dispositivi di protezione?', 'S', 'Elementi mobili');
+(3, '1.1.2-1', 'Gli utilizzatori non sono informati dei rischi che permangono.', 'Gli utilizzatori risultano informati dei rischi residui.', 'Rischi non eliminati', 0, 0, '', 30, 2, 1, 'I rischi residui risultano indicati nelle istruzioni e sulla macchina?', 'S', 'Rischi non eliminati'),
+(4, '1.1.3-1', 'Sono presenti materiali o fluidi nocivi senza misure di protezione.', 'I materiali e i fluidi non causano rischi.', 'Materiali e liquidi', 0, 0, '', 10, 2, 1, 'I materiali e i fluidi impiegati non presentano rischi per la salute o sono adeguatamente protetti?', 'S', 'Materiali e liquidi'),
+(5, '1.1.4-1', 'L''illuminazione incorporata non è necessaria.', 'L''illuminazione incorporata è adeguata.', 'Illuminazione', 0, 0, '', 10, 3, 1, 'Le zone operative e di regolazione sono illuminate a sufficienza?', 'S', 'Illuminazione'),
+(6, '1.3.7-1', 'Gli elementi mobili non sono protetti.', 'Gli elementi mobili sono protetti.', 'Protezione degli elementi mobili', 0, 0, '', 10, 2, 1, 'Gli elementi mobili pericolosi sono protetti con ripari o dispositivi di protezione?', 'S', 'Elementi mobili');
 
 -- emRisultati: the accepted sets of answers (rmId, ascending, comma separated), one set per space.
 INSERT INTO ElementiMultipli (emId, comCodice, evId, emDescrizione, emNoteUtente, emOrdine, emRisultati, emTitolo) VALUES
-(1, '1.1.2-1', 2, 'Ripari installati sulla macchina', '', 1, '1 2 1,2', 'Ripari'),
+(1, '1.1.2-1', 2, 'Ripari montati sulla macchina', '', 1, '1 2 1,2', 'Ripari'),
 (2, '1.1.2-1', 2, 'Segnali e informazioni per l''operatore', '', 2, '4,5', 'Segnalazioni');
 
 INSERT INTO RisposteMultiple (rmId, comCodice, emId, evId, rmDescrizione, rmNoteUtente, rmOrdine, rmTitolo) VALUES
-(1, '1.1.2-1', 1, 2, 'Ripari fissi sulle zone pericolose', '', 1, 'Ripari fissi'),
+(1, '1.1.2-1', 1, 2, 'Schermi fissi sulle zone di pericolo', '', 1, 'Schermi fissi'),
 (2, '1.1.2-1', 1, 2, 'Ripari mobili con dispositivo di interblocco', '', 2, 'Ripari mobili interbloccati'),
 (3, '1.1.2-1', 1, 2, 'Nessun riparo installato', '', 3, 'Nessun riparo'),
 (4, '1.1.2-1', 2, 2, 'Pittogrammi di avvertimento applicati sulla macchina', '', 1, 'Pittogrammi di avvertimento'),
-(5, '1.1.2-1', 2, 2, 'Rischi residui descritti nelle istruzioni per l''uso', '', 2, 'Istruzioni per l''uso');
+(5, '1.1.2-1', 2, 2, 'I rischi residui riportati nelle istruzioni per l''uso', '', 2, 'Libretto d''uso');
 
 INSERT INTO AiutiValutativi (avId, comCodice, avDescrizioneA, avDescrizioneB, avDescrizioneC, avTipo, avTitolo) VALUES
-(1, '1.1.2-1', 'Seguire l''ordine: progettazione sicura, protezioni, informazioni.', 'Documentare ogni scelta nella valutazione dei rischi.', 'Verificare che le misure non creino nuovi pericoli.', 'T', 'Come valutare il comma'),
-(2, '1.3.7-1', 'Preferire ripari fissi dove non serve accedere spesso.', 'Usare ripari interbloccati dove l''accesso è frequente.', 'Controllare le distanze di sicurezza.', 'T', 'Scelta dei ripari');
+(1, '1.1.2-1', 'Seguire l''ordine: progettazione sicura, protezioni, informazioni.', 'Annotare ogni scelta nella valutazione dei rischi.', 'Verificare che le misure non creino nuovi pericoli.', 'T', 'Come valutare il comma'),
+(2, '1.3.7-1', 'Scegliere ripari fissi dove non serve accedere spesso.', 'Scegliere ripari interbloccati dove l''accesso è frequente.', 'Verificare le distanze di sicurezza.', 'T', 'Scelta dei ripari');
 
 INSERT INTO AiutiCompilativi (acId, comCodice, acDescrizioneA, acDescrizioneB, acDescrizioneC, acTipo, acTitolo) VALUES
-(1, '1.1.2-1', 'Elencare i pericoli individuati.', 'Indicare le misure adottate per ciascun pericolo.', 'Riportare i rischi residui e le relative avvertenze.', 'T', 'Contenuto del fascicolo per il comma'),
-(2, '1.3.7-1', 'Indicare il tipo di riparo.', 'Indicare il dispositivo di interblocco.', 'Allegare i disegni dei ripari.', 'T', 'Documentazione dei ripari');
+(1, '1.1.2-1', 'Elencare i pericoli individuati.', 'Indicare le misure adottate per ciascun pericolo.', 'Elencare i rischi residui e le avvertenze relative.', 'T', 'Contenuto del fascicolo per il comma'),
+(2, '1.3.7-1', 'Indicare il tipo di riparo.', 'Indicare il tipo di interblocco.', 'Allegare i disegni dei ripari.', 'T', 'Documentazione dei ripari');
 
 INSERT INTO Esempi (esId, comCodice, esDescrizioneA, esDescrizioneB, esDescrizioneC, esTipo, esTitolo, esOrdine) VALUES
-(1, '1.1.2-1', 'Schiacciamento tra stampo e matrice.', 'Riparo mobile interbloccato sul fronte della pressa.', 'Valutazione dei rischi n. 1 del 15/03/2024.', 'T', 'Pressa: zona stampo', 1),
-(2, '1.1.2-1', 'Trascinamento nella trasmissione a cinghia.', 'Carter fisso avvitato.', 'Disegno del carter n. 12.', 'T', 'Trasmissione a cinghia', 2),
+(1, '1.1.2-1', 'Schiacciamento tra stampo e matrice.', 'Riparo mobile interbloccato sul fronte della macchina.', 'Valutazione dei rischi n. 1 del 15/03/2024.', 'T', 'Pressa: zona stampo', 1),
+(2, '1.1.2-1', 'Trascinamento nella trasmissione a cinghia.', 'Schermo fisso avvitato.', 'Disegno carter n. 12.', 'T', 'Trasmissione a cinghia', 2),
 (3, '1.3.7-1', 'Contatto con il mandrino in rotazione.', 'Schermo mobile con microinterruttore.', 'Schema elettrico, foglio 4.', 'T', 'Tornio: mandrino', 1);
 
 INSERT INTO Allegati (alId, comCodice, alCollocazione, alContenuto, alDenominazione, alIdentificativo, alNumero, alOrdine) VALUES
-(1, '1.1.2-1', 'Archivio tecnico', 'Analisi e valutazione dei rischi della macchina', 'Valutazione dei rischi', 'VR-001', '1', 1),
-(2, '1.1.2-1', 'Archivio tecnico', 'Istruzioni per l''uso con l''elenco dei rischi residui', 'Manuale di istruzioni', 'MI-001', '2', 2),
-(3, '1.3.7-1', 'Ufficio tecnico', 'Disegni costruttivi dei ripari', 'Disegni dei ripari', 'DIS-012', '3', 1);
+(1, '1.1.2-1', 'Archivio tecnico', 'Valutazione dei rischi della macchina', 'Valutazione dei rischi', 'VR-001', '1', 1),
+(2, '1.1.2-1', 'Archivio tecnico', 'Libretto d''uso che elenca i rischi residui', 'Libretto di istruzioni', 'MI-001', '2', 2),
+(3, '1.3.7-1', 'Ufficio tecnico', 'Disegni costruttivi dei ripari', 'Disegni costruttivi dei ripari', 'DIS-012', '3', 1);
 
 -- Norms: norTipoNorma 'U' is a directive, 'L' a national provision, others (A, B, C) a standard.
 INSERT INTO Norme (norUnicei, norEn, norIso, norNumero, norRevisione, norAnno, norCorrispondenza, norDescrizione, norTipoNorma, norTitolo, norOrdinamentoUno, norOrdinamentoDue, norOrdinamentoTre) VALUES
-('UNI', 'EN', 'ISO', '12100', '2010', '2010', 'ISO 12100:2010', 'Principi di progettazione per la sicurezza del macchinario e metodo per la valutazione e la riduzione del rischio.', 'A', 'Sicurezza del macchinario - Principi generali di progettazione - Valutazione del rischio e riduzione del rischio', 'UNI', '12100', '2010'),
-('UNI', 'EN', 'ISO', '13849-1', '2016', '2016', 'ISO 13849-1:2015', 'Requisiti per la progettazione delle parti dei sistemi di comando legate alla sicurezza.', 'B', 'Sicurezza del macchinario - Parti dei sistemi di comando legate alla sicurezza - Parte 1: Principi generali per la progettazione', 'UNI', '13849-1', '2016'),
-('UNI', 'EN', 'ISO', '14120', '2016', '2016', 'ISO 14120:2015', 'Requisiti per la progettazione e la costruzione dei ripari fissi e mobili.', 'B', 'Sicurezza del macchinario - Ripari - Requisiti generali per la progettazione e la costruzione di ripari fissi e mobili', 'UNI', '14120', '2016'),
-('', '', '', '2006/42/CE', '', '2006', '', 'Direttiva relativa alle macchine.', 'U', 'Direttiva 2006/42/CE relativa alle macchine', '', '2006/42/CE', ''),
-('', '', '', '2014/35/UE', '', '2014', '', 'Direttiva sul materiale elettrico destinato a essere adoperato entro taluni limiti di tensione.', 'U', 'Direttiva 2014/35/UE bassa tensione', '', '2014/35/UE', ''),
-('', '', '', 'D.Lgs. 17/2010', '', '2010', '', 'Recepimento italiano della direttiva macchine.', 'L', 'Decreto legislativo 27 gennaio 2010, n. 17', '', 'D.Lgs. 17/2010', ''),
-('', '', '', 'D.Lgs. 81/2008', '', '2008', '', 'Tutela della salute e della sicurezza nei luoghi di lavoro.', 'L', 'Decreto legislativo 9 aprile 2008, n. 81', '', 'D.Lgs. 81/2008', '');
+('UNI', 'EN', 'ISO', '12100', '2010', '2010', 'ISO 12100', 'Principi generali di progettazione per la sicurezza del macchinario e metodo per la valutazione e la riduzione del rischio.', 'A', 'Sicurezza del macchinario - Principi generali di progettazione - Valutazione del rischio e riduzione del rischio', '010', '12100', '2010'),
+('UNI', 'EN', 'ISO', '13849-1', '2016', '2016', 'ISO 13849-1', 'Requisiti di progettazione delle parti dei sistemi di comando legate alla sicurezza.', 'B', 'Sicurezza del macchinario - Parti dei sistemi di comando legate alla sicurezza - Parte 1: Principi generali per la progettazione', '020', '13849-1', '2016'),
+('UNI', 'EN', 'ISO', '14120', '2016', '2016', 'ISO 14120:2015', 'Requisiti per la progettazione e costruzione dei ripari fissi e mobili.', 'B', 'Sicurezza del macchinario - Ripari - Requisiti generali per la progettazione e la costruzione di ripari fissi e mobili', '030', '14120', '2016'),
+('', '', '', '2006/42/CE', '', '2006', '', 'Direttiva relativa alle macchine.', 'U', 'Direttiva 2006/42/CE relativa alle macchine', '110', '2006/42/CE', ''),
+('', '', '', '2014/35/UE', '', '2014', '', 'Direttiva sul materiale elettrico da usare entro taluni limiti di tensione.', 'U', 'Direttiva 2014/35/UE bassa tensione', '120', '2014/35/UE', ''),
+('', '', '', 'D.Lgs. 17/2010', '', '2010', '', 'Attuazione italiana della direttiva macchine.', 'L', 'Decreto legislativo n. 17 del 27 gennaio 2010', '210', 'D.Lgs. 17/2010', ''),
+('', '', '', 'D.Lgs. 81/2008', '', '2008', '', 'Tutela della salute e della sicurezza nei luoghi di lavoro.', 'L', 'Decreto legislativo n. 81 del 9 aprile 2008', '220', 'D.Lgs. 81/2008', '');
 
 -- npParagrafo '0' is the scope of the norm; the requirement views list the links with npParagrafo '0'.
 INSERT INTO NormeParagrafi (norUnicei, norEn, norIso, norNumero, norRevisione, npParagrafo, npScopo) VALUES
 ('UNI', 'EN', 'ISO', '12100', '2010', '0', 'Terminologia, principi e metodo per ottenere la sicurezza nella progettazione del macchinario.'),
-('UNI', 'EN', 'ISO', '12100', '2010', '6', 'Riduzione del rischio con il metodo in tre fasi: progettazione sicura, protezioni, informazioni per l''uso.'),
+('UNI', 'EN', 'ISO', '12100', '2010', '6', 'Riduzione del rischio con il metodo in tre passi: progettazione sicura, protezioni, informazioni per l''uso.'),
 ('UNI', 'EN', 'ISO', '13849-1', '2016', '0', 'Principi per la progettazione delle parti dei sistemi di comando che svolgono funzioni di sicurezza.'),
-('UNI', 'EN', 'ISO', '14120', '2016', '0', 'Requisiti generali per ripari destinati a proteggere le persone dai pericoli meccanici.'),
+('UNI', 'EN', 'ISO', '14120', '2016', '0', 'Requisiti generali per ripari destinati a proteggere le persone contro i pericoli meccanici.'),
 ('', '', '', '2006/42/CE', '', '0', 'Requisiti per l''immissione sul mercato delle macchine.'),
-('', '', '', '2014/35/UE', '', '0', 'Requisiti per il materiale elettrico in bassa tensione.'),
-('', '', '', 'D.Lgs. 17/2010', '', '0', 'Norme nazionali sull''immissione sul mercato delle macchine.'),
+('', '', '', '2014/35/UE', '', '0', 'Requisiti del materiale elettrico in bassa tensione.'),
+('', '', '', 'D.Lgs. 17/2010', '', '0', 'Norme nazionali per l''immissione nel mercato delle macchine.'),
 ('', '', '', 'D.Lgs. 81/2008', '', '0', 'Obblighi di sicurezza nei luoghi di lavoro.');
 
 INSERT INTO NormeParagrafi_RequisitiValutativi (norUnicei, norEn, norIso, norNumero, norRevisione, npParagrafo, sezNumero, cvNumero, rvNumero) VALUES
@@ -165,7 +167,7 @@ INSERT INTO NormeParagrafi_RequisitiCompilativi (norUnicei, norEn, norIso, norNu
 
 -- Module variables: PAR_SILPL lists the commas whose risk analysis offers the SIL/PL graph;
 -- the XB... rows are the WordprocessingML fragments the print jobs (FrmStampa*) join together.
-INSERT INTO Variabili (varVariabile, varValore) VALUES ('PAR_SILPL', '1.2.1-1,1.3.7-1');
+INSERT INTO Variabili (varVariabile, varValore) VALUES ('PAR_SILPL', '1.1.2-1,1.2.1-1,1.3.7-1');
 INSERT INTO Variabili (varVariabile, varValore) VALUES
 ('XBAC_Coda', '</w:body></w:wordDocument>'),
 ('XBAC_Copertina_Immagine', '<w:p><w:r><w:rPr><w:rFonts w:ascii="Arial" w:h-ansi="Arial"/><w:b/></w:rPr><w:t>Copertina</w:t></w:r></w:p><w:p><w:r><w:t>#COPTIPO#</w:t></w:r></w:p><w:p><w:r><w:t>#COPIMPIANTO#</w:t></w:r></w:p><w:p><w:r><w:t>#COPCOSTRUTTORE#</w:t></w:r></w:p><w:p>#COPIMMAGINE#</w:p><w:p><w:r><w:br w:type="page"/></w:r></w:p>'),

@@ -44,13 +44,10 @@ Namespace Infragistics.Win.UltraWinTabControl
             End Set
         End Property
 
-        Public Property SelectedTab() As UltraTab
+        Public ReadOnly Property SelectedTab() As UltraTab
             Get
                 Return _selected
             End Get
-            Set(ByVal value As UltraTab)
-                SelectTab(value)
-            End Set
         End Property
 
         Public Property UseOsThemes() As DefaultableBoolean
@@ -339,12 +336,11 @@ Namespace Infragistics.Win.UltraWinTabControl
             Next
         End Sub
 
-        Public Function Add(ByVal tab As UltraTab) As UltraTab
+        Private Sub Add(ByVal tab As UltraTab)
             _list.Add(tab)
             tab.Owner = _owner
             _owner.OnTabChanged(tab)
-            Return tab
-        End Function
+        End Sub
 
         Friend Function IndexOf(ByVal tab As UltraTab) As Integer
             Return _list.IndexOf(tab)

@@ -11,8 +11,11 @@
 '   the data reader (values and GetFieldType). A schema may declare INT or INTEGER alike; DirectCast(..., Int32)
 '   on a reader value works with either.
 ' - Yes/No columns: declare them YESNO, BOOLEAN or BIT so SQLite hands back Boolean (1 and -1 are True).
-' - Auto-numbered ids: in a schema written for sqlite3 declare them "INTEGER PRIMARY KEY AUTOINCREMENT";
-'   the stand-in turns the program's own "COUNTER" in CREATE TABLE into that.
+' - Yes/No parameters are stored as Jet stores them: -1 for True, 0 for False.
+' - Auto-numbered ids (the ids the INSERTs leave out, read back with SELECT @@IDENTITY): declare them exactly
+'   "INTEGER PRIMARY KEY AUTOINCREMENT" in a schema written for sqlite3 ("INT PRIMARY KEY" numbers nothing;
+'   AUTOINCREMENT, like Jet's counter, never hands out a deleted id again). The stand-in turns the program's own
+'   "COUNTER" in CREATE TABLE into that.
 ' - Text comparison and ORDER BY are case-sensitive in SQLite (Jet's are not): declare key and code columns
 '   with COLLATE NOCASE where the data's case may differ.
 ' - SQL the program sends that SQLite does not take is rewritten (JetToSqlite.Rewrite): SELECT @@IDENTITY,

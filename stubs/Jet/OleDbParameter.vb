@@ -183,15 +183,20 @@ Namespace Global.System.Data.OleDb
             Return _parameterName
         End Function
 
-        ' The value handed to SQLite: DBNull for none, otherwise converted to the declared type.
+        ' The value handed to SQLite: DBNull for none, otherwise converted to the declared type; a Yes/No value is
+        ' stored as Jet stores it, -1 for True and 0 for False.
         Friend Function BoundValue() As Object
             If _value Is Nothing OrElse TypeOf _value Is DBNull Then Return DBNull.Value
-            If Not _typeSet Then Return _value
-            Select Case _oleDbType
-                Case OleDbType.Integer : Return Convert.ToInt32(_value, Globalization.CultureInfo.InvariantCulture)
-                Case OleDbType.Boolean : Return Convert.ToBoolean(_value, Globalization.CultureInfo.InvariantCulture)
-                Case Else : Return Convert.ToString(_value, Globalization.CultureInfo.InvariantCulture)
-            End Select
+            Dim result As Object = _value
+            If _typeSet Then
+                Select Case _oleDbType
+                    Case OleDbType.Integer : result = Convert.ToInt32(_value, Globalization.CultureInfo.InvariantCulture)
+                    Case OleDbType.Boolean : result = Convert.ToBoolean(_value, Globalization.CultureInfo.InvariantCulture)
+                    Case Else : result = Convert.ToString(_value, Globalization.CultureInfo.InvariantCulture)
+                End Select
+            End If
+            If TypeOf result Is Boolean Then Return If(DirectCast(result, Boolean), -1, 0)
+            Return result
         End Function
 
         Private Shared Function InferType(ByVal value As Object) As OleDbType
