@@ -1,0 +1,27 @@
+''' <summary>The program's start: defaults, licence check, modules, main window.</summary>
+Public Class AvvioTests
+
+    <Fact>
+    Public Sub AvvioTrovaIlModuloAccantoAlProgrammaEApreLaFinestraPrincipale()
+        Dim frm As frmMain = Programma.Avvia()
+
+        Assert.Equal(Path.Combine(ClassMain.AppDefault.pathApp, "DirMod"), ClassMain.AppDefault.pathModuliValutativi.Replace("\", Path.DirectorySeparatorChar))
+        Assert.Equal("Demo", ClassMain.AppRegistrazione.regModalita)
+        Assert.Equal(1, ClassMain.Moduli.Count)
+        Assert.Equal("VF5", ClassMain.ModuloValido.software)
+        Assert.True(frm.Visible)
+        Assert.NotNull(frm.UltraToolbarsManagerMain.Tools("mnuNuovo"))
+        Assert.Equal("fascicolo", frm.utcMain.Tabs(6).Key)
+    End Sub
+
+    <Fact>
+    Public Sub UnaFunzioneRiservataMostraIlMessaggioDemo()
+        Programma.Avvia()
+        Dim risultato As Boolean
+        Dim visti = Programma.ConDialoghi(Sub() risultato = ClassMain.IsVersioneDemoConMessaggio())
+
+        Assert.True(risultato)
+        Assert.Contains(visti, Function(t) t.Contains("Funzione non disponibile in Versione Demo"))
+    End Sub
+
+End Class

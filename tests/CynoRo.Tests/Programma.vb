@@ -1,0 +1,135 @@
+Imports System.Reflection
+
+' The program keeps its state in ClassMain's shared fields: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program as ClassMain.main does (defaults, registry preferences, licence check, modules,
+''' main window), without the splash and the message loop, and answers the dialogs it opens.
+''' </summary>
+Friend Module Programma
+
+    Private inizializzato As Boolean
+    Private finestra As frmMain
+
+    ''' <summary>Calls a member of ClassMain by name, private ones included.</summary>
+    Friend Function Chiama(ByVal nome As String, ByVal ParamArray argomenti() As Object) As Object
+        Dim metodo As MethodInfo = GetType(ClassMain).GetMethod(nome, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static)
+        Try
+            Return metodo.Invoke(Nothing, argomenti)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
+    ''' <summary>Calls a member of an object by name, private ones included (a form's handlers).</summary>
+    Friend Function ChiamaSu(ByVal oggetto As Object, ByVal nome As String, ByVal ParamArray argomenti() As Object) As Object
+        Dim metodo As MethodInfo = oggetto.GetType().GetMethod(nome, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+        Try
+            Return metodo.Invoke(oggetto, argomenti)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
+    ''' <summary>The start of ClassMain.main up to Application.Run: a new main window, shown.</summary>
+    Friend Function Avvia() As frmMain
+        If finestra IsNot Nothing Then
+            finestra.Dispose()
+            finestra = Nothing
+        End If
+        If Not inizializzato Then
+            Chiama("Inizializzazione")
+            Chiama("SetDefault")
+            ClassMain.CaricaPersonalizzazioni()
+            ClassMain.ImpostazioniRegistrazioneSoftware()
+            If ClassMain.AppRegistrazione.regModalita = "Demo" Then ClassMain.ResetPersonalizzazioni()
+            ClassMain.AppErrore.numero = 0
+            ClassMain.AppErrore.descrizione = ""
+            Chiama("CaricaModuliValutativi")
+            inizializzato = True
+        End If
+        finestra = New frmMain()
+        ClassMain.refMainForm = finestra
+        ClassMain.CreaTabellaCodificaXML()
+        ClassMain.CaricaDocumentazione()
+        ClassMain.AssegnaDefaultFontColore()
+        ClassMain.ImpostaPreferenzaFormMain()
+        finestra.Show()
+        Application.DoEvents()
+        Return finestra
+    End Function
+
+    ''' <summary>A new empty document made as ClassMain.NuovoModuloSalvataggio makes it once its dialog has
+    ''' given the name, opened as the program opens a file named at its start.</summary>
+    Friend Function NuovoDocumento(ByVal frm As frmMain) As String
+        Dim documento As String = Path.Combine(CartellaTemporanea(), "prova.vf5")
+        File.Copy(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, documento, True)
+        ClassMain.CreaCartellaDS(documento)
+        ClassMain.InserisciDatiModuloSalvataggio(documento)
+        Apri(frm, documento)
+        Return documento
+    End Function
+
+    ''' <summary>Opens a document by the path the start hands on (AppStato.fileavvioparametronuovo), as
+    ''' frmMain's Open does after its dialog.</summary>
+    Friend Sub Apri(ByVal frm As frmMain, ByVal documento As String)
+        ClassMain.AppStato.fileavvioparametronuovo = documento
+        ChiamaSu(frm, "ApriFileDocumentoRecente", documento)
+        Application.DoEvents()
+    End Sub
+
+    Friend Function CartellaTemporanea() As String
+        Dim cartella As String = Path.Combine(Path.GetTempPath(), "cynoro-test-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cartella)
+        Return cartella
+    End Function
+
+    ''' <summary>
+    ''' Runs an action that opens modal windows (message boxes, the program's dialogs). Each window
+    ''' that appears is handed to the answer, which fills it and closes it; without an answer it is
+    ''' closed as Cancel. Returns the titles and texts seen, message box texts included.
+    ''' </summary>
+    Friend Function ConDialoghi(ByVal azione As Action, Optional ByVal risposta As Action(Of Form) = Nothing) As List(Of String)
+        Dim visti As New List(Of String)
+        Dim giaAperte As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            giaAperte.Add(f)
+        Next
+        Dim gestite As New List(Of Form)
+        Dim timer As New Timer()
+        timer.Interval = 150
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If giaAperte.Contains(f) OrElse gestite.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
+                                       gestite.Add(f)
+                                       visti.Add(TestoFinestra(f))
+                                       If risposta IsNot Nothing Then
+                                           risposta(f)
+                                       End If
+                                       If f.Visible AndAlso Not f.IsDisposed Then
+                                           f.DialogResult = If(f.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            azione()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Application.DoEvents()
+        Return visti
+    End Function
+
+    ''' <summary>A window's title and text: a message box's message, or a form's name.</summary>
+    Friend Function TestoFinestra(ByVal f As Form) As String
+        Dim campo As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If campo IsNot Nothing Then
+            Return f.Text & ": " & CStr(campo.GetValue(f))
+        End If
+        Return f.Name & ": " & f.Text
+    End Function
+
+End Module
