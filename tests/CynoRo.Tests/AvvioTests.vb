@@ -15,12 +15,10 @@ Public Class AvvioTests
     End Sub
 
     <Fact>
-    Public Sub UnaFunzioneRiservataMostraIlMessaggioDemo()
-        Programma.Avvia()
-        Dim risultato As Boolean
-        Dim visti = Programma.ConDialoghi(Sub() risultato = ClassMain.IsVersioneDemoConMessaggio())
+    Public Sub UnaFunzioneRiservataDalMenuMostraIlMessaggioDemo()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuDocumentiRecenti"))
 
-        Assert.True(risultato)
         Assert.Contains(visti, Function(t) t.Contains("Funzione non disponibile in Versione Demo"))
     End Sub
 

@@ -79,6 +79,13 @@ Friend Module Programma
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A click on a tool of the main window's menus and tool bar: its ToolClick handler runs with the tool.</summary>
+    Friend Sub Clicca(ByVal frm As frmMain, ByVal chiave As String)
+        Dim strumento = frm.UltraToolbarsManagerMain.Tools(chiave)
+        ChiamaSu(frm, "UltraToolbarsManagerMain_ToolClick", frm.UltraToolbarsManagerMain, New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(strumento))
+        Application.DoEvents()
+    End Sub
+
     Friend Function CartellaTemporanea() As String
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "cynoro-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
