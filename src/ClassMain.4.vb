@@ -631,10 +631,10 @@ Partial Public Class ClassMain
                     'chiede ritorno nome file con estensione
                     errore = 1
 
-                    ' Only backslash is treated as a separator. A value without a backslash
+                    ' Backslash and slash are both separators. A value without either
                     ' returns "" for every tipoRitorno.
-                    If fileSelezionato.LastIndexOf("\") > -1 Then
-                        ris = fileSelezionato.Substring(fileSelezionato.LastIndexOf("\") + 1)
+                    If fileSelezionato.LastIndexOfAny("\/".ToCharArray()) > -1 Then
+                        ris = fileSelezionato.Substring(fileSelezionato.LastIndexOfAny("\/".ToCharArray()) + 1)
                     End If
                 End If
             End If
@@ -644,8 +644,8 @@ Partial Public Class ClassMain
                     'chiede ritorno nome file senza estensione
                     errore = 1
 
-                    If fileSelezionato.LastIndexOf("\") > -1 Then
-                        ris = fileSelezionato.Substring(fileSelezionato.LastIndexOf("\") + 1)
+                    If fileSelezionato.LastIndexOfAny("\/".ToCharArray()) > -1 Then
+                        ris = fileSelezionato.Substring(fileSelezionato.LastIndexOfAny("\/".ToCharArray()) + 1)
                     End If
 
                     If ris <> "" Then
@@ -661,8 +661,8 @@ Partial Public Class ClassMain
                     'chiede ritorno percorso
                     errore = 1
 
-                    If fileSelezionato.LastIndexOf("\") > -1 Then
-                        ris = fileSelezionato.Substring(0, fileSelezionato.LastIndexOf("\"))
+                    If fileSelezionato.LastIndexOfAny("\/".ToCharArray()) > -1 Then
+                        ris = fileSelezionato.Substring(0, fileSelezionato.LastIndexOfAny("\/".ToCharArray()))
                     End If
                 End If
             End If
@@ -672,8 +672,8 @@ Partial Public Class ClassMain
                     'chiede ritorno estensione
                     errore = 1
 
-                    If fileSelezionato.LastIndexOf("\") > -1 Then
-                        ris = fileSelezionato.Substring(fileSelezionato.LastIndexOf("\") + 1)
+                    If fileSelezionato.LastIndexOfAny("\/".ToCharArray()) > -1 Then
+                        ris = fileSelezionato.Substring(fileSelezionato.LastIndexOfAny("\/".ToCharArray()) + 1)
                     End If
 
                     If ris <> "" Then
@@ -702,15 +702,15 @@ Partial Public Class ClassMain
 
         Try
 
-            ' percorso takes precedence over percorsods. Both are joined with "\", so they
-            ' should not end with a backslash; see RimuoviBarraFinalePercorsi.
-            If System.IO.File.Exists(percorso + "\" + file) Then
-                ris = percorso + "\" + file
+            ' percorso takes precedence over percorsods. Both are joined with the path separator,
+            ' so they should not end with one; see RimuoviBarraFinalePercorsi.
+            If System.IO.File.Exists(percorso + System.IO.Path.DirectorySeparatorChar + file) Then
+                ris = percorso + System.IO.Path.DirectorySeparatorChar + file
             End If
 
             If ris = "" Then
-                If System.IO.File.Exists(percorsods + "\" + file) Then
-                    ris = percorsods + "\" + file
+                If System.IO.File.Exists(percorsods + System.IO.Path.DirectorySeparatorChar + file) Then
+                    ris = percorsods + System.IO.Path.DirectorySeparatorChar + file
                 End If
             End If
 

@@ -1036,15 +1036,15 @@ Partial Public Class ClassMain
             TabellaCodificaXML = New ArrayList()
 
             itemTb = New StrCodificaXML
-            itemTb.strInput = "<"
-            itemTb.strTemp = ""
-            itemTb.strOutput = "&lt;"
-            TabellaCodificaXML.Add(itemTb)
-
-            itemTb = New StrCodificaXML
             itemTb.strInput = "&"
             itemTb.strTemp = ""
             itemTb.strOutput = "&amp;"
+            TabellaCodificaXML.Add(itemTb)
+
+            itemTb = New StrCodificaXML
+            itemTb.strInput = "<"
+            itemTb.strTemp = ""
+            itemTb.strOutput = "&lt;"
             TabellaCodificaXML.Add(itemTb)
 
             itemTb = New StrCodificaXML

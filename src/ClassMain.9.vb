@@ -454,7 +454,7 @@ Partial Public Class ClassMain
         Try
             ' The result is True only if the file loads as an image. Size limits are not checked
             ' here, and dimensione is not assigned.
-            Dim img As Image = Image.FromFile(FileName)
+            Dim img As Image = Image.FromFile(FileName.Replace("\"c, IO.Path.DirectorySeparatorChar))
             result = True
         Catch ex As Exception
             result = False

@@ -92,7 +92,6 @@ Partial Class FrmCollegamentiFiles
         'btnCompatibilitaFiles
         '
         Me.btnCompatibilitaFiles.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnCompatibilitaFiles.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCompatibilitaFiles.Location = New System.Drawing.Point(160, 12)
         Me.btnCompatibilitaFiles.Name = "btnCompatibilitaFiles"
         Me.btnCompatibilitaFiles.Size = New System.Drawing.Size(216, 24)

@@ -97,9 +97,6 @@ Public Class FrmCollegamentiFiles
 
     Private Sub btnCompatibilitaFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompatibilitaFiles.Click
 
-        ' Set before the prompt so the dialog stays open whether the user answers Yes or No.
-        Me.flagannullachiusuraform = True
-
         Dim mio As MessageBoxButtons
         mio = MessageBoxButtons.YesNo
         Dim f As DialogResult = MessageBox.Show(Me, "Questa operazione potrebbe richiedere qualche minuto per essere completata, procedere con l'operazione?", ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, mio, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)

@@ -2003,7 +2003,7 @@ Public Class FrmImportaVersionePrecedente
                     ' with a newline and the split below leaves a trailing empty string, which
                     ' every reader of the array skips.
                     If w <> arFileAnalisi.Length - 1 Then
-                        codifica += Environment.NewLine
+                        codifica += vbCrLf
                     End If
                 End If
             Next w
@@ -2056,7 +2056,7 @@ Public Class FrmImportaVersionePrecedente
                 If arFileFascicolo(w) <> "" Then
                     codifica += arFileFascicolo(w)
                     If w <> arFileFascicolo.Length - 1 Then
-                        codifica += Environment.NewLine
+                        codifica += vbCrLf
                     End If
                 End If
             Next w

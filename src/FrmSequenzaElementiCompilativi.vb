@@ -53,8 +53,8 @@ Public Class FrmSequenzaElementiCompilativi
             Exit Sub
         ElseIf True Then
 
-            ' Every close that is not cancelled saves the current answer. Avanti and Indietro have
-            ' already saved, and their close is cancelled above, so they never save twice.
+            ' Every close that is not cancelled saves the current answer. Avanti and Indietro save
+            ' on their own and do not close the dialog.
             SalvaElementoCompilativo()
 
         End If
@@ -85,17 +85,12 @@ Public Class FrmSequenzaElementiCompilativi
 
     Private Sub btnAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAvanti.Click
 
-        flagannullachiusuraform = True
-        ' Avanti carries DialogResult Cancel, so the click also starts closing the dialog. This
-        ' flag makes Closing cancel that one close and keep the dialog open.
         GestioneAvanti()
 
     End Sub
 
     Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro.Click
 
-        flagannullachiusuraform = True
-        ' Set for the same reason as Avanti: Indietro also carries DialogResult Cancel.
         GestioneIndietro()
 
     End Sub

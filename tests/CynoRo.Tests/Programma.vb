@@ -106,17 +106,19 @@ Friend Module Programma
         Dim gestite As New List(Of Form)
         Dim timer As New Timer()
         timer.Interval = 150
+        ' Each answer is posted to its window, so that a window opened from inside an answer is answered too.
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If giaAperte.Contains(f) OrElse gestite.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
                                        gestite.Add(f)
                                        visti.Add(TestoFinestra(f))
-                                       If risposta IsNot Nothing Then
-                                           risposta(f)
-                                       End If
-                                       If f.Visible AndAlso Not f.IsDisposed Then
-                                           f.DialogResult = If(f.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
-                                       End If
+                                       Dim finestra As Form = f
+                                       finestra.BeginInvoke(New MethodInvoker(Sub()
+                                                                                  If risposta IsNot Nothing Then risposta(finestra)
+                                                                                  If finestra.Visible AndAlso Not finestra.IsDisposed AndAlso finestra.DialogResult = DialogResult.None Then
+                                                                                      finestra.DialogResult = If(finestra.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
+                                                                                  End If
+                                                                              End Sub))
                                    Next
                                End Sub
         timer.Start()

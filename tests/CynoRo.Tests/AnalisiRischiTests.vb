@@ -1,0 +1,567 @@
+Imports System.Reflection
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>The risk analysis tabs of a comma: summary, guided assessment, evaluation rows, comments, images, aids, risk items.</summary>
+Public Class AnalisiRischiTests
+
+    Private Const Comma As String = "1.1.2-1"
+
+    Private documento As String
+
+    ''' <summary>A new document, the comma selected in the tree and the "analisi" tab on the given inner tab.</summary>
+    Private Function ApriScheda(ByVal scheda As String) As frmMain
+        Dim frm As frmMain = Programma.Avvia()
+        documento = Programma.NuovoDocumento(frm)
+        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM," & Comma & ",")
+        Application.DoEvents()
+        frm.utcMain.Tabs("analisi").Selected = True
+        frm.utcAnalisiRischi.Tabs(scheda).Selected = True
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    Private Shared Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
+        For Each n As TreeNode In nodi
+            If CStr(n.Tag).StartsWith(inizio) Then Return n
+            Dim trovato As TreeNode = Nodo(n.Nodes, inizio)
+            If trovato IsNot Nothing Then Return trovato
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>A click on the button of a tab tool bar that carries the tag: the tool bar raises ButtonClick.</summary>
+    Private Shared Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
+        Dim bottone As ToolBarButton = barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
+        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, {New ToolBarButtonClickEventArgs(bottone)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Rows of the document file.</summary>
+    Private Function Righe(ByVal sql As String) As DataTable
+        Dim tabella As New DataTable()
+        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
+            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, conn)
+                da.Fill(tabella)
+            End Using
+        End Using
+        Return tabella
+    End Function
+
+    Private Shared Function Controllo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
+        Return CType(f.Controls.Find(nome, True)(0), T)
+    End Function
+
+    Private Shared Function Campo(ByVal oggetto As Object, ByVal nome As String) As Object
+        Return oggetto.GetType().GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oggetto)
+    End Function
+
+    Private Shared Sub Clic(ByVal f As Control, ByVal nome As String)
+        Controllo(Of Button)(f, nome).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Testi(ByVal lista As ListView) As String()
+        Return lista.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+    End Function
+
+    ''' <summary>The answer to a question box: Yes (the program's confirmations default to No).</summary>
+    Private Shared Sub Si(ByVal f As Form)
+        If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
+    End Sub
+
+    ' ---------------------------------------------------------------- Summary
+
+    <Fact>
+    Public Sub RiepilogoStatoRisultatoForzatoEdEsclusioneSalvatiEMostrati()
+        Dim frm As frmMain = ApriScheda("riepilogo")
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiRiepilogo, "btnModificaArRiepilogo"),
+                              Sub(f)
+                                  Controllo(Of UltraCombo)(f, "cboStato").Value = 2
+                                  Controllo(Of CheckBox)(f, "chkForzaRisultato").Checked = True
+                                  Controllo(Of UltraCombo)(f, "cboRisultato").Value = 3
+                                  Controllo(Of CheckBox)(f, "chkEscludiCommentiValutazioneAssistita").Checked = True
+                                  Clic(f, "btnOk")
+                              End Sub)
+
+        Dim voci = frm.lsvRiepilogoAr.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.ImageIndex).ToArray()
+        Assert.Equal({"Stato: Da Completare|2", "Risultato: Non Conforme|5", "Tipo Valutazione: Utente|6",
+                      "Commenti Valutazione Assistita esclusi dalla stampa|6", "|6", "Valutazione Assistita|8", "Stato: Non Eseguita|6"}, voci)
+        Dim r = Righe("SELECT arrStato, arrRisultato, arrForzatura, arrEsclusioneVA FROM ArRiepilogo WHERE comCodice = '" & Comma & "'")
+        Assert.Equal({2L, 3L, 1L, 1L}, r.Rows(0).ItemArray.Select(Function(v) CLng(v)).ToArray())
+    End Sub
+
+    ' ---------------------------------------------------------------- Guided assessment
+
+    ''' <summary>Runs the guided assessment from its button; each step is answered by the given action on the wizard.</summary>
+    Private Shared Function Assistita(ByVal frm As frmMain, ByVal passi As Action(Of Form)) As List(Of String)
+        Return Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiRiepilogo, "btnValutazioneAssistitaArRiepilogo"),
+                                     Sub(f)
+                                         If f.GetType().Name = "MessageBoxForm" Then
+                                             Si(f)
+                                         Else
+                                             passi(f)
+                                         End If
+                                     End Sub)
+    End Function
+
+    ''' <summary>Ticks the answers (rmId) of the multiple element in row "elemento" of the wizard's grid.</summary>
+    Private Shared Sub Spunta(ByVal f As Form, ByVal elemento As Integer, ByVal ParamArray risposte() As Integer)
+        Dim elementi = Controllo(Of UltraGrid)(f, "grdElementiMultipli")
+        For i As Integer = 0 To elementi.Rows.Count - 1
+            elementi.Rows(i).Selected = (i = elemento)
+        Next
+        Programma.ChiamaSu(f, "AggiornaGrigliaRisposteMultiple")
+        Dim grd = Controllo(Of UltraGrid)(f, "grdRisposteMultiple")
+        For i As Integer = 0 To grd.Rows.Count - 1
+            If risposte.Contains(CInt(grd.Rows(i).Cells("rmId").Value)) Then grd.Rows(i).Cells("varStato").Value = True
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ValutazioneAssistitaPercorsoCompletoSalvaSequenzaRisposteERisultato()
+        Dim frm As frmMain = ApriScheda("riepilogo")
+        Dim domande As New List(Of String)
+        Assistita(frm, Sub(f)
+                           Dim tab = Controllo(Of Infragistics.Win.UltraWinTabControl.UltraTabControl)(f, "utcValutazioneAssistita")
+                           ' Step 1, yes/no: yes leads to step 2.
+                           domande.Add(tab.Tabs("singola").Text)
+                           Controllo(Of CheckBox)(f, "chkSi").Checked = True
+                           Clic(f, "btnAvanti")
+                           ' Step 2, multiple answers: "1" is an accepted set of the first element.
+                           domande.Add(tab.Tabs("multipla").Text & If(tab.Tabs("multipla").Visible, " M", ""))
+                           Spunta(f, 0, 1)
+                           Clic(f, "btnAvanti")
+                           ' Step 3, then back to step 2 and forward again: the sequence keeps one record per step.
+                           domande.Add(tab.Tabs("singola").Text)
+                           Clic(f, "btnIndietro")
+                           domande.Add(tab.Tabs("multipla").Text)
+                           Clic(f, "btnAvanti")
+                           Controllo(Of CheckBox)(f, "chkSi").Checked = True
+                           Clic(f, "btnAvanti")
+                       End Sub)
+
+        Assert.Equal({"Domanda 1", "Domanda 2 M", "Domanda 3", "Domanda 2"}, domande)
+        Dim va = Righe("SELECT araStato, araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Assert.Equal(1L, CLng(va.Rows(0)("araStato")))
+        Assert.Equal(2L, CLng(va.Rows(0)("araRisultato")))
+        Assert.Contains("-Schermi fissi", CStr(va.Rows(0)("araCO")))
+        Assert.Contains("Gli utilizzatori risultano informati dei rischi residui.", CStr(va.Rows(0)("araCO")))
+        Assert.Equal("", CStr(va.Rows(0)("araNC")))
+        Dim seq = Righe("SELECT vasNumero, evId FROM ArVASequenza WHERE comCodice = '" & Comma & "' ORDER BY vasNumero")
+        Assert.Equal({"1:1", "2:2", "3:3"}, seq.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString).ToArray())
+        Dim el = Righe("SELECT evId, vaeRisultato FROM ArVAElementi WHERE comCodice = '" & Comma & "' ORDER BY evId")
+        Assert.Equal({"1:1", "2:1", "3:1"}, el.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString).ToArray())
+        Dim ri = Righe("SELECT emId, rmId, varStato FROM ArVARisposte WHERE comCodice = '" & Comma & "'")
+        Assert.Equal({"1:1:1"}, ri.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString & ":" & r(2).ToString).ToArray())
+        Assert.Contains("Stato: Eseguita", Testi(frm.lsvRiepilogoAr))
+        Assert.Contains("Risultato: Conforme", Testi(frm.lsvRiepilogoAr))
+    End Sub
+
+    <Fact>
+    Public Sub ValutazioneAssistitaRisultatoPrendeLaSogliaPiuGraveEIRisultatiNonAccettati()
+        ' Yes at step 1 (no result), answers 1 and 3 together are no accepted set (not compliant),
+        ' step 3 yes (compliant): the total is the gravest, "Non Conforme".
+        Dim frm As frmMain = ApriScheda("riepilogo")
+        Assistita(frm, Sub(f)
+                           Controllo(Of CheckBox)(f, "chkSi").Checked = True
+                           Clic(f, "btnAvanti")
+                           Spunta(f, 0, 1, 3)
+                           Spunta(f, 1, 4, 5)
+                           Clic(f, "btnAvanti")
+                           Controllo(Of CheckBox)(f, "chkSi").Checked = True
+                           Clic(f, "btnAvanti")
+                       End Sub)
+
+        Dim va = Righe("SELECT araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Assert.Equal(3L, CLng(va.Rows(0)("araRisultato")))
+        Assert.StartsWith("Le misure di protezione adottate non sono sufficienti:", CStr(va.Rows(0)("araNC")))
+        Assert.Contains("-Nessun riparo", CStr(va.Rows(0)("araNC")))
+        Assert.Contains("-Libretto d'uso", CStr(va.Rows(0)("araCO")))
+        Dim el = Righe("SELECT vaeRisultato FROM ArVAElementi WHERE comCodice = '" & Comma & "' AND evId = 2")
+        Assert.Equal(2L, CLng(el.Rows(0)(0)))
+        Assert.Contains("Risultato: Non Conforme", Testi(frm.lsvRiepilogoAr))
+    End Sub
+
+    <Fact>
+    Public Sub ValutazioneAssistitaSenzaRispostaAvvisaESalvaOAzzeraRiscrivonoIlComma()
+        Dim frm As frmMain = ApriScheda("riepilogo")
+        ' A multiple question with nothing ticked: the program's message, the wizard stays on step 2.
+        ' Then "Salva" stops the assessment: state "Da Completare", no result, no sequence.
+        Dim visti = Assistita(frm, Sub(f)
+                                       Controllo(Of CheckBox)(f, "chkNo").Checked = False
+                                       Controllo(Of CheckBox)(f, "chkSi").Checked = True
+                                       Clic(f, "btnAvanti")
+                                       Clic(f, "btnAvanti")
+                                       Clic(f, "btnSalva")
+                                   End Sub)
+        Assert.Contains(visti, Function(t) t.Contains("Per proseguire è necessario rispondere ad almeno un quesito."))
+        Dim va = Righe("SELECT araStato, araRisultato FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Assert.Equal({2L, 0L}, va.Rows(0).ItemArray.Select(Function(v) CLng(v)).ToArray())
+        Assert.Contains("Stato: Da Completare", Testi(frm.lsvRiepilogoAr))
+        Assert.Equal(1L, CLng(Righe("SELECT COUNT(*) FROM ArVAElementi WHERE comCodice = '" & Comma & "'").Rows(0)(0)))
+
+        ' The stored answer comes back on the next run; "Azzera" then empties the four tables.
+        Dim ripresa As Boolean
+        Assistita(frm, Sub(f)
+                           ripresa = Controllo(Of CheckBox)(f, "chkSi").Checked
+                           Clic(f, "btnAzzera")
+                       End Sub)
+        Assert.True(ripresa)
+        For Each tabella In {"ArValutazioneAssistita", "ArVAElementi", "ArVARisposte", "ArVASequenza"}
+            Assert.Equal(0L, CLng(Righe("SELECT COUNT(*) FROM " & tabella).Rows(0)(0)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ValutazioneAssistitaSuUnFileNonMiscellaneoMostraIlMessaggio()
+        Dim frm As frmMain = ApriScheda("riepilogo")
+        ClassMain.ImpostaTipologiaFile("G")
+        Dim visti = Assistita(frm, Sub(f) Assert.True(False, "wizard opened"))
+        Assert.Equal(1, visti.Count)
+        Assert.Contains("La Valutazione Assistita non è disponibile per questa tipologia di file", visti(0))
+        Assert.Equal("G", CStr(Righe("SELECT varValore FROM Variabili WHERE varVariabile = 'TipologiaFile'").Rows(0)(0)))
+    End Sub
+
+    ' ---------------------------------------------------------------- Evaluation rows
+
+    <Fact>
+    Public Sub ValutazioneNuovaModificataEliminata()
+        Dim frm As frmMain = ApriScheda("valutazione")
+        For Each testo In {"Primo", "Secondo"}
+            Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
+                                  Sub(f)
+                                      Controllo(Of TextBox)(f, "txtNonConformita").Text = testo & " NC"
+                                      Controllo(Of TextBox)(f, "txtConformita").Text = testo & " CO"
+                                      Controllo(Of TextBox)(f, "txtNonApplicabilita").Text = testo & " NA"
+                                      Clic(f, "btnOk")
+                                  End Sub)
+        Next
+        Assert.Equal(2, frm.grdValutazioneAr.Rows.Count)
+        Assert.Equal("Secondo CO", CStr(frm.grdValutazioneAr.ActiveRow.Cells("arvCO").Value))
+
+        ' A mistake the form checks: an order that is not a number.
+        frm.grdValutazioneAr.ActiveRow = frm.grdValutazioneAr.Rows(0)
+        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnModificaArValutazione"),
+                                          Sub(f)
+                                              If f.GetType().Name = "MessageBoxForm" Then Return
+                                              Controllo(Of TextBox)(f, "txtOrdine").Text = "dieci"
+                                              Clic(f, "btnOk")
+                                              Controllo(Of TextBox)(f, "txtOrdine").Text = "5"
+                                              Controllo(Of TextBox)(f, "txtConformita").Text = "Cambiato"
+                                              Clic(f, "btnOk")
+                                          End Sub)
+        Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
+        Dim r = Righe("SELECT arvOrdine, arvCO, arvNC, arvNA FROM ArValutazione WHERE comCodice = '" & Comma & "' ORDER BY arvOrdine")
+        Assert.Equal({"5|Cambiato|Primo NC|Primo NA", "20|Secondo CO|Secondo NC|Secondo NA"},
+                     r.Rows.Cast(Of DataRow)().Select(Function(x) String.Join("|", x.ItemArray)).ToArray())
+
+        frm.grdValutazioneAr.ActiveRow = frm.grdValutazioneAr.Rows(1)
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnEliminaArValutazione"), AddressOf Si)
+        Assert.Equal(1, frm.grdValutazioneAr.Rows.Count)
+        Assert.Equal(1L, CLng(Righe("SELECT COUNT(*) FROM ArValutazione").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub ValutazioneCopiaTuttoEIncollaTuttoPassanoPerGliAppunti()
+        Dim frm As frmMain = ApriScheda("valutazione")
+        Dim incollaAttivo As Boolean
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
+                              Sub(f)
+                                  Controllo(Of TextBox)(f, "txtNonConformita").Text = "riga 1" & Environment.NewLine & "riga 2"
+                                  Controllo(Of TextBox)(f, "txtConformita").Text = "vedi #DSVF3A"
+                                  Controllo(Of TextBox)(f, "txtNonApplicabilita").Text = "NA"
+                                  Clic(f, "btnCopiaTutto")
+                                  incollaAttivo = Controllo(Of Button)(f, "btnIncollaTutto").Enabled
+                                  Clic(f, "btnAnnulla")
+                              End Sub)
+        Dim nl = Environment.NewLine
+        Assert.Equal("#DSVF3A" & nl & "riga 1" & nl & "riga 2" & nl & "#DSVF3A" & nl & "vedi  #DSVF3A" & nl & "#DSVF3A" & nl & "NA", Clipboard.GetText())
+        Assert.True(incollaAttivo)
+
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
+                              Sub(f)
+                                  If f.GetType().Name = "MessageBoxForm" Then
+                                      Si(f)
+                                      Return
+                                  End If
+                                  Clic(f, "btnIncollaTutto")
+                                  Clic(f, "btnOk")
+                              End Sub)
+        Dim r = Righe("SELECT arvNC, arvCO, arvNA FROM ArValutazione")
+        Assert.Equal(1, r.Rows.Count)
+        Assert.Equal({"riga 1" & nl & "riga 2", "vedi #DSVF3A", "NA"}, r.Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub AppuntiFormatoDSVF3A()
+        ' SetCD writes the type line before each part; GetCD reads the parts back and takes a line
+        ' equal to the header as the start of the next part.
+        Dim st As New ClassMain.StrClipboard
+        st.cliTipo = "#DSVF3A"
+        st.cliTesto01 = "a" & Environment.NewLine & "b"
+        st.cliTesto02 = ""
+        st.cliTesto03 = "c"
+        Assert.True(ClassMain.SetCD(st))
+        Assert.True(ClassMain.CheckTipoCD("#DSVF3A"))
+        Assert.False(ClassMain.CheckTipoCD("#DSVF3F"))
+        Dim letto = ClassMain.GetCD()
+        Assert.Equal("#DSVF3A", letto.cliTipo)
+        Assert.Equal({"a" & Environment.NewLine & "b", "", "c", ""}, {letto.cliTesto01, letto.cliTesto02, letto.cliTesto03, letto.cliTesto04})
+
+        ' An unknown type writes nothing.
+        st.cliTipo = "#XX"
+        Assert.False(ClassMain.SetCD(st))
+        Assert.True(ClassMain.CheckTipoCD("#DSVF3A"))
+    End Sub
+
+    ' ---------------------------------------------------------------- Comments
+
+    <Fact>
+    Public Sub CommentiDellaValutazioneAssistitaMostratiECopiati()
+        Dim frm As frmMain = ApriScheda("riepilogo")
+        Assistita(frm, Sub(f)
+                           Controllo(Of CheckBox)(f, "chkNo").Checked = True
+                           Clic(f, "btnAvanti")
+                       End Sub)
+        frm.utcAnalisiRischi.Tabs("commenti").Selected = True
+        Application.DoEvents()
+        Assert.Equal(1, frm.grdCommentiAr.Rows.Count)
+
+        Dim nc As String = Nothing
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCommenti, "btnVisualizzaArCommenti"),
+                              Sub(f)
+                                  nc = Controllo(Of TextBox)(f, "txtNonConformita").Text
+                                  Clic(f, "btnCopiaTutto")
+                                  Assert.True(f.Visible)
+                              End Sub)
+        Assert.Equal("La valutazione dei rischi non è stata eseguita.", nc)
+        Dim nl = Environment.NewLine
+        Assert.Equal("#DSVF3A" & nl & nc & nl & "#DSVF3A" & nl & nl & "#DSVF3A" & nl, Clipboard.GetText())
+    End Sub
+
+    ' ---------------------------------------------------------------- Images
+
+    <Fact>
+    Public Sub ImmaginiNuovaAnteprimaApriModificaElimina()
+        Dim frm As frmMain = ApriScheda("immagini")
+        Dim cartella = Path.Combine(Path.GetDirectoryName(documento), "prova_ds")
+        Directory.CreateDirectory(cartella)
+        Using bmp As New Drawing.Bitmap(8, 6)
+            bmp.Save(Path.Combine(cartella, "foto.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+
+        Dim link As String = Nothing
+        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnNuovoArImmagini"),
+                                          Sub(f)
+                                              If f.GetType().Name = "MessageBoxForm" Then Return
+                                              Controllo(Of TextBox)(f, "txtOrdine").Text = ""
+                                              Clic(f, "btnOk")
+                                              Controllo(Of TextBox)(f, "txtOrdine").Text = "10"
+                                              Controllo(Of TextBox)(f, "txtFile").Text = "foto.jpg"
+                                              Controllo(Of TextBox)(f, "txtPercorso").Text = cartella
+                                              Controllo(Of TextBox)(f, "txtDidascalia").Text = "Vista frontale"
+                                              link = Controllo(Of TextBox)(f, "txtImmagineLink").Text
+                                              Clic(f, "btnOk")
+                                          End Sub)
+        Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
+        Assert.EndsWith(Path.Combine(cartella, "foto.jpg"), link)
+        Assert.Equal(1, frm.grdImmaginiAr.Rows.Count)
+        Assert.Equal("10|foto.jpg|Vista frontale", String.Join("|", Righe("SELECT ariOrdine, ariFile, ariDidascalia FROM ArImmagini").Rows(0).ItemArray))
+
+        Dim dimensione As Drawing.Size
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnAnteprimaArImmagini"),
+                              Sub(f)
+                                  Dim pb = f.Controls.Find("pbxAnteprima", True).Concat(f.Controls.OfType(Of PictureBox)()).OfType(Of PictureBox)().FirstOrDefault()
+                                  If pb IsNot Nothing AndAlso pb.Image IsNot Nothing Then dimensione = pb.Image.Size
+                              End Sub)
+        Assert.Equal(New Drawing.Size(8, 6), dimensione)
+
+        ' Open file with the program chosen in the preferences: a script that notes what it got.
+        Dim nota = Path.Combine(cartella, "aperto.txt")
+        Dim script = Path.Combine(cartella, "apri.sh")
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & nota & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & script & """").WaitForExit()
+        ClassMain.AppPreferenze.showFileImmaginiTipo = 2
+        ClassMain.AppPreferenze.showFileImmaginiProgramma = script
+        Premi(frm.tbarAnalisiRischiImmagini, "btnApriFileArImmagini")
+        Dim attesa = Date.Now.AddSeconds(10)
+        While Not File.Exists(nota) AndAlso Date.Now < attesa
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.Equal(Path.Combine(cartella, "foto.jpg"), File.ReadAllText(nota).Trim())
+
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnModificaArImmagini"),
+                              Sub(f)
+                                  Controllo(Of TextBox)(f, "txtDidascalia").Text = "Vista laterale"
+                                  Clic(f, "btnOk")
+                              End Sub)
+        Assert.Equal("Vista laterale", CStr(Righe("SELECT ariDidascalia FROM ArImmagini").Rows(0)(0)))
+
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnEliminaArImmagini"), AddressOf Si)
+        Assert.Equal(0, frm.grdImmaginiAr.Rows.Count)
+        Assert.Equal(0L, CLng(Righe("SELECT COUNT(*) FROM ArImmagini").Rows(0)(0)))
+    End Sub
+
+    ' ---------------------------------------------------------------- Aids
+
+    <Fact>
+    Public Sub AiutiDelComma()
+        Dim frm As frmMain = ApriScheda("aiuti")
+        Assert.Equal(1, frm.grdAiutiAr.Rows.Count)
+        Assert.Equal("Come valutare il comma", CStr(frm.grdAiutiAr.Rows(0).Cells("avTitolo").Value))
+    End Sub
+
+    ' ---------------------------------------------------------------- Risk items
+
+    ''' <summary>One row in each management list that feeds the risk item's combos, saved through the program's data layer.</summary>
+    Private Shared Sub ListeDiGestione()
+        Dim dl = ClassMain.dlSalvataggio
+        Dim ds = dl.dsSalvataggio
+        ds.FasiVita.Clear()
+        ds.Operazioni.Clear()
+        ds.Modelli.Clear()
+        ds.Pittogrammi.Clear()
+        Dim fv = ds.FasiVita.NewFasiVitaRow() : fv("fvDescrizione") = "Manutenzione" : ProntaRiga(fv) : ds.FasiVita.Rows.Add(fv)
+        Dim op = ds.Operazioni.NewOperazioniRow() : op("opDescrizione") = "Pulizia" : ProntaRiga(op) : ds.Operazioni.Rows.Add(op)
+        Dim mo = ds.Modelli.NewModelliRow() : mo("moCodice") = "M1" : mo("moDescrizione") = "Pressa" : ProntaRiga(mo) : ds.Modelli.Rows.Add(mo)
+        Dim pt = ds.Pittogrammi.NewPittogrammiRow() : pt("ptDescrizione") = "Pericolo" : pt("ptLink") = "p.jpg" : ProntaRiga(pt) : ds.Pittogrammi.Rows.Add(pt)
+        dl.daFasiVita.Update(ds.FasiVita)
+        dl.daOperazioni.Update(ds.Operazioni)
+        dl.daModelli.Update(ds.Modelli)
+        dl.daPittogrammi.Update(ds.Pittogrammi)
+        ds.AcceptChanges()
+    End Sub
+
+    ''' <summary>Fills the other non-null columns of a list row with neutral values.</summary>
+    Private Shared Sub ProntaRiga(ByVal r As DataRow)
+        For Each c As DataColumn In r.Table.Columns
+            If c.AutoIncrement OrElse Not IsDBNull(r(c)) Then Continue For
+            If c.DataType Is GetType(String) Then
+                r(c) = ""
+            ElseIf c.DataType Is GetType(Integer) OrElse c.DataType Is GetType(Short) OrElse c.DataType Is GetType(Long) Then
+                r(c) = 1
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub Rischio(ByVal f As Form, ByVal lato As String, ByVal g As Integer, ByVal fr As Integer, ByVal p As Integer, ByVal a As Integer)
+        Controllo(Of UltraCombo)(f, "cboGravita" & lato).Value = g
+        Controllo(Of UltraCombo)(f, "cboFrequenza" & lato).Value = fr
+        Controllo(Of UltraCombo)(f, "cboProbabilita" & lato).Value = p
+        Controllo(Of UltraCombo)(f, "cboEvitabilita" & lato).Value = a
+    End Sub
+
+    <Fact>
+    Public Sub CriticitaNuovaConListeESottofinestreModificataEliminata()
+        Dim frm As frmMain = ApriScheda("criticita")
+        ListeDiGestione()
+        Dim fasi As String() = Nothing, silpl As Boolean
+        Dim visti = Programma.ConDialoghi(
+            Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita"),
+            Sub(f)
+                Select Case f.Name
+                    Case "FrmEditArCriticita"
+                        fasi = Controllo(Of ComboBox)(f, "cboFasiDiVita").Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray()
+                        Controllo(Of ComboBox)(f, "cboFasiDiVita").Text = "Manutenzione"
+                        Controllo(Of ComboBox)(f, "cboOperazioni").Text = "Pulizia"
+                        Controllo(Of TextBox)(f, "txtPericolo").Text = "Schiacciamento"
+                        Rischio(f, "In", 2, 3, 4, 5)
+                        Rischio(f, "Out", 1, 1, 1, 1)
+                        silpl = Controllo(Of Button)(f, "btnSILPL").Visible
+                        Clic(f, "btnPEPiu")
+                        Clic(f, "btnMoPiu")
+                        Clic(f, "btnPTPiu")
+                        Clic(f, "btnSILPL")
+                        Clic(f, "btnOk")
+                    Case "FrmEditPersoneEsposte"
+                        Clic(f, "btnOk")
+                        Controllo(Of TextBox)(f, "txtNumero").Text = "2"
+                        Controllo(Of ComboBox)(f, "cboTipologia").SelectedIndex = 1
+                        Clic(f, "btnOk")
+                    Case "FrmEditLegModelli"
+                        Controllo(Of ComboBox)(f, "cboModelli").SelectedIndex = 0
+                        Clic(f, "btnOk")
+                    Case "FrmEditLegPitt"
+                        Controllo(Of ComboBox)(f, "cboPitt").SelectedIndex = 0
+                        Clic(f, "btnOk")
+                    Case "FrmEditSilPl"
+                        Assert.True(Controllo(Of Label)(f, "in_lbl2_1113").Font.Bold)
+                        Clic(f, "btnAnnulla")
+                End Select
+            End Sub)
+
+        Assert.Equal({"Manutenzione"}, fasi)
+        Assert.True(silpl)
+        Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Numero"))
+        Assert.Contains(visti, Function(t) t.StartsWith("FrmEditSilPl"))
+        Dim r = Righe("SELECT * FROM ArCriticita WHERE comCodice = '" & Comma & "'")
+        Assert.Equal(1, r.Rows.Count)
+        Dim c = r.Rows(0)
+        Assert.Equal("Manutenzione|Pulizia|Schiacciamento", String.Join("|", c("arcFasiDiVita"), c("arcOperazioni"), c("arcPericolo")))
+        Assert.Equal("12|ARANCIO|3|", String.Join("|", c("arcClasseClIn"), c("arcClasseClColoreIn"), c("arcClasseClOut"), c("arcClasseClColoreOut")))
+        Assert.Equal("2 OC", CStr(c("arcPersoneEsposte")))
+        Assert.Equal("M1 - Pressa", CStr(c("arcModelli")))
+        Assert.Equal("Pericolo # p.jpg", CStr(c("arcPitt")))
+        Assert.Equal(1, frm.grdCriticitaAr.Rows.Count)
+        Assert.Equal(Drawing.Color.FromArgb(255, 128, 0), frm.grdCriticitaAr.Rows(0).Cells("arcClasseClIn").Appearance.BackColor)
+
+        ' Edit: an order that is not a number is refused, then the residual risk goes yellow.
+        frm.grdCriticitaAr.ActiveRow = frm.grdCriticitaAr.Rows(0)
+        visti = Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnModificaArCriticita"),
+                                      Sub(f)
+                                          If f.GetType().Name = "MessageBoxForm" Then Return
+                                          Assert.Equal("12", Controllo(Of TextBox)(f, "txtClasseIn").Text)
+                                          Controllo(Of TextBox)(f, "txtOrdine").Text = "x"
+                                          Clic(f, "btnOk")
+                                          Controllo(Of TextBox)(f, "txtOrdine").Text = "10"
+                                          Rischio(f, "Out", 3, 1, 2, 2)
+                                          Clic(f, "btnOk")
+                                      End Sub)
+        Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
+        c = Righe("SELECT arcClasseClOut, arcClasseClColoreOut FROM ArCriticita").Rows(0)
+        Assert.Equal("5|GIALLO", String.Join("|", c.ItemArray))
+        Assert.Equal(Drawing.Color.Yellow, frm.grdCriticitaAr.Rows(0).Cells("arcClasseClOut").Appearance.BackColor)
+
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnEliminaArCriticita"), AddressOf Si)
+        Assert.Equal(0, frm.grdCriticitaAr.Rows.Count)
+        Assert.Equal(0L, CLng(Righe("SELECT COUNT(*) FROM ArCriticita").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub CriticitaClasseDiRischioRicalcolataAOgniCambio()
+        Dim frm As frmMain = ApriScheda("criticita")
+        Dim casi As New List(Of String)
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita"),
+                              Sub(f)
+                                  ' severity, frequency, probability, avoidability -> class, colour, marked cell
+                                  For Each v In {({1, 3, 4, 3}), ({1, 1, 2, 1}), ({1, 4, 5, 5}), ({2, 2, 3, 3}), ({3, 1, 2, 2}), ({3, 5, 5, 5}), ({4, 1, 1, 1}), ({0, 5, 5, 5})}
+                                      Rischio(f, "In", v(0), v(1), v(2), v(3))
+                                      Dim marcata = f.Controls.Find("in_lbl" & v(0) & "_34", True).Concat(f.Controls.Find("in_lbl" & v(0) & "_57", True)) _
+                                          .Concat(f.Controls.Find("in_lbl" & v(0) & "_810", True)).Concat(f.Controls.Find("in_lbl" & v(0) & "_1113", True)) _
+                                          .Concat(f.Controls.Find("in_lbl" & v(0) & "_1415", True)).FirstOrDefault(Function(l) l.Text = "I")
+                                      casi.Add(Controllo(Of TextBox)(f, "txtClasseIn").Text & " " & CStr(Campo(f, "coloreIN")) & " " &
+                                               CStr(Campo(f, "descrizioneSIL")) & " " & If(marcata Is Nothing, "-", marcata.Name))
+                                  Next
+                                  ' The Out chart shows the In mark too.
+                                  Rischio(f, "In", 2, 3, 4, 5)
+                                  Rischio(f, "Out", 2, 3, 4, 5)
+                                  casi.Add(Controllo(Of Label)(f, "out_lbl2_1113").Text)
+                              End Sub)
+        Assert.Equal({"10   in_lbl1_810", "4   in_lbl1_34", "14 ARANCIO SIL 1 in_lbl1_1415", "8 GIALLO + MIS in_lbl2_810",
+                      "5 GIALLO + MIS in_lbl3_57", "15 ARANCIO SIL 3 in_lbl3_1415", "3 ARANCIO SIL 2 in_lbl4_34", "15   -", "IO"}, casi)
+    End Sub
+
+    <Fact>
+    Public Sub TipologiaCriticitaSalvataEMostrata()
+        Dim frm As frmMain = ApriScheda("criticita")
+        Assert.Equal({"Tipologia: "}, Testi(frm.lsvCriticitaAr))
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnTipologiaArCriticita"),
+                              Sub(f)
+                                  Controllo(Of UltraCombo)(f, "cboTipologia").Value = 2
+                                  Clic(f, "btnOk")
+                              End Sub)
+        Assert.Equal({"Tipologia: Determinazione rischio intermedio"}, Testi(frm.lsvCriticitaAr))
+        Assert.Equal(2L, CLng(Righe("SELECT actTipo FROM ArCriticitaTipologia WHERE comCodice = '" & Comma & "'").Rows(0)(0)))
+    End Sub
+
+End Class

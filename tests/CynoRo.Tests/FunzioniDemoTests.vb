@@ -1,0 +1,371 @@
+Imports System.Xml
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' The jobs behind the Demo check (print, distribute, convert, import previous version, recent
+''' documents): their menu and tool entries show the Demo message; their own forms, opened as the
+''' program opens them once past the check, do their work.
+''' </summary>
+Public Class FunzioniDemoTests
+
+    <Fact>
+    Public Sub LeFunzioniRiservateMostranoIlMessaggioDemoDaMenuEStrumenti()
+        Dim frm As frmMain = Programma.Avvia()
+        Programma.NuovoDocumento(frm)
+        For Each chiave As String In {"mnuDocumentiRecenti", "mnuStampa", "btnStampa", "mnuDistribuzioneDocumento", "mnuConvertiDocumento", "mnuImportaVersionePrecedente"}
+            Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, chiave))
+
+            Assert.Equal(1, visti.Count)
+            Assert.Contains("Funzione non disponibile in Versione Demo", visti(0))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub StampaScriveDaiModelliDelModuloIlFileXmlDiOgniTipoConIDatiDelDocumento()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Esegui(documento, "INSERT INTO Revisioni (revNumero, revData, revNote, revPreparato, revVerificato, revApprovato, revOrdine) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1)", "R1", "01/02/2024", "Prima <emissione> & note", "Rossi", "Bianchi", "Verdi")
+        Esegui(documento, "INSERT INTO Norme (norRiferimento, norTitolo, norTipo, norOrdine) VALUES (@p0, @p1, @p2, 1)", "EN ISO 12100", "Sicurezza del macchinario", "A")
+        Esegui(documento, "INSERT INTO FtValutazione (comCodice, ftvEC, ftvMA, ftvCO, ftvOrdine) VALUES (@p0, @p1, @p2, @p3, 1)", "1.1.2-1", "Elemento FT", "Manuale FT", "Commento FT")
+        Esegui(documento, "INSERT INTO ArValutazione (comCodice, arvNC, arvCO, arvNA, arvOrdine) VALUES (@p0, @p1, @p2, @p3, 1)", "1.1.2-1", "Non conformita AR", "Conforme AR", "NA AR")
+        ' A risk item and a to-do row as their edit forms write them: every column filled.
+        InserisciRigaCompleta(documento, "ArCriticita", "comCodice", "1.1.2-1", "arcPericolo", "Pericolo di schiacciamento", "arcCommenti", "Commento criticita")
+        InserisciRigaCompleta(documento, "ToDo", "tdlDescrizione", "Verificare le protezioni", "tdlAssegnatoA", "Neri")
+
+        Dim attesi As New Dictionary(Of String, String()) From {
+            {"AR", {"Prima <emissione> & note", "EN ISO 12100", "Non conformita AR"}},
+            {"FT", {"Prima <emissione> & note", "EN ISO 12100", "Elemento FT"}},
+            {"AC", {"Pericolo di schiacciamento"}},
+            {"VR", {"Pericolo di schiacciamento"}},
+            {"TD", {"Verificare le protezioni"}}}
+        For Each tipo As String In attesi.Keys
+            Dim fileStampa As String = Path.Combine(Path.GetDirectoryName(documento), tipo & ".xml")
+            Dim log As String = ""
+            Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraStampa"),
+                                  Sub(f) log = CompilaStampa(f, tipo, fileStampa))
+
+            Assert.True(File.Exists(fileStampa), tipo & ": " & log)
+            Dim xml As New XmlDocument()
+            xml.Load(fileStampa)
+            For Each testo As String In attesi(tipo)
+                Assert.Contains(testo, xml.InnerText)
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DistribuzioneCopiaDocumentoEFileCollegatiNellaCartellaDsERiscriveIPercorsi()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim immagini As String = Programma.CartellaTemporanea()
+        Dim altre As String = Programma.CartellaTemporanea()
+        File.WriteAllText(Path.Combine(immagini, "foto.png"), "uno")
+        File.WriteAllText(Path.Combine(altre, "foto.png"), "due")
+        File.WriteAllText(Path.Combine(immagini, "pitt.png"), "pitt")
+        Esegui(documento, "INSERT INTO Copertine (copCodice, copAzienda, copTitolo, copFile, copPercorso, immZoneFile, testoStMisRi, testoStPittIstr) VALUES ('copertina', 'Ditta', 'Pressa', @p0, @p1, '', '', '')", "foto.png", immagini)
+        ' The same name from another folder is renamed; the same file named twice is copied once.
+        Esegui(documento, "INSERT INTO ArImmagini (comCodice, ariDidascalia, ariFile, ariPercorso, ariOrdine) VALUES ('1.1.2-1', 'a', @p0, @p1, 1)", "foto.png", altre)
+        Esegui(documento, "INSERT INTO FtImmagini (comCodice, ftiDidascalia, ftiFile, ftiPercorso, ftiOrdine) VALUES ('1.1.2-1', 'b', @p0, @p1, 1)", "foto.png", immagini)
+        Esegui(documento, "INSERT INTO Pittogrammi (ptCodice, ptDescrizione, ptOrdine, ptLink, ptNoteUtente) VALUES ('P1', 'Pitt', 1, @p0, '')", Path.Combine(immagini, "pitt.png"))
+        Dim destinazione As String = Programma.CartellaTemporanea()
+
+        Dim log As String = Distribuisci(frm, documento, destinazione)
+
+        Dim copia As String = Path.Combine(destinazione, "prova.vf5")
+        Dim cartellaDs As String = Path.Combine(destinazione, "prova_ds")
+        Assert.True(File.Exists(copia), log)
+        Assert.Equal("uno", File.ReadAllText(Path.Combine(cartellaDs, "foto.png")))
+        Assert.Equal("due", File.ReadAllText(Path.Combine(cartellaDs, "foto_1.png")))
+        Assert.Equal("pitt", File.ReadAllText(Path.Combine(cartellaDs, "pitt.png")))
+        Assert.Equal(3, Directory.GetFiles(cartellaDs).Length)
+        Assert.Equal("foto.png|", Leggi(copia, "SELECT copFile || '|' || copPercorso FROM Copertine"))
+        Assert.Equal("foto_1.png|", Leggi(copia, "SELECT ariFile || '|' || ariPercorso FROM ArImmagini"))
+        Assert.Equal("foto.png|", Leggi(copia, "SELECT ftiFile || '|' || ftiPercorso FROM FtImmagini"))
+        Assert.Equal(destinazione & "\prova_ds\pitt.png", Leggi(copia, "SELECT ptLink FROM Pittogrammi"))
+        ' The original keeps its paths.
+        Assert.Equal(immagini, Leggi(documento, "SELECT copPercorso FROM Copertine"))
+
+        ' A destination that already holds the document is refused and left as it is.
+        File.WriteAllText(Path.Combine(cartellaDs, "foto.png"), "modificato")
+        log = Distribuisci(frm, documento, destinazione)
+        Assert.Contains("esiste già nella cartella di destinazione", log)
+        Assert.Equal("modificato", File.ReadAllText(Path.Combine(cartellaDs, "foto.png")))
+        ' So is one that holds only the _ds folder.
+        File.Delete(copia)
+        Assert.Contains("esiste già una cartella prova_ds", Distribuisci(frm, documento, destinazione))
+        Assert.False(File.Exists(copia))
+    End Sub
+
+    <Fact>
+    Public Sub ConversioneRendeUnDocumentoVersione7UnDocumentoCorrenteCheSiApre()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim cartella As String = Programma.CartellaTemporanea()
+        ' The module of version 7 the document was made with, installed beside the current one.
+        Dim modulo7 As String = Path.Combine(cartella, "modulo7.dsm")
+        File.Copy(ClassMain.ModuloValido.percorsomodulovalutativo, modulo7)
+        File.Copy(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, Path.ChangeExtension(modulo7, ".dss"))
+        Esegui(modulo7, "UPDATE DatiModulo SET dmVersione = @p0", 7)
+        Dim datiModulo7 As Object = Programma.Chiama("GetDatiModulo", modulo7, Path.ChangeExtension(modulo7, ".dss"))
+        ClassMain.Moduli.Add(datiModulo7)
+        Try
+            ' A version-7 document: the template without the tables and columns the conversion adds.
+            Dim vecchio As String = Path.Combine(cartella, "vecchio.vf4")
+            File.Copy(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, vecchio)
+            For Each tabella As String In {"Modelli", "Operazioni", "Pittogrammi", "FasiVita", "GestioneZone", "MisRischio"}
+                Esegui(vecchio, "DROP TABLE " & tabella)
+            Next
+            For Each colonna As String In {"immZoneFile", "testoStMisRi", "testoStPittIstr"}
+                Esegui(vecchio, "ALTER TABLE Copertine DROP COLUMN " & colonna)
+            Next
+            For Each colonna As String In {"arcModelli", "arcRid1", "arcRid1Imm", "arcRid2", "arcRid2Imm", "arcRid3", "arcRid3Imm", "arcPitt", "arcOperazioni", "arcIstrPitt"}
+                Esegui(vecchio, "ALTER TABLE ArCriticita DROP COLUMN " & colonna)
+            Next
+            Esegui(vecchio, "UPDATE DatiModulo SET dmVersione = @p0, dmSoftware = @p1", 7, "VF4")
+            InserisciRigaCompleta(vecchio, "Copertine", "copCodice", "copertina", "copTitolo", "Pressa piegatrice")
+            InserisciRigaCompleta(vecchio, "Intestazioni", "intCodice", "intestazione", "intAzienda", "Officine Test")
+            InserisciRigaCompleta(vecchio, "Revisioni", "revNote", "Prima emissione")
+            InserisciRigaCompleta(vecchio, "Norme", "norRiferimento", "EN ISO 12100")
+            InserisciRigaCompleta(vecchio, "Direttive", "dirRiferimento", "2006/42/CE")
+            InserisciRigaCompleta(vecchio, "Disposizioni", "disRiferimento", "D.Lgs. 17/2010")
+            InserisciRigaCompleta(vecchio, "DocumentiAllegati", "dalDescrizione", "Schema elettrico")
+            InserisciRigaCompleta(vecchio, "ToDo", "tdlDescrizione", "Verificare le protezioni")
+            InserisciRigaCompleta(vecchio, "ElementiCompilativi", "ecCodice", "DenImpianto", "ecValore", "Pressa 200t")
+            InserisciRigaCompleta(vecchio, "FtRiepilogo", "comCodice", "1.1.2-1", "ftrRisultato", 2)
+            InserisciRigaCompleta(vecchio, "FtValutazione", "comCodice", "1.1.2-1", "ftvEC", "Elemento FT")
+            InserisciRigaCompleta(vecchio, "FtAllegati", "comCodice", "1.1.2-1", "ftaDenominazione", "Manuale")
+            InserisciRigaCompleta(vecchio, "FtImmagini", "comCodice", "1.1.2-1", "ftiDidascalia", "Vista FT")
+            InserisciRigaCompleta(vecchio, "ArRiepilogo", "comCodice", "1.1.2-1", "arrRisultato", 3)
+            InserisciRigaCompleta(vecchio, "ArValutazione", "comCodice", "1.1.2-1", "arvNC", "Non conformita AR")
+            InserisciRigaCompleta(vecchio, "ArImmagini", "comCodice", "1.1.2-1", "ariDidascalia", "Vista AR")
+            InserisciRigaCompleta(vecchio, "ArValutazioneAssistita", "comCodice", "1.1.2-1", "araNC", "Assistita")
+            InserisciRigaCompleta(vecchio, "ArCriticita", "comCodice", "1.1.2-1", "arcPericolo", "Schiacciamento")
+            InserisciRigaCompleta(vecchio, "ArCriticitaTipologia", "comCodice", "1.1.2-1", "actTipo", 2)
+            Dim nuovo As String = Path.Combine(cartella, "nuovo.vf5")
+
+            Dim log As String = ""
+            Dim visti = Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraConvertiDocumento"),
+                                              Sub(f)
+                                                  Dim c As FrmConvertiDocumento = CType(f, FrmConvertiDocumento)
+                                                  c.txtFileOrigine.Text = vecchio
+                                                  c.txtFileDestinazione.Text = nuovo
+                                                  c.btnAvanti.PerformClick()
+                                                  c.btnAvanti.PerformClick()
+                                                  c.btnAvviaOperazione.PerformClick()
+                                                  log = c.txtLog.Text
+                                                  c.btnFine.PerformClick()
+                                              End Sub)
+
+            Assert.Contains("Processo di Conversione del documento terminato.", log)
+            Assert.False(File.Exists(Path.Combine(cartella, "vecchio_appo.vf5")))
+            ' Table by table, each row reaches the new document.
+            Dim attesi As New Dictionary(Of String, String) From {
+                {"copTitolo FROM Copertine", "Pressa piegatrice"}, {"intAzienda FROM Intestazioni", "Officine Test"},
+                {"revNote FROM Revisioni", "Prima emissione"}, {"norRiferimento FROM Norme", "EN ISO 12100"},
+                {"dirRiferimento FROM Direttive", "2006/42/CE"}, {"disRiferimento FROM Disposizioni", "D.Lgs. 17/2010"},
+                {"dalDescrizione FROM DocumentiAllegati", "Schema elettrico"}, {"tdlDescrizione FROM ToDo", "Verificare le protezioni"},
+                {"ecValore FROM ElementiCompilativi", "Pressa 200t"}, {"ftrRisultato FROM FtRiepilogo", "2"},
+                {"ftvEC FROM FtValutazione", "Elemento FT"}, {"ftaDenominazione FROM FtAllegati", "Manuale"},
+                {"ftiDidascalia FROM FtImmagini", "Vista FT"}, {"arrRisultato FROM ArRiepilogo", "3"},
+                {"arvNC FROM ArValutazione", "Non conformita AR"}, {"ariDidascalia FROM ArImmagini", "Vista AR"},
+                {"araNC FROM ArValutazioneAssistita", "Assistita"}, {"arcPericolo FROM ArCriticita", "Schiacciamento"},
+                {"actTipo FROM ArCriticitaTipologia", "2"}}
+            For Each coppia In attesi
+                Assert.Equal(coppia.Key & " = " & coppia.Value, coppia.Key & " = " & Leggi(nuovo, "SELECT " & coppia.Key))
+            Next
+
+            visti = Programma.ConDialoghi(Sub() Programma.Apri(frm, nuovo))
+            Assert.Empty(visti)
+            Assert.Equal(nuovo, ClassMain.AppStato.filesalvataggio)
+        Finally
+            ClassMain.Moduli.Remove(datiModulo7)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ImportazioneLeggeLeEsportazioniDellaVersionePrecedenteInUnNuovoDocumento()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim cartella As String = Programma.CartellaTemporanea()
+        ' The module of version 2, with the schemas that map the exports' pages and fields to codes.
+        Dim modulo2 As String = Path.Combine(cartella, "modulo2.dsm")
+        File.Copy(ClassMain.ModuloValido.percorsomodulovalutativo, modulo2)
+        File.Copy(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, Path.ChangeExtension(modulo2, ".dss"))
+        Esegui(modulo2, "UPDATE DatiModulo SET dmVersione = @p0", 2)
+        Esegui(Path.ChangeExtension(modulo2, ".dss"), "UPDATE DatiModulo SET dmVersione = @p0", 2)
+        Dim schemi As New Dictionary(Of String, String) From {
+            {"VPFTAR_ElementiCompilativi", "od110-01" & vbTab & "denominazione" & vbTab & "DenImpianto"},
+            {"VPFT_CommiValutazione", "df11030-01" & vbTab & "1.1.2-1"},
+            {"VPFT_Allegati", "al11030-01" & vbTab & "1.1.2-1" & vbTab & "1"},
+            {"VPAR_CommentiCommi", "rs11300-010" & vbTab & "1.1.2" & vbTab & "1"},
+            {"VPAR_ElementiMultipli", "rs11300-010" & vbTab & "m1" & vbTab & "1.1.2-1" & vbTab & "1" & vbTab & "1" & vbTab & "0"},
+            {"VPAR_ElementiValutativi", "rs11300-010" & vbTab & "v1" & vbTab & "1.1.2-1" & vbTab & "1"},
+            {"VPAR_NoteBranotix", "nv11030" & vbTab & "1.1.2" & vbTab & "1"},
+            {"VPAR_RisposteMultiple", "1.1.2-1" & vbTab & "1" & vbTab & "0" & vbTab & "" & vbTab & "1" & vbTab & "0" & vbTab & "0"}}
+        For Each voce In schemi
+            Esegui(modulo2, "INSERT INTO Variabili (varVariabile, varValore) VALUES (@p0, @p1)", voce.Key, voce.Value)
+        Next
+        Dim datiModulo2 As Object = Programma.Chiama("GetDatiModulo", modulo2, Path.ChangeExtension(modulo2, ".dss"))
+        ClassMain.Moduli.Add(datiModulo2)
+        Try
+            ' The exports: one "page <tab> field <tab> value" line each; a line with no known page
+            ' goes on the line before it.
+            Dim fascicolo As String = Path.Combine(cartella, "macchina.ftx")
+            File.WriteAllText(fascicolo, String.Join(vbCrLf, {
+                "od110-01" & vbTab & "denominazione" & vbTab & "Pressa importata",
+                "df11030-01" & vbTab & "conforme" & vbTab & "Ripari fissi",
+                "df11030-01" & vbTab & "commento" & vbTab & "Prima riga",
+                "seconda riga",
+                "df11030-01" & vbTab & "app" & vbTab & "Applicabile",
+                "al11030-01-01" & vbTab & "allden" & vbTab & "Manuale d'uso",
+                "al11030-01-01" & vbTab & "allide" & vbTab & "MU-01"}))
+            Dim analisi As String = Path.Combine(cartella, "macchina.arx")
+            File.WriteAllText(analisi, String.Join(vbCrLf, {
+                "od110-01" & vbTab & "denominazione" & vbTab & "Pressa da analisi",
+                "rs11300-010" & vbTab & "conf-01" & vbTab & "",
+                "nv11030" & vbTab & "conforme" & vbTab & ""}))
+            Dim nuovo As String = Path.Combine(cartella, "importato.vf5")
+
+            Dim log As String = ""
+            Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraImportaVersionePrecedente"),
+                                  Sub(f)
+                                      Dim i As FrmImportaVersionePrecedente = CType(f, FrmImportaVersionePrecedente)
+                                      i.txtFileAnalisi.Text = analisi
+                                      i.txtFileFascicolo.Text = fascicolo
+                                      i.txtFileSalvataggio.Text = nuovo
+                                      i.rdbSezioneUnoDaFascicolo.Checked = True
+                                      For passo As Integer = 1 To 4
+                                          i.btnAvanti.PerformClick()
+                                      Next
+                                      i.btnAvviaOperazione.PerformClick()
+                                      log = i.txtLog.Text
+                                      i.btnFine.PerformClick()
+                                  End Sub)
+
+            Assert.True(File.Exists(nuovo), log)
+            Assert.Equal("2", Leggi(nuovo, "SELECT max(dmVersione) FROM DatiModulo WHERE dmTipo = 'MODULOSALVATAGGIO'"))
+            Assert.Equal("Pressa importata", Leggi(nuovo, "SELECT ecValore FROM ElementiCompilativi WHERE ecCodice = 'DenImpianto'"))
+            Assert.Equal("Ripari fissi|Prima riga" & vbCrLf & "seconda riga", Leggi(nuovo, "SELECT ftvEC || '|' || ftvCO FROM FtValutazione WHERE comCodice = '1.1.2-1'"))
+            Assert.Equal("4", Leggi(nuovo, "SELECT ftrRisultato FROM FtRiepilogo WHERE comCodice = '1.1.2-1'"))
+            Assert.Equal("1|Manuale d'uso|MU-01", Leggi(nuovo, "SELECT ftaNumero || '|' || ftaDenominazione || '|' || ftaIdentificativo FROM FtAllegati"))
+        Finally
+            ClassMain.Moduli.Remove(datiModulo2)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DocumentiRecentiElencaIFileApertiDalRegistroPerUltimoIlPiuVecchio()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim primo As String = Programma.NuovoDocumento(frm)
+        Dim secondo As String = Path.Combine(Programma.CartellaTemporanea(), "secondo.vf5")
+        File.Copy(primo, secondo)
+        Programma.Apri(frm, secondo)
+
+        Dim elenco As New List(Of String)
+        Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraDocumentiRecenti"),
+                                          Sub(f)
+                                              Dim r As FrmDocumentiRecenti = CType(f, FrmDocumentiRecenti)
+                                              For Each voce As ListViewItem In r.lsvFiles.Items
+                                                  elenco.Add(voce.SubItems(2).Text)
+                                              Next
+                                          End Sub)
+
+        Assert.Equal(secondo, elenco(0))
+        Assert.Equal(primo, elenco(1))
+        Assert.Equal("", ClassMain.AppStato.drDocumentoRecente)
+    End Sub
+
+    ''' <summary>Runs the distribution wizard as the program opens it, on a file and a folder; returns its log.</summary>
+    Private Shared Function Distribuisci(ByVal frm As frmMain, ByVal documento As String, ByVal destinazione As String) As String
+        Dim log As String = ""
+        Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraDistibuzioneDocumento"),
+                              Sub(f)
+                                  Dim d As FrmDistribuzioneDocumento = CType(f, FrmDistribuzioneDocumento)
+                                  d.txtFile.Text = documento
+                                  d.txtCartella.Text = destinazione
+                                  For passo As Integer = 1 To 3
+                                      d.btnAvanti.PerformClick()
+                                  Next
+                                  d.btnAvviaOperazione.PerformClick()
+                                  log = d.txtLog.Text
+                                  d.btnAnnulla.PerformClick()
+                                  d.btnFine.PerformClick()
+                              End Sub)
+        Return log
+    End Function
+
+    <Fact>
+    Public Sub CodificaXmlDeiTestiDiStampa()
+        Programma.Avvia()
+
+        ' Each special character once, "&" included, and a new line becomes a new paragraph.
+        Assert.Equal("a&lt;b&gt; &amp;lt; &quot;c&apos;</w:t></w:r></w:p><w:p><w:r><w:t>d", ClassMain.ParagrafoXML("a<b> &lt; ""c'" & Environment.NewLine & "d"))
+        Assert.Equal("x</w:t></w:r></w:p><w:p><w:pPr><w:jc w:val=""both""/></w:pPr><w:r><w:t>y", ClassMain.ParagrafoXMLGiustificato("x" & Environment.NewLine & "y"))
+        Assert.Equal("", ClassMain.ParagrafoXML(""))
+        ' The template's fonts follow the chosen one and its line breaks go.
+        Assert.Equal("<w:rFonts w:ascii=""Times New Roman""/><w:b/>", ClassMain.PuliziaImpostazioneXML("<w:rFonts w:ascii=""Arial""/>" & Environment.NewLine & "<w:b/>", "times"))
+        ' A missing picture leaves the caption only and says why.
+        Dim errore As String = ""
+        Assert.Equal("Foto &amp; c", ClassMain.ImmagineXML("Foto & c", "/nessuna/foto.png", 100, 100, "centrato", errore))
+        Assert.Equal("/nessuna/foto.png non trovato", errore)
+    End Sub
+
+    ''' <summary>Walks the print wizard: type, the five steps, no file opened afterwards, Avvia, Fine.</summary>
+    Private Shared Function CompilaStampa(ByVal f As Form, ByVal tipo As String, ByVal fileStampa As String) As String
+        Dim s As FrmStampa = CType(f, FrmStampa)
+        Dim tipi As RadioButton() = {s.rdbAR, s.rdbAC, s.rdbVR, s.rdbFT, s.rdbTD}
+        tipi(Array.IndexOf({"AR", "AC", "VR", "FT", "TD"}, tipo)).Checked = True
+        s.chkApriFile.Checked = False
+        s.chkApriCartella.Checked = False
+        s.txtFile.Text = fileStampa
+        For passo As Integer = 1 To 4
+            s.btnAvanti.PerformClick()
+        Next
+        s.btnAvviaStampa.PerformClick()
+        Dim log As String = s.txtLog.Text
+        s.btnFine.PerformClick()
+        Return log
+    End Function
+
+    ''' <summary>Adds a row with the given column values and every other column filled with "" or 0.</summary>
+    Private Shared Sub InserisciRigaCompleta(ByVal documento As String, ByVal tabella As String, ByVal ParamArray colonneValori() As Object)
+        Dim valori As New Dictionary(Of String, Object)
+        Using cn As New SqliteConnection("Data Source=" & documento)
+            cn.Open()
+            Using cmd As New SqliteCommand("PRAGMA table_info(" & tabella & ")", cn)
+                Using dr = cmd.ExecuteReader()
+                    While dr.Read()
+                        If CInt(dr("pk")) = 0 Then valori(CStr(dr("name"))) = If(CStr(dr("type")).StartsWith("INT"), CObj(0), CObj(""))
+                    End While
+                End Using
+            End Using
+        End Using
+        For i As Integer = 0 To colonneValori.Length - 1 Step 2
+            valori(CStr(colonneValori(i))) = colonneValori(i + 1)
+        Next
+        Dim nomi As List(Of String) = valori.Keys.ToList()
+        Esegui(documento, "INSERT INTO " & tabella & " (" & String.Join(", ", nomi) & ") VALUES (" & String.Join(", ", nomi.Select(Function(n, i) "@p" & i)) & ")", nomi.Select(Function(n) valori(n)).ToArray())
+    End Sub
+
+    ''' <summary>The first value of a query on a document file, as text.</summary>
+    Private Shared Function Leggi(ByVal documento As String, ByVal sql As String) As String
+        Using cn As New SqliteConnection("Data Source=" & documento)
+            cn.Open()
+            Using cmd As New SqliteCommand(sql, cn)
+                Return Convert.ToString(cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Runs one SQL text with its values as parameters on a document file.</summary>
+    Private Shared Sub Esegui(ByVal documento As String, ByVal sql As String, ByVal ParamArray valori() As Object)
+        Using cn As New SqliteConnection("Data Source=" & documento)
+            cn.Open()
+            Using cmd As New SqliteCommand(sql, cn)
+                For i As Integer = 0 To valori.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, valori(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,451 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+''' <summary>The document tools (cover, header, revisions, normative framework, attached documents,
+''' to-do list, notes) and the archives of norms, directives and dispositions.</summary>
+Public Class StrumentiDocumentoTests
+
+    ''' <summary>A click on a button of a tool bar: its ButtonClick runs with the button of that tag.</summary>
+    Private Shared Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
+        Dim bottone As ToolBarButton = barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
+        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, New Object() {New ToolBarButtonClickEventArgs(bottone)})
+    End Sub
+
+    ''' <summary>One value read from the document file.</summary>
+    Private Shared Function Leggi(ByVal documento As String, ByVal sql As String) As Object
+        Using cn As New SqliteConnection("Data Source=" & documento)
+            cn.Open()
+            Using cmd As New SqliteCommand(sql, cn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' As Programma.ConDialoghi, but each new modal window is answered from its own message loop (the
+    ''' answer is posted to the window), so an answer may open further modal windows (list form, then its
+    ''' edit form, then a message box) and they are answered too. A window the answer leaves open
+    ''' without a result is closed as Cancel (a message box as OK). Returns the texts seen.
+    ''' </summary>
+    Private Shared Function Dialoghi(ByVal azione As Action, ByVal risposta As Action(Of Form)) As List(Of String)
+        Dim visti As New List(Of String)
+        Dim gestite As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim timer As New Timer()
+        timer.Interval = 100
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If gestite.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
+                                       gestite.Add(f)
+                                       visti.Add(Programma.TestoFinestra(f))
+                                       Dim finestra As Form = f
+                                       finestra.BeginInvoke(New MethodInvoker(Sub()
+                                                                                  risposta(finestra)
+                                                                                  If finestra.Visible AndAlso Not finestra.IsDisposed AndAlso finestra.DialogResult = DialogResult.None Then
+                                                                                      finestra.DialogResult = If(finestra.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
+                                                                                  End If
+                                                                              End Sub))
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            azione()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Application.DoEvents()
+        Return visti
+    End Function
+
+    ''' <summary>Answers Mono's file dialog as a user does: the path typed in the file name box, then Open.</summary>
+    Private Shared Sub ScegliFile(ByVal dialogo As Form, ByVal percorso As String)
+        Dim tutti As New List(Of Control)
+        Dim da As New Queue(Of Control)(dialogo.Controls.Cast(Of Control)())
+        While da.Count > 0
+            Dim c = da.Dequeue()
+            tutti.Add(c)
+            For Each figlio As Control In c.Controls
+                da.Enqueue(figlio)
+            Next
+        End While
+        tutti.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = percorso
+        tutti.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+    End Sub
+
+    ''' <summary>A click on a message box button by its text (Yes, No).</summary>
+    Private Shared Sub Rispondi(ByVal messaggio As Form, ByVal bottone As String)
+        messaggio.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = bottone).PerformClick()
+    End Sub
+
+    Private Shared Function Immagine(ByVal cartella As String) As String
+        Dim percorso As String = Path.Combine(cartella, "logo.jpg")
+        Using bmp As New Drawing.Bitmap(40, 30)
+            bmp.Save(percorso, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Return percorso
+    End Function
+
+    ' ---- the jobs, from the main window ----
+
+    <Fact>
+    Public Sub CopertinaConImmagineSalvataEMostrataDopoRiapertura()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim logo As String = Immagine(Programma.CartellaTemporanea())
+        Dim anteprima As Drawing.Image = Nothing
+        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuCopertina"),
+            Sub(f)
+                If TypeOf f Is FrmEditCopertina Then
+                    Dim c = CType(f, FrmEditCopertina)
+                    c.txtTitolo.Text = "Pressa 300"
+                    c.txtSocieta.Text = "Officine Rossi"
+                    c.btnSfoglia.PerformClick()
+                    c.utcEditCopertina.Tabs("tabAnteprima").Selected = True
+                    anteprima = c.pbxAnteprima.Image
+                    c.btnOk.PerformClick()
+                ElseIf f.GetType().Name <> "MessageBoxForm" Then
+                    ScegliFile(f, logo)
+                End If
+            End Sub)
+        Assert.NotNull(anteprima)
+        Assert.Equal("Pressa 300|Officine Rossi|logo.jpg|" & Path.GetDirectoryName(logo),
+                     Leggi(documento, "SELECT copTitolo || '|' || copAzienda || '|' || copFile || '|' || copPercorso FROM Copertine WHERE copCodice = 'copertina'"))
+
+        Programma.Apri(frm, documento)
+        Dim riletti As String = ""
+        Dialoghi(Sub() Programma.Clicca(frm, "btnCopertina"),
+            Sub(f)
+                Dim c = CType(f, FrmEditCopertina)
+                riletti = c.txtTitolo.Text & "|" & c.txtFile.Text & "|" & c.txtImmagineLink.Text
+            End Sub)
+        Assert.Equal("Pressa 300|logo.jpg|Percorso Immagine:" & Environment.NewLine & logo, riletti)
+    End Sub
+
+    <Fact>
+    Public Sub IntestazioneSalvataEMostrataDopoRiapertura()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dialoghi(Sub() Programma.Clicca(frm, "mnuIntestazione"),
+            Sub(f)
+                Dim i = CType(f, FrmEditIntestazione)
+                i.txtSocieta.Text = "Officine Rossi"
+                i.txtDocumentoNumero.Text = "FT-01"
+                i.txtData.Text = "01/02/2024"
+                i.txtRevisioneNumero.Text = "2"
+                i.btnOk.PerformClick()
+            End Sub)
+        Assert.Equal("Officine Rossi|FT-01|01/02/2024|2", Leggi(documento, "SELECT intAzienda || '|' || intDocumentoNumero || '|' || intData || '|' || intRevisioneNumero FROM Intestazioni"))
+
+        Programma.Apri(frm, documento)
+        Dim riletti As String = ""
+        Dialoghi(Sub() Programma.Clicca(frm, "btnIntestazione"),
+            Sub(f) riletti = CType(f, FrmEditIntestazione).txtDocumentoNumero.Text)
+        Assert.Equal("FT-01", riletti)
+    End Sub
+
+    <Fact>
+    Public Sub TabellaRevisioniNuovaModificaElimina()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim numero As Integer = 0
+        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuTabellaRevisioni"),
+            Sub(f)
+                If TypeOf f Is FrmTabellaRevisioni Then
+                    Dim lista = CType(f, FrmTabellaRevisioni)
+                    Premi(lista.tbarTabellaRevisioni, "btnNuovoTabellaRevisioni")
+                    Premi(lista.tbarTabellaRevisioni, "btnNuovoTabellaRevisioni")
+                    Premi(lista.tbarTabellaRevisioni, "btnModificaTabellaRevisioni")
+                    lista.grdTabellaRevisioni.ActiveRow = lista.grdTabellaRevisioni.Rows(0)
+                    Premi(lista.tbarTabellaRevisioni, "btnEliminaTabellaRevisioni")
+                ElseIf TypeOf f Is FrmEditTabellaRevisioni Then
+                    Dim e = CType(f, FrmEditTabellaRevisioni)
+                    numero += 1
+                    e.txtNumero.Text = "R" & numero & " " & e.txtOrdine.Text
+                    e.btnOk.PerformClick()
+                Else
+                    Rispondi(f, "Yes")
+                End If
+            End Sub)
+        Assert.Contains(visti, Function(t) t.Contains("Eliminare l'elemento selezionato?"))
+        Assert.Equal("R3 20|20", Leggi(documento, "SELECT group_concat(revNumero || '|' || revOrdine) FROM Revisioni"))
+    End Sub
+
+    <Fact>
+    Public Sub QuadroNormativoNormeDirettiveDisposizioniNuovaModificaElimina()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuQuadroNormativo"),
+            Sub(f)
+                If TypeOf f Is FrmQuadroNormativo Then
+                    Dim q = CType(f, FrmQuadroNormativo)
+                    For Each parte In {"QuadroNormativo", "QuadroDirettive", "QuadroDisposizioni"}
+                        Dim barra = CType(q.GetType().GetProperty("tbar" & parte, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(q), ToolBar)
+                        Dim griglia = CType(q.GetType().GetProperty("grd" & parte, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(q), Infragistics.Win.UltraWinGrid.UltraGrid)
+                        Premi(barra, "btnNuovo" & parte)
+                        Premi(barra, "btnNuovo" & parte)
+                        Premi(barra, "btnModifica" & parte)
+                        griglia.ActiveRow = griglia.Rows(0)
+                        Premi(barra, "btnElimina" & parte)
+                    Next
+                ElseIf f.GetType().Name = "MessageBoxForm" Then
+                    Rispondi(f, "Yes")
+                Else
+                    Dim riferimento = CType(f.Controls.Find("txtRiferimento", True)(0), TextBox)
+                    Dim ordine = CType(f.Controls.Find("txtOrdine", True)(0), TextBox)
+                    riferimento.Text = If(f.Text = "Nuovo", "Rif " & ordine.Text, riferimento.Text & " mod")
+                    CType(f.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                End If
+            End Sub)
+        Assert.Equal(3, visti.Where(Function(t) t.Contains("Eliminare l'elemento selezionato?")).Count())
+        Assert.Equal("20|Rif 20 mod", Leggi(documento, "SELECT group_concat(norOrdine || '|' || norRiferimento) FROM Norme"))
+        Assert.Equal("20|Rif 20 mod", Leggi(documento, "SELECT group_concat(dirOrdine || '|' || dirRiferimento) FROM Direttive"))
+        Assert.Equal("20|Rif 20 mod", Leggi(documento, "SELECT group_concat(disOrdine || '|' || disRiferimento) FROM Disposizioni"))
+    End Sub
+
+    <Fact>
+    Public Sub DocumentiAllegatiNuovoModificaElimina()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim cartella As String = Programma.CartellaTemporanea()
+        File.WriteAllText(Path.Combine(cartella, "manuale.txt"), "manuale")
+        Dim link As String = ""
+        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuDocumentiAllegati"),
+            Sub(f)
+                If TypeOf f Is FrmDocumentiAllegati Then
+                    Dim lista = CType(f, FrmDocumentiAllegati)
+                    Premi(lista.tbarDocumentiAllegati, "btnNuovoDocumentoAllegato")
+                    Premi(lista.tbarDocumentiAllegati, "btnNuovoDocumentoAllegato")
+                    Premi(lista.tbarDocumentiAllegati, "btnModificaDocumentoAllegato")
+                    lista.grdDocumentiAllegati.ActiveRow = lista.grdDocumentiAllegati.Rows(0)
+                    Premi(lista.tbarDocumentiAllegati, "btnEliminaDocumentoAllegato")
+                ElseIf TypeOf f Is FrmEditDocumentiAllegati Then
+                    Dim e = CType(f, FrmEditDocumentiAllegati)
+                    If f.Text = "Nuovo" Then
+                        e.txtFile.Text = "manuale.txt"
+                        e.txtPercorso.Text = cartella
+                        e.txtDescrizione.Text = "Manuale " & e.txtOrdine.Text
+                    Else
+                        link = e.txtDocumentoLink.Text
+                        e.txtNote.Text = "rivisto"
+                    End If
+                    e.btnOk.PerformClick()
+                Else
+                    Rispondi(f, "Yes")
+                End If
+            End Sub)
+        Assert.Equal("Percorso Documento:" & Environment.NewLine & Path.Combine(cartella, "manuale.txt"), link)
+        Assert.Equal("20|manuale.txt|Manuale 20|rivisto", Leggi(documento, "SELECT group_concat(dalOrdine || '|' || dalFile || '|' || dalDescrizione || '|' || dalNote) FROM DocumentiAllegati"))
+    End Sub
+
+    <Fact>
+    Public Sub ToDoNuovoModificaEliminaESvuota()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim righeDopoElimina As Object = Nothing
+        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuToDoList"),
+            Sub(f)
+                If TypeOf f Is FrmToDo Then
+                    Dim lista = CType(f, FrmToDo)
+                    For i = 1 To 3
+                        Premi(lista.tbarToDo, "btnNuovoToDo")
+                    Next
+                    Premi(lista.tbarToDo, "btnModificaToDo")
+                    lista.grdToDo.ActiveRow = lista.grdToDo.Rows(0)
+                    Premi(lista.tbarToDo, "btnEliminaToDo")
+                    righeDopoElimina = Leggi(documento, "SELECT group_concat(tdlOrdine || '|' || tdlDescrizione) FROM ToDo")
+                    Premi(lista.tbarToDo, "btnSvuotaToDo")
+                ElseIf TypeOf f Is FrmEditToDo Then
+                    Dim e = CType(f, FrmEditToDo)
+                    e.txtDescrizione.Text = If(f.Text = "Nuovo", "Compito " & e.txtOrdine.Text, e.txtDescrizione.Text & " mod")
+                    e.btnOk.PerformClick()
+                Else
+                    Rispondi(f, "Yes")
+                End If
+            End Sub)
+        Assert.Equal("20|Compito 20,30|Compito 30 mod", righeDopoElimina)
+        Assert.Contains(visti, Function(t) t.Contains("Svuotare la tabella?"))
+        Assert.Equal(0L, Leggi(documento, "SELECT count(*) FROM ToDo"))
+    End Sub
+
+    <Fact>
+    Public Sub NoteDocumentoSalvateEMostrateDopoRiapertura()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dialoghi(Sub() Programma.Clicca(frm, "mnuNoteDocumento"),
+            Sub(f)
+                CType(f, FrmNoteDocumento).txtNoteDocumento.Text = "Verificare il riparo"
+                CType(f, FrmNoteDocumento).btnOk.PerformClick()
+            End Sub)
+        Assert.Equal("Verificare il riparo", Leggi(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'NoteDocumento'"))
+
+        Programma.Apri(frm, documento)
+        Dim riletto As String = ""
+        Dialoghi(Sub() Programma.Clicca(frm, "mnuNoteDocumento"), Sub(f) riletto = CType(f, FrmNoteDocumento).txtNoteDocumento.Text)
+        Assert.Equal("Verificare il riparo", riletto)
+    End Sub
+
+    <Fact>
+    Public Sub ArchiviBloccatiInDemoDaiLoroBottoni()
+        Dim frm As frmMain = Programma.Avvia()
+        Programma.NuovoDocumento(frm)
+        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "btnQuadroNormativo"),
+            Sub(f)
+                If TypeOf f Is FrmQuadroNormativo Then
+                    Dim q = CType(f, FrmQuadroNormativo)
+                    Premi(q.tbarQuadroNormativo, "btnArchivioQuadroNormativo")
+                    Premi(q.tbarQuadroDirettive, "btnArchivioQuadroDirettive")
+                    Premi(q.tbarQuadroDisposizioni, "btnArchivioQuadroDisposizioni")
+                End If
+            End Sub)
+        Assert.Equal(3, visti.Where(Function(t) t.Contains("Funzione non disponibile in Versione Demo")).Count())
+        Assert.Equal(4, visti.Count)
+    End Sub
+
+    ''' <summary>Each archive opened by the framework's own code behind the Demo check: the module's list,
+    ''' the text filter, the preview, and "add" prefilling the edit form, whose OK saves the row.</summary>
+    <Theory>
+    <InlineData("ArchivioNorme", "grdArchivioNorme", 3, "13849", "UNI EN ISO 13849-1 Rev. (2016)", "SELECT norRiferimento || '|' || norTipo FROM Norme", "|B")>
+    <InlineData("ArchivioDirettive", "grdArchivioDirettive", 2, "35/UE", "2014/35/UE", "SELECT dirRiferimento FROM Direttive", "")>
+    <InlineData("ArchivioDisposizioni", "grdArchivioDisposizioni", 2, "81/", "D.Lgs. 81/2008", "SELECT disRiferimento FROM Disposizioni", "")>
+    Public Sub ArchivioElencoFiltroAnteprimaEAggiunta(ByVal metodo As String, ByVal griglia As String, ByVal righe As Integer, ByVal filtro As String, ByVal riferimento As String, ByVal sql As String, ByVal coda As String)
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim elenco As Integer = 0, filtrate As Integer = 0
+        Dim anteprima As String = "", proposto As String = ""
+        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuQuadroNormativo"),
+            Sub(f)
+                If TypeOf f Is FrmQuadroNormativo Then
+                    Programma.ChiamaSu(f, metodo)
+                ElseIf f.Name.StartsWith("FrmArchivio") Then
+                    Dim grd = CType(f.Controls.Find(griglia, True)(0), Infragistics.Win.UltraWinGrid.UltraGrid)
+                    Dim barra = CType(f.Controls.Find("tbarArchivio", True)(0), ToolBar)
+                    elenco = grd.Rows.VisibleRowCount
+                    Premi(barra, "btnFiltro")
+                    filtrate = grd.Rows.VisibleRowCount
+                    Premi(barra, "btnAnteprima")
+                    CType(f.Controls.Find("btnAggiungi", True)(0), Button).PerformClick()
+                ElseIf TypeOf f Is FrmFiltroNorme Then
+                    CType(f, FrmFiltroNorme).txtFiltro.Text = filtro
+                    CType(f, FrmFiltroNorme).btnMostraFiltro.PerformClick()
+                ElseIf TypeOf f Is FrmAnteprimaNorme Then
+                    anteprima = CType(f, FrmAnteprimaNorme).rtbNormeDettaglio.Text
+                Else
+                    proposto = f.Text & "|" & f.Controls.Find("txtRiferimento", True)(0).Text
+                    CType(f.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                End If
+            End Sub)
+        Assert.Equal(righe, elenco)
+        Assert.Equal(1, filtrate)
+        Assert.StartsWith(Environment.NewLine & riferimento.Replace(" Rev. (2016)", ""), anteprima)
+        Assert.Contains("Scopo:", anteprima)
+        Assert.Equal("Nuovo|" & riferimento, proposto)
+        Assert.Equal(riferimento & coda, Leggi(documento, sql))
+    End Sub
+
+    ' ---- the rules the jobs rest on ----
+
+    ''' <summary>Each edit form proposes the highest order plus IncrOrdine, and refuses an order that is
+    ''' not a number with the program's message, staying open and saving nothing.</summary>
+    <Fact>
+    Public Sub OrdinePropostoConIncrOrdineEOrdineNonNumericoRifiutato()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim ds = ClassMain.dlSalvataggio.dsSalvataggio
+        For Each tabella As DataTable In {ds.Revisioni, ds.Norme, ds.Direttive, ds.Disposizioni, ds.DocumentiAllegati, ds.ToDo}
+            Dim riga = tabella.NewRow()
+            riga(tabella.Columns.Cast(Of DataColumn)().First(Function(c) c.ColumnName.EndsWith("Ordine")).ColumnName) = 30
+            tabella.Rows.Add(riga)
+        Next
+        ClassMain.AppStato.revId = -1 : ClassMain.AppStato.norId = -1 : ClassMain.AppStato.dirId = -1
+        ClassMain.AppStato.disId = -1 : ClassMain.AppStato.dalId = -1 : ClassMain.AppStato.tdlId = -1
+        Dim incremento As Integer = ClassMain.AppPreferenze.incrOrdine
+        ClassMain.AppPreferenze.incrOrdine = 5
+        Dim proposti As New List(Of String), aperte As New List(Of Boolean)
+        Try
+            For Each modifica As Form In New Form() {New FrmEditTabellaRevisioni(), New FrmEditQuadroNormativo(), New FrmEditQuadroDirettive(),
+                                                     New FrmEditQuadroDisposizioni(), New FrmEditDocumentiAllegati(), New FrmEditToDo()}
+                Dim visti = Dialoghi(Sub() modifica.ShowDialog(),
+                    Sub(f)
+                        If f Is modifica Then
+                            Dim ordine = f.Controls.Find("txtOrdine", True)(0)
+                            proposti.Add(ordine.Text)
+                            ordine.Text = "trenta"
+                            CType(f.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                            aperte.Add(f.Visible)
+                        End If
+                    End Sub)
+                Assert.Equal({"Valore non valido per il campo Ordine"}, visti.Skip(1).Select(Function(t) t.Substring(t.IndexOf(": ") + 2)))
+            Next
+        Finally
+            ClassMain.AppPreferenze.incrOrdine = incremento
+        End Try
+        Assert.Equal(Enumerable.Repeat("35", 6), proposti)
+        Assert.Equal(Enumerable.Repeat(True, 6), aperte)
+        Assert.Equal(0L, Leggi(documento, "SELECT (SELECT count(*) FROM Revisioni) + (SELECT count(*) FROM Norme) + (SELECT count(*) FROM ToDo)"))
+    End Sub
+
+    ''' <summary>A new norm, directive or disposition whose reference is already in the framework asks
+    ''' first; No saves nothing and keeps the form open. Editing a row does not compare it with itself.</summary>
+    <Fact>
+    Public Sub RiferimentoGiaPresenteNelQuadroNormativoChiedeConferma()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim domande As New List(Of String)
+        For Each tipo In {GetType(FrmEditQuadroNormativo), GetType(FrmEditQuadroDirettive), GetType(FrmEditQuadroDisposizioni)}
+            For Each passo In {"nuovo", "doppio", "modifica"}
+                ClassMain.AppStato.norId = If(passo = "modifica", 1, -1)
+                ClassMain.AppStato.dirId = ClassMain.AppStato.norId
+                ClassMain.AppStato.disId = ClassMain.AppStato.norId
+                Dim modifica = CType(Activator.CreateInstance(tipo), Form)
+                Dim aperta As Boolean = False
+                domande.AddRange(Dialoghi(Sub() modifica.ShowDialog(),
+                    Sub(f)
+                        If f Is modifica Then
+                            f.Controls.Find("txtRiferimento", True)(0).Text = "EN 60204-1"
+                            CType(f.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                            aperta = f.Visible
+                        Else
+                            Rispondi(f, "No")
+                        End If
+                    End Sub).Skip(1))
+                Assert.Equal(passo = "doppio", aperta)
+            Next
+        Next
+        Assert.Equal({"La norma è già presente nel quadro normativo, procedere con l'operazione?",
+                      "La direttiva è già presente nel quadro normativo, procedere con l'operazione?",
+                      "La disposizione è già presente nel quadro normativo, procedere con l'operazione?"},
+                     domande.Select(Function(t) t.Substring(t.IndexOf(": ") + 2)))
+        Assert.Equal("EN 60204-1|EN 60204-1|EN 60204-1", Leggi(documento, "SELECT (SELECT group_concat(norRiferimento) FROM Norme) || '|' || (SELECT group_concat(dirRiferimento) FROM Direttive) || '|' || (SELECT group_concat(disRiferimento) FROM Disposizioni)"))
+    End Sub
+
+    ''' <summary>The archive's text filter looks in the reference the grid composes (norRiferimentoCompleto,
+    ''' with "Rev. (...)"), an empty text keeps the filter, and "Mostra tutto" removes it.</summary>
+    <Fact>
+    Public Sub FiltroArchivioSulRiferimentoCompleto()
+        Programma.Avvia()
+        Dim testi As New Queue(Of String)({"Rev. (2016)", "", "*"})
+        Dim visibili As New List(Of Integer)
+        Dim archivio As New FrmArchivioNorme()
+        Dialoghi(Sub() archivio.ShowDialog(),
+            Sub(f)
+                If f Is archivio Then
+                    For i = 1 To 3
+                        Premi(archivio.tbarArchivio, "btnFiltro")
+                        visibili.Add(archivio.grdArchivioNorme.Rows.VisibleRowCount)
+                    Next
+                ElseIf TypeOf f Is FrmFiltroNorme Then
+                    Dim filtro = CType(f, FrmFiltroNorme)
+                    Dim testo = testi.Dequeue()
+                    If testo = "*" Then
+                        filtro.btnMostraTutto.PerformClick()
+                    Else
+                        filtro.txtFiltro.Text = testo
+                        filtro.btnMostraFiltro.PerformClick()
+                        If testo = "" Then filtro.btnAnnulla.PerformClick()
+                    End If
+                End If
+            End Sub)
+        Assert.Equal({2, 2, 3}, visibili)
+    End Sub
+
+End Class
