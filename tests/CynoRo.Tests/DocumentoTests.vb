@@ -227,12 +227,13 @@ Public Class DocumentoTests
         Assert.Contains(documento, Enumerable.Range(1, 10).Select(Function(i) ClassMain.GetHKCUKey("drFile" & i)))
     End Sub
 
-    ''' <summary>Fills Mono's file dialog: the file name box, then its Save/Open button.</summary>
+    ''' <summary>Fills Mono's file dialog: the file name box, then its Save/Open button; Close keeps its OK.</summary>
     Private Shared Sub ScegliFile(ByVal f As Form, ByVal percorso As String)
         Dim nome As ComboBox = Controlli(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
         If nome Is Nothing OrElse f.AcceptButton Is Nothing Then Return
         nome.Text = percorso
         CType(f.AcceptButton, Button).PerformClick()
+        f.Close()
     End Sub
 
     Private Shared Function Controlli(ByVal c As Control) As IEnumerable(Of Control)
@@ -249,6 +250,8 @@ Public Class DocumentoTests
         AddHandler timer.Tick, Sub()
                                    Dim frm = ClassMain.refMainForm
                                    If frm Is Nothing OrElse Not frm.Visible Then Return
+                                   ' Its Load pumps messages while it opens the start file: wait for its end.
+                                   If New Diagnostics.StackTrace().GetFrames().Any(Function(s) s.GetMethod().Name = "frmMain_Load") Then Return
                                    timer.Stop()
                                    azione(frm)
                                    Programma.Clicca(frm, "mnuEsci")

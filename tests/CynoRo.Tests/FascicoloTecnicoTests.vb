@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.Reflection
 Imports Infragistics.Win.UltraWinGrid
 
@@ -5,20 +6,350 @@ Imports Infragistics.Win.UltraWinGrid
 Public Class FascicoloTecnicoTests
 
     Private Const Comma As String = "1.1.2-1"
+    Private Const Marcatore As String = "#DSVF3F"
 
     Private documento As String
+
+#Region " Jobs "
+
+    <Fact>
+    Public Sub RiepilogoStatoERisultatoSalvatiEMostrati()
+        Dim frm As frmMain = ApriScheda("riepilogo")
+        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoRiepilogo, "btnModificaFtRiepilogo"),
+                              Sub(f)
+                                  Controllo(Of UltraCombo)(f, "cboStato").Value = 1
+                                  Controllo(Of UltraCombo)(f, "cboRisultato").Value = 4
+                                  Controllo(Of Button)(f, "btnOk").PerformClick()
+                              End Sub)
+
+        Assert.Equal({"Stato: Valutato", "Risultato: Applicabile"}, frm.lsvRiepilogoFt.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+        Dim r = Righe("SELECT ftrStato, ftrRisultato FROM FtRiepilogo WHERE comCodice = '" & Comma & "'")
+        Assert.Equal({1L, 4L}, {CLng(r.Rows(0)(0)), CLng(r.Rows(0)(1))})
+    End Sub
+
+    <Fact>
+    Public Sub ValutazioneNuovaModificataEliminataERiapertaInOrdine()
+        Dim frm As frmMain = ApriScheda("valutazione")
+        Dim proposti As New List(Of String)
+        For Each testo In {"Primo", "Secondo", "Terzo"}
+            Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
+                                  Sub(f)
+                                      proposti.Add(Controllo(Of TextBox)(f, "txtOrdine").Text)
+                                      Controllo(Of TextBox)(f, "txtConformita").Text = testo & " EC"
+                                      Controllo(Of TextBox)(f, "txtSicurezza").Text = testo & " MA"
+                                      Controllo(Of TextBox)(f, "txtCommento").Text = testo & " CO"
+                                      Controllo(Of Button)(f, "btnOk").PerformClick()
+                                  End Sub)
+        Next
+        Assert.Equal({"10", "20", "30"}, proposti)
+        Assert.Equal("Terzo EC", frm.grdValutazioneFt.ActiveRow.Cells("ftvEC").Value)
+
+        ' A double click on the first row edits it: it moves to the end of the order.
+        Programma.ConDialoghi(Sub() DoppioClic(frm.grdValutazioneFt, 0),
+                              Sub(f)
+                                  Controllo(Of TextBox)(f, "txtOrdine").Text = "40"
+                                  Controllo(Of TextBox)(f, "txtCommento").Text = "Cambiato"
+                                  Controllo(Of Button)(f, "btnOk").PerformClick()
+                              End Sub)
+        Assert.Equal("Cambiato", Righe("SELECT ftvCO FROM FtValutazione WHERE ftvOrdine = 40").Rows(0)(0))
+
+        ' The second row in the grid is deleted after the question.
+        frm.grdValutazioneFt.ActiveRow = frm.grdValutazioneFt.Rows(1)
+        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnEliminaFtValutazione"), AddressOf Si)
+        Assert.Contains(visti, Function(t) t.Contains("Eliminare l'elemento selezionato?"))
+        Assert.Equal(2, frm.grdValutazioneFt.Rows.Count)
+
+        Programma.Apri(frm, documento)
+        SelezionaScheda(frm, "valutazione")
+        Assert.Equal({"Secondo EC", "Primo EC"}, Colonna(frm.grdValutazioneFt, "ftvEC"))
+        Assert.Equal({"Secondo EC", "Primo EC"}, Righe("SELECT ftvEC FROM FtValutazione ORDER BY ftvOrdine").Rows.Cast(Of DataRow)().Select(Function(x) CStr(x(0))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ValutazioneCopiaTuttoEIncollaTuttoAttraversoGliAppunti()
+        Dim frm As frmMain = ApriScheda("valutazione")
+        Dim appunti As String = Nothing
+        Dim incolla As Boolean
+        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
+                              Sub(f)
+                                  If f.GetType().Name = "MessageBoxForm" Then
+                                      Si(f)
+                                      Return
+                                  End If
+                                  Controllo(Of TextBox)(f, "txtConformita").Text = "Riga uno" & Environment.NewLine & "riga due"
+                                  Controllo(Of TextBox)(f, "txtSicurezza").Text = "Con " & Marcatore & " dentro"
+                                  Controllo(Of TextBox)(f, "txtCommento").Text = "Commento"
+                                  Controllo(Of Button)(f, "btnCopiaTutto").PerformClick()
+                                  appunti = Clipboard.GetText()
+                                  incolla = Controllo(Of Button)(f, "btnIncollaTutto").Enabled
+                                  For Each nome In {"txtConformita", "txtSicurezza", "txtCommento"}
+                                      Controllo(Of TextBox)(f, nome).Text = ""
+                                  Next
+                                  Controllo(Of Button)(f, "btnIncollaTutto").PerformClick()
+                                  Controllo(Of Button)(f, "btnOk").PerformClick()
+                              End Sub)
+
+        Assert.True(incolla)
+        Assert.Equal(String.Join(Environment.NewLine, {Marcatore, "Riga uno", "riga due", Marcatore, "Con  " & Marcatore & " dentro", Marcatore, "Commento"}), appunti)
+        Dim r = Righe("SELECT ftvEC, ftvMA, ftvCO FROM FtValutazione")
+        Assert.Equal({"Riga uno" & Environment.NewLine & "riga due", "Con " & Marcatore & " dentro", "Commento"}, {CStr(r.Rows(0)(0)), CStr(r.Rows(0)(1)), CStr(r.Rows(0)(2))})
+    End Sub
+
+    <Fact>
+    Public Sub AllegatiNuovoModificatoEliminato()
+        Dim frm As frmMain = ApriScheda("allegati")
+        Dim proposto As String = Nothing
+        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoAllegati, "btnNuovoFtAllegati"),
+                              Sub(f)
+                                  proposto = Controllo(Of TextBox)(f, "txtOrdine").Text
+                                  Controllo(Of TextBox)(f, "txtNumero").Text = "A1"
+                                  Controllo(Of TextBox)(f, "txtDenominazione").Text = "Schema elettrico"
+                                  Controllo(Of TextBox)(f, "txtIdentificativo").Text = "SE-01"
+                                  Controllo(Of TextBox)(f, "txtCollocazione").Text = "Ufficio"
+                                  Controllo(Of TextBox)(f, "txtContenuto").Text = "Quadro principale"
+                                  Controllo(Of Button)(f, "btnOk").PerformClick()
+                              End Sub)
+        Assert.Equal("10", proposto)
+        Assert.Equal({"Schema elettrico"}, Colonna(frm.grdAllegatiFt, "ftaDenominazione"))
+
+        Programma.ConDialoghi(Sub() DoppioClic(frm.grdAllegatiFt, 0),
+                              Sub(f)
+                                  Controllo(Of TextBox)(f, "txtCollocazione").Text = "Archivio"
+                                  Controllo(Of Button)(f, "btnOk").PerformClick()
+                              End Sub)
+        Dim r = Righe("SELECT ftaNumero, ftaIdentificativo, ftaCollocazione, ftaContenuto, comCodice FROM FtAllegati")
+        Assert.Equal({"A1", "SE-01", "Archivio", "Quadro principale", Comma}, r.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+
+        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoAllegati, "btnEliminaFtAllegati"), AddressOf Si)
+        Assert.Equal(0, frm.grdAllegatiFt.Rows.Count)
+        Assert.Equal(0, Righe("SELECT * FROM FtAllegati").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AllegatoDallArchivioDelModuloPrecompilaLaScheda()
+        Dim frm As frmMain = ApriScheda("allegati")
+        Dim archivio As New List(Of String)
+        Dim precompilati As String() = Nothing
+        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoAllegati, "btnArchivioFtAllegati"),
+                              Sub(f)
+                                  If TypeOf f Is FrmArchivioFtAllegati Then
+                                      Dim griglia = Controllo(Of UltraGrid)(f, "grdArchivioAllegatiFt")
+                                      archivio.AddRange(Colonna(griglia, "alDenominazione"))
+                                      griglia.ActiveRow = griglia.Rows(1)
+                                      Controllo(Of Button)(f, "btnAggiungi").PerformClick()
+                                  Else
+                                      precompilati = {"txtNumero", "txtDenominazione", "txtIdentificativo", "txtCollocazione", "txtContenuto"}.Select(Function(n) Controllo(Of TextBox)(f, n).Text).ToArray()
+                                      Controllo(Of Button)(f, "btnOk").PerformClick()
+                                  End If
+                              End Sub)
+
+        Assert.Equal({"Valutazione dei rischi", "Libretto di istruzioni"}, archivio)
+        Assert.Equal({"2", "Libretto di istruzioni", "", "", "Libretto d'uso che elenca i rischi residui"}, precompilati)
+        Assert.Equal({"Libretto di istruzioni"}, Colonna(frm.grdAllegatiFt, "ftaDenominazione"))
+        Assert.Equal(1, Righe("SELECT * FROM FtAllegati WHERE ftaNumero = '2' AND comCodice = '" & Comma & "'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ImmagineSceltaDaSfogliaSalvataModificataVistaInAnteprimaEdEliminata()
+        Dim frm As frmMain = ApriScheda("immagini")
+        Dim cartella As String = Programma.CartellaTemporanea()
+        Dim immagine As String = Path.Combine(cartella, "pressa.jpg")
+        Using bmp As New Bitmap(40, 30)
+            bmp.Save(immagine, Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim collegamento As String = Nothing
+        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoImmagini, "btnNuovoFtImmagini"),
+                              Sub(f)
+                                  If TypeOf f Is FrmEditFtImmagini Then
+                                      Controllo(Of Button)(f, "btnSfoglia").PerformClick()
+                                      collegamento = Controllo(Of TextBox)(f, "txtImmagineLink").Text
+                                      Controllo(Of TextBox)(f, "txtDidascalia").Text = "Zona stampo"
+                                      Controllo(Of Button)(f, "btnOk").PerformClick()
+                                  Else
+                                      ScegliFile(f, immagine)
+                                  End If
+                              End Sub)
+        Dim r = Righe("SELECT ftiFile, ftiPercorso, ftiDidascalia, ftiOrdine FROM FtImmagini")
+        Assert.Equal({"pressa.jpg", cartella, "Zona stampo", "10"}, r.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
+        Assert.EndsWith("pressa.jpg", collegamento)
+
+        Programma.ConDialoghi(Sub() DoppioClic(frm.grdImmaginiFt, 0),
+                              Sub(f)
+                                  Controllo(Of TextBox)(f, "txtDidascalia").Text = "Zona stampo aperta"
+                                  Controllo(Of Button)(f, "btnOk").PerformClick()
+                              End Sub)
+        Assert.Equal("Zona stampo aperta", Righe("SELECT ftiDidascalia FROM FtImmagini").Rows(0)(0))
+
+        Dim anteprima As Image = Nothing
+        Dim testo As String = Nothing
+        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoImmagini, "btnAnteprimaFtImmagini"),
+                              Sub(f)
+                                  anteprima = Controllo(Of Infragistics.Win.UltraWinEditors.UltraPictureBox)(f, "pbxAnteprima").Image
+                                  testo = Controllo(Of TextBox)(f, "txtAnteprimaLink").Text
+                              End Sub)
+        Assert.Equal(New Size(40, 30), anteprima.Size)
+        Assert.EndsWith("pressa.jpg", testo)
+
+        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoImmagini, "btnEliminaFtImmagini"), AddressOf Si)
+        Assert.Equal(0, frm.grdImmaginiFt.Rows.Count)
+        Assert.Equal(0, Righe("SELECT * FROM FtImmagini").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ApriFileEApriCartellaSenzaProgrammaAssociatoNonMostranoErrori()
+        Dim frm As frmMain = ApriScheda("immagini")
+        Dim cartella As String = Programma.CartellaTemporanea()
+        Using bmp As New Bitmap(8, 8)
+            bmp.Save(Path.Combine(cartella, "foto.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim riga = ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini.NewFtImmaginiRow()
+        riga.comCodice = Comma
+        riga.ftiOrdine = 10
+        riga.ftiFile = "foto.jpg"
+        riga.ftiPercorso = cartella
+        riga.ftiDidascalia = ""
+        ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini.AddFtImmaginiRow(riga)
+        frm.grdImmaginiFt.ActiveRow = frm.grdImmaginiFt.Rows(0)
+
+        Dim visti = Programma.ConDialoghi(Sub()
+                                              Premi(frm.tbarFascicoloTecnicoImmagini, "btnApriFileFtImmagini")
+                                              Premi(frm.tbarFascicoloTecnicoImmagini, "btnApriCartellaFtImmagini")
+                                          End Sub)
+        Assert.Empty(visti)
+    End Sub
+
+    <Fact>
+    Public Sub AiutiInSolaLetturaEdEsempioCopiatoNegliAppunti()
+        Dim frm As frmMain = ApriScheda("aiuti")
+        Assert.Equal({"Contenuto del fascicolo per il comma"}, Colonna(frm.grdAiutiFt, "acTitolo"))
+
+        SelezionaScheda(frm, "esempi")
+        Assert.Equal({"Pressa: zona stampo", "Trasmissione a cinghia"}, Colonna(frm.grdEsempiFt, "esTitolo"))
+        frm.grdEsempiFt.ActiveRow = frm.grdEsempiFt.Rows(1)
+        Clipboard.SetText("altro")
+        Premi(frm.tbarFascicoloTecnicoEsempi, "btnCopiaFtEsempi")
+        Assert.Equal(String.Join(Environment.NewLine, {Marcatore, "Trascinamento nella trasmissione a cinghia.", Marcatore, "Schermo fisso avvitato.", Marcatore, "Disegno carter n. 12."}), Clipboard.GetText())
+    End Sub
+
+#End Region
+
+#Region " Mistakes the edit forms check "
+
+    <Fact>
+    Public Sub OrdineNonNumericoFermaOgniSchedaConIlMessaggioDelProgramma()
+        Dim frm As frmMain = ApriScheda("valutazione")
+        For Each prova In {New With {.Barra = frm.tbarFascicoloTecnicoValutazione, .Tag = "btnNuovoFtValutazione", .Tabella = "FtValutazione"},
+                           New With {.Barra = frm.tbarFascicoloTecnicoAllegati, .Tag = "btnNuovoFtAllegati", .Tabella = "FtAllegati"},
+                           New With {.Barra = frm.tbarFascicoloTecnicoImmagini, .Tag = "btnNuovoFtImmagini", .Tabella = "FtImmagini"}}
+            Dim apertaDopo As Boolean
+            Dim visti = Programma.ConDialoghi(Sub() Premi(prova.Barra, prova.Tag),
+                                              Sub(f)
+                                                  If f.GetType().Name = "MessageBoxForm" Then Return
+                                                  Controllo(Of TextBox)(f, "txtOrdine").Text = "dieci"
+                                                  Controllo(Of Button)(f, "btnOk").PerformClick()
+                                                  apertaDopo = f.Visible
+                                              End Sub)
+            Assert.True(apertaDopo, prova.Tag)
+            Assert.Contains(visti, Function(t) t.EndsWith("Valore non valido per il campo Ordine"))
+            Assert.Equal(0, Righe("SELECT * FROM " & prova.Tabella).Rows.Count)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub IncollaTuttoSenzaDatiDelFascicoloNegliAppuntiNonCambiaNulla()
+        Dim frm As frmMain = ApriScheda("valutazione")
+        Clipboard.SetText("#DSVF3A" & Environment.NewLine & "commento di analisi rischi")
+        Dim abilitato As Boolean = True
+        Dim testo As String = Nothing
+        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
+                                          Sub(f)
+                                              If f.GetType().Name = "MessageBoxForm" Then Return
+                                              abilitato = Controllo(Of Button)(f, "btnIncollaTutto").Enabled
+                                              ChiamaSuForm(f, "btnIncollaTutto_Click")
+                                              testo = Controllo(Of TextBox)(f, "txtConformita").Text
+                                          End Sub)
+        Assert.False(abilitato)
+        Assert.Contains(visti, Function(t) t.EndsWith("Non è possibile completare l'operazione"))
+        Assert.Equal("", testo)
+    End Sub
+
+#End Region
+
+#Region " Rules "
+
+    <Fact>
+    Public Sub OrdinePropostoSegueIlMassimoDiOgniTabella()
+        Dim frm As frmMain = ApriScheda("valutazione")
+        Dim ds = ClassMain.dlSalvataggio.dsSalvataggio
+        ds.FtValutazione.AddFtValutazioneRow(Comma, "", "", "", 35)
+        ds.FtValutazione.AddFtValutazioneRow(Comma, "", "", "", 7)
+        ds.FtAllegati.AddFtAllegatiRow(Comma, "", "", "", "", "", 12)
+        ClassMain.AppStato.ftvId = -1
+        ClassMain.AppStato.ftaId = -1
+        ClassMain.AppStato.ftiId = -1
+        Dim proposti As New List(Of String)
+        For Each scheda As Form In {New FrmEditFtValutazione(), New FrmEditFtAllegati(), New FrmEditFtImmagini()}
+            Using scheda
+                scheda.Show()
+                proposti.Add(Controllo(Of TextBox)(scheda, "txtOrdine").Text)
+            End Using
+        Next
+        Assert.Equal({"45", "22", "10"}, proposti)
+    End Sub
+
+    <Fact>
+    Public Sub OrdineDecimaleONegativoSecondoIControlliDellaScheda()
+        Assert.True(ClassMain.isNumeric("-3"))
+        Assert.False(ClassMain.isNumeric("12.9"))
+        Assert.False(ClassMain.isNumeric(""))
+        Assert.False(ClassMain.isNumeric("99999999999"))
+    End Sub
+
+    <Fact>
+    Public Sub FormatoAppuntiDelFascicoloAndataERitorno()
+        Dim dati As New ClassMain.StrClipboard
+        dati.cliTipo = Marcatore
+        dati.cliTesto01 = "a" & Environment.NewLine & "b"
+        dati.cliTesto02 = ""
+        dati.cliTesto03 = "c"
+        Assert.True(ClassMain.SetCD(dati))
+        Assert.True(ClassMain.CheckTipoCD(Marcatore))
+        Assert.False(ClassMain.CheckTipoCD("#DSVF3A"))
+        Dim letti = ClassMain.GetCD()
+        Assert.Equal({Marcatore, "a" & Environment.NewLine & "b", "", "c"}, {letti.cliTipo, letti.cliTesto01, letti.cliTesto02, letti.cliTesto03})
+
+        dati.cliTipo = "#DSVF9"
+        Assert.False(ClassMain.SetCD(dati))
+        Assert.Equal(Marcatore, ClassMain.GetCD().cliTipo)
+    End Sub
+
+    <Fact>
+    Public Sub ScorporaFilePercorsoSuPercorsiDiWindowsEDiLinux()
+        Assert.Equal({"foto.tar.gz", "foto.tar", "C:\dir", ".gz"}, {0, 1, 2, 3}.Select(Function(t) ClassMain.ScorporaFilePercorso("C:\dir\foto.tar.gz", t)).ToArray())
+        Assert.Equal({"foto.jpg", "foto", "/home/u/img", ".jpg"}, {0, 1, 2, 3}.Select(Function(t) ClassMain.ScorporaFilePercorso("/home/u/img/foto.jpg", t)).ToArray())
+        Assert.Equal("/home/u/img", ClassMain.ScorporaFilePercorso("/home/u/img\foto.jpg", 2))
+        Assert.Equal("", ClassMain.ScorporaFilePercorso("foto.jpg", 0))
+    End Sub
+
+#End Region
+
+#Region " Helpers "
 
     ''' <summary>A new document, the comma selected in the tree and the "fascicolo" tab on the given inner tab.</summary>
     Private Function ApriScheda(ByVal scheda As String) As frmMain
         Dim frm As frmMain = Programma.Avvia()
         documento = Programma.NuovoDocumento(frm)
+        SelezionaScheda(frm, scheda)
+        Return frm
+    End Function
+
+    Private Shared Sub SelezionaScheda(ByVal frm As frmMain, ByVal scheda As String)
         frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM," & Comma & ",")
         Application.DoEvents()
         frm.utcMain.Tabs("fascicolo").Selected = True
         frm.utcFascicoloTecnico.Tabs(scheda).Selected = True
         Application.DoEvents()
-        Return frm
-    End Function
+    End Sub
 
     Private Shared Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
         For Each n As TreeNode In nodi
@@ -36,7 +367,43 @@ Public Class FascicoloTecnicoTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>The rows of a document table for the comma, read from the file.</summary>
+    ''' <summary>A double click on a grid row as the mouse makes it: the row becomes active and DoubleClickRow follows.</summary>
+    Private Shared Sub DoppioClic(ByVal griglia As UltraGrid, ByVal riga As Integer)
+        Dim dgv = CType(GetType(UltraGrid).GetField("_dgv", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(griglia), DataGridView)
+        Dim cella = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, riga, False)
+        GetType(UltraGrid).GetMethod("Dgv_MouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(griglia, {dgv, New MouseEventArgs(MouseButtons.Left, 2, cella.X + 2, cella.Y + 2, 0)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Answers Yes to a question box.</summary>
+    Private Shared Sub Si(ByVal f As Form)
+        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()
+    End Sub
+
+    ''' <summary>Types the full path of a file in an open-file dialog and presses its Open button.</summary>
+    Private Shared Sub ScegliFile(ByVal f As Form, ByVal percorso As String)
+        Dim nome As Control = Tutti(f).First(Function(c) TypeOf c Is ComboBox AndAlso c.Name.StartsWith("fileName", StringComparison.OrdinalIgnoreCase))
+        nome.Text = percorso
+        Tutti(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+    End Sub
+
+    Private Shared Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
+    End Function
+
+    Private Shared Sub ChiamaSuForm(ByVal f As Form, ByVal nome As String)
+        Programma.ChiamaSu(f, nome, f, EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Controllo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
+        Return CType(f.Controls.Find(nome, True)(0), T)
+    End Function
+
+    Private Shared Function Colonna(ByVal griglia As UltraGrid, ByVal chiave As String) As String()
+        Return Enumerable.Range(0, griglia.Rows.Count).Select(Function(i) CStr(griglia.Rows(i).Cells(chiave).Value)).ToArray()
+    End Function
+
+    ''' <summary>Rows of the document file, read straight from it.</summary>
     Private Function Righe(ByVal sql As String) As DataTable
         Dim tabella As New DataTable()
         Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
@@ -47,71 +414,6 @@ Public Class FascicoloTecnicoTests
         Return tabella
     End Function
 
-    Private Shared Function Controllo(Of T As Control)(ByVal f As Form, ByVal nome As String) As T
-        Return CType(f.Controls.Find(nome, True)(0), T)
-    End Function
-
-    <Fact>
-    Public Sub RiepilogoStatoERisultatoSalvatiEMostrati()
-        Dim frm As frmMain = ApriScheda("riepilogo")
-        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoRiepilogo, "btnModificaFtRiepilogo"),
-                                          Sub(f)
-                                              Controllo(Of UltraCombo)(f, "cboStato").Value = 1
-                                              Controllo(Of UltraCombo)(f, "cboRisultato").Value = 4
-                                              Controllo(Of Button)(f, "btnOk").PerformClick()
-                                          End Sub)
-        Assert.Equal({"Stato: Valutato", "Risultato: Applicabile"}, frm.lsvRiepilogoFt.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
-        Dim r = Righe("SELECT ftrStato, ftrRisultato FROM FtRiepilogo WHERE comCodice = '" & Comma & "'")
-        Assert.Equal(1, r.Rows.Count)
-        Assert.Equal(1L, CLng(r.Rows(0)(0)))
-        Assert.Equal(4L, CLng(r.Rows(0)(1)))
-    End Sub
-
-    <Fact>
-    Public Sub ValutazioneNuovaModificataEliminata()
-        Dim frm As frmMain = ApriScheda("valutazione")
-        For Each testo In {"Primo", "Secondo"}
-            Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
-                                  Sub(f)
-                                      Controllo(Of TextBox)(f, "txtConformita").Text = testo & " EC"
-                                      Controllo(Of TextBox)(f, "txtSicurezza").Text = testo & " MA"
-                                      Controllo(Of TextBox)(f, "txtCommento").Text = testo & " CO"
-                                      Controllo(Of Button)(f, "btnOk").PerformClick()
-                                  End Sub)
-        Next
-        Assert.Equal(2, frm.grdValutazioneFt.Rows.Count)
-        Assert.Equal("Secondo EC", frm.grdValutazioneFt.ActiveRow.Cells("ftvEC").Value)
-        Dim r = Righe("SELECT ftvOrdine, ftvEC, ftvMA, ftvCO FROM FtValutazione WHERE comCodice = '" & Comma & "' ORDER BY ftvOrdine")
-        Assert.Equal({10L, 20L}, r.Rows.Cast(Of DataRow)().Select(Function(x) CLng(x(0))).ToArray())
-        Assert.Equal("Primo MA", r.Rows(0)(2))
-
-        Dim visti = Programma.ConDialoghi(Sub() DoppioClic(frm.grdValutazioneFt, 0),
-                                          Sub(f)
-                                              Controllo(Of TextBox)(f, "txtOrdine").Text = "30"
-                                              Controllo(Of TextBox)(f, "txtCommento").Text = "Cambiato"
-                                              Controllo(Of Button)(f, "btnOk").PerformClick()
-                                          End Sub)
-        r = Righe("SELECT ftvOrdine, ftvCO FROM FtValutazione WHERE ftvEC = 'Primo EC'")
-        Assert.Equal(30L, CLng(r.Rows(0)(0)))
-        Assert.Equal("Cambiato", r.Rows(0)(1))
-
-        visti = Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnEliminaFtValutazione"), AddressOf Si)
-        Assert.Contains(visti, Function(t) t.Contains("Eliminare l'elemento selezionato?"))
-        Assert.Equal(1, frm.grdValutazioneFt.Rows.Count)
-        Assert.Equal(1, Righe("SELECT * FROM FtValutazione").Rows.Count)
-    End Sub
-
-    ''' <summary>Answers Yes to a question box.</summary>
-    Private Shared Sub Si(ByVal f As Form)
-        f.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.Yes).PerformClick()
-    End Sub
-
-    ''' <summary>A double click on a grid row as the mouse makes it: the row becomes active and DoubleClickRow follows.</summary>
-    Private Shared Sub DoppioClic(ByVal griglia As UltraGrid, ByVal riga As Integer)
-        Dim dgv = CType(GetType(UltraGrid).GetField("_dgv", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(griglia), DataGridView)
-        Dim cella = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, riga, False)
-        GetType(UltraGrid).GetMethod("Dgv_MouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(griglia, {dgv, New MouseEventArgs(MouseButtons.Left, 2, cella.X + 2, cella.Y + 2, 0)})
-        Application.DoEvents()
-    End Sub
+#End Region
 
 End Class

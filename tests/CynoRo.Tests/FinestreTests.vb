@@ -31,19 +31,19 @@ Public Class FinestreTests
 
     <Fact>
     Public Sub LaRegistrazioneRifiutaUnCodiceInventatoENonScriveNulla()
-        Dim frm As frmMain = Programma.Avvia()
+        Programma.Avvia()
         Dim prima As String = ClassMain.GetHKCULMKey("RegSerial")
 
-        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuRegistrazione"),
-                                          Sub(f)
-                                              Dim registrazione = TryCast(f, FrmRegistrazione)
-                                              If registrazione Is Nothing Then Return
-                                              registrazione.txtUtente.Text = "Mario Rossi"
-                                              For Each casella In {registrazione.txtCodice1, registrazione.txtCodice2, registrazione.txtCodice3, registrazione.txtCodice4, registrazione.txtCodice5, registrazione.txtCodice6, registrazione.txtCodice7, registrazione.txtCodice8}
-                                                  casella.Text = "A1B2C"
-                                              Next
-                                              registrazione.btnOk.PerformClick()
-                                          End Sub)
+        Dim visti As List(Of String)
+        Using registrazione As New FrmRegistrazione
+            registrazione.Show()
+            Application.DoEvents()
+            registrazione.txtUtente.Text = "Mario Rossi"
+            For Each casella In {registrazione.txtCodice1, registrazione.txtCodice2, registrazione.txtCodice3, registrazione.txtCodice4, registrazione.txtCodice5, registrazione.txtCodice6, registrazione.txtCodice7, registrazione.txtCodice8}
+                casella.Text = "A1B2C"
+            Next
+            visti = Programma.ConDialoghi(Sub() registrazione.btnOk.PerformClick())
+        End Using
 
         Assert.Contains(visti, Function(t) t.Contains("I dati di registrazione non sono validi per questa versione del software."))
         Assert.Equal(prima, ClassMain.GetHKCULMKey("RegSerial"))

@@ -24,14 +24,13 @@ Public Class GestioneTests
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
         Dim proposti As New List(Of String)
-        Dim messaggi As New List(Of String)
         Dim compila = Function(testo As String) As Action(Of Form)
                           Return Sub(edit)
                                      proposti.Add(Campo(edit, "txtOrdine").Text)
                                      Dim giusto As String = Campo(edit, "txtOrdine").Text
                                      If testo = "Prima" Then
                                          Campo(edit, "txtOrdine").Text = "dieci"
-                                         messaggi.AddRange(Programma.ConDialoghi(Sub() CType(Campo(edit, "btnOk"), Button).PerformClick()))
+                                         CType(Campo(edit, "btnOk"), Button).PerformClick()
                                          Campo(edit, "txtOrdine").Text = giusto
                                      End If
                                      Campo(edit, campoTesto).Text = testo
@@ -39,14 +38,13 @@ Public Class GestioneTests
                                  End Sub
                       End Function
 
-        NellaLista(frm, menu, "btnNuovo" & nome, compila("Prima"))
+        Dim primo = NellaLista(frm, menu, "btnNuovo" & nome, compila("Prima"))
         NellaLista(frm, menu, "btnNuovo" & nome, compila("Seconda"))
         NellaLista(frm, menu, "btnModifica" & nome, compila("Cambiata"), 0)
-        Dim conferma = NellaLista(frm, menu, "btnElimina" & nome, AddressOf Si, 1)
+        Dim conferma = NellaLista(frm, menu, "btnElimina" & nome, Nothing, 1)
 
         Assert.Equal({"10", "20", "10"}, proposti)
-        Assert.Single(messaggi)
-        Assert.Contains(OrdineNonValido, messaggi(0))
+        Assert.Single(primo, Function(t) t.Contains(OrdineNonValido))
         Assert.Contains(conferma, Function(t) t.Contains("Eliminare l'elemento selezionato?"))
         Assert.Equal("10|Cambiata", Leggi(documento, "SELECT " & colOrdine & " || '|' || " & colTesto & " FROM " & tabella))
     End Sub
@@ -111,17 +109,16 @@ Public Class GestioneTests
                 Dim colore As Color = Color.FromArgb(255, 200, 30, 40)
                 Dim messaggi As New List(Of String)
 
-                Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuPreferenze"),
-                    Sub(f)
-                        Dim pref = CType(f, FrmPreferenze)
+                messaggi.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
+                    Sub(pref)
                         pref.txtIncremento.Text = "cinque"
-                        messaggi.AddRange(Programma.ConDialoghi(Sub() pref.btnOk.PerformClick()))
+                        pref.btnOk.PerformClick()
                         pref.txtIncremento.Text = "5"
                         pref.chkRidimensionaFinestre.Checked = True
                         ImpostaCampo(pref, "lFont", carattere)
                         ImpostaCampo(pref, "lColorAR", colore)
                         pref.btnOk.PerformClick()
-                    End Sub)
+                    End Sub)))
 
                 Assert.Contains(messaggi, Function(t) t.Contains("Incremento di default Ordine non è valido"))
                 Assert.Equal(carattere.Name, frm.grdCriticitaAr.Font.Name)
@@ -148,12 +145,11 @@ Public Class GestioneTests
                 ClassMain.SetHKCUKey("IncrOrdine", "7")
                 ClassMain.AppPreferenze.incrOrdine = 7
 
-                Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuPreferenze"),
-                    Sub(f)
-                        If TypeOf f Is FrmPreferenze Then
-                            Programma.ConDialoghi(Sub() CType(f, FrmPreferenze).btnReset.PerformClick(), AddressOf Si)
-                        End If
-                    End Sub)
+                Dim visti As New List(Of String)
+                visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
+                    Sub(pref) Programma.ChiamaSu(pref, "btnReset_Click", pref.btnReset, EventArgs.Empty))))
+
+                Assert.Contains(visti, Function(t) t.Contains("sostituirà tutti i dati inseriti in precedenza con i valori di default"))
 
                 Assert.Equal(10, ClassMain.AppPreferenze.incrOrdine)
                 Assert.Equal("", ClassMain.GetHKCUKey("IncrOrdine"))
@@ -169,8 +165,8 @@ Public Class GestioneTests
                 ClassMain.SetHKCUKey("drFile2", "/tmp/b.vf5")
 
                 Dim visti As New List(Of String)
-                Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuPreferenze"),
-                    Sub(f) visti.AddRange(Programma.ConDialoghi(Sub() CType(f, FrmPreferenze).btnEliminaElencoDocumentiRecenti.PerformClick(), AddressOf Si)))
+                visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
+                    Sub(pref) pref.btnEliminaElencoDocumentiRecenti.PerformClick())))
 
                 Assert.Contains(visti, Function(t) t.Contains("Eliminare l'elenco dei Documenti Recenti?"))
                 Assert.Equal("", ClassMain.GetHKCUKey("drFile1"))
@@ -188,15 +184,14 @@ Public Class GestioneTests
                 Dim dopo As RegistryKey = Nothing
                 Dim visti As New List(Of String)
 
-                Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuPreferenze"),
-                    Sub(f)
-                        Dim pref = CType(f, FrmPreferenze)
-                        visti.AddRange(Programma.ConDialoghi(Sub() pref.btnCreaAssociazioneVF4.PerformClick()))
+                visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
+                    Sub(pref)
+                        pref.btnCreaAssociazioneVF4.PerformClick()
                         tipo = CStr(Registry.ClassesRoot.OpenSubKey(".vf5")?.GetValue(""))
                         comando = CStr(Registry.ClassesRoot.OpenSubKey("vf5 File\shell\open\command")?.GetValue(""))
-                        visti.AddRange(Programma.ConDialoghi(Sub() pref.btnRimuoviAssociazioneVF4.PerformClick()))
+                        pref.btnRimuoviAssociazioneVF4.PerformClick()
                         dopo = Registry.ClassesRoot.OpenSubKey(".vf5")
-                    End Sub)
+                    End Sub)))
 
                 Assert.True(visti.Any(Function(t) t.Contains("Creazione associazione file vf5 completata")), String.Join(" | ", visti))
                 Assert.Contains(visti, Function(t) t.Contains("Rimozione associazione file vf5 completata"))
@@ -216,16 +211,15 @@ Public Class GestioneTests
                 Dim stato As String = ""
                 Dim visti As New List(Of String)
 
-                Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuRegistrazione"),
-                    Sub(f)
-                        Dim reg = CType(f, FrmRegistrazione)
+                visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuRegistrazione"), Rispondi(Of FrmRegistrazione)(
+                    Sub(reg)
                         stato = reg.txtStatoRegistrazione.Text
                         reg.txtUtente.Text = "Mario Rossi"
                         For Each casella In {reg.txtCodice1, reg.txtCodice2, reg.txtCodice3, reg.txtCodice4, reg.txtCodice5, reg.txtCodice6, reg.txtCodice7, reg.txtCodice8}
                             casella.Text = "A1B2C"
                         Next
-                        visti.AddRange(Programma.ConDialoghi(Sub() reg.btnOk.PerformClick()))
-                    End Sub)
+                        reg.btnOk.PerformClick()
+                    End Sub)))
 
                 Assert.Equal("Demo", stato)
                 Assert.Contains(visti, Function(t) t.Contains("I dati di registrazione non sono validi per questa versione del software."))
@@ -395,18 +389,72 @@ Public Class GestioneTests
     ' ---- helpers ----
 
     ''' <summary>Opens a list from the main menu, optionally activates one of its grid rows, presses a tool
-    ''' bar button there and hands the windows it opens to the answer. Returns the texts seen inside.</summary>
+    ''' bar button there and hands the edit window it opens to the answer; question boxes get Yes. Returns
+    ''' the texts of every window seen.</summary>
     Private Shared Function NellaLista(ByVal frm As frmMain, ByVal menu As String, ByVal tag As String, ByVal risposta As Action(Of Form), Optional ByVal riga As Integer = -1) As List(Of String)
+        Return Finestre(Sub() Programma.Clicca(frm, menu),
+                        Sub(f)
+                            Dim barra = Trova(Of ToolBar)(f)
+                            If barra IsNot Nothing Then
+                                If riga >= 0 Then
+                                    Dim griglia = Trova(Of UltraGrid)(f)
+                                    griglia.ActiveRow = griglia.Rows(riga)
+                                End If
+                                Premi(barra, tag)
+                            ElseIf Not Domanda(f) AndAlso risposta IsNot Nothing Then
+                                risposta(f)
+                            End If
+                        End Sub)
+    End Function
+
+    ''' <summary>Like Programma.ConDialoghi, but each window's answer runs from the message loop (posted with
+    ''' BeginInvoke), so the timer keeps meeting the windows that the answer itself opens (an edit window
+    ''' from a list, a message from an edit window). Returns the texts of every window seen.</summary>
+    Private Shared Function Finestre(ByVal azione As Action, ByVal risposta As Action(Of Form)) As List(Of String)
         Dim visti As New List(Of String)
-        Programma.ConDialoghi(Sub() Programma.Clicca(frm, menu),
-            Sub(lista)
-                If riga >= 0 Then
-                    Dim griglia = Trova(Of UltraGrid)(lista)
-                    griglia.ActiveRow = griglia.Rows(riga)
-                End If
-                visti.AddRange(Programma.ConDialoghi(Sub() Premi(Trova(Of ToolBar)(lista), tag), risposta))
-            End Sub)
+        Dim viste As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If viste.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
+                                       viste.Add(f)
+                                       visti.Add(Programma.TestoFinestra(f))
+                                       f.BeginInvoke(New Action(Sub()
+                                                                    If risposta IsNot Nothing Then risposta(f)
+                                                                    If f.Visible AndAlso Not f.IsDisposed Then
+                                                                        f.DialogResult = If(f.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
+                                                                    End If
+                                                                End Sub))
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            azione()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Application.DoEvents()
         Return visti
+    End Function
+
+    ''' <summary>The answer for a window of type T; a question box on the way gets Yes.</summary>
+    Private Shared Function Rispondi(Of T As Form)(ByVal azione As Action(Of T)) As Action(Of Form)
+        Return Sub(f)
+                   If TypeOf f Is T Then
+                       azione(CType(f, T))
+                   Else
+                       Domanda(f)
+                   End If
+               End Sub
+    End Function
+
+    ''' <summary>Answers Yes to a question box; False for any other window.</summary>
+    Private Shared Function Domanda(ByVal f As Form) As Boolean
+        Dim si = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
+        If si Is Nothing Then Return False
+        si.PerformClick()
+        Return True
     End Function
 
     ''' <summary>A click on the tool bar button with that Tag: the tool bar raises its ButtonClick.</summary>
@@ -424,11 +472,6 @@ Public Class GestioneTests
         Next
         Return Nothing
     End Function
-
-    ''' <summary>Answers Yes to a question box.</summary>
-    Private Shared Sub Si(ByVal f As Form)
-        f.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.Yes).PerformClick()
-    End Sub
 
     Private Shared Function Campo(ByVal f As Form, ByVal nome As String) As Control
         Return f.Controls.Find(nome, True)(0)

@@ -162,6 +162,7 @@ Public Class VisualizzazioneTests
     Public Sub ElementiCompilativiModificaSequenzaERiapertura()
         Dim frm As frmMain = Apri()
         Seleziona(frm, "PAR,A.1.1.1,")
+        frm.grdElementiCompilativi.ActiveRow = frm.grdElementiCompilativi.Rows(0)
         Programma.ConDialoghi(Sub() Premi(frm.tbParagrafo, "btnModificaElementoCompilativo"),
                               Sub(f)
                                   Dim m As FrmEditElementiCompilativi = CType(f, FrmEditElementiCompilativi)
@@ -241,7 +242,8 @@ Public Class VisualizzazioneTests
                                           Sub(f)
                                               If Not TypeOf f Is FrmCollegamentiFiles Then
                                                   ' The question box is answered Yes, the result box OK.
-                                                  If f.Controls.OfType(Of Button)().Any(Function(b) b.DialogResult = DialogResult.Yes) Then f.DialogResult = DialogResult.Yes
+                                                  Dim si As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes")
+                                                  If si IsNot Nothing Then si.PerformClick()
                                                   Return
                                               End If
                                               Dim c As FrmCollegamentiFiles = CType(f, FrmCollegamentiFiles)
