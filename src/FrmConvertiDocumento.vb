@@ -10,10 +10,6 @@ Public Class FrmConvertiDocumento
 
     'Variabili d'ambiente della maschera
     Dim statoConversione As ClassMain.StrConversione
-    ''' <summary>
-    ''' This is True only between a click on btnAvanti or btnIndietro and the Closing event that
-    ''' click causes.
-    ''' </summary>
     Dim flagannullachiusuraform As Boolean = False
 
     'Metodi Eventi della Maschera
@@ -24,10 +20,7 @@ Public Class FrmConvertiDocumento
         Call ControllerWizard()
     End Sub
     Private Sub FrmConvertiDocumento_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' When the form is shown as a modal dialog, btnAvanti and btnIndietro close it after their
-        ' Click, because the designer gives them DialogResult.Cancel. They set this flag first, so
-        ' the one close they cause is cancelled. The flag is then cleared so the next close goes
-        ' through.
+        ' A True flag cancels one close and is then cleared, so the next close goes through.
         If flagannullachiusuraform = True Then
             e.Cancel = True
             flagannullachiusuraform = False
@@ -36,15 +29,13 @@ Public Class FrmConvertiDocumento
         ' handled while it runs. Cancelling it here keeps the form open until the run stops.
         If statoConversione.conEsecuzioneConversioneInCorso = True Then
             e.Cancel = True
-            ' The flag is cleared here too, so a leftover navigation flag cannot cancel a later
-            ' close.
+            ' The flag is cleared here too, so it cannot cancel a later close.
             flagannullachiusuraform = False
         End If
     End Sub
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
         Try
-            ' The flag is cleared first, so a flag left by an earlier navigation click cannot
-            ' cancel this close.
+            ' The flag is cleared first, so this close goes through.
             flagannullachiusuraform = False
             Me.Close()
         Catch ex As Exception
@@ -52,9 +43,6 @@ Public Class FrmConvertiDocumento
     End Sub
     Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro.Click
         Try
-            ' The flag is set before the step changes, so in a modal dialog the Closing event that
-            ' follows this click is cancelled.
-            flagannullachiusuraform = True
             statoConversione.conSequenzaWizard = statoConversione.conSequenzaWizard - 1
             Call ControllerWizard()
         Catch ex As Exception
@@ -62,7 +50,6 @@ Public Class FrmConvertiDocumento
     End Sub
     Private Sub btnAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAvanti.Click
         Try
-            flagannullachiusuraform = True
             statoConversione.conSequenzaWizard = statoConversione.conSequenzaWizard + 1
             Call ControllerWizard()
         Catch ex As Exception

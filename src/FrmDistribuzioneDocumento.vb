@@ -23,10 +23,8 @@ Public Class FrmDistribuzioneDocumento
     '****************************************************************************************************************************
     Private statoDistribuzione As ClassMain.StrDistribuzione
     ''' <summary>
-    ''' Indietro and Avanti set this to True just before they change page. Like Annulla and Fine,
-    ''' those buttons carry DialogResult.Cancel from the designer, so on a modal form a click also
-    ''' starts closing it. The Closing handler sees the flag, cancels that close and clears the
-    ''' flag. Annulla sets it to False so that its close goes through.
+    ''' While True, the Closing handler cancels one close and clears the flag. Annulla sets it to
+    ''' False so that its close goes through.
     ''' </summary>
     Private flagannullachiusuraform As Boolean = False
     Private ListaFiles As ArrayList
@@ -43,8 +41,8 @@ Public Class FrmDistribuzioneDocumento
     '**** CHIUSURA MODULO
     '****************************************************************************************************************************
     Private Sub FrmDistribuzioneDocumento_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' A page change set the flag. Cancelling here keeps the form open, and clearing the flag
-        ' lets the next close request through.
+        ' Cancelling here keeps the form open, and clearing the flag lets the next close request
+        ' through.
         If flagannullachiusuraform Then
             e.Cancel = True
             flagannullachiusuraform = False
@@ -69,7 +67,6 @@ Public Class FrmDistribuzioneDocumento
     End Sub
     Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro.Click
         Try
-            flagannullachiusuraform = True
             ' Indietro is disabled on step 1 and Avanti on step 4, which keeps the step inside the
             ' 1 to 4 range that ControllerWizard handles. A value outside it would hide every tab.
             statoDistribuzione.disSequenzaWizard = statoDistribuzione.disSequenzaWizard - 1
@@ -79,7 +76,6 @@ Public Class FrmDistribuzioneDocumento
     End Sub
     Private Sub btnAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAvanti.Click
         Try
-            flagannullachiusuraform = True
             statoDistribuzione.disSequenzaWizard = statoDistribuzione.disSequenzaWizard + 1
             ControllerWizard()
         Catch ex As Exception

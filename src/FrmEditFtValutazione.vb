@@ -33,9 +33,7 @@ Public Class FrmEditFtValutazione
     End Sub
 
     Private Sub FrmEditFtValutazione_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' The copy and paste buttons have DialogResult Cancel, so clicking them starts a close of
-        ' the dialog. The flag cancels that one close and is cleared, so the next real close goes
-        ' through.
+        ' While the flag is set, one close is cancelled and the flag is cleared.
         If flagannullachiusuraform = True Then
             ' annulla la chiusura
             e.Cancel = True
@@ -194,13 +192,10 @@ Public Class FrmEditFtValutazione
 #Region "CopiaIncollaTutt"
 
     Private Sub btnCopiaTutto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopiaTutto.Click
-        ' Set before the button's Cancel result closes the form, so Closing keeps the dialog open.
-        flagannullachiusuraform = True
         CopiaTutto()
     End Sub
 
     Private Sub btnIncollaTutto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncollaTutto.Click
-        flagannullachiusuraform = True
         IncollaTutto()
     End Sub
 

@@ -36,10 +36,6 @@ Public Class FrmFiltroNorme
                 ClassMain.AppStato.filtroArchivioTesto = txtFiltro.Text
                 ClassMain.AppStato.filtroArchivioAzione = "OK"
                 Me.Close()
-            Else
-                ' Every button has DialogResult Cancel, so a modal close follows the click anyway.
-                ' This flag makes Closing veto that close when the filter is empty.
-                flagannullachiusuraform = True
             End If
         Catch ex As Exception
 

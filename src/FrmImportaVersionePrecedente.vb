@@ -157,10 +157,8 @@ Public Class FrmImportaVersionePrecedente
     End Sub
 
     ''' <summary>
-    ''' Every wizard button has DialogResult Cancel in the designer. Clicking one therefore also
-    ''' starts a close of the form after its Click handler has run. Avanti and Indietro set
-    ''' flagannullachiusuraform first, so this handler cancels that close once and clears the flag.
-    ''' Annulla and Fine leave it False and the form closes.
+    ''' Annulla and Fine carry DialogResult Cancel in the designer and close the form. While
+    ''' flagannullachiusuraform is True this handler cancels one close and clears the flag.
     ''' </summary>
     Private Sub FrmImportaVersionePrecedente_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         'Controllo chiusura per procedura wizard
@@ -246,9 +244,6 @@ Public Class FrmImportaVersionePrecedente
 
     Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro.Click
         Try
-            ' Must be set before the click completes, so the Closing handler can cancel the close
-            ' that DialogResult Cancel causes.
-            flagannullachiusuraform = True
             'Torna indietro di uno il contatore della wizard e controlla lo stato della procedura
             statoImportazione.impSequenzaWizard -= 1
             ControllerWizard()
@@ -259,9 +254,6 @@ Public Class FrmImportaVersionePrecedente
 
     Private Sub btnAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAvanti.Click
         Try
-            ' Must be set before the click completes, so the Closing handler can cancel the close
-            ' that DialogResult Cancel causes.
-            flagannullachiusuraform = True
             'Aumenta di uno il contatore della wizard e controlla lo stato della procedura
             statoImportazione.impSequenzaWizard += 1
             ControllerWizard()

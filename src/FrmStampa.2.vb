@@ -101,9 +101,7 @@ Partial Public Class FrmStampa
 
 
     Private Sub FrmStampa_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' A True flag swallows exactly one close request and then clears itself. Avanti and
-        ' Indietro set it before redrawing the step, so a close raised during that click is
-        ' cancelled once.
+        ' A True flag swallows exactly one close request and then clears itself.
         If Me.flagannullachiusuraform Then
             e.Cancel = True
             Me.flagannullachiusuraform = False
@@ -120,8 +118,7 @@ Partial Public Class FrmStampa
 
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
         Try
-            ' Clear the flag first so that this close goes through even if the last navigation
-            ' left it set.
+            ' Clear the flag first so that this close goes through.
             Me.flagannullachiusuraform = False
             Me.Close()
         Catch ex As Exception
@@ -131,7 +128,6 @@ Partial Public Class FrmStampa
 
     Private Sub btnIndietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndietro.Click
         Try
-            Me.flagannullachiusuraform = True
             statoStampa.staSequenzaWizard -= 1
             ControllerWizard()
         Catch ex As Exception
@@ -141,7 +137,6 @@ Partial Public Class FrmStampa
 
     Private Sub btnAvanti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAvanti.Click
         Try
-            Me.flagannullachiusuraform = True
             statoStampa.staSequenzaWizard += 1
             ControllerWizard()
         Catch ex As Exception

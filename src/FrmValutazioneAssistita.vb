@@ -50,9 +50,8 @@ Public Class FrmValutazioneAssistita
 
     Private valutazioneAssistita As StrValutazioneAssistita
     ''' <summary>
-    ''' All bottom buttons have DialogResult Cancel, so when the form runs as a dialog, any click
-    ''' also closes it. Buttons that must keep the form open set this flag, and the Closing handler
-    ''' cancels that one close. Code that really closes clears the flag before calling Close.
+    ''' While True, the Closing handler cancels one close. Code that really closes clears the flag
+    ''' before calling Close.
     ''' </summary>
     Private flagannullachiusuraform As Boolean = False
     Private dvEm As DataView
@@ -138,7 +137,6 @@ Public Class FrmValutazioneAssistita
         (ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles btnAvanti.Click
 
-        flagannullachiusuraform = True
         GestioneAvanti()
 
     End Sub
@@ -146,7 +144,6 @@ Public Class FrmValutazioneAssistita
         (ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles btnIndietro.Click
 
-        flagannullachiusuraform = True
         GestioneIndietro()
 
     End Sub
@@ -162,7 +159,6 @@ Public Class FrmValutazioneAssistita
         (ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles btnSalva.Click
 
-        flagannullachiusuraform = True
         GestioneSalvaInterrompiValutazione()
 
     End Sub
@@ -170,7 +166,6 @@ Public Class FrmValutazioneAssistita
         (ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles btnAzzera.Click
 
-        flagannullachiusuraform = True
         GestioneAzzeraValutazione()
 
     End Sub
@@ -982,8 +977,7 @@ Public Class FrmValutazioneAssistita
     ''' <summary>
     ''' Writes result 0, status 2 and empty comments, and removes the archived sequence. Per-element
     ''' answers already in ArVAElementi are kept, but checked multiple-choice answers are not
-    ''' transferred. No is the default button. On No, the flag set by the click stays True and the
-    ''' form stays open.
+    ''' transferred. No is the default button. On No the form stays open.
     ''' </summary>
     Private Sub GestioneSalvaInterrompiValutazione()
 

@@ -254,7 +254,8 @@ Public Class DocumentoTests
                                    If New Diagnostics.StackTrace().GetFrames().Any(Function(s) s.GetMethod().Name = "frmMain_Load") Then Return
                                    timer.Stop()
                                    azione(frm)
-                                   Programma.Clicca(frm, "mnuEsci")
+                                   ' As Programma.Clicca without its DoEvents, which would take the quit message of Application.Exit.
+                                   Programma.ChiamaSu(frm, "UltraToolbarsManagerMain_ToolClick", frm.UltraToolbarsManagerMain, New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(frm.UltraToolbarsManagerMain.Tools("mnuEsci")))
                                End Sub
         Programma.ConDialoghi(Sub()
                                   timer.Start()

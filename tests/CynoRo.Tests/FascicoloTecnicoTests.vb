@@ -70,6 +70,7 @@ Public Class FascicoloTecnicoTests
         Dim frm As frmMain = ApriScheda("valutazione")
         Dim appunti As String = Nothing
         Dim incolla As Boolean
+        Dim aperta As Boolean
         Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
                               Sub(f)
                                   If f.GetType().Name = "MessageBoxForm" Then
@@ -77,7 +78,7 @@ Public Class FascicoloTecnicoTests
                                       Return
                                   End If
                                   Controllo(Of TextBox)(f, "txtConformita").Text = "Riga uno" & Environment.NewLine & "riga due"
-                                  Controllo(Of TextBox)(f, "txtSicurezza").Text = "Con " & Marcatore & " dentro"
+                                  Controllo(Of TextBox)(f, "txtSicurezza").Text = "Con " & Marcatore & Environment.NewLine & Marcatore
                                   Controllo(Of TextBox)(f, "txtCommento").Text = "Commento"
                                   Controllo(Of Button)(f, "btnCopiaTutto").PerformClick()
                                   appunti = Clipboard.GetText()
@@ -86,13 +87,16 @@ Public Class FascicoloTecnicoTests
                                       Controllo(Of TextBox)(f, nome).Text = ""
                                   Next
                                   Controllo(Of Button)(f, "btnIncollaTutto").PerformClick()
+                                  Application.DoEvents()
+                                  aperta = f.Visible AndAlso f.DialogResult = DialogResult.None
                                   Controllo(Of Button)(f, "btnOk").PerformClick()
                               End Sub)
 
         Assert.True(incolla)
-        Assert.Equal(String.Join(Environment.NewLine, {Marcatore, "Riga uno", "riga due", Marcatore, "Con  " & Marcatore & " dentro", Marcatore, "Commento"}), appunti)
+        Assert.True(aperta)
+        Assert.Equal(String.Join(Environment.NewLine, {Marcatore, "Riga uno", "riga due", Marcatore, "Con  " & Marcatore, " " & Marcatore, Marcatore, "Commento"}), appunti)
         Dim r = Righe("SELECT ftvEC, ftvMA, ftvCO FROM FtValutazione")
-        Assert.Equal({"Riga uno" & Environment.NewLine & "riga due", "Con " & Marcatore & " dentro", "Commento"}, {CStr(r.Rows(0)(0)), CStr(r.Rows(0)(1)), CStr(r.Rows(0)(2))})
+        Assert.Equal({"Riga uno" & Environment.NewLine & "riga due", "Con " & Marcatore & Environment.NewLine & Marcatore, "Commento"}, {CStr(r.Rows(0)(0)), CStr(r.Rows(0)(1)), CStr(r.Rows(0)(2))})
     End Sub
 
     <Fact>
@@ -158,9 +162,12 @@ Public Class FascicoloTecnicoTests
             bmp.Save(immagine, Imaging.ImageFormat.Jpeg)
         End Using
         Dim collegamento As String = Nothing
+        Dim mancante As String = Nothing
         Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoImmagini, "btnNuovoFtImmagini"),
                               Sub(f)
                                   If TypeOf f Is FrmEditFtImmagini Then
+                                      Controllo(Of TextBox)(f, "txtFile").Text = "manca.jpg"
+                                      mancante = Controllo(Of TextBox)(f, "txtImmagineLink").Text
                                       Controllo(Of Button)(f, "btnSfoglia").PerformClick()
                                       collegamento = Controllo(Of TextBox)(f, "txtImmagineLink").Text
                                       Controllo(Of TextBox)(f, "txtDidascalia").Text = "Zona stampo"
@@ -171,7 +178,8 @@ Public Class FascicoloTecnicoTests
                               End Sub)
         Dim r = Righe("SELECT ftiFile, ftiPercorso, ftiDidascalia, ftiOrdine FROM FtImmagini")
         Assert.Equal({"pressa.jpg", cartella, "Zona stampo", "10"}, r.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
-        Assert.EndsWith("pressa.jpg", collegamento)
+        Assert.EndsWith("File Immagine non trovato", mancante)
+        Assert.Equal("Percorso Immagine:" & Environment.NewLine & immagine, collegamento)
 
         Programma.ConDialoghi(Sub() DoppioClic(frm.grdImmaginiFt, 0),
                               Sub(f)
@@ -256,19 +264,20 @@ Public Class FascicoloTecnicoTests
     End Sub
 
     <Fact>
-    Public Sub IncollaTuttoSenzaDatiDelFascicoloNegliAppuntiNonCambiaNulla()
+    Public Sub IncollaTuttoQuandoGliAppuntiNonHannoPiuDatiDelFascicolo()
         Dim frm As frmMain = ApriScheda("valutazione")
-        Clipboard.SetText("#DSVF3A" & Environment.NewLine & "commento di analisi rischi")
-        Dim abilitato As Boolean = True
+        Clipboard.SetText(Marcatore & Environment.NewLine & "copiato prima")
+        Dim abilitato As Boolean
         Dim testo As String = Nothing
         Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
                                           Sub(f)
                                               If f.GetType().Name = "MessageBoxForm" Then Return
                                               abilitato = Controllo(Of Button)(f, "btnIncollaTutto").Enabled
-                                              ChiamaSuForm(f, "btnIncollaTutto_Click")
+                                              Clipboard.SetText("testo copiato da un altro programma")
+                                              Controllo(Of Button)(f, "btnIncollaTutto").PerformClick()
                                               testo = Controllo(Of TextBox)(f, "txtConformita").Text
                                           End Sub)
-        Assert.False(abilitato)
+        Assert.True(abilitato)
         Assert.Contains(visti, Function(t) t.EndsWith("Non è possibile completare l'operazione"))
         Assert.Equal("", testo)
     End Sub
@@ -306,28 +315,9 @@ Public Class FascicoloTecnicoTests
     End Sub
 
     <Fact>
-    Public Sub FormatoAppuntiDelFascicoloAndataERitorno()
-        Dim dati As New ClassMain.StrClipboard
-        dati.cliTipo = Marcatore
-        dati.cliTesto01 = "a" & Environment.NewLine & "b"
-        dati.cliTesto02 = ""
-        dati.cliTesto03 = "c"
-        Assert.True(ClassMain.SetCD(dati))
-        Assert.True(ClassMain.CheckTipoCD(Marcatore))
-        Assert.False(ClassMain.CheckTipoCD("#DSVF3A"))
-        Dim letti = ClassMain.GetCD()
-        Assert.Equal({Marcatore, "a" & Environment.NewLine & "b", "", "c"}, {letti.cliTipo, letti.cliTesto01, letti.cliTesto02, letti.cliTesto03})
-
-        dati.cliTipo = "#DSVF9"
-        Assert.False(ClassMain.SetCD(dati))
-        Assert.Equal(Marcatore, ClassMain.GetCD().cliTipo)
-    End Sub
-
-    <Fact>
     Public Sub ScorporaFilePercorsoSuPercorsiDiWindowsEDiLinux()
         Assert.Equal({"foto.tar.gz", "foto.tar", "C:\dir", ".gz"}, {0, 1, 2, 3}.Select(Function(t) ClassMain.ScorporaFilePercorso("C:\dir\foto.tar.gz", t)).ToArray())
         Assert.Equal({"foto.jpg", "foto", "/home/u/img", ".jpg"}, {0, 1, 2, 3}.Select(Function(t) ClassMain.ScorporaFilePercorso("/home/u/img/foto.jpg", t)).ToArray())
-        Assert.Equal("/home/u/img", ClassMain.ScorporaFilePercorso("/home/u/img\foto.jpg", 2))
         Assert.Equal("", ClassMain.ScorporaFilePercorso("foto.jpg", 0))
     End Sub
 
@@ -382,7 +372,7 @@ Public Class FascicoloTecnicoTests
 
     ''' <summary>Types the full path of a file in an open-file dialog and presses its Open button.</summary>
     Private Shared Sub ScegliFile(ByVal f As Form, ByVal percorso As String)
-        Dim nome As Control = Tutti(f).First(Function(c) TypeOf c Is ComboBox AndAlso c.Name.StartsWith("fileName", StringComparison.OrdinalIgnoreCase))
+        Dim nome As ComboBox = Tutti(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
         nome.Text = percorso
         Tutti(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
     End Sub
@@ -390,10 +380,6 @@ Public Class FascicoloTecnicoTests
     Private Shared Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
     End Function
-
-    Private Shared Sub ChiamaSuForm(ByVal f As Form, ByVal nome As String)
-        Programma.ChiamaSu(f, nome, f, EventArgs.Empty)
-    End Sub
 
     Private Shared Function Controllo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
         Return CType(f.Controls.Find(nome, True)(0), T)

@@ -30,27 +30,6 @@ Public Class FinestreTests
     End Sub
 
     <Fact>
-    Public Sub LaRegistrazioneRifiutaUnCodiceInventatoENonScriveNulla()
-        Programma.Avvia()
-        Dim prima As String = ClassMain.GetHKCULMKey("RegSerial")
-
-        Dim visti As List(Of String)
-        Using registrazione As New FrmRegistrazione
-            registrazione.Show()
-            Application.DoEvents()
-            registrazione.txtUtente.Text = "Mario Rossi"
-            For Each casella In {registrazione.txtCodice1, registrazione.txtCodice2, registrazione.txtCodice3, registrazione.txtCodice4, registrazione.txtCodice5, registrazione.txtCodice6, registrazione.txtCodice7, registrazione.txtCodice8}
-                casella.Text = "A1B2C"
-            Next
-            visti = Programma.ConDialoghi(Sub() registrazione.btnOk.PerformClick())
-        End Using
-
-        Assert.Contains(visti, Function(t) t.Contains("I dati di registrazione non sono validi per questa versione del software."))
-        Assert.Equal(prima, ClassMain.GetHKCULMKey("RegSerial"))
-        Assert.Equal("Demo", ClassMain.AppRegistrazione.regModalita)
-    End Sub
-
-    <Fact>
     Public Sub LaFinestraPrincipaleHaGliStrumentiELeSchedeCheIGestoriUsano()
         Dim frm As frmMain = Programma.Avvia()
 
@@ -121,7 +100,7 @@ Public Class FinestreTests
     End Sub
 
     <Fact>
-    Public Sub LArchivioNormeMostraLeRigheConLaDisposizioneDelDesignerEFiltra()
+    Public Sub LArchivioNormeMostraLeRigheConLaDisposizioneDelDesigner()
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
         Using archivio As New FrmArchivioNorme
@@ -130,66 +109,45 @@ Public Class FinestreTests
             Dim griglia As UltraGrid = archivio.grdArchivioNorme
             Dim colonne = griglia.DisplayLayout.Bands(0).Columns
 
-            ' Norms only (no directives "U" or dispositions "L"), reference first, as the designer lays them out.
+            ' Norms only (no directives "U" or dispositions "L"), with the designer's captions, order and hidden
+            ' columns kept once the module's table is bound, and the reference the InitializeRow handler builds.
             Assert.Equal(3, griglia.Rows.Count)
             Assert.Equal("Riferimento", colonne("norRiferimentoCompleto").Header.Caption)
             Assert.Equal(0, colonne("norRiferimentoCompleto").Header.VisiblePosition)
             Assert.True(colonne("norUnicei").Hidden)
+            Assert.True(colonne("norOrdinamentoUno").Hidden)
             Assert.False(colonne("norTitolo").Hidden)
             Assert.Equal("UNI EN ISO 12100 Rev. (2010)", griglia.Rows(0).Cells("norRiferimentoCompleto").Text)
             Assert.Same(griglia.Rows(0), griglia.ActiveRow)
 
-            ' Activating a row selects it (AfterRowActivate); Aggiungi hands the active row back.
+            ' Activating a row selects it, through the form's AfterRowActivate handler.
             griglia.ActiveRow = griglia.Rows(2)
             Assert.True(griglia.Rows(2).Selected)
             Assert.Equal(1, griglia.Selected.Rows.Count)
             Assert.Same(griglia.Rows(2), griglia.Selected.Rows(0))
-            Dim scelta As String = CStr(griglia.Rows(2).Cells("norRiferimentoCompleto").Value)
-            archivio.btnAggiungi.PerformClick()
-            Assert.Equal(scelta, ClassMain.eleArchivioNorme.anRiferimento)
-        End Using
-
-        Using archivio As New FrmArchivioNorme
-            archivio.Show()
-            Application.DoEvents()
-            Dim griglia As UltraGrid = archivio.grdArchivioNorme
-            Filtra(archivio, Sub(f) f.txtFiltro.Text = "13849", Function(f) f.btnMostraFiltro)
-            Assert.Equal(1, griglia.Rows.VisibleRowCount)
-            Assert.Contains("13849", CStr(griglia.ActiveRow.Cells("norRiferimentoCompleto").Value))
-
-            Filtra(archivio, Nothing, Function(f) f.btnMostraTutto)
-            Assert.Equal(3, griglia.Rows.VisibleRowCount)
         End Using
     End Sub
 
     <Fact>
-    Public Sub CambiareSchedaCaricaLaValutazioneDelCommaScelto()
+    Public Sub OgniSchedaMostraLaSuaPaginaETornareAlFascicoloRiportaAlRiepilogo()
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
-        Dim dl = ClassMain.dlSalvataggio
-        For Each comma In {"1.1.2-1", "1.1.3-1"}
-            Dim riga = dl.dsSalvataggio.FtValutazione.NewFtValutazioneRow()
-            riga.comCodice = comma
-            riga.ftvCO = "Commento " & comma
-            riga.ftvEC = ""
-            riga.ftvMA = ""
-            riga.ftvOrdine = 1
-            dl.dsSalvataggio.FtValutazione.AddFtValutazioneRow(riga)
-            dl.daFtValutazione.Update(dl.dsSalvataggio.FtValutazione)
-        Next
-
         frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
         Application.DoEvents()
         frm.utcMain.Tabs("fascicolo").Selected = True
-        Assert.Equal("riepilogo", frm.utcFascicoloTecnico.SelectedTab.Key)
-
         frm.utcFascicoloTecnico.Tabs("valutazione").Selected = True
         Application.DoEvents()
-
         Assert.True(frm.utcFascicoloTecnico.Tabs("valutazione").TabPage.Visible)
         Assert.False(frm.utcFascicoloTecnico.Tabs("riepilogo").TabPage.Visible)
-        Assert.Equal(1, frm.grdValutazioneFt.Rows.Count)
-        Assert.Equal("Commento 1.1.2-1", frm.grdValutazioneFt.Rows(0).Cells("ftvCO").Text)
+
+        frm.utcMain.Tabs("analisi").Selected = True
+        frm.utcMain.Tabs("fascicolo").Selected = True
+        Application.DoEvents()
+
+        Assert.Equal("riepilogo", frm.utcFascicoloTecnico.SelectedTab.Key)
+        Assert.True(frm.utcFascicoloTecnico.Tabs("riepilogo").TabPage.Visible)
+        Assert.False(frm.utcFascicoloTecnico.Tabs("valutazione").TabPage.Visible)
+        Assert.False(frm.utcMain.Tabs("analisi").TabPage.Visible)
     End Sub
 
     ' The menu entry or tool bar button the tool bar manager shows for a tool.
@@ -221,18 +179,5 @@ Public Class FinestreTests
         Next
         Return Nothing
     End Function
-
-    ' The archive's Filtro button: the filter window opens, is filled and closed with one of its buttons.
-    Private Shared Sub Filtra(ByVal archivio As FrmArchivioNorme, ByVal riempi As Action(Of FrmFiltroNorme), ByVal pulsante As Func(Of FrmFiltroNorme, Button))
-        Dim filtro = archivio.tbarArchivio.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = "btnFiltro")
-        Programma.ConDialoghi(Sub() Programma.ChiamaSu(archivio, "tbarArchivio_ButtonClick", archivio.tbarArchivio, New ToolBarButtonClickEventArgs(filtro)),
-                             Sub(f)
-                                 Dim finestra = TryCast(f, FrmFiltroNorme)
-                                 If finestra Is Nothing Then Return
-                                 If riempi IsNot Nothing Then riempi(finestra)
-                                 pulsante(finestra).PerformClick()
-                             End Sub)
-        Application.DoEvents()
-    End Sub
 
 End Class

@@ -451,7 +451,7 @@ Public Class GestioneTests
 
     ''' <summary>Answers Yes to a question box; False for any other window.</summary>
     Private Shared Function Domanda(ByVal f As Form) As Boolean
-        Dim si = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
+        Dim si = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
         If si Is Nothing Then Return False
         si.PerformClick()
         Return True

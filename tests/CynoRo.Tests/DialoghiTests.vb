@@ -1,0 +1,59 @@
+''' <summary>Dialogs shown modally as the program shows them: a button that moves on, or refuses an
+''' empty choice, leaves the window open.</summary>
+Public Class DialoghiTests
+
+    <Theory>
+    <InlineData("MostraStampa")>
+    <InlineData("MostraConvertiDocumento")>
+    <InlineData("MostraDistibuzioneDocumento")>
+    <InlineData("MostraImportaVersionePrecedente")>
+    <InlineData("ValutazioneAssistitaAr")>
+    Public Sub AvantiPassaAlPassoSuccessivoELasciaApertaLaProcedura(ByVal mostra As String)
+        Dim frm As frmMain = Programma.Avvia()
+        Programma.NuovoDocumento(frm)
+        ' The comma the guided assessment works on.
+        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
+        Application.DoEvents()
+        Dim risultato As DialogResult = DialogResult.Abort
+        Dim indietro As Boolean
+        Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, mostra),
+                              Sub(f)
+                                  For Each si As CheckBox In f.Controls.Find("chkSi", True)
+                                      si.Checked = True
+                                  Next
+                                  CType(f.Controls.Find("btnAvanti", True)(0), Button).PerformClick()
+                                  Application.DoEvents()
+                                  risultato = f.DialogResult
+                                  indietro = f.Controls.Find("btnIndietro", True)(0).Enabled
+                              End Sub)
+
+        Assert.Equal(DialogResult.None, risultato)
+        Assert.True(indietro)
+    End Sub
+
+    <Fact>
+    Public Sub FiltroVuotoLasciaApertaLaFinestra()
+        Programma.Avvia()
+        Dim risultato As DialogResult = DialogResult.Abort
+        Programma.ConDialoghi(Sub() Programma.ChiamaSu(New FrmArchivioNorme(), "FiltroArchivio"),
+                              Sub(f)
+                                  Dim filtro As FrmFiltroNorme = CType(f, FrmFiltroNorme)
+                                  filtro.txtFiltro.Text = ""
+                                  filtro.btnMostraFiltro.PerformClick()
+                                  Application.DoEvents()
+                                  risultato = filtro.DialogResult
+                              End Sub)
+
+        Assert.Equal(DialogResult.None, risultato)
+    End Sub
+
+    Private Shared Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
+        For Each n As TreeNode In nodi
+            If CStr(n.Tag).StartsWith(inizio) Then Return n
+            Dim trovato As TreeNode = Nodo(n.Nodes, inizio)
+            If trovato IsNot Nothing Then Return trovato
+        Next
+        Return Nothing
+    End Function
+
+End Class
