@@ -1,10 +1,6 @@
 Public Class FrmEditArValutazione
 
 #Region " Variabili private "
-    ''' <summary>
-    ''' Set by the copy and paste buttons. Their DialogResult is Cancel, which would close this
-    ''' modal dialog, so the Closing handler cancels that one close and clears the flag.
-    ''' </summary>
     Dim flagannullachiusuraform As Boolean = False
     Dim flagprimofocus As Boolean = True
     ''' <summary>
@@ -234,12 +230,10 @@ Public Class FrmEditArValutazione
 
 #Region " Copia-incolla-tutto codice "
     Private Sub btnCopiaTutto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopiaTutto.Click
-        Me.flagannullachiusuraform = True
         CopiaTutto()
     End Sub
 
     Private Sub btnIncollaTutto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIncollaTutto.Click
-        Me.flagannullachiusuraform = True
         IncollaTutto()
     End Sub
 

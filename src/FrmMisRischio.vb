@@ -213,7 +213,7 @@ Public Class FrmMisRischio
     ''' <summary>
     ''' Splits a full path. tipoRitorno 0 gives the name with extension, 1 the name without it, 2
     ''' the folder and 3 the extension including its dot. Any other value is treated as 0. Nothing,
-    ''' an empty path or a path with no backslash gives "".
+    ''' an empty path or a path with no backslash (for 2, no backslash or slash) gives "".
     ''' </summary>
     Friend Shared Function ScorporaFilePercorso(ByVal fileSelezionato As String, ByVal tipoRitorno As Integer) As String
 
@@ -277,10 +277,10 @@ Public Class FrmMisRischio
 
                     flagErrore = 1
 
-                    If fileSelezionato.LastIndexOf("\") > -1 Then
+                    If fileSelezionato.LastIndexOfAny("\/".ToCharArray()) > -1 Then
                         ' A file in a drive root such as C:\a.pdf gives C: without a trailing
-                        ' backslash.
-                        valRitorno = fileSelezionato.Substring(0, fileSelezionato.LastIndexOf("\"))
+                        ' separator; backslash and slash are both separators.
+                        valRitorno = fileSelezionato.Substring(0, fileSelezionato.LastIndexOfAny("\/".ToCharArray()))
                     End If
 
                 End If

@@ -84,7 +84,6 @@ Partial Class FrmProprietaDocumento
         'btnModificaTipologia
         '
         Me.btnModificaTipologia.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnModificaTipologia.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnModificaTipologia.Location = New System.Drawing.Point(8, 12)
         Me.btnModificaTipologia.Name = "btnModificaTipologia"
         Me.btnModificaTipologia.Size = New System.Drawing.Size(128, 24)

@@ -16,8 +16,7 @@ Public Class FrmProprietaDocumento
 
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
         Try
-            ' Cleared so Chiudi always closes, even if a flag from an earlier click was never
-            ' used.
+            ' Cleared so Chiudi always closes.
             flagannullachiusuraform = False
             Me.Close()
         Catch ex As Exception
@@ -88,9 +87,6 @@ Public Class FrmProprietaDocumento
     End Sub
     Private Sub btnModificaTipologia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModificaTipologia.Click
         Try
-            ' Set before the child dialog opens, so the close that this button's DialogResult
-            ' starts is cancelled.
-            flagannullachiusuraform = True
             Dim x As New FrmEditTipologiaFile
             x.ShowDialog()
             Call MostraProprieta()
@@ -102,8 +98,7 @@ Public Class FrmProprietaDocumento
     End Sub
 
     ''' <summary>
-    ''' btnModificaTipologia has DialogResult Cancel, so clicking it would also close this dialog.
-    ''' The flag cancels that one close and is then cleared, so later closes go through.
+    ''' The flag cancels one close and is then cleared, so later closes go through.
     ''' </summary>
     Private Sub FrmProprietaDocumento_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If flagannullachiusuraform = True Then

@@ -150,7 +150,6 @@ Partial Class FrmShowArCommento
         'btnCopiaTutto
         '
         Me.btnCopiaTutto.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnCopiaTutto.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCopiaTutto.Location = New System.Drawing.Point(392, 12)
         Me.btnCopiaTutto.Name = "btnCopiaTutto"
         Me.btnCopiaTutto.Size = New System.Drawing.Size(88, 24)

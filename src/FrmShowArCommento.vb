@@ -8,10 +8,6 @@ Public Class FrmShowArCommento
 
     End Sub
 
-    ''' <summary>
-    ''' Set only by Copia Tutto, whose DialogResult of Cancel would otherwise close this dialog on
-    ''' click.
-    ''' </summary>
     Private flagannullachiusuraform As Boolean = False
     Private tipoCopiaIncolla As String = "#DSVF3A"
 
@@ -59,8 +55,6 @@ Public Class FrmShowArCommento
     End Sub
 
     Private Sub btnCopiaTutto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCopiaTutto.Click
-        ' Must be set before the click returns, or the button's Cancel result closes the form.
-        flagannullachiusuraform = True
         CopiaTutto()
     End Sub
 

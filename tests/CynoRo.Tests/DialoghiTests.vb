@@ -31,17 +31,25 @@ Public Class DialoghiTests
         Assert.True(indietro)
     End Sub
 
-    <Fact>
-    Public Sub FiltroVuotoLasciaApertaLaFinestra()
-        Programma.Avvia()
+    ''' <summary>Copy, paste, the type editor and an empty filter do their work in the window and leave it open.</summary>
+    <Theory>
+    <InlineData("NuovoArValutazione", "btnCopiaTutto")>
+    <InlineData("MostraProprietaDocumento", "btnModificaTipologia")>
+    <InlineData("FiltroArchivio", "btnMostraFiltro")>
+    Public Sub UnPulsanteCheNonChiudeLasciaApertaLaFinestra(ByVal mostra As String, ByVal bottone As String)
+        Dim frm As frmMain = Programma.Avvia()
+        Programma.NuovoDocumento(frm)
+        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
+        ClassMain.AppStato.filtroArchivioNormeTesto = ""
+        ' The norms filter opens from the norms archive, the others from the main window.
+        Dim da As Object = If(mostra = "FiltroArchivio", New FrmArchivioNorme(), frm)
         Dim risultato As DialogResult = DialogResult.Abort
-        Programma.ConDialoghi(Sub() Programma.ChiamaSu(New FrmArchivioNorme(), "FiltroArchivio"),
+        Programma.ConDialoghi(Sub() Programma.ChiamaSu(da, mostra),
                               Sub(f)
-                                  Dim filtro As FrmFiltroNorme = CType(f, FrmFiltroNorme)
-                                  filtro.txtFiltro.Text = ""
-                                  filtro.btnMostraFiltro.PerformClick()
+                                  If risultato <> DialogResult.Abort Then Exit Sub
+                                  CType(f.Controls.Find(bottone, True)(0), Button).PerformClick()
                                   Application.DoEvents()
-                                  risultato = filtro.DialogResult
+                                  risultato = f.DialogResult
                               End Sub)
 
         Assert.Equal(DialogResult.None, risultato)

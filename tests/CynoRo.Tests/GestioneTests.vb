@@ -186,14 +186,14 @@ Public Class GestioneTests
 
                 visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
                     Sub(pref)
-                        pref.btnCreaAssociazioneVF4.PerformClick()
+                        Programma.ChiamaSu(pref, "btnCreaAssociazioneVF4_Click", pref.btnCreaAssociazioneVF4, EventArgs.Empty)
                         tipo = CStr(Registry.ClassesRoot.OpenSubKey(".vf5")?.GetValue(""))
                         comando = CStr(Registry.ClassesRoot.OpenSubKey("vf5 File\shell\open\command")?.GetValue(""))
-                        pref.btnRimuoviAssociazioneVF4.PerformClick()
+                        Programma.ChiamaSu(pref, "btnRimuoviAssociazioneVF4_Click", pref.btnRimuoviAssociazioneVF4, EventArgs.Empty)
                         dopo = Registry.ClassesRoot.OpenSubKey(".vf5")
                     End Sub)))
 
-                Assert.True(visti.Any(Function(t) t.Contains("Creazione associazione file vf5 completata")), String.Join(" | ", visti))
+                Assert.Contains(visti, Function(t) t.Contains("Creazione associazione file vf5 completata"))
                 Assert.Contains(visti, Function(t) t.Contains("Rimozione associazione file vf5 completata"))
                 Assert.Equal("vf5 File", tipo)
                 Assert.Equal("""" & GetType(ClassMain).Assembly.Location & """ ""%1""", comando)
@@ -277,23 +277,24 @@ Public Class GestioneTests
 
     <Fact>
     Public Sub CaricaDocumentazioneTieneSoloLeVociConTitoloEFileEsistente()
-        Dim frm As frmMain = Programma.Avvia()
+        Programma.Avvia()
         Dim cartella As String = ClassMain.AppDefault.pathDocumentazione
         Try
             Dim prova As String = Programma.CartellaTemporanea()
             File.WriteAllText(Path.Combine(prova, "a.pdf"), "%PDF")
             File.WriteAllText(Path.Combine(prova, "c.pdf"), "%PDF")
-            File.WriteAllLines(Path.Combine(prova, "dsvfdocs.dvf"), {
+            ' The index is a Windows text file: its lines end with CR LF.
+            File.WriteAllText(Path.Combine(prova, "dsvfdocs.dvf"), String.Join(vbCrLf, {
                 "File03=a.pdf", "Tito03=Manuale A",
                 "File04=manca.pdf", "Tito04=Non c'è",
                 "File05=c.pdf",
                 "File21=c.pdf", "Tito21=Fuori",
-                "File07=c.pdf", "Tito07=Primo", "Tito07=Secondo"})
+                "File07=c.pdf", "Tito07=Primo", "Tito07=Secondo"}))
             ClassMain.AppDefault.pathDocumentazione = prova
-            ClassMain.CaricaDocumentazione()
+            Dim frm As frmMain = Programma.Avvia()
 
             Dim visibili = Enumerable.Range(1, 20).Where(Function(i) frm.UltraToolbarsManagerMain.Tools("btndoc" & i.ToString("00")).SharedProps.Visible).ToArray()
-            Assert.True(visibili.SequenceEqual({3, 7}), String.Join(",", visibili) & " " & String.Join(";", Enumerable.Range(1, 20).Select(Function(i) CType(ClassMain.Documentazioni(i), ClassMain.StrDocumentazioni).docFile)))
+            Assert.Equal({3, 7}, visibili)
             Assert.Equal("Manuale A", frm.UltraToolbarsManagerMain.Tools("btndoc03").SharedProps.Caption)
             Assert.Equal("Secondo", CType(ClassMain.Documentazioni(7), ClassMain.StrDocumentazioni).docTitolo)
             Assert.Equal("", CType(ClassMain.Documentazioni(5), ClassMain.StrDocumentazioni).docFile)
@@ -319,9 +320,9 @@ Public Class GestioneTests
                 Next
             End Sub)
 
-        Assert.True(righe.Any(Function(r) r.StartsWith("Versione=5.0_") AndAlso r.EndsWith("(Versione Base)")), String.Join(" | ", righe))
+        Assert.Contains(righe, Function(r) r.StartsWith("Versione=5.0_" & Application.ProductVersion))
         Assert.Contains("Lingua=Italiano", righe)
-        Assert.Contains(righe, Function(r) r.StartsWith("Licenza="))
+        Assert.Contains("Licenza=Versione Demo", righe)
         Assert.Equal(3, moduli.Count)
         Assert.StartsWith("VF5-V", moduli(0))
         Assert.Equal(moduli(0), moduli(2))
@@ -384,6 +385,15 @@ Public Class GestioneTests
         Finally
             ClassMain.AppPreferenze.formAutoSize = autoSize
         End Try
+    End Sub
+
+    ''' <summary>The risk measure keeps the folder of the file chosen with Sfoglia, on either kind of path.</summary>
+    <Theory>
+    <InlineData("/home/utente/misure/scheda.pdf", "/home/utente/misure")>
+    <InlineData("C:\doc\scheda.pdf", "C:\doc")>
+    <InlineData("scheda.pdf", "")>
+    Public Sub LaMisuraDiRischioTieneLaCartellaDelFileScelto(ByVal scelto As String, ByVal cartella As String)
+        Assert.Equal(cartella, FrmMisRischio.ScorporaFilePercorso(scelto, 2))
     End Sub
 
     ' ---- helpers ----
@@ -449,11 +459,11 @@ Public Class GestioneTests
                End Sub
     End Function
 
-    ''' <summary>Answers Yes to a question box; False for any other window.</summary>
+    ''' <summary>True for a message box, answering Yes where it asks; False for any other window.</summary>
     Private Shared Function Domanda(ByVal f As Form) As Boolean
-        Dim si = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text.Replace("&", "") = "Yes")
-        If si Is Nothing Then Return False
-        si.PerformClick()
+        If f.GetType().Name <> "MessageBoxForm" Then Return False
+        Dim si = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+        If si IsNot Nothing Then si.PerformClick()
         Return True
     End Function
 
