@@ -489,14 +489,14 @@ Partial Public Class ClassMain
 
                 'verifica se esiste la cartella di lavoro
                 If cartelladilavoro <> "" And Directory.Exists(cartelladilavoro) Then
-                    info.FileName = RacchiudiDoppiApici(exedaeseguire)
+                    info.FileName = exedaeseguire
                     info.Arguments = RacchiudiDoppiApici(filedalanciare)
                     info.UseShellExecute = True
                     info.WorkingDirectory = RacchiudiDoppiApici(cartelladilavoro)
                     System.Diagnostics.Process.Start(info)
                     esegui = True
                 Else
-                    info.FileName = RacchiudiDoppiApici(exedaeseguire)
+                    info.FileName = exedaeseguire
                     info.Arguments = RacchiudiDoppiApici(filedalanciare)
                     info.UseShellExecute = True
                     System.Diagnostics.Process.Start(info)

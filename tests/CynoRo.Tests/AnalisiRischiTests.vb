@@ -60,6 +60,25 @@ Public Class AnalisiRischiTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A click on a dialog's button that opens windows of its own: they are answered as ConDialoghi answers them.</summary>
+    Private Shared Function ClicAperto(ByVal f As Control, ByVal nome As String, Optional ByVal risposta As Action(Of Form) = Nothing) As List(Of String)
+        Return Programma.ConDialoghi(Sub() Clic(f, nome), risposta)
+    End Function
+
+    ''' <summary>As ClicAperto, on a button of a dialog's tab page: the tab is selected first, as a user does.</summary>
+    Private Shared Function ClicSuScheda(ByVal f As Form, ByVal nome As String, ByVal risposta As Action(Of Form)) As List(Of String)
+        Dim pagina As Control = Controllo(Of Button)(f, nome)
+        While Not TypeOf pagina Is Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+            pagina = pagina.Parent
+        End While
+        Dim schede = CType(pagina.Parent, Infragistics.Win.UltraWinTabControl.UltraTabControl)
+        For i As Integer = 0 To schede.Tabs.Count - 1
+            If schede.Tabs(i).TabPage Is pagina Then schede.Tabs(i).Selected = True
+        Next
+        Application.DoEvents()
+        Return ClicAperto(f, nome, risposta)
+    End Function
+
     Private Shared Function Testi(ByVal lista As ListView) As String()
         Return lista.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
     End Function
@@ -94,14 +113,7 @@ Public Class AnalisiRischiTests
 
     ''' <summary>Runs the guided assessment from its button; each step is answered by the given action on the wizard.</summary>
     Private Shared Function Assistita(ByVal frm As frmMain, ByVal passi As Action(Of Form)) As List(Of String)
-        Return Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiRiepilogo, "btnValutazioneAssistitaArRiepilogo"),
-                                     Sub(f)
-                                         If f.GetType().Name = "MessageBoxForm" Then
-                                             Si(f)
-                                         Else
-                                             passi(f)
-                                         End If
-                                     End Sub)
+        Return Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiRiepilogo, "btnValutazioneAssistitaArRiepilogo"), passi)
     End Function
 
     ''' <summary>Ticks the answers (rmId) of the multiple element in row "elemento" of the wizard's grid.</summary>
@@ -187,13 +199,13 @@ Public Class AnalisiRischiTests
         Dim frm As frmMain = ApriScheda("riepilogo")
         ' A multiple question with nothing ticked: the program's message, the wizard stays on step 2.
         ' Then "Salva" stops the assessment: state "Da Completare", no result, no sequence.
-        Dim visti = Assistita(frm, Sub(f)
-                                       Controllo(Of CheckBox)(f, "chkNo").Checked = False
-                                       Controllo(Of CheckBox)(f, "chkSi").Checked = True
-                                       Clic(f, "btnAvanti")
-                                       Clic(f, "btnAvanti")
-                                       Clic(f, "btnSalva")
-                                   End Sub)
+        Dim visti As List(Of String) = Nothing
+        Assistita(frm, Sub(f)
+                           Controllo(Of CheckBox)(f, "chkSi").Checked = True
+                           Clic(f, "btnAvanti")
+                           visti = ClicAperto(f, "btnAvanti")
+                           ClicAperto(f, "btnSalva", AddressOf Si)
+                       End Sub)
         Assert.Contains(visti, Function(t) t.Contains("Per proseguire è necessario rispondere ad almeno un quesito."))
         Dim va = Righe("SELECT araStato, araRisultato FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
         Assert.Equal({2L, 0L}, va.Rows(0).ItemArray.Select(Function(v) CLng(v)).ToArray())
@@ -204,7 +216,7 @@ Public Class AnalisiRischiTests
         Dim ripresa As Boolean
         Assistita(frm, Sub(f)
                            ripresa = Controllo(Of CheckBox)(f, "chkSi").Checked
-                           Clic(f, "btnAzzera")
+                           ClicAperto(f, "btnAzzera", AddressOf Si)
                        End Sub)
         Assert.True(ripresa)
         For Each tabella In {"ArValutazioneAssistita", "ArVAElementi", "ArVARisposte", "ArVASequenza"}
@@ -216,7 +228,7 @@ Public Class AnalisiRischiTests
     Public Sub ValutazioneAssistitaSuUnFileNonMiscellaneoMostraIlMessaggio()
         Dim frm As frmMain = ApriScheda("riepilogo")
         ClassMain.ImpostaTipologiaFile("G")
-        Dim visti = Assistita(frm, Sub(f) Assert.True(False, "wizard opened"))
+        Dim visti = Assistita(frm, Nothing)
         Assert.Equal(1, visti.Count)
         Assert.Contains("La Valutazione Assistita non è disponibile per questa tipologia di file", visti(0))
         Assert.Equal("G", CStr(Righe("SELECT varValore FROM Variabili WHERE varVariabile = 'TipologiaFile'").Rows(0)(0)))
@@ -241,11 +253,11 @@ Public Class AnalisiRischiTests
 
         ' A mistake the form checks: an order that is not a number.
         frm.grdValutazioneAr.ActiveRow = frm.grdValutazioneAr.Rows(0)
-        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnModificaArValutazione"),
+        Dim visti As List(Of String) = Nothing
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnModificaArValutazione"),
                                           Sub(f)
-                                              If f.GetType().Name = "MessageBoxForm" Then Return
                                               Controllo(Of TextBox)(f, "txtOrdine").Text = "dieci"
-                                              Clic(f, "btnOk")
+                                              visti = ClicAperto(f, "btnOk")
                                               Controllo(Of TextBox)(f, "txtOrdine").Text = "5"
                                               Controllo(Of TextBox)(f, "txtConformita").Text = "Cambiato"
                                               Clic(f, "btnOk")
@@ -280,11 +292,7 @@ Public Class AnalisiRischiTests
 
         Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
                               Sub(f)
-                                  If f.GetType().Name = "MessageBoxForm" Then
-                                      Si(f)
-                                      Return
-                                  End If
-                                  Clic(f, "btnIncollaTutto")
+                                  ClicAperto(f, "btnIncollaTutto", AddressOf Si)
                                   Clic(f, "btnOk")
                               End Sub)
         Dim r = Righe("SELECT arvNC, arvCO, arvNA FROM ArValutazione")
@@ -351,11 +359,11 @@ Public Class AnalisiRischiTests
         End Using
 
         Dim link As String = Nothing
-        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnNuovoArImmagini"),
+        Dim visti As List(Of String) = Nothing
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnNuovoArImmagini"),
                                           Sub(f)
-                                              If f.GetType().Name = "MessageBoxForm" Then Return
                                               Controllo(Of TextBox)(f, "txtOrdine").Text = ""
-                                              Clic(f, "btnOk")
+                                              visti = ClicAperto(f, "btnOk")
                                               Controllo(Of TextBox)(f, "txtOrdine").Text = "10"
                                               Controllo(Of TextBox)(f, "txtFile").Text = "foto.jpg"
                                               Controllo(Of TextBox)(f, "txtPercorso").Text = cartella
@@ -455,45 +463,44 @@ Public Class AnalisiRischiTests
     Public Sub CriticitaNuovaConListeESottofinestreModificataEliminata()
         Dim frm As frmMain = ApriScheda("criticita")
         ListeDiGestione()
-        Dim fasi As String() = Nothing, silpl As Boolean
-        Dim visti = Programma.ConDialoghi(
+        Dim fasi As String() = Nothing, silpl, grassetto As Boolean
+        Dim visti As New List(Of String)
+        Programma.ConDialoghi(
             Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita"),
             Sub(f)
-                Select Case f.Name
-                    Case "FrmEditArCriticita"
-                        fasi = Controllo(Of ComboBox)(f, "cboFasiDiVita").Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray()
-                        Controllo(Of ComboBox)(f, "cboFasiDiVita").Text = "Manutenzione"
-                        Controllo(Of ComboBox)(f, "cboOperazioni").Text = "Pulizia"
-                        Controllo(Of TextBox)(f, "txtPericolo").Text = "Schiacciamento"
-                        Rischio(f, "In", 2, 3, 4, 5)
-                        Rischio(f, "Out", 1, 1, 1, 1)
-                        silpl = Controllo(Of Button)(f, "btnSILPL").Visible
-                        Clic(f, "btnPEPiu")
-                        Clic(f, "btnMoPiu")
-                        Clic(f, "btnPTPiu")
-                        Clic(f, "btnSILPL")
-                        Clic(f, "btnOk")
-                    Case "FrmEditPersoneEsposte"
-                        Clic(f, "btnOk")
-                        Controllo(Of TextBox)(f, "txtNumero").Text = "2"
-                        Controllo(Of ComboBox)(f, "cboTipologia").SelectedIndex = 1
-                        Clic(f, "btnOk")
-                    Case "FrmEditLegModelli"
-                        Controllo(Of ComboBox)(f, "cboModelli").SelectedIndex = 0
-                        Clic(f, "btnOk")
-                    Case "FrmEditLegPitt"
-                        Controllo(Of ComboBox)(f, "cboPitt").SelectedIndex = 0
-                        Clic(f, "btnOk")
-                    Case "FrmEditSilPl"
-                        Assert.True(Controllo(Of Label)(f, "in_lbl2_1113").Font.Bold)
-                        Clic(f, "btnAnnulla")
-                End Select
+                fasi = Controllo(Of ComboBox)(f, "cboFasiDiVita").Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray()
+                Controllo(Of ComboBox)(f, "cboFasiDiVita").Text = "Manutenzione"
+                Controllo(Of ComboBox)(f, "cboOperazioni").Text = "Pulizia"
+                Controllo(Of TextBox)(f, "txtPericolo").Text = "Schiacciamento"
+                Rischio(f, "In", 2, 3, 4, 5)
+                Rischio(f, "Out", 1, 1, 1, 1)
+                visti.AddRange(ClicSuScheda(f, "btnPEPiu", Sub(p)
+                                                            visti.AddRange(ClicAperto(p, "btnOk"))
+                                                            Controllo(Of TextBox)(p, "txtNumero").Text = "2"
+                                                            Controllo(Of ComboBox)(p, "cboTipologia").SelectedIndex = 1
+                                                            Clic(p, "btnOk")
+                                                        End Sub))
+                ClicSuScheda(f, "btnMoPiu", Sub(m)
+                                              Controllo(Of ComboBox)(m, "cboModelli").SelectedIndex = 0
+                                              Clic(m, "btnOk")
+                                          End Sub)
+                ClicSuScheda(f, "btnPTPiu", Sub(t)
+                                              Controllo(Of ComboBox)(t, "cboPitt").SelectedIndex = 0
+                                              Clic(t, "btnOk")
+                                          End Sub)
+                visti.AddRange(ClicSuScheda(f, "btnSILPL", Sub(sp)
+                                                             silpl = Controllo(Of Button)(f, "btnSILPL").Visible
+                                                             grassetto = Controllo(Of Label)(sp, "in_lbl2_1113").Font.Bold
+                                                             Clic(sp, "btnAnnulla")
+                                                         End Sub))
+                Clic(f, "btnOk")
             End Sub)
 
         Assert.Equal({"Manutenzione"}, fasi)
-        Assert.True(silpl)
+        Assert.True(silpl, "btnSILPL shown")
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Numero"))
         Assert.Contains(visti, Function(t) t.StartsWith("FrmEditSilPl"))
+        Assert.True(grassetto)
         Dim r = Righe("SELECT * FROM ArCriticita WHERE comCodice = '" & Comma & "'")
         Assert.Equal(1, r.Rows.Count)
         Dim c = r.Rows(0)
@@ -507,16 +514,17 @@ Public Class AnalisiRischiTests
 
         ' Edit: an order that is not a number is refused, then the residual risk goes yellow.
         frm.grdCriticitaAr.ActiveRow = frm.grdCriticitaAr.Rows(0)
-        visti = Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnModificaArCriticita"),
+        Dim classe As String = Nothing
+        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnModificaArCriticita"),
                                       Sub(f)
-                                          If f.GetType().Name = "MessageBoxForm" Then Return
-                                          Assert.Equal("12", Controllo(Of TextBox)(f, "txtClasseIn").Text)
+                                          classe = Controllo(Of TextBox)(f, "txtClasseIn").Text
                                           Controllo(Of TextBox)(f, "txtOrdine").Text = "x"
-                                          Clic(f, "btnOk")
+                                          visti = ClicAperto(f, "btnOk")
                                           Controllo(Of TextBox)(f, "txtOrdine").Text = "10"
                                           Rischio(f, "Out", 3, 1, 2, 2)
                                           Clic(f, "btnOk")
                                       End Sub)
+        Assert.Equal("12", classe)
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
         c = Righe("SELECT arcClasseClOut, arcClasseClColoreOut FROM ArCriticita").Rows(0)
         Assert.Equal("5|GIALLO", String.Join("|", c.ItemArray))

@@ -2,6 +2,12 @@ Imports Mono.Data.Sqlite
 
 ''' <summary>The document file: new, open, close, start with a file, properties, inspect, exit.</summary>
 Public Class DocumentoTests
+    Implements IDisposable
+
+    ''' <summary>A failed opening leaves its error behind, and the next main window's Load would show it.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ClassMain.ResetErrore()
+    End Sub
 
     <Fact>
     Public Sub NuovoDalMenuCopiaIlModelloCreaLaCartellaDsEApreIlDocumento()
