@@ -109,7 +109,7 @@ Public Class GestioneTests
                 Dim colore As Color = Color.FromArgb(255, 200, 30, 40)
                 Dim messaggi As New List(Of String)
 
-                messaggi.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
+                messaggi.AddRange(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
                     Sub(pref)
                         pref.txtIncremento.Text = "cinque"
                         pref.btnOk.PerformClick()
@@ -146,7 +146,7 @@ Public Class GestioneTests
                 ClassMain.AppPreferenze.incrOrdine = 7
 
                 Dim visti As New List(Of String)
-                visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
+                visti.AddRange(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
                     Sub(pref) Programma.ChiamaSu(pref, "btnReset_Click", pref.btnReset, EventArgs.Empty))))
 
                 Assert.Contains(visti, Function(t) t.Contains("sostituirà tutti i dati inseriti in precedenza con i valori di default"))
@@ -165,7 +165,7 @@ Public Class GestioneTests
                 ClassMain.SetHKCUKey("drFile2", "/tmp/b.vf5")
 
                 Dim visti As New List(Of String)
-                visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
+                visti.AddRange(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
                     Sub(pref) pref.btnEliminaElencoDocumentiRecenti.PerformClick())))
 
                 Assert.Contains(visti, Function(t) t.Contains("Eliminare l'elenco dei Documenti Recenti?"))
@@ -184,7 +184,7 @@ Public Class GestioneTests
                 Dim dopo As RegistryKey = Nothing
                 Dim visti As New List(Of String)
 
-                visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
+                visti.AddRange(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuPreferenze"), Rispondi(Of FrmPreferenze)(
                     Sub(pref)
                         Programma.ChiamaSu(pref, "btnCreaAssociazioneVF4_Click", pref.btnCreaAssociazioneVF4, EventArgs.Empty)
                         tipo = CStr(Registry.ClassesRoot.OpenSubKey(".vf5")?.GetValue(""))
@@ -211,7 +211,7 @@ Public Class GestioneTests
                 Dim stato As String = ""
                 Dim visti As New List(Of String)
 
-                visti.AddRange(Finestre(Sub() Programma.Clicca(frm, "mnuRegistrazione"), Rispondi(Of FrmRegistrazione)(
+                visti.AddRange(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuRegistrazione"), Rispondi(Of FrmRegistrazione)(
                     Sub(reg)
                         stato = reg.txtStatoRegistrazione.Text
                         reg.txtUtente.Text = "Mario Rossi"
@@ -402,7 +402,7 @@ Public Class GestioneTests
     ''' bar button there and hands the edit window it opens to the answer; question boxes get Yes. Returns
     ''' the texts of every window seen.</summary>
     Private Shared Function NellaLista(ByVal frm As frmMain, ByVal menu As String, ByVal tag As String, ByVal risposta As Action(Of Form), Optional ByVal riga As Integer = -1) As List(Of String)
-        Return Finestre(Sub() Programma.Clicca(frm, menu),
+        Return Programma.ConDialoghi(Sub() Programma.Clicca(frm, menu),
                         Sub(f)
                             Dim barra = Trova(Of ToolBar)(f)
                             If barra IsNot Nothing Then
@@ -415,37 +415,6 @@ Public Class GestioneTests
                                 risposta(f)
                             End If
                         End Sub)
-    End Function
-
-    ''' <summary>Like Programma.ConDialoghi, but each window's answer runs from the message loop (posted with
-    ''' BeginInvoke), so the timer keeps meeting the windows that the answer itself opens (an edit window
-    ''' from a list, a message from an edit window). Returns the texts of every window seen.</summary>
-    Private Shared Function Finestre(ByVal azione As Action, ByVal risposta As Action(Of Form)) As List(Of String)
-        Dim visti As New List(Of String)
-        Dim viste As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim timer As New Timer() With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If viste.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
-                                       viste.Add(f)
-                                       visti.Add(Programma.TestoFinestra(f))
-                                       f.BeginInvoke(New Action(Sub()
-                                                                    If risposta IsNot Nothing Then risposta(f)
-                                                                    If f.Visible AndAlso Not f.IsDisposed Then
-                                                                        f.DialogResult = If(f.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
-                                                                    End If
-                                                                End Sub))
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            azione()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Application.DoEvents()
-        Return visti
     End Function
 
     ''' <summary>The answer for a window of type T; a question box on the way gets Yes.</summary>

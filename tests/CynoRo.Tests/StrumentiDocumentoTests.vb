@@ -21,42 +21,6 @@ Public Class StrumentiDocumentoTests
         End Using
     End Function
 
-    ''' <summary>
-    ''' As Programma.ConDialoghi, but each new modal window is answered from its own message loop (the
-    ''' answer is posted to the window), so an answer may open further modal windows (list form, then its
-    ''' edit form, then a message box) and they are answered too. A window the answer leaves open
-    ''' without a result is closed as Cancel (a message box as OK). Returns the texts seen.
-    ''' </summary>
-    Private Shared Function Dialoghi(ByVal azione As Action, ByVal risposta As Action(Of Form)) As List(Of String)
-        Dim visti As New List(Of String)
-        Dim gestite As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim timer As New Timer()
-        timer.Interval = 100
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If gestite.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
-                                       gestite.Add(f)
-                                       visti.Add(Programma.TestoFinestra(f))
-                                       Dim finestra As Form = f
-                                       finestra.BeginInvoke(New MethodInvoker(Sub()
-                                                                                  risposta(finestra)
-                                                                                  If finestra.Visible AndAlso Not finestra.IsDisposed AndAlso finestra.DialogResult = DialogResult.None Then
-                                                                                      finestra.DialogResult = If(finestra.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
-                                                                                  End If
-                                                                              End Sub))
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            azione()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Application.DoEvents()
-        Return visti
-    End Function
-
     ''' <summary>Answers Mono's file dialog as a user does: the path typed in the file name box, then Open.</summary>
     Private Shared Sub ScegliFile(ByVal dialogo As Form, ByVal percorso As String)
         Dim tutti As New List(Of Control)
@@ -93,7 +57,7 @@ Public Class StrumentiDocumentoTests
         Dim documento As String = Programma.NuovoDocumento(frm)
         Dim logo As String = Immagine(Programma.CartellaTemporanea())
         Dim anteprima As Drawing.Image = Nothing
-        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuCopertina"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuCopertina"),
             Sub(f)
                 If TypeOf f Is FrmEditCopertina Then
                     Dim c = CType(f, FrmEditCopertina)
@@ -113,7 +77,7 @@ Public Class StrumentiDocumentoTests
 
         Programma.Apri(frm, documento)
         Dim riletti As String = ""
-        Dialoghi(Sub() Programma.Clicca(frm, "btnCopertina"),
+        Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnCopertina"),
             Sub(f)
                 Dim c = CType(f, FrmEditCopertina)
                 riletti = c.txtTitolo.Text & "|" & c.txtFile.Text & "|" & c.txtImmagineLink.Text
@@ -125,7 +89,7 @@ Public Class StrumentiDocumentoTests
     Public Sub IntestazioneSalvataEMostrataDopoRiapertura()
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
-        Dialoghi(Sub() Programma.Clicca(frm, "mnuIntestazione"),
+        Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuIntestazione"),
             Sub(f)
                 Dim i = CType(f, FrmEditIntestazione)
                 i.txtSocieta.Text = "Officine Rossi"
@@ -138,7 +102,7 @@ Public Class StrumentiDocumentoTests
 
         Programma.Apri(frm, documento)
         Dim riletti As String = ""
-        Dialoghi(Sub() Programma.Clicca(frm, "btnIntestazione"),
+        Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnIntestazione"),
             Sub(f) riletti = CType(f, FrmEditIntestazione).txtDocumentoNumero.Text)
         Assert.Equal("FT-01", riletti)
     End Sub
@@ -148,7 +112,7 @@ Public Class StrumentiDocumentoTests
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
         Dim numero As Integer = 0
-        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuTabellaRevisioni"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuTabellaRevisioni"),
             Sub(f)
                 If TypeOf f Is FrmTabellaRevisioni Then
                     Dim lista = CType(f, FrmTabellaRevisioni)
@@ -174,7 +138,7 @@ Public Class StrumentiDocumentoTests
     Public Sub QuadroNormativoNormeDirettiveDisposizioniNuovaModificaElimina()
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
-        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuQuadroNormativo"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuQuadroNormativo"),
             Sub(f)
                 If TypeOf f Is FrmQuadroNormativo Then
                     Dim q = CType(f, FrmQuadroNormativo)
@@ -209,7 +173,7 @@ Public Class StrumentiDocumentoTests
         Dim cartella As String = Programma.CartellaTemporanea()
         File.WriteAllText(Path.Combine(cartella, "manuale.txt"), "manuale")
         Dim link As String = ""
-        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuDocumentiAllegati"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuDocumentiAllegati"),
             Sub(f)
                 If TypeOf f Is FrmDocumentiAllegati Then
                     Dim lista = CType(f, FrmDocumentiAllegati)
@@ -242,7 +206,7 @@ Public Class StrumentiDocumentoTests
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
         Dim righeDopoElimina As Object = Nothing
-        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuToDoList"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuToDoList"),
             Sub(f)
                 If TypeOf f Is FrmToDo Then
                     Dim lista = CType(f, FrmToDo)
@@ -271,7 +235,7 @@ Public Class StrumentiDocumentoTests
     Public Sub NoteDocumentoSalvateEMostrateDopoRiapertura()
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
-        Dialoghi(Sub() Programma.Clicca(frm, "mnuNoteDocumento"),
+        Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuNoteDocumento"),
             Sub(f)
                 CType(f, FrmNoteDocumento).txtNoteDocumento.Text = "Verificare il riparo"
                 CType(f, FrmNoteDocumento).btnOk.PerformClick()
@@ -280,7 +244,7 @@ Public Class StrumentiDocumentoTests
 
         Programma.Apri(frm, documento)
         Dim riletto As String = ""
-        Dialoghi(Sub() Programma.Clicca(frm, "mnuNoteDocumento"), Sub(f) riletto = CType(f, FrmNoteDocumento).txtNoteDocumento.Text)
+        Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuNoteDocumento"), Sub(f) riletto = CType(f, FrmNoteDocumento).txtNoteDocumento.Text)
         Assert.Equal("Verificare il riparo", riletto)
     End Sub
 
@@ -288,7 +252,7 @@ Public Class StrumentiDocumentoTests
     Public Sub ArchiviBloccatiInDemoDaiLoroBottoni()
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
-        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "btnQuadroNormativo"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnQuadroNormativo"),
             Sub(f)
                 If TypeOf f Is FrmQuadroNormativo Then
                     Dim q = CType(f, FrmQuadroNormativo)
@@ -312,7 +276,7 @@ Public Class StrumentiDocumentoTests
         Dim documento As String = Programma.NuovoDocumento(frm)
         Dim elenco As Integer = 0, filtrate As Integer = 0
         Dim anteprima As String = "", proposto As String = ""
-        Dim visti = Dialoghi(Sub() Programma.Clicca(frm, "mnuQuadroNormativo"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuQuadroNormativo"),
             Sub(f)
                 If TypeOf f Is FrmQuadroNormativo Then
                     Programma.ChiamaSu(f, metodo)
@@ -364,7 +328,7 @@ Public Class StrumentiDocumentoTests
         Try
             For Each modifica As Form In New Form() {New FrmEditTabellaRevisioni(), New FrmEditQuadroNormativo(), New FrmEditQuadroDirettive(),
                                                      New FrmEditQuadroDisposizioni(), New FrmEditDocumentiAllegati(), New FrmEditToDo()}
-                Dim visti = Dialoghi(Sub() modifica.ShowDialog(),
+                Dim visti = Programma.ConDialoghi(Sub() modifica.ShowDialog(),
                     Sub(f)
                         If f Is modifica Then
                             Dim ordine = f.Controls.Find("txtOrdine", True)(0)
@@ -398,7 +362,7 @@ Public Class StrumentiDocumentoTests
                 ClassMain.AppStato.disId = ClassMain.AppStato.norId
                 Dim modifica = CType(Activator.CreateInstance(tipo), Form)
                 Dim aperta As Boolean = False
-                domande.AddRange(Dialoghi(Sub() modifica.ShowDialog(),
+                domande.AddRange(Programma.ConDialoghi(Sub() modifica.ShowDialog(),
                     Sub(f)
                         If f Is modifica Then
                             f.Controls.Find("txtRiferimento", True)(0).Text = "EN 60204-1"
@@ -426,7 +390,7 @@ Public Class StrumentiDocumentoTests
         Dim testi As New Queue(Of String)({"Rev. (2016)", "", "*"})
         Dim visibili As New List(Of Integer)
         Dim archivio As New FrmArchivioNorme()
-        Dialoghi(Sub() archivio.ShowDialog(),
+        Programma.ConDialoghi(Sub() archivio.ShowDialog(),
             Sub(f)
                 If f Is archivio Then
                     For i = 1 To 3
