@@ -31,7 +31,7 @@ Public Class DialoghiTests
         Assert.True(indietro)
     End Sub
 
-    ''' <summary>Copy, paste, the type editor and an empty filter do their work in the window and leave it open.</summary>
+    ''' <summary>Copy, the type editor and an empty filter do their work in the window and leave it open.</summary>
     <Theory>
     <InlineData("NuovoArValutazione", "btnCopiaTutto")>
     <InlineData("MostraProprietaDocumento", "btnModificaTipologia")>
@@ -44,9 +44,12 @@ Public Class DialoghiTests
         ' The norms filter opens from the norms archive, the others from the main window.
         Dim da As Object = If(mostra = "FiltroArchivio", New FrmArchivioNorme(), frm)
         Dim risultato As DialogResult = DialogResult.Abort
+        Dim cliccato As Boolean
         Programma.ConDialoghi(Sub() Programma.ChiamaSu(da, mostra),
                               Sub(f)
-                                  If risultato <> DialogResult.Abort Then Exit Sub
+                                  ' A window the click opens (the type editor) is left to close as Cancel.
+                                  If cliccato Then Exit Sub
+                                  cliccato = True
                                   CType(f.Controls.Find(bottone, True)(0), Button).PerformClick()
                                   Application.DoEvents()
                                   risultato = f.DialogResult
