@@ -79,10 +79,10 @@ Public Class DocumentoTests
         Dim documento As String = Programma.NuovoDocumento(Programma.Avvia())
         Dim titolo As String = Nothing
 
-        Dim terminato As Boolean = AvviaMain({documento}, Sub(frm) titolo = frm.Text)
+        Dim uscito As Boolean = AvviaMain({documento}, Sub(frm) titolo = frm.Text)
 
         Assert.Equal("prova.vf5 - DSBranotix&Fast 5", titolo)
-        Assert.True(terminato)
+        Assert.True(uscito)
     End Sub
 
     <Fact>
@@ -247,10 +247,10 @@ Public Class DocumentoTests
     End Function
 
     ''' <summary>Runs ClassMain.main with the arguments; once its main window shows, hands it to the
-    ''' action and clicks File > Exit. Returns True when main has returned.</summary>
+    ''' action and clicks File > Exit. Returns True when Exit closed the window (else it is closed, so main returns).</summary>
     Private Shared Function AvviaMain(ByVal argomenti() As String, ByVal azione As Action(Of frmMain)) As Boolean
         ClassMain.refMainForm = Nothing
-        Dim terminato As Boolean = False
+        Dim uscito As Boolean = False
         Dim timer As New Timer()
         timer.Interval = 200
         AddHandler timer.Tick, Sub()
@@ -262,14 +262,15 @@ Public Class DocumentoTests
                                    azione(frm)
                                    ' As Programma.Clicca without its DoEvents, which would take the quit message of Application.Exit.
                                    Programma.ChiamaSu(frm, "UltraToolbarsManagerMain_ToolClick", frm.UltraToolbarsManagerMain, New Infragistics.Win.UltraWinToolbars.ToolClickEventArgs(frm.UltraToolbarsManagerMain.Tools("mnuEsci")))
+                                   uscito = frm.IsDisposed
+                                   If Not uscito Then frm.Close()
                                End Sub
         Programma.ConDialoghi(Sub()
                                   timer.Start()
                                   Programma.Chiama("main", New Object() {argomenti})
-                                  terminato = True
                               End Sub)
         timer.Dispose()
-        Return terminato
+        Return uscito
     End Function
 
     Private Shared Function Valore(ByVal documento As String, ByVal sql As String) As Object
