@@ -12,29 +12,13 @@ Public Class AnalisiRischiTests
     Private Function ApriScheda(ByVal scheda As String) As frmMain
         Dim frm As frmMain = Programma.Avvia()
         documento = Programma.NuovoDocumento(frm)
-        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM," & Comma & ",")
+        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM," & Comma & ",")
         Application.DoEvents()
         frm.utcMain.Tabs("analisi").Selected = True
         frm.utcAnalisiRischi.Tabs(scheda).Selected = True
         Application.DoEvents()
         Return frm
     End Function
-
-    Private Shared Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
-        For Each n As TreeNode In nodi
-            If CStr(n.Tag).StartsWith(inizio) Then Return n
-            Dim trovato As TreeNode = Nodo(n.Nodes, inizio)
-            If trovato IsNot Nothing Then Return trovato
-        Next
-        Return Nothing
-    End Function
-
-    ''' <summary>A click on the button of a tab tool bar that carries the tag: the tool bar raises ButtonClick.</summary>
-    Private Shared Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
-        Dim bottone As ToolBarButton = barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, {New ToolBarButtonClickEventArgs(bottone)})
-        Application.DoEvents()
-    End Sub
 
     ''' <summary>Rows of the document file.</summary>
     Private Function Righe(ByVal sql As String) As DataTable
@@ -93,7 +77,7 @@ Public Class AnalisiRischiTests
     <Fact>
     Public Sub RiepilogoStatoRisultatoForzatoEdEsclusioneSalvatiEMostrati()
         Dim frm As frmMain = ApriScheda("riepilogo")
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiRiepilogo, "btnModificaArRiepilogo"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiRiepilogo, "btnModificaArRiepilogo"),
                               Sub(f)
                                   Controllo(Of UltraCombo)(f, "cboStato").Value = 2
                                   Controllo(Of CheckBox)(f, "chkForzaRisultato").Checked = True
@@ -113,7 +97,7 @@ Public Class AnalisiRischiTests
 
     ''' <summary>Runs the guided assessment from its button; each step is answered by the given action on the wizard.</summary>
     Private Shared Function Assistita(ByVal frm As frmMain, ByVal passi As Action(Of Form)) As List(Of String)
-        Return Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiRiepilogo, "btnValutazioneAssistitaArRiepilogo"), passi)
+        Return Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiRiepilogo, "btnValutazioneAssistitaArRiepilogo"), passi)
     End Function
 
     ''' <summary>Ticks the answers (rmId) of the multiple element in row "elemento" of the wizard's grid.</summary>
@@ -240,7 +224,7 @@ Public Class AnalisiRischiTests
     Public Sub ValutazioneNuovaModificataEliminata()
         Dim frm As frmMain = ApriScheda("valutazione")
         For Each testo In {"Primo", "Secondo"}
-            Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
+            Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
                                   Sub(f)
                                       Controllo(Of TextBox)(f, "txtNonConformita").Text = testo & " NC"
                                       Controllo(Of TextBox)(f, "txtConformita").Text = testo & " CO"
@@ -254,7 +238,7 @@ Public Class AnalisiRischiTests
         ' A mistake the form checks: an order that is not a number.
         frm.grdValutazioneAr.ActiveRow = frm.grdValutazioneAr.Rows(0)
         Dim visti As List(Of String) = Nothing
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnModificaArValutazione"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiValutazione, "btnModificaArValutazione"),
                                           Sub(f)
                                               Controllo(Of TextBox)(f, "txtOrdine").Text = "dieci"
                                               visti = ClicAperto(f, "btnOk")
@@ -268,7 +252,7 @@ Public Class AnalisiRischiTests
                      r.Rows.Cast(Of DataRow)().Select(Function(x) String.Join("|", x.ItemArray)).ToArray())
 
         frm.grdValutazioneAr.ActiveRow = frm.grdValutazioneAr.Rows(1)
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnEliminaArValutazione"), AddressOf Si)
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiValutazione, "btnEliminaArValutazione"), AddressOf Si)
         Assert.Equal(1, frm.grdValutazioneAr.Rows.Count)
         Assert.Equal(1L, CLng(Righe("SELECT COUNT(*) FROM ArValutazione").Rows(0)(0)))
     End Sub
@@ -277,7 +261,7 @@ Public Class AnalisiRischiTests
     Public Sub ValutazioneCopiaTuttoEIncollaTuttoPassanoPerGliAppunti()
         Dim frm As frmMain = ApriScheda("valutazione")
         Dim incollaAttivo As Boolean
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
                               Sub(f)
                                   Controllo(Of TextBox)(f, "txtNonConformita").Text = "riga 1" & Environment.NewLine & "riga 2"
                                   Controllo(Of TextBox)(f, "txtConformita").Text = "vedi #DSVF3A"
@@ -290,7 +274,7 @@ Public Class AnalisiRischiTests
         Assert.Equal("#DSVF3A" & nl & "riga 1" & nl & "riga 2" & nl & "#DSVF3A" & nl & "vedi  #DSVF3A" & nl & "#DSVF3A" & nl & "NA", Clipboard.GetText())
         Assert.True(incollaAttivo)
 
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione"),
                               Sub(f)
                                   ClicAperto(f, "btnIncollaTutto", AddressOf Si)
                                   Clic(f, "btnOk")
@@ -336,7 +320,7 @@ Public Class AnalisiRischiTests
         Assert.Equal(1, frm.grdCommentiAr.Rows.Count)
 
         Dim nc As String = Nothing
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCommenti, "btnVisualizzaArCommenti"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiCommenti, "btnVisualizzaArCommenti"),
                               Sub(f)
                                   nc = Controllo(Of TextBox)(f, "txtNonConformita").Text
                                   Clic(f, "btnCopiaTutto")
@@ -360,7 +344,7 @@ Public Class AnalisiRischiTests
 
         Dim link As String = Nothing
         Dim visti As List(Of String) = Nothing
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnNuovoArImmagini"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnNuovoArImmagini"),
                                           Sub(f)
                                               Controllo(Of TextBox)(f, "txtOrdine").Text = ""
                                               visti = ClicAperto(f, "btnOk")
@@ -377,7 +361,7 @@ Public Class AnalisiRischiTests
         Assert.Equal("10|foto.jpg|Vista frontale", String.Join("|", Righe("SELECT ariOrdine, ariFile, ariDidascalia FROM ArImmagini").Rows(0).ItemArray))
 
         Dim dimensione As Drawing.Size
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnAnteprimaArImmagini"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnAnteprimaArImmagini"),
                               Sub(f)
                                   Dim pb = f.Controls.Find("pbxAnteprima", True).Concat(f.Controls.OfType(Of PictureBox)()).OfType(Of PictureBox)().FirstOrDefault()
                                   If pb IsNot Nothing AndAlso pb.Image IsNot Nothing Then dimensione = pb.Image.Size
@@ -391,21 +375,21 @@ Public Class AnalisiRischiTests
         Diagnostics.Process.Start("chmod", "+x """ & script & """").WaitForExit()
         ClassMain.AppPreferenze.showFileImmaginiTipo = 2
         ClassMain.AppPreferenze.showFileImmaginiProgramma = script
-        Premi(frm.tbarAnalisiRischiImmagini, "btnApriFileArImmagini")
+        Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnApriFileArImmagini")
         Dim attesa = Date.Now.AddSeconds(10)
         While Not File.Exists(nota) AndAlso Date.Now < attesa
             Threading.Thread.Sleep(100)
         End While
         Assert.Equal(Path.Combine(cartella, "foto.jpg"), File.ReadAllText(nota).Trim())
 
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnModificaArImmagini"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnModificaArImmagini"),
                               Sub(f)
                                   Controllo(Of TextBox)(f, "txtDidascalia").Text = "Vista laterale"
                                   Clic(f, "btnOk")
                               End Sub)
         Assert.Equal("Vista laterale", CStr(Righe("SELECT ariDidascalia FROM ArImmagini").Rows(0)(0)))
 
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiImmagini, "btnEliminaArImmagini"), AddressOf Si)
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnEliminaArImmagini"), AddressOf Si)
         Assert.Equal(0, frm.grdImmaginiAr.Rows.Count)
         Assert.Equal(0L, CLng(Righe("SELECT COUNT(*) FROM ArImmagini").Rows(0)(0)))
     End Sub
@@ -466,7 +450,7 @@ Public Class AnalisiRischiTests
         Dim fasi As String() = Nothing, silpl, grassetto As Boolean
         Dim visti As New List(Of String)
         Programma.ConDialoghi(
-            Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita"),
+            Sub() Programma.Premi(frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita"),
             Sub(f)
                 fasi = Controllo(Of ComboBox)(f, "cboFasiDiVita").Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray()
                 Controllo(Of ComboBox)(f, "cboFasiDiVita").Text = "Manutenzione"
@@ -515,7 +499,7 @@ Public Class AnalisiRischiTests
         ' Edit: an order that is not a number is refused, then the residual risk goes yellow.
         frm.grdCriticitaAr.ActiveRow = frm.grdCriticitaAr.Rows(0)
         Dim classe As String = Nothing
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnModificaArCriticita"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiCriticita, "btnModificaArCriticita"),
                                       Sub(f)
                                           classe = Controllo(Of TextBox)(f, "txtClasseIn").Text
                                           Controllo(Of TextBox)(f, "txtOrdine").Text = "x"
@@ -530,7 +514,7 @@ Public Class AnalisiRischiTests
         Assert.Equal("5|GIALLO", String.Join("|", c.ItemArray))
         Assert.Equal(Drawing.Color.Yellow, frm.grdCriticitaAr.Rows(0).Cells("arcClasseClOut").Appearance.BackColor)
 
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnEliminaArCriticita"), AddressOf Si)
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiCriticita, "btnEliminaArCriticita"), AddressOf Si)
         Assert.Equal(0, frm.grdCriticitaAr.Rows.Count)
         Assert.Equal(0L, CLng(Righe("SELECT COUNT(*) FROM ArCriticita").Rows(0)(0)))
     End Sub
@@ -539,7 +523,7 @@ Public Class AnalisiRischiTests
     Public Sub CriticitaClasseDiRischioRicalcolataAOgniCambio()
         Dim frm As frmMain = ApriScheda("criticita")
         Dim casi As New List(Of String)
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita"),
                               Sub(f)
                                   ' severity, frequency, probability, avoidability -> class, colour, marked cell
                                   For Each v In {({1, 3, 4, 3}), ({1, 1, 2, 1}), ({1, 4, 5, 5}), ({2, 2, 3, 3}), ({3, 1, 2, 2}), ({3, 5, 5, 5}), ({4, 1, 1, 1}), ({0, 5, 5, 5})}
@@ -563,7 +547,7 @@ Public Class AnalisiRischiTests
     Public Sub TipologiaCriticitaSalvataEMostrata()
         Dim frm As frmMain = ApriScheda("criticita")
         Assert.Equal({"Tipologia: "}, Testi(frm.lsvCriticitaAr))
-        Programma.ConDialoghi(Sub() Premi(frm.tbarAnalisiRischiCriticita, "btnTipologiaArCriticita"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiCriticita, "btnTipologiaArCriticita"),
                               Sub(f)
                                   Controllo(Of UltraCombo)(f, "cboTipologia").Value = 2
                                   Clic(f, "btnOk")

@@ -12,7 +12,7 @@ Public Class DialoghiTests
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
         ' The comma the guided assessment works on.
-        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
+        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
         Application.DoEvents()
         Dim risultato As DialogResult = DialogResult.Abort
         Dim indietro As Boolean
@@ -39,7 +39,7 @@ Public Class DialoghiTests
     Public Sub UnPulsanteCheNonChiudeLasciaApertaLaFinestra(ByVal mostra As String, ByVal bottone As String)
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
-        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
+        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
         ClassMain.AppStato.filtroArchivioNormeTesto = ""
         ' The norms filter opens from the norms archive, the others from the main window.
         Dim da As Object = If(mostra = "FiltroArchivio", New FrmArchivioNorme(), frm)
@@ -57,14 +57,5 @@ Public Class DialoghiTests
 
         Assert.Equal(DialogResult.None, risultato)
     End Sub
-
-    Private Shared Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
-        For Each n As TreeNode In nodi
-            If CStr(n.Tag).StartsWith(inizio) Then Return n
-            Dim trovato As TreeNode = Nodo(n.Nodes, inizio)
-            If trovato IsNot Nothing Then Return trovato
-        Next
-        Return Nothing
-    End Function
 
 End Class

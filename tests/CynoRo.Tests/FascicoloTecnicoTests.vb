@@ -15,7 +15,7 @@ Public Class FascicoloTecnicoTests
     <Fact>
     Public Sub RiepilogoStatoERisultatoSalvatiEMostrati()
         Dim frm As frmMain = ApriScheda("riepilogo")
-        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoRiepilogo, "btnModificaFtRiepilogo"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoRiepilogo, "btnModificaFtRiepilogo"),
                               Sub(f)
                                   Controllo(Of UltraCombo)(f, "cboStato").Value = 1
                                   Controllo(Of UltraCombo)(f, "cboRisultato").Value = 4
@@ -32,7 +32,7 @@ Public Class FascicoloTecnicoTests
         Dim frm As frmMain = ApriScheda("valutazione")
         Dim proposti As New List(Of String)
         For Each testo In {"Primo", "Secondo", "Terzo"}
-            Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
+            Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
                                   Sub(f)
                                       proposti.Add(Controllo(Of TextBox)(f, "txtOrdine").Text)
                                       Controllo(Of TextBox)(f, "txtConformita").Text = testo & " EC"
@@ -55,7 +55,7 @@ Public Class FascicoloTecnicoTests
 
         ' The second row in the grid is deleted after the question.
         frm.grdValutazioneFt.ActiveRow = frm.grdValutazioneFt.Rows(1)
-        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnEliminaFtValutazione"), AddressOf Si)
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoValutazione, "btnEliminaFtValutazione"), AddressOf Si)
         Assert.Contains(visti, Function(t) t.Contains("Eliminare l'elemento selezionato?"))
         Assert.Equal(2, frm.grdValutazioneFt.Rows.Count)
 
@@ -71,7 +71,7 @@ Public Class FascicoloTecnicoTests
         Dim appunti As String = Nothing
         Dim incolla As Boolean
         Dim aperta As Boolean
-        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
                               Sub(f)
                                   If f.GetType().Name = "MessageBoxForm" Then
                                       Si(f)
@@ -103,7 +103,7 @@ Public Class FascicoloTecnicoTests
     Public Sub AllegatiNuovoModificatoEliminato()
         Dim frm As frmMain = ApriScheda("allegati")
         Dim proposto As String = Nothing
-        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoAllegati, "btnNuovoFtAllegati"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoAllegati, "btnNuovoFtAllegati"),
                               Sub(f)
                                   proposto = Controllo(Of TextBox)(f, "txtOrdine").Text
                                   Controllo(Of TextBox)(f, "txtNumero").Text = "A1"
@@ -124,7 +124,7 @@ Public Class FascicoloTecnicoTests
         Dim r = Righe("SELECT ftaNumero, ftaIdentificativo, ftaCollocazione, ftaContenuto, comCodice FROM FtAllegati")
         Assert.Equal({"A1", "SE-01", "Archivio", "Quadro principale", Comma}, r.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
 
-        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoAllegati, "btnEliminaFtAllegati"), AddressOf Si)
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoAllegati, "btnEliminaFtAllegati"), AddressOf Si)
         Assert.Equal(0, frm.grdAllegatiFt.Rows.Count)
         Assert.Equal(0, Righe("SELECT * FROM FtAllegati").Rows.Count)
     End Sub
@@ -134,7 +134,7 @@ Public Class FascicoloTecnicoTests
         Dim frm As frmMain = ApriScheda("allegati")
         Dim archivio As New List(Of String)
         Dim precompilati As String() = Nothing
-        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoAllegati, "btnArchivioFtAllegati"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoAllegati, "btnArchivioFtAllegati"),
                               Sub(f)
                                   If TypeOf f Is FrmArchivioFtAllegati Then
                                       Dim griglia = Controllo(Of UltraGrid)(f, "grdArchivioAllegatiFt")
@@ -163,7 +163,7 @@ Public Class FascicoloTecnicoTests
         End Using
         Dim collegamento As String = Nothing
         Dim mancante As String = Nothing
-        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoImmagini, "btnNuovoFtImmagini"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnNuovoFtImmagini"),
                               Sub(f)
                                   If TypeOf f Is FrmEditFtImmagini Then
                                       Controllo(Of TextBox)(f, "txtFile").Text = "manca.jpg"
@@ -190,7 +190,7 @@ Public Class FascicoloTecnicoTests
 
         Dim anteprima As Image = Nothing
         Dim testo As String = Nothing
-        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoImmagini, "btnAnteprimaFtImmagini"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnAnteprimaFtImmagini"),
                               Sub(f)
                                   anteprima = Controllo(Of Infragistics.Win.UltraWinEditors.UltraPictureBox)(f, "pbxAnteprima").Image
                                   testo = Controllo(Of TextBox)(f, "txtAnteprimaLink").Text
@@ -198,7 +198,7 @@ Public Class FascicoloTecnicoTests
         Assert.Equal(New Size(40, 30), anteprima.Size)
         Assert.EndsWith("pressa.jpg", testo)
 
-        Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoImmagini, "btnEliminaFtImmagini"), AddressOf Si)
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnEliminaFtImmagini"), AddressOf Si)
         Assert.Equal(0, frm.grdImmaginiFt.Rows.Count)
         Assert.Equal(0, Righe("SELECT * FROM FtImmagini").Rows.Count)
     End Sub
@@ -220,8 +220,8 @@ Public Class FascicoloTecnicoTests
         frm.grdImmaginiFt.ActiveRow = frm.grdImmaginiFt.Rows(0)
 
         Dim visti = Programma.ConDialoghi(Sub()
-                                              Premi(frm.tbarFascicoloTecnicoImmagini, "btnApriFileFtImmagini")
-                                              Premi(frm.tbarFascicoloTecnicoImmagini, "btnApriCartellaFtImmagini")
+                                              Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnApriFileFtImmagini")
+                                              Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnApriCartellaFtImmagini")
                                           End Sub)
         Assert.Empty(visti)
     End Sub
@@ -235,7 +235,7 @@ Public Class FascicoloTecnicoTests
         Assert.Equal({"Pressa: zona stampo", "Trasmissione a cinghia"}, Colonna(frm.grdEsempiFt, "esTitolo"))
         frm.grdEsempiFt.ActiveRow = frm.grdEsempiFt.Rows(1)
         Clipboard.SetText("altro")
-        Premi(frm.tbarFascicoloTecnicoEsempi, "btnCopiaFtEsempi")
+        Programma.Premi(frm.tbarFascicoloTecnicoEsempi, "btnCopiaFtEsempi")
         Assert.Equal(String.Join(Environment.NewLine, {Marcatore, "Trascinamento nella trasmissione a cinghia.", Marcatore, "Schermo fisso avvitato.", Marcatore, "Disegno carter n. 12."}), Clipboard.GetText())
     End Sub
 
@@ -250,7 +250,7 @@ Public Class FascicoloTecnicoTests
                            New With {.Barra = frm.tbarFascicoloTecnicoAllegati, .Tag = "btnNuovoFtAllegati", .Tabella = "FtAllegati"},
                            New With {.Barra = frm.tbarFascicoloTecnicoImmagini, .Tag = "btnNuovoFtImmagini", .Tabella = "FtImmagini"}}
             Dim apertaDopo As Boolean
-            Dim visti = Programma.ConDialoghi(Sub() Premi(prova.Barra, prova.Tag),
+            Dim visti = Programma.ConDialoghi(Sub() Programma.Premi(prova.Barra, prova.Tag),
                                               Sub(f)
                                                   If f.GetType().Name = "MessageBoxForm" Then Return
                                                   Controllo(Of TextBox)(f, "txtOrdine").Text = "dieci"
@@ -269,7 +269,7 @@ Public Class FascicoloTecnicoTests
         Clipboard.SetText(Marcatore & Environment.NewLine & "copiato prima")
         Dim abilitato As Boolean
         Dim testo As String = Nothing
-        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione"),
                                           Sub(f)
                                               If f.GetType().Name = "MessageBoxForm" Then Return
                                               abilitato = Controllo(Of Button)(f, "btnIncollaTutto").Enabled
@@ -334,26 +334,10 @@ Public Class FascicoloTecnicoTests
     End Function
 
     Private Shared Sub SelezionaScheda(ByVal frm As frmMain, ByVal scheda As String)
-        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM," & Comma & ",")
+        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM," & Comma & ",")
         Application.DoEvents()
         frm.utcMain.Tabs("fascicolo").Selected = True
         frm.utcFascicoloTecnico.Tabs(scheda).Selected = True
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
-        For Each n As TreeNode In nodi
-            If CStr(n.Tag).StartsWith(inizio) Then Return n
-            Dim trovato As TreeNode = Nodo(n.Nodes, inizio)
-            If trovato IsNot Nothing Then Return trovato
-        Next
-        Return Nothing
-    End Function
-
-    ''' <summary>A click on the button of a tab tool bar that carries the tag: the tool bar raises ButtonClick.</summary>
-    Private Shared Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
-        Dim bottone As ToolBarButton = barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, {New ToolBarButtonClickEventArgs(bottone)})
         Application.DoEvents()
     End Sub
 

@@ -132,7 +132,7 @@ Public Class FinestreTests
     Public Sub OgniSchedaMostraLaSuaPaginaETornareAlFascicoloRiportaAlRiepilogo()
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
-        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
+        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
         Application.DoEvents()
         frm.utcMain.Tabs("fascicolo").Selected = True
         frm.utcFascicoloTecnico.Tabs("valutazione").Selected = True
@@ -169,15 +169,6 @@ Public Class FinestreTests
             Next
         End While
         Return voci.First(Function(v) v.Name = chiave)
-    End Function
-
-    Private Shared Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizioTag As String) As TreeNode
-        For Each n As TreeNode In nodi
-            If n.Tag IsNot Nothing AndAlso n.Tag.ToString().StartsWith(inizioTag) Then Return n
-            Dim trovato = Nodo(n.Nodes, inizioTag)
-            If trovato IsNot Nothing Then Return trovato
-        Next
-        Return Nothing
     End Function
 
 End Class

@@ -410,7 +410,7 @@ Public Class GestioneTests
                                     Dim griglia = Trova(Of UltraGrid)(f)
                                     griglia.ActiveRow = griglia.Rows(riga)
                                 End If
-                                Premi(barra, tag)
+                                Programma.Premi(barra, tag)
                             ElseIf Not Domanda(f) AndAlso risposta IsNot Nothing Then
                                 risposta(f)
                             End If
@@ -435,13 +435,6 @@ Public Class GestioneTests
         If si IsNot Nothing Then si.PerformClick()
         Return True
     End Function
-
-    ''' <summary>A click on the tool bar button with that Tag: the tool bar raises its ButtonClick.</summary>
-    Private Shared Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
-        Dim bottone As ToolBarButton = barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
-        Dim metodo = GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        metodo.Invoke(barra, New Object() {New ToolBarButtonClickEventArgs(bottone)})
-    End Sub
 
     Private Shared Function Trova(Of T As Control)(ByVal padre As Control) As T
         For Each figlio As Control In padre.Controls

@@ -86,6 +86,23 @@ Friend Module Programma
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The tree node whose Tag begins with the given code (e.g. "COM,1.1.2-1,").</summary>
+    Friend Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
+        For Each n As TreeNode In nodi
+            If n.Tag IsNot Nothing AndAlso n.Tag.ToString().StartsWith(inizio) Then Return n
+            Dim trovato As TreeNode = Nodo(n.Nodes, inizio)
+            If trovato IsNot Nothing Then Return trovato
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>A click on the button of a tab tool bar that carries the tag: the tool bar raises ButtonClick.</summary>
+    Friend Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
+        Dim bottone As ToolBarButton = barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
+        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, New Object() {New ToolBarButtonClickEventArgs(bottone)})
+        Application.DoEvents()
+    End Sub
+
     Friend Function CartellaTemporanea() As String
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "cynoro-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)

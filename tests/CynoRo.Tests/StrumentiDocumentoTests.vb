@@ -5,12 +5,6 @@ Imports Mono.Data.Sqlite
 ''' to-do list, notes) and the archives of norms, directives and dispositions.</summary>
 Public Class StrumentiDocumentoTests
 
-    ''' <summary>A click on a button of a tool bar: its ButtonClick runs with the button of that tag.</summary>
-    Private Shared Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
-        Dim bottone As ToolBarButton = barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, New Object() {New ToolBarButtonClickEventArgs(bottone)})
-    End Sub
-
     ''' <summary>One value read from the document file.</summary>
     Private Shared Function Leggi(ByVal documento As String, ByVal sql As String) As Object
         Using cn As New SqliteConnection("Data Source=" & documento)
@@ -116,11 +110,11 @@ Public Class StrumentiDocumentoTests
             Sub(f)
                 If TypeOf f Is FrmTabellaRevisioni Then
                     Dim lista = CType(f, FrmTabellaRevisioni)
-                    Premi(lista.tbarTabellaRevisioni, "btnNuovoTabellaRevisioni")
-                    Premi(lista.tbarTabellaRevisioni, "btnNuovoTabellaRevisioni")
-                    Premi(lista.tbarTabellaRevisioni, "btnModificaTabellaRevisioni")
+                    Programma.Premi(lista.tbarTabellaRevisioni, "btnNuovoTabellaRevisioni")
+                    Programma.Premi(lista.tbarTabellaRevisioni, "btnNuovoTabellaRevisioni")
+                    Programma.Premi(lista.tbarTabellaRevisioni, "btnModificaTabellaRevisioni")
                     lista.grdTabellaRevisioni.ActiveRow = lista.grdTabellaRevisioni.Rows(0)
-                    Premi(lista.tbarTabellaRevisioni, "btnEliminaTabellaRevisioni")
+                    Programma.Premi(lista.tbarTabellaRevisioni, "btnEliminaTabellaRevisioni")
                 ElseIf TypeOf f Is FrmEditTabellaRevisioni Then
                     Dim e = CType(f, FrmEditTabellaRevisioni)
                     numero += 1
@@ -145,11 +139,11 @@ Public Class StrumentiDocumentoTests
                     For Each parte In {"QuadroNormativo", "QuadroDirettive", "QuadroDisposizioni"}
                         Dim barra = CType(q.GetType().GetProperty("tbar" & parte, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(q), ToolBar)
                         Dim griglia = CType(q.GetType().GetProperty("grd" & parte, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(q), Infragistics.Win.UltraWinGrid.UltraGrid)
-                        Premi(barra, "btnNuovo" & parte)
-                        Premi(barra, "btnNuovo" & parte)
-                        Premi(barra, "btnModifica" & parte)
+                        Programma.Premi(barra, "btnNuovo" & parte)
+                        Programma.Premi(barra, "btnNuovo" & parte)
+                        Programma.Premi(barra, "btnModifica" & parte)
                         griglia.ActiveRow = griglia.Rows(0)
-                        Premi(barra, "btnElimina" & parte)
+                        Programma.Premi(barra, "btnElimina" & parte)
                     Next
                 ElseIf f.GetType().Name = "MessageBoxForm" Then
                     Rispondi(f, "Yes")
@@ -177,11 +171,11 @@ Public Class StrumentiDocumentoTests
             Sub(f)
                 If TypeOf f Is FrmDocumentiAllegati Then
                     Dim lista = CType(f, FrmDocumentiAllegati)
-                    Premi(lista.tbarDocumentiAllegati, "btnNuovoDocumentoAllegato")
-                    Premi(lista.tbarDocumentiAllegati, "btnNuovoDocumentoAllegato")
-                    Premi(lista.tbarDocumentiAllegati, "btnModificaDocumentoAllegato")
+                    Programma.Premi(lista.tbarDocumentiAllegati, "btnNuovoDocumentoAllegato")
+                    Programma.Premi(lista.tbarDocumentiAllegati, "btnNuovoDocumentoAllegato")
+                    Programma.Premi(lista.tbarDocumentiAllegati, "btnModificaDocumentoAllegato")
                     lista.grdDocumentiAllegati.ActiveRow = lista.grdDocumentiAllegati.Rows(0)
-                    Premi(lista.tbarDocumentiAllegati, "btnEliminaDocumentoAllegato")
+                    Programma.Premi(lista.tbarDocumentiAllegati, "btnEliminaDocumentoAllegato")
                 ElseIf TypeOf f Is FrmEditDocumentiAllegati Then
                     Dim e = CType(f, FrmEditDocumentiAllegati)
                     If f.Text = "Nuovo" Then
@@ -211,13 +205,13 @@ Public Class StrumentiDocumentoTests
                 If TypeOf f Is FrmToDo Then
                     Dim lista = CType(f, FrmToDo)
                     For i = 1 To 3
-                        Premi(lista.tbarToDo, "btnNuovoToDo")
+                        Programma.Premi(lista.tbarToDo, "btnNuovoToDo")
                     Next
-                    Premi(lista.tbarToDo, "btnModificaToDo")
+                    Programma.Premi(lista.tbarToDo, "btnModificaToDo")
                     lista.grdToDo.ActiveRow = lista.grdToDo.Rows(0)
-                    Premi(lista.tbarToDo, "btnEliminaToDo")
+                    Programma.Premi(lista.tbarToDo, "btnEliminaToDo")
                     righeDopoElimina = Leggi(documento, "SELECT group_concat(tdlOrdine || '|' || tdlDescrizione) FROM ToDo")
-                    Premi(lista.tbarToDo, "btnSvuotaToDo")
+                    Programma.Premi(lista.tbarToDo, "btnSvuotaToDo")
                 ElseIf TypeOf f Is FrmEditToDo Then
                     Dim e = CType(f, FrmEditToDo)
                     e.txtDescrizione.Text = If(f.Text = "Nuovo", "Compito " & e.txtOrdine.Text, e.txtDescrizione.Text & " mod")
@@ -256,9 +250,9 @@ Public Class StrumentiDocumentoTests
             Sub(f)
                 If TypeOf f Is FrmQuadroNormativo Then
                     Dim q = CType(f, FrmQuadroNormativo)
-                    Premi(q.tbarQuadroNormativo, "btnArchivioQuadroNormativo")
-                    Premi(q.tbarQuadroDirettive, "btnArchivioQuadroDirettive")
-                    Premi(q.tbarQuadroDisposizioni, "btnArchivioQuadroDisposizioni")
+                    Programma.Premi(q.tbarQuadroNormativo, "btnArchivioQuadroNormativo")
+                    Programma.Premi(q.tbarQuadroDirettive, "btnArchivioQuadroDirettive")
+                    Programma.Premi(q.tbarQuadroDisposizioni, "btnArchivioQuadroDisposizioni")
                 End If
             End Sub)
         Assert.Equal(3, visti.Where(Function(t) t.Contains("Funzione non disponibile in Versione Demo")).Count())
@@ -284,9 +278,9 @@ Public Class StrumentiDocumentoTests
                     Dim grd = CType(f.Controls.Find(griglia, True)(0), Infragistics.Win.UltraWinGrid.UltraGrid)
                     Dim barra = CType(f.Controls.Find("tbarArchivio", True)(0), ToolBar)
                     elenco = grd.Rows.VisibleRowCount
-                    Premi(barra, "btnFiltro")
+                    Programma.Premi(barra, "btnFiltro")
                     filtrate = grd.Rows.VisibleRowCount
-                    Premi(barra, "btnAnteprima")
+                    Programma.Premi(barra, "btnAnteprima")
                     CType(f.Controls.Find("btnAggiungi", True)(0), Button).PerformClick()
                 ElseIf TypeOf f Is FrmFiltroNorme Then
                     CType(f, FrmFiltroNorme).txtFiltro.Text = filtro
@@ -394,7 +388,7 @@ Public Class StrumentiDocumentoTests
             Sub(f)
                 If f Is archivio Then
                     For i = 1 To 3
-                        Premi(archivio.tbarArchivio, "btnFiltro")
+                        Programma.Premi(archivio.tbarArchivio, "btnFiltro")
                         visibili.Add(archivio.grdArchivioNorme.Rows.VisibleRowCount)
                     Next
                 ElseIf TypeOf f Is FrmFiltroNorme Then

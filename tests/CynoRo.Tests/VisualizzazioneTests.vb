@@ -13,29 +13,14 @@ Public Class VisualizzazioneTests
 
     ''' <summary>Selects in the tree the node whose tag starts with the given text, as a click does.</summary>
     Private Shared Sub Seleziona(ByVal frm As frmMain, ByVal inizio As String)
-        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, inizio)
+        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, inizio)
         Application.DoEvents()
     End Sub
-
-    Private Shared Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
-        For Each n As TreeNode In nodi
-            If CStr(n.Tag).StartsWith(inizio) Then Return n
-            Dim trovato As TreeNode = Nodo(n.Nodes, inizio)
-            If trovato IsNot Nothing Then Return trovato
-        Next
-        Return Nothing
-    End Function
 
     ''' <summary>A double-click on the item of a list: the item is selected, then the list's DoubleClick handler runs.</summary>
     Private Shared Sub DoppioClic(ByVal frm As frmMain, ByVal lista As ListView, ByVal indice As Integer)
         lista.Items(indice).Selected = True
         Programma.ChiamaSu(frm, lista.Name & "_DoubleClick", lista, EventArgs.Empty)
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
-        Dim bottone As ToolBarButton = barra.Buttons.Cast(Of ToolBarButton)().First(Function(b) CStr(b.Tag) = tag)
-        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, {New ToolBarButtonClickEventArgs(bottone)})
         Application.DoEvents()
     End Sub
 
@@ -135,7 +120,7 @@ Public Class VisualizzazioneTests
         Assert.Contains("Direttiva 2006/42/CE relativa alle macchine", frm.rtbNormeDettaglio.Text)
 
         Dim riferimento As String = ""
-        Dim visti = Programma.ConDialoghi(Sub() Premi(frm.tbarNorme, "btnAggiungiaQuadroNormativoNorme"),
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnAggiungiaQuadroNormativoNorme"),
                                           Sub(f)
                                               Dim q As FrmEditQuadroNormativo = CType(f, FrmEditQuadroNormativo)
                                               riferimento = q.txtRiferimento.Text
@@ -147,14 +132,14 @@ Public Class VisualizzazioneTests
         Assert.Equal("Direttiva 2006/42/CE relativa alle macchine", CStr(r.Rows(0)("norTitolo")))
 
         ' A second add warns; the answer No saves nothing.
-        visti = Programma.ConDialoghi(Sub() Premi(frm.tbarNorme, "btnAggiungiaQuadroNormativoNorme"),
+        visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnAggiungiaQuadroNormativoNorme"),
                                       Sub(f)
                                           If TypeOf f Is FrmEditQuadroNormativo Then CType(f, FrmEditQuadroNormativo).btnOk.PerformClick()
                                       End Sub)
         Assert.Contains(visti, Function(t) t.Contains("La norma è già presente nel quadro normativo"))
         Assert.Equal(1, Righe("SELECT * FROM Norme").Rows.Count)
 
-        visti = Programma.ConDialoghi(Sub() Premi(frm.tbarNorme, "btnCollegamentoNormeNorme"))
+        visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnCollegamentoNormeNorme"))
         Assert.Contains(visti, Function(t) t.Contains("Il Collegamento alle Norme non è stato abilitato"))
     End Sub
 
@@ -163,7 +148,7 @@ Public Class VisualizzazioneTests
         Dim frm As frmMain = Apri()
         Seleziona(frm, "PAR,A.1.1.1,")
         frm.grdElementiCompilativi.ActiveRow = frm.grdElementiCompilativi.Rows(0)
-        Programma.ConDialoghi(Sub() Premi(frm.tbParagrafo, "btnModificaElementoCompilativo"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbParagrafo, "btnModificaElementoCompilativo"),
                               Sub(f)
                                   Dim m As FrmEditElementiCompilativi = CType(f, FrmEditElementiCompilativi)
                                   m.txtElementoCompilativo.Text = "ACME Srl"
@@ -172,7 +157,7 @@ Public Class VisualizzazioneTests
         Assert.Equal("ACME Srl", CStr(frm.grdElementiCompilativi.Rows(0).Cells("ecNoteUtente").Value))
 
         Dim risultatoDopoAvanti As DialogResult = DialogResult.Abort
-        Programma.ConDialoghi(Sub() Premi(frm.tbParagrafo, "btnSequenzaElementoCompilativo"),
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbParagrafo, "btnSequenzaElementoCompilativo"),
                               Sub(f)
                                   Dim s As FrmSequenzaElementiCompilativi = CType(f, FrmSequenzaElementiCompilativi)
                                   Assert.Equal("ACME Srl", s.txtElementoCompilativo.Text)
@@ -286,7 +271,7 @@ Public Class VisualizzazioneTests
         Assert.Equal({"SEC,A", "CAC,A.1,SEC,A", "REC,A.1.1,SEC,A,CAC,A.1", "PAR,A.1.1.1,SEC,A,CAC,A.1,REC,A.1.1"}, codici.Take(4).ToArray())
         For i As Integer = 0 To codici.Count - 1
             Assert.Equal(i, CInt(ClassMain.IndiceElementiHT(codici(i))))
-            Assert.NotNull(Nodo(frm.ObjTree.Nodes, codici(i)))
+            Assert.NotNull(Programma.Nodo(frm.ObjTree.Nodes, codici(i)))
         Next
         Dim comma = CType(ClassMain.IndiceElementi(codici.IndexOf("COM,1.1.2-1,SEV,1,CAV,1.1,REV,1.1.2")), ClassMain.StrIndiceElementi)
         Assert.Equal("REV,1.1.2,SEV,1,CAV,1.1", comma.codificaElementoPadre)
