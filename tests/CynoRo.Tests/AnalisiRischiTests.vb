@@ -20,17 +20,6 @@ Public Class AnalisiRischiTests
         Return frm
     End Function
 
-    ''' <summary>Rows of the document file.</summary>
-    Private Function Righe(ByVal sql As String) As DataTable
-        Dim tabella As New DataTable()
-        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
-            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, conn)
-                da.Fill(tabella)
-            End Using
-        End Using
-        Return tabella
-    End Function
-
     Private Shared Function Controllo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
         Return CType(f.Controls.Find(nome, True)(0), T)
     End Function
@@ -89,7 +78,7 @@ Public Class AnalisiRischiTests
         Dim voci = frm.lsvRiepilogoAr.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.ImageIndex).ToArray()
         Assert.Equal({"Stato: Da Completare|2", "Risultato: Non Conforme|5", "Tipo Valutazione: Utente|6",
                       "Commenti Valutazione Assistita esclusi dalla stampa|6", "|6", "Valutazione Assistita|8", "Stato: Non Eseguita|6"}, voci)
-        Dim r = Righe("SELECT arrStato, arrRisultato, arrForzatura, arrEsclusioneVA FROM ArRiepilogo WHERE comCodice = '" & Comma & "'")
+        Dim r = Programma.Righe(documento, "SELECT arrStato, arrRisultato, arrForzatura, arrEsclusioneVA FROM ArRiepilogo WHERE comCodice = '" & Comma & "'")
         Assert.Equal({2L, 3L, 1L, 1L}, r.Rows(0).ItemArray.Select(Function(v) CLng(v)).ToArray())
     End Sub
 
@@ -137,17 +126,17 @@ Public Class AnalisiRischiTests
                        End Sub)
 
         Assert.Equal({"Domanda 1", "Domanda 2 M", "Domanda 3", "Domanda 2"}, domande)
-        Dim va = Righe("SELECT araStato, araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Dim va = Programma.Righe(documento, "SELECT araStato, araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
         Assert.Equal(1L, CLng(va.Rows(0)("araStato")))
         Assert.Equal(2L, CLng(va.Rows(0)("araRisultato")))
         Assert.Contains("-Schermi fissi", CStr(va.Rows(0)("araCO")))
         Assert.Contains("Gli utilizzatori risultano informati dei rischi residui.", CStr(va.Rows(0)("araCO")))
         Assert.Equal("", CStr(va.Rows(0)("araNC")))
-        Dim seq = Righe("SELECT vasNumero, evId FROM ArVASequenza WHERE comCodice = '" & Comma & "' ORDER BY vasNumero")
+        Dim seq = Programma.Righe(documento, "SELECT vasNumero, evId FROM ArVASequenza WHERE comCodice = '" & Comma & "' ORDER BY vasNumero")
         Assert.Equal({"1:1", "2:2", "3:3"}, seq.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString).ToArray())
-        Dim el = Righe("SELECT evId, vaeRisultato FROM ArVAElementi WHERE comCodice = '" & Comma & "' ORDER BY evId")
+        Dim el = Programma.Righe(documento, "SELECT evId, vaeRisultato FROM ArVAElementi WHERE comCodice = '" & Comma & "' ORDER BY evId")
         Assert.Equal({"1:1", "2:1", "3:1"}, el.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString).ToArray())
-        Dim ri = Righe("SELECT emId, rmId, varStato FROM ArVARisposte WHERE comCodice = '" & Comma & "'")
+        Dim ri = Programma.Righe(documento, "SELECT emId, rmId, varStato FROM ArVARisposte WHERE comCodice = '" & Comma & "'")
         Assert.Equal({"1:1:1"}, ri.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString & ":" & r(2).ToString).ToArray())
         Assert.Contains("Stato: Eseguita", Testi(frm.lsvRiepilogoAr))
         Assert.Contains("Risultato: Conforme", Testi(frm.lsvRiepilogoAr))
@@ -168,12 +157,12 @@ Public Class AnalisiRischiTests
                            Clic(f, "btnAvanti")
                        End Sub)
 
-        Dim va = Righe("SELECT araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Dim va = Programma.Righe(documento, "SELECT araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
         Assert.Equal(3L, CLng(va.Rows(0)("araRisultato")))
         Assert.StartsWith("Le misure di protezione adottate non sono sufficienti:", CStr(va.Rows(0)("araNC")))
         Assert.Contains("-Nessun riparo", CStr(va.Rows(0)("araNC")))
         Assert.Contains("-Libretto d'uso", CStr(va.Rows(0)("araCO")))
-        Dim el = Righe("SELECT vaeRisultato FROM ArVAElementi WHERE comCodice = '" & Comma & "' AND evId = 2")
+        Dim el = Programma.Righe(documento, "SELECT vaeRisultato FROM ArVAElementi WHERE comCodice = '" & Comma & "' AND evId = 2")
         Assert.Equal(2L, CLng(el.Rows(0)(0)))
         Assert.Contains("Risultato: Non Conforme", Testi(frm.lsvRiepilogoAr))
     End Sub
@@ -191,10 +180,10 @@ Public Class AnalisiRischiTests
                            ClicAperto(f, "btnSalva", AddressOf Si)
                        End Sub)
         Assert.Contains(visti, Function(t) t.Contains("Per proseguire è necessario rispondere ad almeno un quesito."))
-        Dim va = Righe("SELECT araStato, araRisultato FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Dim va = Programma.Righe(documento, "SELECT araStato, araRisultato FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
         Assert.Equal({2L, 0L}, va.Rows(0).ItemArray.Select(Function(v) CLng(v)).ToArray())
         Assert.Contains("Stato: Da Completare", Testi(frm.lsvRiepilogoAr))
-        Assert.Equal(1L, CLng(Righe("SELECT COUNT(*) FROM ArVAElementi WHERE comCodice = '" & Comma & "'").Rows(0)(0)))
+        Assert.Equal(1L, CLng(Programma.Righe(documento, "SELECT COUNT(*) FROM ArVAElementi WHERE comCodice = '" & Comma & "'").Rows(0)(0)))
 
         ' The stored answer comes back on the next run; "Azzera" then empties the four tables.
         Dim ripresa As Boolean
@@ -204,7 +193,7 @@ Public Class AnalisiRischiTests
                        End Sub)
         Assert.True(ripresa)
         For Each tabella In {"ArValutazioneAssistita", "ArVAElementi", "ArVARisposte", "ArVASequenza"}
-            Assert.Equal(0L, CLng(Righe("SELECT COUNT(*) FROM " & tabella).Rows(0)(0)))
+            Assert.Equal(0L, CLng(Programma.Righe(documento, "SELECT COUNT(*) FROM " & tabella).Rows(0)(0)))
         Next
     End Sub
 
@@ -215,7 +204,7 @@ Public Class AnalisiRischiTests
         Dim visti = Assistita(frm, Nothing)
         Assert.Equal(1, visti.Count)
         Assert.Contains("La Valutazione Assistita non è disponibile per questa tipologia di file", visti(0))
-        Assert.Equal("G", CStr(Righe("SELECT varValore FROM Variabili WHERE varVariabile = 'TipologiaFile'").Rows(0)(0)))
+        Assert.Equal("G", CStr(Programma.Righe(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'TipologiaFile'").Rows(0)(0)))
     End Sub
 
     ' ---------------------------------------------------------------- Evaluation rows
@@ -247,14 +236,14 @@ Public Class AnalisiRischiTests
                                               Clic(f, "btnOk")
                                           End Sub)
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
-        Dim r = Righe("SELECT arvOrdine, arvCO, arvNC, arvNA FROM ArValutazione WHERE comCodice = '" & Comma & "' ORDER BY arvOrdine")
+        Dim r = Programma.Righe(documento, "SELECT arvOrdine, arvCO, arvNC, arvNA FROM ArValutazione WHERE comCodice = '" & Comma & "' ORDER BY arvOrdine")
         Assert.Equal({"5|Cambiato|Primo NC|Primo NA", "20|Secondo CO|Secondo NC|Secondo NA"},
                      r.Rows.Cast(Of DataRow)().Select(Function(x) String.Join("|", x.ItemArray)).ToArray())
 
         frm.grdValutazioneAr.ActiveRow = frm.grdValutazioneAr.Rows(1)
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiValutazione, "btnEliminaArValutazione"), AddressOf Si)
         Assert.Equal(1, frm.grdValutazioneAr.Rows.Count)
-        Assert.Equal(1L, CLng(Righe("SELECT COUNT(*) FROM ArValutazione").Rows(0)(0)))
+        Assert.Equal(1L, CLng(Programma.Righe(documento, "SELECT COUNT(*) FROM ArValutazione").Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -279,7 +268,7 @@ Public Class AnalisiRischiTests
                                   ClicAperto(f, "btnIncollaTutto", AddressOf Si)
                                   Clic(f, "btnOk")
                               End Sub)
-        Dim r = Righe("SELECT arvNC, arvCO, arvNA FROM ArValutazione")
+        Dim r = Programma.Righe(documento, "SELECT arvNC, arvCO, arvNA FROM ArValutazione")
         Assert.Equal(1, r.Rows.Count)
         Assert.Equal({"riga 1" & nl & "riga 2", "vedi #DSVF3A", "NA"}, r.Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray())
     End Sub
@@ -358,7 +347,7 @@ Public Class AnalisiRischiTests
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
         Assert.EndsWith(Path.Combine(cartella, "foto.jpg"), link)
         Assert.Equal(1, frm.grdImmaginiAr.Rows.Count)
-        Assert.Equal("10|foto.jpg|Vista frontale", String.Join("|", Righe("SELECT ariOrdine, ariFile, ariDidascalia FROM ArImmagini").Rows(0).ItemArray))
+        Assert.Equal("10|foto.jpg|Vista frontale", String.Join("|", Programma.Righe(documento, "SELECT ariOrdine, ariFile, ariDidascalia FROM ArImmagini").Rows(0).ItemArray))
 
         Dim dimensione As Drawing.Size
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnAnteprimaArImmagini"),
@@ -387,11 +376,11 @@ Public Class AnalisiRischiTests
                                   Controllo(Of TextBox)(f, "txtDidascalia").Text = "Vista laterale"
                                   Clic(f, "btnOk")
                               End Sub)
-        Assert.Equal("Vista laterale", CStr(Righe("SELECT ariDidascalia FROM ArImmagini").Rows(0)(0)))
+        Assert.Equal("Vista laterale", CStr(Programma.Righe(documento, "SELECT ariDidascalia FROM ArImmagini").Rows(0)(0)))
 
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnEliminaArImmagini"), AddressOf Si)
         Assert.Equal(0, frm.grdImmaginiAr.Rows.Count)
-        Assert.Equal(0L, CLng(Righe("SELECT COUNT(*) FROM ArImmagini").Rows(0)(0)))
+        Assert.Equal(0L, CLng(Programma.Righe(documento, "SELECT COUNT(*) FROM ArImmagini").Rows(0)(0)))
     End Sub
 
     ' ---------------------------------------------------------------- Aids
@@ -485,7 +474,7 @@ Public Class AnalisiRischiTests
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Numero"))
         Assert.Contains(visti, Function(t) t.StartsWith("FrmEditSilPl"))
         Assert.True(grassetto)
-        Dim r = Righe("SELECT * FROM ArCriticita WHERE comCodice = '" & Comma & "'")
+        Dim r = Programma.Righe(documento, "SELECT * FROM ArCriticita WHERE comCodice = '" & Comma & "'")
         Assert.Equal(1, r.Rows.Count)
         Dim c = r.Rows(0)
         Assert.Equal("Manutenzione|Pulizia|Schiacciamento", String.Join("|", c("arcFasiDiVita"), c("arcOperazioni"), c("arcPericolo")))
@@ -510,13 +499,13 @@ Public Class AnalisiRischiTests
                                       End Sub)
         Assert.Equal("12", classe)
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
-        c = Righe("SELECT arcClasseClOut, arcClasseClColoreOut FROM ArCriticita").Rows(0)
+        c = Programma.Righe(documento, "SELECT arcClasseClOut, arcClasseClColoreOut FROM ArCriticita").Rows(0)
         Assert.Equal("5|GIALLO", String.Join("|", c.ItemArray))
         Assert.Equal(Drawing.Color.Yellow, frm.grdCriticitaAr.Rows(0).Cells("arcClasseClOut").Appearance.BackColor)
 
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiCriticita, "btnEliminaArCriticita"), AddressOf Si)
         Assert.Equal(0, frm.grdCriticitaAr.Rows.Count)
-        Assert.Equal(0L, CLng(Righe("SELECT COUNT(*) FROM ArCriticita").Rows(0)(0)))
+        Assert.Equal(0L, CLng(Programma.Righe(documento, "SELECT COUNT(*) FROM ArCriticita").Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -553,7 +542,7 @@ Public Class AnalisiRischiTests
                                   Clic(f, "btnOk")
                               End Sub)
         Assert.Equal({"Tipologia: Determinazione rischio intermedio"}, Testi(frm.lsvCriticitaAr))
-        Assert.Equal(2L, CLng(Righe("SELECT actTipo FROM ArCriticitaTipologia WHERE comCodice = '" & Comma & "'").Rows(0)(0)))
+        Assert.Equal(2L, CLng(Programma.Righe(documento, "SELECT actTipo FROM ArCriticitaTipologia WHERE comCodice = '" & Comma & "'").Rows(0)(0)))
     End Sub
 
 End Class

@@ -16,12 +16,12 @@ Public Class DocumentoTests
         Dim prima As Integer = ClassMain.AppPreferenze.creaCartellaDS
         ClassMain.AppPreferenze.creaCartellaDS = 1
         Try
-            Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuNuovo"), Sub(f) ScegliFile(f, documento))
+            Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuNuovo"), Sub(f) Programma.ScegliFile(f, documento))
         Finally
             ClassMain.AppPreferenze.creaCartellaDS = prima
         End Try
 
-        Assert.Equal("MODULOSALVATAGGIO|VF5|IT|1|8", Valore(documento, "SELECT dmTipo || '|' || dmSoftware || '|' || dmLingua || '|' || dmSchema || '|' || dmVersione FROM DatiModulo"))
+        Assert.Equal("MODULOSALVATAGGIO|VF5|IT|1|8", Programma.Valore(documento, "SELECT dmTipo || '|' || dmSoftware || '|' || dmLingua || '|' || dmSchema || '|' || dmVersione FROM DatiModulo"))
         Assert.True(Directory.Exists(Path.Combine(Path.GetDirectoryName(documento), "nuovo_ds")))
         VerificaDocumentoAperto(frm, documento)
     End Sub
@@ -36,7 +36,7 @@ Public Class DocumentoTests
         ClassMain.AppPreferenze.backupTipo = 1
         ClassMain.AppPreferenze.percorsoBackUp = cartellaBackup
         Try
-            Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuApri"), Sub(f) ScegliFile(f, documento))
+            Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuApri"), Sub(f) Programma.ScegliFile(f, documento))
         Finally
             ClassMain.AppPreferenze = preferenze
         End Try
@@ -51,7 +51,7 @@ Public Class DocumentoTests
         Dim testo As String = Path.Combine(Programma.CartellaTemporanea(), "testo.vf5")
         File.WriteAllText(testo, "non un documento")
 
-        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuApri"), Sub(f) ScegliFile(f, testo))
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuApri"), Sub(f) Programma.ScegliFile(f, testo))
 
         Assert.Contains(visti, Function(t) t.Contains("il file " & testo & " non è un file valido"))
         Assert.Equal(0, frm.ObjTree.Nodes.Count)
@@ -118,7 +118,7 @@ Public Class DocumentoTests
                               End Sub)
 
         Assert.Equal("Macchina", tipologia)
-        Assert.Equal("G", Valore(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'TipologiaFile'"))
+        Assert.Equal("G", Programma.Valore(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'TipologiaFile'"))
     End Sub
 
     <Fact>
@@ -131,7 +131,7 @@ Public Class DocumentoTests
         Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuInformazioniDocumento"),
                               Sub(f)
                                   Dim informazioni = CType(f, FrmInformazioniDocumento)
-                                  Programma.ConDialoghi(Sub() informazioni.btnSfoglia.PerformClick(), Sub(d) ScegliFile(d, documento))
+                                  Programma.ConDialoghi(Sub() informazioni.btnSfoglia.PerformClick(), Sub(d) Programma.ScegliFile(d, documento))
                                   For Each riga As ListViewItem In informazioni.lsvInformazioniDocumento.Items
                                       righe.Add(riga.Text & "=" & riga.SubItems(1).Text)
                                   Next
@@ -233,19 +233,6 @@ Public Class DocumentoTests
         Assert.Contains(documento, Enumerable.Range(1, 10).Select(Function(i) ClassMain.GetHKCUKey("drFile" & i)))
     End Sub
 
-    ''' <summary>Fills Mono's file dialog: the file name box, then its Save/Open button; Close keeps its OK.</summary>
-    Private Shared Sub ScegliFile(ByVal f As Form, ByVal percorso As String)
-        Dim nome As ComboBox = Controlli(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-        If nome Is Nothing OrElse f.AcceptButton Is Nothing Then Return
-        nome.Text = percorso
-        CType(f.AcceptButton, Button).PerformClick()
-        f.Close()
-    End Sub
-
-    Private Shared Function Controlli(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Controlli(x)))
-    End Function
-
     ''' <summary>Runs ClassMain.main with the arguments; once its main window shows, hands it to the
     ''' action and clicks File > Exit. Returns True when Exit closed the window (else it is closed, so main returns).</summary>
     Private Shared Function AvviaMain(ByVal argomenti() As String, ByVal azione As Action(Of frmMain)) As Boolean
@@ -271,15 +258,6 @@ Public Class DocumentoTests
                               End Sub)
         timer.Dispose()
         Return uscito
-    End Function
-
-    Private Shared Function Valore(ByVal documento As String, ByVal sql As String) As Object
-        Using cn As New SqliteConnection("Data Source=" & documento)
-            cn.Open()
-            Using cmd As New SqliteCommand(sql, cn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
     End Function
 
     Private Shared Sub Esegui(ByVal documento As String, ByVal sql As String)

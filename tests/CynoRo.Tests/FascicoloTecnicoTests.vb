@@ -23,7 +23,7 @@ Public Class FascicoloTecnicoTests
                               End Sub)
 
         Assert.Equal({"Stato: Valutato", "Risultato: Applicabile"}, frm.lsvRiepilogoFt.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
-        Dim r = Righe("SELECT ftrStato, ftrRisultato FROM FtRiepilogo WHERE comCodice = '" & Comma & "'")
+        Dim r = Programma.Righe(documento, "SELECT ftrStato, ftrRisultato FROM FtRiepilogo WHERE comCodice = '" & Comma & "'")
         Assert.Equal({1L, 4L}, {CLng(r.Rows(0)(0)), CLng(r.Rows(0)(1))})
     End Sub
 
@@ -51,7 +51,7 @@ Public Class FascicoloTecnicoTests
                                   Controllo(Of TextBox)(f, "txtCommento").Text = "Cambiato"
                                   Controllo(Of Button)(f, "btnOk").PerformClick()
                               End Sub)
-        Assert.Equal("Cambiato", Righe("SELECT ftvCO FROM FtValutazione WHERE ftvOrdine = 40").Rows(0)(0))
+        Assert.Equal("Cambiato", Programma.Righe(documento, "SELECT ftvCO FROM FtValutazione WHERE ftvOrdine = 40").Rows(0)(0))
 
         ' The second row in the grid is deleted after the question.
         frm.grdValutazioneFt.ActiveRow = frm.grdValutazioneFt.Rows(1)
@@ -62,7 +62,7 @@ Public Class FascicoloTecnicoTests
         Programma.Apri(frm, documento)
         SelezionaScheda(frm, "valutazione")
         Assert.Equal({"Secondo EC", "Primo EC"}, Colonna(frm.grdValutazioneFt, "ftvEC"))
-        Assert.Equal({"Secondo EC", "Primo EC"}, Righe("SELECT ftvEC FROM FtValutazione ORDER BY ftvOrdine").Rows.Cast(Of DataRow)().Select(Function(x) CStr(x(0))).ToArray())
+        Assert.Equal({"Secondo EC", "Primo EC"}, Programma.Righe(documento, "SELECT ftvEC FROM FtValutazione ORDER BY ftvOrdine").Rows.Cast(Of DataRow)().Select(Function(x) CStr(x(0))).ToArray())
     End Sub
 
     <Fact>
@@ -95,7 +95,7 @@ Public Class FascicoloTecnicoTests
         Assert.True(incolla)
         Assert.True(aperta)
         Assert.Equal(String.Join(Environment.NewLine, {Marcatore, "Riga uno", "riga due", Marcatore, "Con  " & Marcatore, " " & Marcatore, Marcatore, "Commento"}), appunti)
-        Dim r = Righe("SELECT ftvEC, ftvMA, ftvCO FROM FtValutazione")
+        Dim r = Programma.Righe(documento, "SELECT ftvEC, ftvMA, ftvCO FROM FtValutazione")
         Assert.Equal({"Riga uno" & Environment.NewLine & "riga due", "Con " & Marcatore & Environment.NewLine & Marcatore, "Commento"}, {CStr(r.Rows(0)(0)), CStr(r.Rows(0)(1)), CStr(r.Rows(0)(2))})
     End Sub
 
@@ -121,12 +121,12 @@ Public Class FascicoloTecnicoTests
                                   Controllo(Of TextBox)(f, "txtCollocazione").Text = "Archivio"
                                   Controllo(Of Button)(f, "btnOk").PerformClick()
                               End Sub)
-        Dim r = Righe("SELECT ftaNumero, ftaIdentificativo, ftaCollocazione, ftaContenuto, comCodice FROM FtAllegati")
+        Dim r = Programma.Righe(documento, "SELECT ftaNumero, ftaIdentificativo, ftaCollocazione, ftaContenuto, comCodice FROM FtAllegati")
         Assert.Equal({"A1", "SE-01", "Archivio", "Quadro principale", Comma}, r.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
 
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoAllegati, "btnEliminaFtAllegati"), AddressOf Si)
         Assert.Equal(0, frm.grdAllegatiFt.Rows.Count)
-        Assert.Equal(0, Righe("SELECT * FROM FtAllegati").Rows.Count)
+        Assert.Equal(0, Programma.Righe(documento, "SELECT * FROM FtAllegati").Rows.Count)
     End Sub
 
     <Fact>
@@ -150,7 +150,7 @@ Public Class FascicoloTecnicoTests
         Assert.Equal({"Valutazione dei rischi", "Libretto di istruzioni"}, archivio)
         Assert.Equal({"2", "Libretto di istruzioni", "", "", "Libretto d'uso che elenca i rischi residui"}, precompilati)
         Assert.Equal({"Libretto di istruzioni"}, Colonna(frm.grdAllegatiFt, "ftaDenominazione"))
-        Assert.Equal(1, Righe("SELECT * FROM FtAllegati WHERE ftaNumero = '2' AND comCodice = '" & Comma & "'").Rows.Count)
+        Assert.Equal(1, Programma.Righe(documento, "SELECT * FROM FtAllegati WHERE ftaNumero = '2' AND comCodice = '" & Comma & "'").Rows.Count)
     End Sub
 
     <Fact>
@@ -173,10 +173,10 @@ Public Class FascicoloTecnicoTests
                                       Controllo(Of TextBox)(f, "txtDidascalia").Text = "Zona stampo"
                                       Controllo(Of Button)(f, "btnOk").PerformClick()
                                   Else
-                                      ScegliFile(f, immagine)
+                                      Programma.ScegliFile(f, immagine)
                                   End If
                               End Sub)
-        Dim r = Righe("SELECT ftiFile, ftiPercorso, ftiDidascalia, ftiOrdine FROM FtImmagini")
+        Dim r = Programma.Righe(documento, "SELECT ftiFile, ftiPercorso, ftiDidascalia, ftiOrdine FROM FtImmagini")
         Assert.Equal({"pressa.jpg", cartella, "Zona stampo", "10"}, r.Rows(0).ItemArray.Select(Function(x) CStr(x)).ToArray())
         Assert.EndsWith("File Immagine non trovato", mancante)
         Assert.Equal("Percorso Immagine:" & Environment.NewLine & immagine, collegamento)
@@ -186,7 +186,7 @@ Public Class FascicoloTecnicoTests
                                   Controllo(Of TextBox)(f, "txtDidascalia").Text = "Zona stampo aperta"
                                   Controllo(Of Button)(f, "btnOk").PerformClick()
                               End Sub)
-        Assert.Equal("Zona stampo aperta", Righe("SELECT ftiDidascalia FROM FtImmagini").Rows(0)(0))
+        Assert.Equal("Zona stampo aperta", Programma.Righe(documento, "SELECT ftiDidascalia FROM FtImmagini").Rows(0)(0))
 
         Dim anteprima As Image = Nothing
         Dim testo As String = Nothing
@@ -200,7 +200,7 @@ Public Class FascicoloTecnicoTests
 
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnEliminaFtImmagini"), AddressOf Si)
         Assert.Equal(0, frm.grdImmaginiFt.Rows.Count)
-        Assert.Equal(0, Righe("SELECT * FROM FtImmagini").Rows.Count)
+        Assert.Equal(0, Programma.Righe(documento, "SELECT * FROM FtImmagini").Rows.Count)
     End Sub
 
     <Fact>
@@ -259,7 +259,7 @@ Public Class FascicoloTecnicoTests
                                               End Sub)
             Assert.True(apertaDopo, prova.Tag)
             Assert.Contains(visti, Function(t) t.EndsWith("Valore non valido per il campo Ordine"))
-            Assert.Equal(0, Righe("SELECT * FROM " & prova.Tabella).Rows.Count)
+            Assert.Equal(0, Programma.Righe(documento, "SELECT * FROM " & prova.Tabella).Rows.Count)
         Next
     End Sub
 
@@ -354,34 +354,12 @@ Public Class FascicoloTecnicoTests
         f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()
     End Sub
 
-    ''' <summary>Types the full path of a file in an open-file dialog and presses its Open button.</summary>
-    Private Shared Sub ScegliFile(ByVal f As Form, ByVal percorso As String)
-        Dim nome As ComboBox = Tutti(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-        nome.Text = percorso
-        Tutti(f).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-    End Sub
-
-    Private Shared Function Tutti(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tutti(x)))
-    End Function
-
     Private Shared Function Controllo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
         Return CType(f.Controls.Find(nome, True)(0), T)
     End Function
 
     Private Shared Function Colonna(ByVal griglia As UltraGrid, ByVal chiave As String) As String()
         Return Enumerable.Range(0, griglia.Rows.Count).Select(Function(i) CStr(griglia.Rows(i).Cells(chiave).Value)).ToArray()
-    End Function
-
-    ''' <summary>Rows of the document file, read straight from it.</summary>
-    Private Function Righe(ByVal sql As String) As DataTable
-        Dim tabella As New DataTable()
-        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
-            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, conn)
-                da.Fill(tabella)
-            End Using
-        End Using
-        Return tabella
     End Function
 
 #End Region

@@ -103,6 +103,40 @@ Friend Module Programma
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Fills Mono's file dialog: the file name box, then its Save/Open button; Close keeps its OK.</summary>
+    Friend Sub ScegliFile(ByVal f As Form, ByVal percorso As String)
+        Dim nome As ComboBox = Controlli(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+        If nome Is Nothing OrElse f.AcceptButton Is Nothing Then Return
+        nome.Text = percorso
+        CType(f.AcceptButton, Button).PerformClick()
+        f.Close()
+    End Sub
+
+    Private Function Controlli(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Controlli(x)))
+    End Function
+
+    ''' <summary>Rows of a document file, read straight from it.</summary>
+    Friend Function Righe(ByVal documento As String, ByVal sql As String) As DataTable
+        Dim tabella As New DataTable()
+        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
+            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, conn)
+                da.Fill(tabella)
+            End Using
+        End Using
+        Return tabella
+    End Function
+
+    ''' <summary>One value read straight from a document file.</summary>
+    Friend Function Valore(ByVal documento As String, ByVal sql As String) As Object
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
+            cn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
     Friend Function CartellaTemporanea() As String
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "cynoro-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)

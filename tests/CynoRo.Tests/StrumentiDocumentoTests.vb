@@ -5,31 +5,6 @@ Imports Mono.Data.Sqlite
 ''' to-do list, notes) and the archives of norms, directives and dispositions.</summary>
 Public Class StrumentiDocumentoTests
 
-    ''' <summary>One value read from the document file.</summary>
-    Private Shared Function Leggi(ByVal documento As String, ByVal sql As String) As Object
-        Using cn As New SqliteConnection("Data Source=" & documento)
-            cn.Open()
-            Using cmd As New SqliteCommand(sql, cn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    ''' <summary>Answers Mono's file dialog as a user does: the path typed in the file name box, then Open.</summary>
-    Private Shared Sub ScegliFile(ByVal dialogo As Form, ByVal percorso As String)
-        Dim tutti As New List(Of Control)
-        Dim da As New Queue(Of Control)(dialogo.Controls.Cast(Of Control)())
-        While da.Count > 0
-            Dim c = da.Dequeue()
-            tutti.Add(c)
-            For Each figlio As Control In c.Controls
-                da.Enqueue(figlio)
-            Next
-        End While
-        tutti.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = percorso
-        tutti.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-    End Sub
-
     ''' <summary>A click on a message box button by its text (Yes, No).</summary>
     Private Shared Sub Rispondi(ByVal messaggio As Form, ByVal bottone As String)
         messaggio.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = bottone).PerformClick()
@@ -62,12 +37,12 @@ Public Class StrumentiDocumentoTests
                     anteprima = c.pbxAnteprima.Image
                     c.btnOk.PerformClick()
                 ElseIf f.GetType().Name <> "MessageBoxForm" Then
-                    ScegliFile(f, logo)
+                    Programma.ScegliFile(f, logo)
                 End If
             End Sub)
         Assert.NotNull(anteprima)
         Assert.Equal("Pressa 300|Officine Rossi|logo.jpg|" & Path.GetDirectoryName(logo),
-                     Leggi(documento, "SELECT copTitolo || '|' || copAzienda || '|' || copFile || '|' || copPercorso FROM Copertine WHERE copCodice = 'copertina'"))
+                     Programma.Valore(documento, "SELECT copTitolo || '|' || copAzienda || '|' || copFile || '|' || copPercorso FROM Copertine WHERE copCodice = 'copertina'"))
 
         Programma.Apri(frm, documento)
         Dim riletti As String = ""
@@ -92,7 +67,7 @@ Public Class StrumentiDocumentoTests
                 i.txtRevisioneNumero.Text = "2"
                 i.btnOk.PerformClick()
             End Sub)
-        Assert.Equal("Officine Rossi|FT-01|01/02/2024|2", Leggi(documento, "SELECT intAzienda || '|' || intDocumentoNumero || '|' || intData || '|' || intRevisioneNumero FROM Intestazioni"))
+        Assert.Equal("Officine Rossi|FT-01|01/02/2024|2", Programma.Valore(documento, "SELECT intAzienda || '|' || intDocumentoNumero || '|' || intData || '|' || intRevisioneNumero FROM Intestazioni"))
 
         Programma.Apri(frm, documento)
         Dim riletti As String = ""
@@ -125,7 +100,7 @@ Public Class StrumentiDocumentoTests
                 End If
             End Sub)
         Assert.Contains(visti, Function(t) t.Contains("Eliminare l'elemento selezionato?"))
-        Assert.Equal("R3 20|20", Leggi(documento, "SELECT group_concat(revNumero || '|' || revOrdine) FROM Revisioni"))
+        Assert.Equal("R3 20|20", Programma.Valore(documento, "SELECT group_concat(revNumero || '|' || revOrdine) FROM Revisioni"))
     End Sub
 
     <Fact>
@@ -155,9 +130,9 @@ Public Class StrumentiDocumentoTests
                 End If
             End Sub)
         Assert.Equal(3, visti.Where(Function(t) t.Contains("Eliminare l'elemento selezionato?")).Count())
-        Assert.Equal("20|Rif 20 mod", Leggi(documento, "SELECT group_concat(norOrdine || '|' || norRiferimento) FROM Norme"))
-        Assert.Equal("20|Rif 20 mod", Leggi(documento, "SELECT group_concat(dirOrdine || '|' || dirRiferimento) FROM Direttive"))
-        Assert.Equal("20|Rif 20 mod", Leggi(documento, "SELECT group_concat(disOrdine || '|' || disRiferimento) FROM Disposizioni"))
+        Assert.Equal("20|Rif 20 mod", Programma.Valore(documento, "SELECT group_concat(norOrdine || '|' || norRiferimento) FROM Norme"))
+        Assert.Equal("20|Rif 20 mod", Programma.Valore(documento, "SELECT group_concat(dirOrdine || '|' || dirRiferimento) FROM Direttive"))
+        Assert.Equal("20|Rif 20 mod", Programma.Valore(documento, "SELECT group_concat(disOrdine || '|' || disRiferimento) FROM Disposizioni"))
     End Sub
 
     <Fact>
@@ -192,7 +167,7 @@ Public Class StrumentiDocumentoTests
                 End If
             End Sub)
         Assert.Equal("Percorso Documento:" & Environment.NewLine & Path.Combine(cartella, "manuale.txt"), link)
-        Assert.Equal("20|manuale.txt|Manuale 20|rivisto", Leggi(documento, "SELECT group_concat(dalOrdine || '|' || dalFile || '|' || dalDescrizione || '|' || dalNote) FROM DocumentiAllegati"))
+        Assert.Equal("20|manuale.txt|Manuale 20|rivisto", Programma.Valore(documento, "SELECT group_concat(dalOrdine || '|' || dalFile || '|' || dalDescrizione || '|' || dalNote) FROM DocumentiAllegati"))
     End Sub
 
     <Fact>
@@ -210,7 +185,7 @@ Public Class StrumentiDocumentoTests
                     Programma.Premi(lista.tbarToDo, "btnModificaToDo")
                     lista.grdToDo.ActiveRow = lista.grdToDo.Rows(0)
                     Programma.Premi(lista.tbarToDo, "btnEliminaToDo")
-                    righeDopoElimina = Leggi(documento, "SELECT group_concat(tdlOrdine || '|' || tdlDescrizione) FROM ToDo")
+                    righeDopoElimina = Programma.Valore(documento, "SELECT group_concat(tdlOrdine || '|' || tdlDescrizione) FROM ToDo")
                     Programma.Premi(lista.tbarToDo, "btnSvuotaToDo")
                 ElseIf TypeOf f Is FrmEditToDo Then
                     Dim e = CType(f, FrmEditToDo)
@@ -222,7 +197,7 @@ Public Class StrumentiDocumentoTests
             End Sub)
         Assert.Equal("20|Compito 20,30|Compito 30 mod", righeDopoElimina)
         Assert.Contains(visti, Function(t) t.Contains("Svuotare la tabella?"))
-        Assert.Equal(0L, Leggi(documento, "SELECT count(*) FROM ToDo"))
+        Assert.Equal(0L, Programma.Valore(documento, "SELECT count(*) FROM ToDo"))
     End Sub
 
     <Fact>
@@ -234,7 +209,7 @@ Public Class StrumentiDocumentoTests
                 CType(f, FrmNoteDocumento).txtNoteDocumento.Text = "Verificare il riparo"
                 CType(f, FrmNoteDocumento).btnOk.PerformClick()
             End Sub)
-        Assert.Equal("Verificare il riparo", Leggi(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'NoteDocumento'"))
+        Assert.Equal("Verificare il riparo", Programma.Valore(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'NoteDocumento'"))
 
         Programma.Apri(frm, documento)
         Dim riletto As String = ""
@@ -297,7 +272,7 @@ Public Class StrumentiDocumentoTests
         Assert.StartsWith(Environment.NewLine & riferimento.Replace(" Rev. (2016)", ""), anteprima)
         Assert.Contains("Scopo:", anteprima)
         Assert.Equal("Nuovo|" & riferimento, proposto)
-        Assert.Equal(riferimento & coda, Leggi(documento, sql))
+        Assert.Equal(riferimento & coda, Programma.Valore(documento, sql))
     End Sub
 
     ' ---- the rules the jobs rest on ----
@@ -339,7 +314,7 @@ Public Class StrumentiDocumentoTests
         End Try
         Assert.Equal(Enumerable.Repeat("35", 6), proposti)
         Assert.Equal(Enumerable.Repeat(True, 6), aperte)
-        Assert.Equal(0L, Leggi(documento, "SELECT (SELECT count(*) FROM Revisioni) + (SELECT count(*) FROM Norme) + (SELECT count(*) FROM ToDo)"))
+        Assert.Equal(0L, Programma.Valore(documento, "SELECT (SELECT count(*) FROM Revisioni) + (SELECT count(*) FROM Norme) + (SELECT count(*) FROM ToDo)"))
     End Sub
 
     ''' <summary>A new norm, directive or disposition whose reference is already in the framework asks
@@ -373,7 +348,7 @@ Public Class StrumentiDocumentoTests
                       "La direttiva è già presente nel quadro normativo, procedere con l'operazione?",
                       "La disposizione è già presente nel quadro normativo, procedere con l'operazione?"},
                      domande.Select(Function(t) t.Substring(t.IndexOf(": ") + 2)))
-        Assert.Equal("EN 60204-1|EN 60204-1|EN 60204-1", Leggi(documento, "SELECT (SELECT group_concat(norRiferimento) FROM Norme) || '|' || (SELECT group_concat(dirRiferimento) FROM Direttive) || '|' || (SELECT group_concat(disRiferimento) FROM Disposizioni)"))
+        Assert.Equal("EN 60204-1|EN 60204-1|EN 60204-1", Programma.Valore(documento, "SELECT (SELECT group_concat(norRiferimento) FROM Norme) || '|' || (SELECT group_concat(dirRiferimento) FROM Direttive) || '|' || (SELECT group_concat(disRiferimento) FROM Disposizioni)"))
     End Sub
 
     ''' <summary>The archive's text filter looks in the reference the grid composes (norRiferimentoCompleto,

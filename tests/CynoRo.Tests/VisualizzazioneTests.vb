@@ -32,16 +32,6 @@ Public Class VisualizzazioneTests
         Return Enumerable.Range(0, frm.utcMain.Tabs.Count).Where(Function(i) frm.utcMain.Tabs(i).Visible).ToArray()
     End Function
 
-    Private Function Righe(ByVal sql As String) As DataTable
-        Dim tabella As New DataTable()
-        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
-            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, conn)
-                da.Fill(tabella)
-            End Using
-        End Using
-        Return tabella
-    End Function
-
     Private Sub Esegui(ByVal sql As String)
         Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
             conn.Open()
@@ -127,7 +117,7 @@ Public Class VisualizzazioneTests
                                               q.btnOk.PerformClick()
                                           End Sub)
         Assert.Equal("2006/42/CE", riferimento)
-        Dim r = Righe("SELECT norRiferimento, norTitolo, norTipo FROM Norme")
+        Dim r = Programma.Righe(documento, "SELECT norRiferimento, norTitolo, norTipo FROM Norme")
         Assert.Equal(1, r.Rows.Count)
         Assert.Equal("Direttiva 2006/42/CE relativa alle macchine", CStr(r.Rows(0)("norTitolo")))
 
@@ -137,7 +127,7 @@ Public Class VisualizzazioneTests
                                           If TypeOf f Is FrmEditQuadroNormativo Then CType(f, FrmEditQuadroNormativo).btnOk.PerformClick()
                                       End Sub)
         Assert.Contains(visti, Function(t) t.Contains("La norma è già presente nel quadro normativo"))
-        Assert.Equal(1, Righe("SELECT * FROM Norme").Rows.Count)
+        Assert.Equal(1, Programma.Righe(documento, "SELECT * FROM Norme").Rows.Count)
 
         visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnCollegamentoNormeNorme"))
         Assert.Contains(visti, Function(t) t.Contains("Il Collegamento alle Norme non è stato abilitato"))
@@ -168,7 +158,7 @@ Public Class VisualizzazioneTests
                                   s.btnChiudi.PerformClick()
                               End Sub)
         Assert.Equal(DialogResult.None, risultatoDopoAvanti)
-        Dim r = Righe("SELECT ecCodice, ecValore FROM ElementiCompilativi ORDER BY ecCodice")
+        Dim r = Programma.Righe(documento, "SELECT ecCodice, ecValore FROM ElementiCompilativi ORDER BY ecCodice")
         Assert.Equal({"FAB_INDIRIZZO=Via Roma 1", "FAB_RAGSOC=ACME Srl"}, r.Rows.Cast(Of DataRow)().Select(Function(x) x(0) & "=" & x(1)).ToArray())
 
         Programma.Apri(frm, documento)
