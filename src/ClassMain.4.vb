@@ -489,7 +489,7 @@ Partial Public Class ClassMain
 
                 'verifica se esiste la cartella di lavoro
                 If cartelladilavoro <> "" And Directory.Exists(cartelladilavoro) Then
-                    info.FileName = exedaeseguire
+                    info.FileName = RacchiudiDoppiApici(exedaeseguire)
                     info.Arguments = RacchiudiDoppiApici(filedalanciare)
                     info.UseShellExecute = True
                     info.WorkingDirectory = RacchiudiDoppiApici(cartelladilavoro)

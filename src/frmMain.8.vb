@@ -15,10 +15,10 @@ Partial Public Class frmMain
             If AppPreferenze.abilitaProgrammaEsterno = 1 Then
                 If File.Exists(AppPreferenze.abilitaProgrammaEsternoApp) Then
                     Dim processo As New ProcessStartInfo
-                    processo.FileName = RacchiudiDoppiApici(AppPreferenze.abilitaProgrammaEsternoApp)
+                    processo.FileName = AppPreferenze.abilitaProgrammaEsternoApp
                     processo.Arguments = AppPreferenze.abilitaProgrammaEsternoPar
                     processo.UseShellExecute = True
-                    processo.WorkingDirectory = RacchiudiDoppiApici(ScorporaFilePercorso(AppPreferenze.abilitaProgrammaEsternoApp, 2))
+                    processo.WorkingDirectory = ScorporaFilePercorso(AppPreferenze.abilitaProgrammaEsternoApp, 2)
                     Process.Start(processo)
                 Else
                     MessageBox.Show("Questa versione del software non è abilitata alla visualizzazionee della guida alla redazione del manuale istruzioni", AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
@@ -395,10 +395,10 @@ Partial Public Class frmMain
             If AppPreferenze.abilitaNorme = 1 Then
                 If File.Exists(AppPreferenze.abilitaNormeApp) Then
                     Dim processo As New ProcessStartInfo
-                    processo.FileName = RacchiudiDoppiApici(AppPreferenze.abilitaNormeApp)
+                    processo.FileName = AppPreferenze.abilitaNormeApp
                     processo.Arguments = AppPreferenze.abilitaNormePar
                     processo.UseShellExecute = True
-                    processo.WorkingDirectory = RacchiudiDoppiApici(ScorporaFilePercorso(AppPreferenze.abilitaNormeApp, 2))
+                    processo.WorkingDirectory = ScorporaFilePercorso(AppPreferenze.abilitaNormeApp, 2)
                     Process.Start(processo)
                 Else
                     MessageBox.Show("Il Collegamento alle Norme non è configurato correttamente nelle preferenze del software", AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)

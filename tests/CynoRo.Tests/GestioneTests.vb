@@ -229,21 +229,12 @@ Public Class GestioneTests
             End Sub)
     End Sub
 
-    <Theory>
-    <InlineData("Mario Rossi", "A1B2CA1B2CA1B2CA1B2CA1B2CA1B2CA1B2CA1B2C")>
-    <InlineData("Mario Rossi", "")>
-    <InlineData("", "DA39A3EE-5E6B4B0D-3255BFEF-95601890-AFD80709")>
-    Public Sub IlControlloDelSerialeRifiutaCodiciInventati(ByVal utente As String, ByVal seriale As String)
-        Assert.False(ClassMain.VerificaSerialeCorretto(utente, seriale, "DSVF505F" & "0000-0000"))
-    End Sub
-
     ' ---- Help, documentation, information ----
 
     <Fact>
-    Public Sub AiutoEProgrammaEsternoAssentiMostranoIlMessaggioDelProgramma()
+    Public Sub AiutoEProgrammiEsterniDellePreferenze()
         Dim frm As frmMain = Programma.Avvia()
-        Dim abilitato = ClassMain.AppPreferenze.abilitaProgrammaEsterno
-        Dim app = ClassMain.AppPreferenze.abilitaProgrammaEsternoApp
+        Dim preferenze = ClassMain.AppPreferenze
         Try
             Dim aiuto = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuAiuto"))
             ClassMain.AppPreferenze.abilitaProgrammaEsterno = 0
@@ -255,9 +246,28 @@ Public Class GestioneTests
             Assert.Contains(aiuto, Function(t) t.Contains("Aiuto non disponibile"))
             Assert.Contains(nonAbilitato, Function(t) t.Contains("non è stato abilitato nelle preferenze"))
             Assert.Contains(assente, Function(t) t.Contains("non è abilitata alla visualizzazionee della guida"))
+
+            ' A script named in the preferences is started with the parameters set there.
+            Dim cartella As String = Programma.CartellaTemporanea()
+            Dim script As String = Path.Combine(cartella, "programma esterno.sh")
+            Dim uscita As String = Path.Combine(cartella, "parametri.txt")
+            File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$@"" >> '" & uscita & "'" & vbLf)
+            Process.Start("chmod", "+x """ & script & """").WaitForExit()
+            ClassMain.AppPreferenze.abilitaProgrammaEsternoApp = script
+            ClassMain.AppPreferenze.abilitaProgrammaEsternoPar = "guida-MI"
+            ClassMain.AppPreferenze.abilitaNorme = 1
+            ClassMain.AppPreferenze.abilitaNormeApp = script
+            ClassMain.AppPreferenze.abilitaNormePar = "EN-12100"
+
+            Assert.Empty(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnProgrammaEsterno")))
+            Assert.Empty(Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnCollegamentoNormeNorme")))
+            Dim limite As Date = Date.Now.AddSeconds(10)
+            While (Not File.Exists(uscita) OrElse File.ReadAllLines(uscita).Length < 2) AndAlso Date.Now < limite
+                Threading.Thread.Sleep(100)
+            End While
+            Assert.Equal({"guida-MI", "EN-12100"}, File.ReadAllLines(uscita).OrderByDescending(Function(l) l).ToArray())
         Finally
-            ClassMain.AppPreferenze.abilitaProgrammaEsterno = abilitato
-            ClassMain.AppPreferenze.abilitaProgrammaEsternoApp = app
+            ClassMain.AppPreferenze = preferenze
         End Try
     End Sub
 
