@@ -1023,7 +1023,8 @@ Partial Public Class ClassMain
 
     ''' <summary>
     ''' Rebuilds TabellaCodificaXML from scratch on each call with the five predefined XML entities.
-    ''' They are added in the order "&lt;", "&amp;", "&gt;", quote, apostrophe, and strTemp is left
+    ''' They are added in the order "&amp;", "&lt;", "&gt;", quote, apostrophe ("&amp;" first, so the
+    ''' entities written for the others are not coded again), and strTemp is left
     ''' empty in every entry.
     ''' </summary>
     Public Shared Sub CreaTabellaCodificaXML()

@@ -20,7 +20,7 @@ Public Class FrmConvertiDocumento
         Call ControllerWizard()
     End Sub
     Private Sub FrmConvertiDocumento_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' A True flag cancels one close and is then cleared, so the next close goes through.
+        ' Nothing sets the flag any more, so this check cancels no close.
         If flagannullachiusuraform = True Then
             e.Cancel = True
             flagannullachiusuraform = False
@@ -29,13 +29,11 @@ Public Class FrmConvertiDocumento
         ' handled while it runs. Cancelling it here keeps the form open until the run stops.
         If statoConversione.conEsecuzioneConversioneInCorso = True Then
             e.Cancel = True
-            ' The flag is cleared here too, so it cannot cancel a later close.
             flagannullachiusuraform = False
         End If
     End Sub
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
         Try
-            ' The flag is cleared first, so this close goes through.
             flagannullachiusuraform = False
             Me.Close()
         Catch ex As Exception

@@ -23,8 +23,7 @@ Public Class FrmDistribuzioneDocumento
     '****************************************************************************************************************************
     Private statoDistribuzione As ClassMain.StrDistribuzione
     ''' <summary>
-    ''' While True, the Closing handler cancels one close and clears the flag. Annulla sets it to
-    ''' False so that its close goes through.
+    ''' Nothing sets it to True any more, so the Closing handler cancels no close for it.
     ''' </summary>
     Private flagannullachiusuraform As Boolean = False
     Private ListaFiles As ArrayList
@@ -41,8 +40,7 @@ Public Class FrmDistribuzioneDocumento
     '**** CHIUSURA MODULO
     '****************************************************************************************************************************
     Private Sub FrmDistribuzioneDocumento_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' Cancelling here keeps the form open, and clearing the flag lets the next close request
-        ' through.
+        ' Nothing sets the flag any more, so this check cancels no close.
         If flagannullachiusuraform Then
             e.Cancel = True
             flagannullachiusuraform = False

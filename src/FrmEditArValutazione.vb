@@ -34,8 +34,7 @@ Public Class FrmEditArValutazione
 
     End Sub
     ''' <summary>
-    ''' The flag stops only a single close. Annulla, Esc and a successful save leave it False, so
-    ''' they close normally.
+    ''' Nothing sets the flag any more, so this check cancels no close.
     ''' </summary>
     Private Sub FrmEditArValutazione_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 

@@ -53,7 +53,7 @@ Public Class FrmFiltroNorme
     Private Sub FrmFiltroNorme_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If flagannullachiusuraform Then
             e.Cancel = True
-            ' Cleared after one veto so the next close (Chiudi, Esc, the X) goes through.
+            ' Not reached: nothing sets the flag any more.
             flagannullachiusuraform = False
         End If
     End Sub

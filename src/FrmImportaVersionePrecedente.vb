@@ -157,8 +157,8 @@ Public Class FrmImportaVersionePrecedente
     End Sub
 
     ''' <summary>
-    ''' Annulla and Fine carry DialogResult Cancel in the designer and close the form. While
-    ''' flagannullachiusuraform is True this handler cancels one close and clears the flag.
+    ''' Annulla and Fine carry DialogResult Cancel in the designer and close the form. Nothing sets
+    ''' flagannullachiusuraform any more, so only a running import keeps the form open.
     ''' </summary>
     Private Sub FrmImportaVersionePrecedente_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         'Controllo chiusura per procedura wizard
@@ -171,8 +171,7 @@ Public Class FrmImportaVersionePrecedente
         'Se è in corso l'importazione non fa chiudere la form
         If statoImportazione.impEsecuzioneImportazioneInCorso Then
             ' While an import runs, every close request is refused, including the window close
-            ' box. The flag is cleared as well, so the cancel does not carry over to a later
-            ' close.
+            ' box.
             e.Cancel = True
             'Reset flag
             flagannullachiusuraform = False

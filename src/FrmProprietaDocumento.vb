@@ -98,7 +98,7 @@ Public Class FrmProprietaDocumento
     End Sub
 
     ''' <summary>
-    ''' The flag cancels one close and is then cleared, so later closes go through.
+    ''' Nothing sets the flag any more, so this check cancels no close.
     ''' </summary>
     Private Sub FrmProprietaDocumento_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If flagannullachiusuraform = True Then

@@ -45,8 +45,8 @@ Public Class FrmSequenzaElementiCompilativi
 
     Private Sub FrmSequenzaElementiCompilativi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
-        ' The flag cancels one close only and is reset here, so the next close, from Chiudi or the
-        ' window's close box, goes on to save.
+        ' Nothing sets the flag any more, so every close, from Chiudi or the window's close box,
+        ' goes on to save.
         If flagannullachiusuraform Then
             e.Cancel = True
             flagannullachiusuraform = False

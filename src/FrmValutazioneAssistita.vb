@@ -50,8 +50,8 @@ Public Class FrmValutazioneAssistita
 
     Private valutazioneAssistita As StrValutazioneAssistita
     ''' <summary>
-    ''' While True, the Closing handler cancels one close. Code that really closes clears the flag
-    ''' before calling Close.
+    ''' Nothing sets it to True any more, so the Closing handler cancels no close. Code that closes
+    ''' still clears it before calling Close.
     ''' </summary>
     Private flagannullachiusuraform As Boolean = False
     Private dvEm As DataView
@@ -93,8 +93,7 @@ Public Class FrmValutazioneAssistita
         (ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _
         Handles MyBase.Closing
 
-        ' Cleared after one use so that a later close, for example from the title bar, is not
-        ' blocked.
+        ' Nothing sets the flag any more, so this check cancels no close.
         If flagannullachiusuraform Then
             e.Cancel = True
             flagannullachiusuraform = False

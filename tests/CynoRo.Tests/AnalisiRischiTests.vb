@@ -445,6 +445,7 @@ Public Class AnalisiRischiTests
                 Controllo(Of ComboBox)(f, "cboFasiDiVita").Text = "Manutenzione"
                 Controllo(Of ComboBox)(f, "cboOperazioni").Text = "Pulizia"
                 Controllo(Of TextBox)(f, "txtPericolo").Text = "Schiacciamento"
+                Controllo(Of TextBox)(f, "txtRischiResiduiCommento").Text = "Protezione fissa"
                 Rischio(f, "In", 2, 3, 4, 5)
                 Rischio(f, "Out", 1, 1, 1, 1)
                 visti.AddRange(ClicSuScheda(f, "btnPEPiu", Sub(p)
@@ -484,6 +485,8 @@ Public Class AnalisiRischiTests
         Assert.Equal("Pericolo # p.jpg", CStr(c("arcPitt")))
         Assert.Equal(1, frm.grdCriticitaAr.Rows.Count)
         Assert.Equal(Drawing.Color.FromArgb(255, 128, 0), frm.grdCriticitaAr.Rows(0).Cells("arcClasseClIn").Appearance.BackColor)
+        Dim residui = frm.grdCriticitaAr.DisplayLayout.Bands(0).Columns("arcRischiResiduiCommento")
+        Assert.Equal("Rischi residui|False|Protezione fissa", String.Join("|", residui.Header.Caption, residui.Hidden, frm.grdCriticitaAr.Rows(0).Cells("arcRischiResiduiCommento").Value))
 
         ' Edit: an order that is not a number is refused, then the residual risk goes yellow.
         frm.grdCriticitaAr.ActiveRow = frm.grdCriticitaAr.Rows(0)
