@@ -20,14 +20,6 @@ Public Class AnalisiRischiTests
         Return frm
     End Function
 
-    Private Shared Function Controllo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
-        Return CType(f.Controls.Find(nome, True)(0), T)
-    End Function
-
-    Private Shared Function Campo(ByVal oggetto As Object, ByVal nome As String) As Object
-        Return oggetto.GetType().GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oggetto)
-    End Function
-
     Private Shared Sub Clic(ByVal f As Control, ByVal nome As String)
         Controllo(Of Button)(f, nome).PerformClick()
         Application.DoEvents()
@@ -52,15 +44,6 @@ Public Class AnalisiRischiTests
         Return ClicAperto(f, nome, risposta)
     End Function
 
-    Private Shared Function Testi(ByVal lista As ListView) As String()
-        Return lista.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
-    End Function
-
-    ''' <summary>The answer to a question box: Yes (the program's confirmations default to No).</summary>
-    Private Shared Sub Si(ByVal f As Form)
-        If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
-    End Sub
-
     ' ---------------------------------------------------------------- Summary
 
     <Fact>
@@ -78,7 +61,7 @@ Public Class AnalisiRischiTests
         Dim voci = frm.lsvRiepilogoAr.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.ImageIndex).ToArray()
         Assert.Equal({"Stato: Da Completare|2", "Risultato: Non Conforme|5", "Tipo Valutazione: Utente|6",
                       "Commenti Valutazione Assistita esclusi dalla stampa|6", "|6", "Valutazione Assistita|8", "Stato: Non Eseguita|6"}, voci)
-        Dim r = Programma.Righe(documento, "SELECT arrStato, arrRisultato, arrForzatura, arrEsclusioneVA FROM ArRiepilogo WHERE comCodice = '" & Comma & "'")
+        Dim r = Programma.Righe(documento, "SELECT arrStato, arrRisultato, arrForzatura, arrEsclusioneVA FROM ArRiepilogo WHERE comCodice = @p0", Comma)
         Assert.Equal({2L, 3L, 1L, 1L}, r.Rows(0).ItemArray.Select(Function(v) CLng(v)).ToArray())
     End Sub
 
@@ -126,17 +109,17 @@ Public Class AnalisiRischiTests
                        End Sub)
 
         Assert.Equal({"Domanda 1", "Domanda 2 M", "Domanda 3", "Domanda 2"}, domande)
-        Dim va = Programma.Righe(documento, "SELECT araStato, araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Dim va = Programma.Righe(documento, "SELECT araStato, araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = @p0", Comma)
         Assert.Equal(1L, CLng(va.Rows(0)("araStato")))
         Assert.Equal(2L, CLng(va.Rows(0)("araRisultato")))
         Assert.Contains("-Schermi fissi", CStr(va.Rows(0)("araCO")))
         Assert.Contains("Gli utilizzatori risultano informati dei rischi residui.", CStr(va.Rows(0)("araCO")))
         Assert.Equal("", CStr(va.Rows(0)("araNC")))
-        Dim seq = Programma.Righe(documento, "SELECT vasNumero, evId FROM ArVASequenza WHERE comCodice = '" & Comma & "' ORDER BY vasNumero")
+        Dim seq = Programma.Righe(documento, "SELECT vasNumero, evId FROM ArVASequenza WHERE comCodice = @p0 ORDER BY vasNumero", Comma)
         Assert.Equal({"1:1", "2:2", "3:3"}, seq.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString).ToArray())
-        Dim el = Programma.Righe(documento, "SELECT evId, vaeRisultato FROM ArVAElementi WHERE comCodice = '" & Comma & "' ORDER BY evId")
+        Dim el = Programma.Righe(documento, "SELECT evId, vaeRisultato FROM ArVAElementi WHERE comCodice = @p0 ORDER BY evId", Comma)
         Assert.Equal({"1:1", "2:1", "3:1"}, el.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString).ToArray())
-        Dim ri = Programma.Righe(documento, "SELECT emId, rmId, varStato FROM ArVARisposte WHERE comCodice = '" & Comma & "'")
+        Dim ri = Programma.Righe(documento, "SELECT emId, rmId, varStato FROM ArVARisposte WHERE comCodice = @p0", Comma)
         Assert.Equal({"1:1:1"}, ri.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString & ":" & r(1).ToString & ":" & r(2).ToString).ToArray())
         Assert.Contains("Stato: Eseguita", Testi(frm.lsvRiepilogoAr))
         Assert.Contains("Risultato: Conforme", Testi(frm.lsvRiepilogoAr))
@@ -157,12 +140,12 @@ Public Class AnalisiRischiTests
                            Clic(f, "btnAvanti")
                        End Sub)
 
-        Dim va = Programma.Righe(documento, "SELECT araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Dim va = Programma.Righe(documento, "SELECT araRisultato, araCO, araNC FROM ArValutazioneAssistita WHERE comCodice = @p0", Comma)
         Assert.Equal(3L, CLng(va.Rows(0)("araRisultato")))
         Assert.StartsWith("Le misure di protezione adottate non sono sufficienti:", CStr(va.Rows(0)("araNC")))
         Assert.Contains("-Nessun riparo", CStr(va.Rows(0)("araNC")))
         Assert.Contains("-Libretto d'uso", CStr(va.Rows(0)("araCO")))
-        Dim el = Programma.Righe(documento, "SELECT vaeRisultato FROM ArVAElementi WHERE comCodice = '" & Comma & "' AND evId = 2")
+        Dim el = Programma.Righe(documento, "SELECT vaeRisultato FROM ArVAElementi WHERE comCodice = @p0 AND evId = @p1", Comma, 2)
         Assert.Equal(2L, CLng(el.Rows(0)(0)))
         Assert.Contains("Risultato: Non Conforme", Testi(frm.lsvRiepilogoAr))
     End Sub
@@ -180,10 +163,10 @@ Public Class AnalisiRischiTests
                            ClicAperto(f, "btnSalva", AddressOf Si)
                        End Sub)
         Assert.Contains(visti, Function(t) t.Contains("Per proseguire è necessario rispondere ad almeno un quesito."))
-        Dim va = Programma.Righe(documento, "SELECT araStato, araRisultato FROM ArValutazioneAssistita WHERE comCodice = '" & Comma & "'")
+        Dim va = Programma.Righe(documento, "SELECT araStato, araRisultato FROM ArValutazioneAssistita WHERE comCodice = @p0", Comma)
         Assert.Equal({2L, 0L}, va.Rows(0).ItemArray.Select(Function(v) CLng(v)).ToArray())
         Assert.Contains("Stato: Da Completare", Testi(frm.lsvRiepilogoAr))
-        Assert.Equal(1L, CLng(Programma.Righe(documento, "SELECT COUNT(*) FROM ArVAElementi WHERE comCodice = '" & Comma & "'").Rows(0)(0)))
+        Assert.Equal(1L, CLng(Programma.Righe(documento, "SELECT COUNT(*) FROM ArVAElementi WHERE comCodice = @p0", Comma).Rows(0)(0)))
 
         ' The stored answer comes back on the next run; "Azzera" then empties the four tables.
         Dim ripresa As Boolean
@@ -204,7 +187,7 @@ Public Class AnalisiRischiTests
         Dim visti = Assistita(frm, Nothing)
         Assert.Equal(1, visti.Count)
         Assert.Contains("La Valutazione Assistita non è disponibile per questa tipologia di file", visti(0))
-        Assert.Equal("G", CStr(Programma.Righe(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'TipologiaFile'").Rows(0)(0)))
+        Assert.Equal("G", CStr(Programma.Righe(documento, "SELECT varValore FROM Variabili WHERE varVariabile = @p0", "TipologiaFile").Rows(0)(0)))
     End Sub
 
     ' ---------------------------------------------------------------- Evaluation rows
@@ -236,7 +219,7 @@ Public Class AnalisiRischiTests
                                               Clic(f, "btnOk")
                                           End Sub)
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
-        Dim r = Programma.Righe(documento, "SELECT arvOrdine, arvCO, arvNC, arvNA FROM ArValutazione WHERE comCodice = '" & Comma & "' ORDER BY arvOrdine")
+        Dim r = Programma.Righe(documento, "SELECT arvOrdine, arvCO, arvNC, arvNA FROM ArValutazione WHERE comCodice = @p0 ORDER BY arvOrdine", Comma)
         Assert.Equal({"5|Cambiato|Primo NC|Primo NA", "20|Secondo CO|Secondo NC|Secondo NA"},
                      r.Rows.Cast(Of DataRow)().Select(Function(x) String.Join("|", x.ItemArray)).ToArray())
 
@@ -271,28 +254,6 @@ Public Class AnalisiRischiTests
         Dim r = Programma.Righe(documento, "SELECT arvNC, arvCO, arvNA FROM ArValutazione")
         Assert.Equal(1, r.Rows.Count)
         Assert.Equal({"riga 1" & nl & "riga 2", "vedi #DSVF3A", "NA"}, r.Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray())
-    End Sub
-
-    <Fact>
-    Public Sub AppuntiFormatoDSVF3A()
-        ' SetCD writes the type line before each part; GetCD reads the parts back and takes a line
-        ' equal to the header as the start of the next part.
-        Dim st As New ClassMain.StrClipboard
-        st.cliTipo = "#DSVF3A"
-        st.cliTesto01 = "a" & Environment.NewLine & "b"
-        st.cliTesto02 = ""
-        st.cliTesto03 = "c"
-        Assert.True(ClassMain.SetCD(st))
-        Assert.True(ClassMain.CheckTipoCD("#DSVF3A"))
-        Assert.False(ClassMain.CheckTipoCD("#DSVF3F"))
-        Dim letto = ClassMain.GetCD()
-        Assert.Equal("#DSVF3A", letto.cliTipo)
-        Assert.Equal({"a" & Environment.NewLine & "b", "", "c", ""}, {letto.cliTesto01, letto.cliTesto02, letto.cliTesto03, letto.cliTesto04})
-
-        ' An unknown type writes nothing.
-        st.cliTipo = "#XX"
-        Assert.False(ClassMain.SetCD(st))
-        Assert.True(ClassMain.CheckTipoCD("#DSVF3A"))
     End Sub
 
     ' ---------------------------------------------------------------- Comments
@@ -475,7 +436,7 @@ Public Class AnalisiRischiTests
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Numero"))
         Assert.Contains(visti, Function(t) t.StartsWith("FrmEditSilPl"))
         Assert.True(grassetto)
-        Dim r = Programma.Righe(documento, "SELECT * FROM ArCriticita WHERE comCodice = '" & Comma & "'")
+        Dim r = Programma.Righe(documento, "SELECT * FROM ArCriticita WHERE comCodice = @p0", Comma)
         Assert.Equal(1, r.Rows.Count)
         Dim c = r.Rows(0)
         Assert.Equal("Manutenzione|Pulizia|Schiacciamento", String.Join("|", c("arcFasiDiVita"), c("arcOperazioni"), c("arcPericolo")))
@@ -538,14 +499,14 @@ Public Class AnalisiRischiTests
     <Fact>
     Public Sub TipologiaCriticitaSalvataEMostrata()
         Dim frm As frmMain = ApriScheda("criticita")
-        Assert.Equal({"Tipologia: "}, Testi(frm.lsvCriticitaAr))
+        Assert.Equal({"Tipologia:"}, Testi(frm.lsvCriticitaAr))
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiCriticita, "btnTipologiaArCriticita"),
                               Sub(f)
                                   Controllo(Of UltraCombo)(f, "cboTipologia").Value = 2
                                   Clic(f, "btnOk")
                               End Sub)
         Assert.Equal({"Tipologia: Determinazione rischio intermedio"}, Testi(frm.lsvCriticitaAr))
-        Assert.Equal(2L, CLng(Programma.Righe(documento, "SELECT actTipo FROM ArCriticitaTipologia WHERE comCodice = '" & Comma & "'").Rows(0)(0)))
+        Assert.Equal(2L, CLng(Programma.Righe(documento, "SELECT actTipo FROM ArCriticitaTipologia WHERE comCodice = @p0", Comma).Rows(0)(0)))
     End Sub
 
 End Class

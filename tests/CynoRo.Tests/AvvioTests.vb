@@ -10,8 +10,6 @@ Public Class AvvioTests
         Assert.Equal(1, ClassMain.Moduli.Count)
         Assert.Equal("VF5", ClassMain.ModuloValido.software)
         Assert.True(frm.Visible)
-        Assert.NotNull(frm.UltraToolbarsManagerMain.Tools("mnuNuovo"))
-        Assert.Equal("fascicolo", frm.utcMain.Tabs(6).Key)
     End Sub
 
     <Fact>

@@ -1,4 +1,3 @@
-Imports Mono.Data.Sqlite
 
 ''' <summary>The document file: new, open, close, start with a file, properties, inspect, exit.</summary>
 Public Class DocumentoTests
@@ -118,7 +117,7 @@ Public Class DocumentoTests
                               End Sub)
 
         Assert.Equal("Macchina", tipologia)
-        Assert.Equal("G", Programma.Valore(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'TipologiaFile'"))
+        Assert.Equal("G", Programma.Valore(documento, "SELECT varValore FROM Variabili WHERE varVariabile = @p0", "TipologiaFile"))
     End Sub
 
     <Fact>
@@ -146,17 +145,17 @@ Public Class DocumentoTests
     ' ---- The rules the opening rests on ----
 
     <Theory>
-    <InlineData("dmSoftware", "'XX'", 7, "non è un file valido")>
-    <InlineData("dmLingua", "'EN'", 8, "le impostazioni internazionali non corrispondono")>
-    <InlineData("dmSchema", "2", 9, "la versione dello schema non è compatibile")>
-    <InlineData("dmVersione", "9", 0, "creato con una versione più recente")>
-    <InlineData("dmVersione", "7", 0, "versione del motore di valutazione non installata")>
-    Public Sub AperturaRifiutaUnDocumentoDiAltroSoftwareLinguaSchemaOVersione(ByVal campo As String, ByVal valore As String, ByVal errore As Integer, ByVal messaggio As String)
+    <InlineData("dmSoftware", "XX", 7, "non è un file valido")>
+    <InlineData("dmLingua", "EN", 8, "le impostazioni internazionali non corrispondono")>
+    <InlineData("dmSchema", 2, 9, "la versione dello schema non è compatibile")>
+    <InlineData("dmVersione", 9, 0, "creato con una versione più recente")>
+    <InlineData("dmVersione", 7, 0, "versione del motore di valutazione non installata")>
+    Public Sub AperturaRifiutaUnDocumentoDiAltroSoftwareLinguaSchemaOVersione(ByVal campo As String, ByVal valore As Object, ByVal errore As Integer, ByVal messaggio As String)
         Programma.Avvia()
         Dim documento As String = Path.Combine(Programma.CartellaTemporanea(), "altro.vf5")
         File.Copy(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, documento)
         ClassMain.InserisciDatiModuloSalvataggio(documento)
-        Esegui(documento, "UPDATE DatiModulo SET " & campo & " = " & valore)
+        Esegui(documento, "UPDATE DatiModulo SET " & campo & " = @p0", valore)
         ClassMain.ResetErrore()
 
         ClassMain.AppStato.fileavvioparametronuovo = documento
@@ -259,14 +258,5 @@ Public Class DocumentoTests
         timer.Dispose()
         Return uscito
     End Function
-
-    Private Shared Sub Esegui(ByVal documento As String, ByVal sql As String)
-        Using cn As New SqliteConnection("Data Source=" & documento)
-            cn.Open()
-            Using cmd As New SqliteCommand(sql, cn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
 
 End Class

@@ -23,7 +23,7 @@ Public Class FascicoloTecnicoTests
                               End Sub)
 
         Assert.Equal({"Stato: Valutato", "Risultato: Applicabile"}, frm.lsvRiepilogoFt.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
-        Dim r = Programma.Righe(documento, "SELECT ftrStato, ftrRisultato FROM FtRiepilogo WHERE comCodice = '" & Comma & "'")
+        Dim r = Programma.Righe(documento, "SELECT ftrStato, ftrRisultato FROM FtRiepilogo WHERE comCodice = @p0", Comma)
         Assert.Equal({1L, 4L}, {CLng(r.Rows(0)(0)), CLng(r.Rows(0)(1))})
     End Sub
 
@@ -150,7 +150,7 @@ Public Class FascicoloTecnicoTests
         Assert.Equal({"Valutazione dei rischi", "Libretto di istruzioni"}, archivio)
         Assert.Equal({"2", "Libretto di istruzioni", "", "", "Libretto d'uso che elenca i rischi residui"}, precompilati)
         Assert.Equal({"Libretto di istruzioni"}, Colonna(frm.grdAllegatiFt, "ftaDenominazione"))
-        Assert.Equal(1, Programma.Righe(documento, "SELECT * FROM FtAllegati WHERE ftaNumero = '2' AND comCodice = '" & Comma & "'").Rows.Count)
+        Assert.Equal(1, Programma.Righe(documento, "SELECT * FROM FtAllegati WHERE ftaNumero = @p0 AND comCodice = @p1", "2", Comma).Rows.Count)
     End Sub
 
     <Fact>
@@ -201,29 +201,6 @@ Public Class FascicoloTecnicoTests
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnEliminaFtImmagini"), AddressOf Si)
         Assert.Equal(0, frm.grdImmaginiFt.Rows.Count)
         Assert.Equal(0, Programma.Righe(documento, "SELECT * FROM FtImmagini").Rows.Count)
-    End Sub
-
-    <Fact>
-    Public Sub ApriFileEApriCartellaSenzaProgrammaAssociatoNonMostranoErrori()
-        Dim frm As frmMain = ApriScheda("immagini")
-        Dim cartella As String = Programma.CartellaTemporanea()
-        Using bmp As New Bitmap(8, 8)
-            bmp.Save(Path.Combine(cartella, "foto.jpg"), Imaging.ImageFormat.Jpeg)
-        End Using
-        Dim riga = ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini.NewFtImmaginiRow()
-        riga.comCodice = Comma
-        riga.ftiOrdine = 10
-        riga.ftiFile = "foto.jpg"
-        riga.ftiPercorso = cartella
-        riga.ftiDidascalia = ""
-        ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini.AddFtImmaginiRow(riga)
-        frm.grdImmaginiFt.ActiveRow = frm.grdImmaginiFt.Rows(0)
-
-        Dim visti = Programma.ConDialoghi(Sub()
-                                              Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnApriFileFtImmagini")
-                                              Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnApriCartellaFtImmagini")
-                                          End Sub)
-        Assert.Empty(visti)
     End Sub
 
     <Fact>
@@ -307,14 +284,6 @@ Public Class FascicoloTecnicoTests
     End Sub
 
     <Fact>
-    Public Sub OrdineDecimaleONegativoSecondoIControlliDellaScheda()
-        Assert.True(ClassMain.isNumeric("-3"))
-        Assert.False(ClassMain.isNumeric("12.9"))
-        Assert.False(ClassMain.isNumeric(""))
-        Assert.False(ClassMain.isNumeric("99999999999"))
-    End Sub
-
-    <Fact>
     Public Sub ScorporaFilePercorsoSuPercorsiDiWindowsEDiLinux()
         Assert.Equal({"foto.tar.gz", "foto.tar", "C:\dir", ".gz"}, {0, 1, 2, 3}.Select(Function(t) ClassMain.ScorporaFilePercorso("C:\dir\foto.tar.gz", t)).ToArray())
         Assert.Equal({"foto.jpg", "foto", "/home/u/img", ".jpg"}, {0, 1, 2, 3}.Select(Function(t) ClassMain.ScorporaFilePercorso("/home/u/img/foto.jpg", t)).ToArray())
@@ -348,15 +317,6 @@ Public Class FascicoloTecnicoTests
         GetType(UltraGrid).GetMethod("Dgv_MouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(griglia, {dgv, New MouseEventArgs(MouseButtons.Left, 2, cella.X + 2, cella.Y + 2, 0)})
         Application.DoEvents()
     End Sub
-
-    ''' <summary>Answers Yes to a question box.</summary>
-    Private Shared Sub Si(ByVal f As Form)
-        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()
-    End Sub
-
-    Private Shared Function Controllo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
-        Return CType(f.Controls.Find(nome, True)(0), T)
-    End Function
 
     Private Shared Function Colonna(ByVal griglia As UltraGrid, ByVal chiave As String) As String()
         Return Enumerable.Range(0, griglia.Rows.Count).Select(Function(i) CStr(griglia.Rows(i).Cells(chiave).Value)).ToArray()

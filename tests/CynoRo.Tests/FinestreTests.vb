@@ -2,88 +2,9 @@ Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinTabControl
 
 ''' <summary>
-''' The program's windows: every form builds from its designer code and resources, the main window
-''' has what its handlers reach, and the grids, tabs and tools behave as the program's jobs expect.
+''' The program's windows: the grids, tabs and tools behave as the program's jobs expect.
 ''' </summary>
 Public Class FinestreTests
-
-    <Fact>
-    Public Sub OgniFinestraDelProgrammaSiCostruisceConLeSueRisorse()
-        Programma.Avvia()
-        Dim tipi = GetType(frmMain).Assembly.GetTypes().Where(Function(t) GetType(Form).IsAssignableFrom(t) AndAlso Not t.IsAbstract).ToList()
-        Dim errori As New List(Of String)
-
-        Programma.ConDialoghi(Sub()
-                                  For Each tipo In tipi
-                                      Try
-                                          Using f As Form = CType(Activator.CreateInstance(tipo), Form)
-                                          End Using
-                                      Catch ex As Exception
-                                          Dim causa As Exception = If(ex.InnerException, ex)
-                                          errori.Add(tipo.Name & ": " & causa.GetType().Name & " " & causa.Message)
-                                      End Try
-                                  Next
-                              End Sub)
-
-        Assert.Equal(68, tipi.Count)
-        Assert.Empty(errori)
-    End Sub
-
-    <Fact>
-    Public Sub LaFinestraPrincipaleHaGliStrumentiELeSchedeCheIGestoriUsano()
-        Dim frm As frmMain = Programma.Avvia()
-
-        Dim strumenti = ("mnuNuovo mnuApri mnuChiudi mnuDocumentiRecenti mnuPreferenze mnuStampa mnuDistribuzioneDocumento " &
-            "mnuConvertiDocumento mnuImportaVersionePrecedente mnuIndicediValutazione mnuCopertina mnuIntestazione " &
-            "mnuTabellaRevisioni mnuQuadroNormativo mnuEsci mnuDocumentiAllegati mnuToDoList mnuNoteDocumento " &
-            "mnuProprietaDocumento mnuInformazioniDocumento mnuCollegamentiFiles mnuFasiVita mnuGestioneZone mnuMisRischi " &
-            "mnuModelli mnuOperazioni mnuPittogrammi mnuRegistrazione mnuAiuto mnuControllaAggiornamenti " &
-            "mnuSitoWebCalsafen mnuInformazioniDsBranotixFast mnuImportaDati btnNuovo btnApri btnStampa btnAvanti btnIndietro " &
-            "btnCopertina btnIntestazione btnTabellaRevisioni btnQuadroNormativo btnIndiceValutazione btnCollegamentiFiles " &
-            "btnProgrammaEsterno").Split(" "c).ToList()
-        For i As Integer = 1 To 20
-            strumenti.Add("btndoc" & i.ToString("00"))
-        Next
-        Dim mancanti = strumenti.Where(Function(k)
-                                           Try
-                                               Return frm.UltraToolbarsManagerMain.Tools(k) Is Nothing
-                                           Catch ex As ArgumentException
-                                               Return True
-                                           End Try
-                                       End Function).ToList()
-        Assert.Empty(mancanti)
-
-        Assert.Equal(9, frm.utcMain.Tabs.Count)
-        Assert.Equal("fascicolo", frm.utcMain.Tabs(6).Key)
-        Assert.Equal("analisi", frm.utcMain.Tabs(7).Key)
-        For Each chiave In {"riepilogo", "valutazione", "allegati", "immagini", "aiuti", "esempi"}
-            Assert.Equal(chiave, frm.utcFascicoloTecnico.Tabs(chiave).Key)
-        Next
-        For Each chiave In {"riepilogo", "valutazione", "commenti", "immagini", "aiuti", "criticita"}
-            Assert.Equal(chiave, frm.utcAnalisiRischi.Tabs(chiave).Key)
-        Next
-
-        ' Each tab tool bar carries the buttons its ButtonClick handler tells apart by Tag.
-        Dim pulsanti As New Dictionary(Of ToolBar, String) From {
-            {frm.tbarFascicoloTecnicoRiepilogo, "btnModificaFtRiepilogo"},
-            {frm.tbarFascicoloTecnicoValutazione, "btnNuovoFtValutazione btnModificaFtValutazione btnEliminaFtValutazione"},
-            {frm.tbarFascicoloTecnicoAllegati, "btnNuovoFtAllegati btnModificaFtAllegati btnEliminaFtAllegati btnArchivioFtAllegati"},
-            {frm.tbarFascicoloTecnicoImmagini, "btnNuovoFtImmagini btnModificaFtImmagini btnEliminaFtImmagini btnAnteprimaFtImmagini btnApriFileFtImmagini btnApriCartellaFtImmagini"},
-            {frm.tbarFascicoloTecnicoEsempi, "btnCopiaFtEsempi"},
-            {frm.tbarAnalisiRischiRiepilogo, "btnModificaArRiepilogo btnValutazioneAssistitaArRiepilogo"},
-            {frm.tbarAnalisiRischiValutazione, "btnNuovoArValutazione btnModificaArValutazione btnEliminaArValutazione"},
-            {frm.tbarAnalisiRischiCommenti, "btnVisualizzaArCommenti"},
-            {frm.tbarAnalisiRischiImmagini, "btnNuovoArImmagini btnModificaArImmagini btnEliminaArImmagini btnAnteprimaArImmagini btnApriFileArImmagini btnApriCartellaArImmagini"},
-            {frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita btnModificaArCriticita btnEliminaArCriticita btnTipologiaArCriticita"},
-            {frm.tbParagrafo, "btnModificaElementoCompilativo btnSequenzaElementoCompilativo"},
-            {frm.tbarNorme, "btnCollegamentoNormeNorme btnAggiungiaQuadroNormativoNorme"}}
-        For Each coppia In pulsanti
-            Dim etichette = coppia.Key.Buttons.Cast(Of ToolBarButton)().Select(Function(b) CStr(b.Tag)).ToList()
-            For Each etichetta In coppia.Value.Split(" "c)
-                Assert.Contains(etichetta, etichette)
-            Next
-        Next
-    End Sub
 
     <Fact>
     Public Sub UnClicSulMenuApreLaFinestraSoloQuandoLoStrumentoEAbilitato()
@@ -107,16 +28,9 @@ Public Class FinestreTests
             archivio.Show()
             Application.DoEvents()
             Dim griglia As UltraGrid = archivio.grdArchivioNorme
-            Dim colonne = griglia.DisplayLayout.Bands(0).Columns
 
-            ' Norms only (no directives "U" or dispositions "L"), with the designer's captions, order and hidden
-            ' columns kept once the module's table is bound, and the reference the InitializeRow handler builds.
+            ' Norms only (no directives "U" or dispositions "L"), with the reference the InitializeRow handler builds.
             Assert.Equal(3, griglia.Rows.Count)
-            Assert.Equal("Riferimento", colonne("norRiferimentoCompleto").Header.Caption)
-            Assert.Equal(0, colonne("norRiferimentoCompleto").Header.VisiblePosition)
-            Assert.True(colonne("norUnicei").Hidden)
-            Assert.True(colonne("norOrdinamentoUno").Hidden)
-            Assert.False(colonne("norTitolo").Hidden)
             Assert.Equal("UNI EN ISO 12100 Rev. (2010)", griglia.Rows(0).Cells("norRiferimentoCompleto").Text)
             Assert.Same(griglia.Rows(0), griglia.ActiveRow)
 

@@ -1,7 +1,6 @@
 Imports System.Drawing
 Imports System.Reflection
 Imports Microsoft.Win32
-Imports Mono.Data.Sqlite
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>Management lists, preferences, registration, help and information (jobs §8, §10, §11, §16).</summary>
@@ -26,15 +25,15 @@ Public Class GestioneTests
         Dim proposti As New List(Of String)
         Dim compila = Function(testo As String) As Action(Of Form)
                           Return Sub(edit)
-                                     proposti.Add(Campo(edit, "txtOrdine").Text)
-                                     Dim giusto As String = Campo(edit, "txtOrdine").Text
+                                     proposti.Add(Controllo(Of Control)(edit, "txtOrdine").Text)
+                                     Dim giusto As String = Controllo(Of Control)(edit, "txtOrdine").Text
                                      If testo = "Prima" Then
-                                         Campo(edit, "txtOrdine").Text = "dieci"
-                                         CType(Campo(edit, "btnOk"), Button).PerformClick()
-                                         Campo(edit, "txtOrdine").Text = giusto
+                                         Controllo(Of Control)(edit, "txtOrdine").Text = "dieci"
+                                         Controllo(Of Button)(edit, "btnOk").PerformClick()
+                                         Controllo(Of Control)(edit, "txtOrdine").Text = giusto
                                      End If
-                                     Campo(edit, campoTesto).Text = testo
-                                     CType(Campo(edit, "btnOk"), Button).PerformClick()
+                                     Controllo(Of Control)(edit, campoTesto).Text = testo
+                                     Controllo(Of Button)(edit, "btnOk").PerformClick()
                                  End Sub
                       End Function
 
@@ -72,7 +71,7 @@ Public Class GestioneTests
                                   anteprima = zone.pbxAnteprima.Image
                               End Sub)
 
-        Assert.Equal(immagine, Leggi(documento, "SELECT immZoneFile FROM Copertine WHERE copCodice = 'copertina'"))
+        Assert.Equal(immagine, Leggi(documento, "SELECT immZoneFile FROM Copertine WHERE copCodice = @p0", "copertina"))
         Assert.NotNull(anteprima)
         Assert.Equal(40, anteprima.Width)
     End Sub
@@ -455,28 +454,10 @@ Public Class GestioneTests
         Return Nothing
     End Function
 
-    Private Shared Function Campo(ByVal f As Form, ByVal nome As String) As Control
-        Return f.Controls.Find(nome, True)(0)
-    End Function
-
     ''' <summary>Sets a form's private field, as its font or colour dialog would.</summary>
     Private Shared Sub ImpostaCampo(ByVal oggetto As Object, ByVal nome As String, ByVal valore As Object)
         oggetto.GetType().GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(oggetto, valore)
     End Sub
-
-    ''' <summary>The rows of a query on the document file, one line each.</summary>
-    Private Shared Function Leggi(ByVal documento As String, ByVal sql As String) As String
-        Using cn As New SqliteConnection("Data Source=" & documento)
-            cn.Open()
-            Using cmd As New SqliteCommand(sql, cn), r = cmd.ExecuteReader()
-                Dim righe As New List(Of String)
-                While r.Read()
-                    righe.Add(Convert.ToString(r(0)))
-                End While
-                Return String.Join(Environment.NewLine, righe)
-            End Using
-        End Using
-    End Function
 
     ''' <summary>Runs an action that writes the program's registry keys (its HKCU and HKLM nodes, the .vf5
     ''' association) and puts them back as they were, then reloads the preferences from them.</summary>

@@ -116,11 +116,20 @@ Friend Module Programma
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Controlli(x)))
     End Function
 
+    ''' <summary>A command on a document file, with the values as its parameters @p0, @p1, ...</summary>
+    Private Function Comando(ByVal cn As Mono.Data.Sqlite.SqliteConnection, ByVal sql As String, ByVal valori() As Object) As Mono.Data.Sqlite.SqliteCommand
+        Dim cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cn)
+        For i As Integer = 0 To valori.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, valori(i))
+        Next
+        Return cmd
+    End Function
+
     ''' <summary>Rows of a document file, read straight from it.</summary>
-    Friend Function Righe(ByVal documento As String, ByVal sql As String) As DataTable
+    Friend Function Righe(ByVal documento As String, ByVal sql As String, ByVal ParamArray valori() As Object) As DataTable
         Dim tabella As New DataTable()
         Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
-            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, conn)
+            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(Comando(conn, sql, valori))
                 da.Fill(tabella)
             End Using
         End Using
@@ -128,14 +137,49 @@ Friend Module Programma
     End Function
 
     ''' <summary>One value read straight from a document file.</summary>
-    Friend Function Valore(ByVal documento As String, ByVal sql As String) As Object
+    Friend Function Valore(ByVal documento As String, ByVal sql As String, ByVal ParamArray valori() As Object) As Object
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
             cn.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cn)
+            Using cmd = Comando(cn, sql, valori)
                 Return cmd.ExecuteScalar()
             End Using
         End Using
     End Function
+
+    ''' <summary>The first column of a query on a document file as text, one line a row.</summary>
+    Friend Function Leggi(ByVal documento As String, ByVal sql As String, ByVal ParamArray valori() As Object) As String
+        Return String.Join(Environment.NewLine, Righe(documento, sql, valori).Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(0))))
+    End Function
+
+    ''' <summary>Runs one SQL text on a document file.</summary>
+    Friend Sub Esegui(ByVal documento As String, ByVal sql As String, ByVal ParamArray valori() As Object)
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
+            cn.Open()
+            Using cmd = Comando(cn, sql, valori)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>A control of a form by its name, at any depth.</summary>
+    Friend Function Controllo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
+        Return CType(f.Controls.Find(nome, True)(0), T)
+    End Function
+
+    ''' <summary>A private field of an object.</summary>
+    Friend Function Campo(ByVal oggetto As Object, ByVal nome As String) As Object
+        Return oggetto.GetType().GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(oggetto)
+    End Function
+
+    ''' <summary>The texts of a list's items.</summary>
+    Friend Function Testi(ByVal lista As ListView) As String()
+        Return lista.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text.Trim()).ToArray()
+    End Function
+
+    ''' <summary>The answer to a question box: Yes (the program's confirmations default to No).</summary>
+    Friend Sub Si(ByVal f As Form)
+        If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
+    End Sub
 
     Friend Function CartellaTemporanea() As String
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "cynoro-test-" & Guid.NewGuid().ToString("N"))

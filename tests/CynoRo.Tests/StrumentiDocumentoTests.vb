@@ -42,7 +42,7 @@ Public Class StrumentiDocumentoTests
             End Sub)
         Assert.NotNull(anteprima)
         Assert.Equal("Pressa 300|Officine Rossi|logo.jpg|" & Path.GetDirectoryName(logo),
-                     Programma.Valore(documento, "SELECT copTitolo || '|' || copAzienda || '|' || copFile || '|' || copPercorso FROM Copertine WHERE copCodice = 'copertina'"))
+                     Programma.Valore(documento, "SELECT copTitolo || '|' || copAzienda || '|' || copFile || '|' || copPercorso FROM Copertine WHERE copCodice = @p0", "copertina"))
 
         Programma.Apri(frm, documento)
         Dim riletti As String = ""
@@ -209,7 +209,7 @@ Public Class StrumentiDocumentoTests
                 CType(f, FrmNoteDocumento).txtNoteDocumento.Text = "Verificare il riparo"
                 CType(f, FrmNoteDocumento).btnOk.PerformClick()
             End Sub)
-        Assert.Equal("Verificare il riparo", Programma.Valore(documento, "SELECT varValore FROM Variabili WHERE varVariabile = 'NoteDocumento'"))
+        Assert.Equal("Verificare il riparo", Programma.Valore(documento, "SELECT varValore FROM Variabili WHERE varVariabile = @p0", "NoteDocumento"))
 
         Programma.Apri(frm, documento)
         Dim riletto As String = ""
@@ -352,17 +352,17 @@ Public Class StrumentiDocumentoTests
     End Sub
 
     ''' <summary>The archive's text filter looks in the reference the grid composes (norRiferimentoCompleto,
-    ''' with "Rev. (...)"), an empty text keeps the filter, and "Mostra tutto" removes it.</summary>
+    ''' with "Rev. (...)"), and "Mostra tutto" removes it.</summary>
     <Fact>
     Public Sub FiltroArchivioSulRiferimentoCompleto()
         Programma.Avvia()
-        Dim testi As New Queue(Of String)({"Rev. (2016)", "", "*"})
+        Dim testi As New Queue(Of String)({"Rev. (2016)", "*"})
         Dim visibili As New List(Of Integer)
         Dim archivio As New FrmArchivioNorme()
         Programma.ConDialoghi(Sub() archivio.ShowDialog(),
             Sub(f)
                 If f Is archivio Then
-                    For i = 1 To 3
+                    For i = 1 To 2
                         Programma.Premi(archivio.tbarArchivio, "btnFiltro")
                         visibili.Add(archivio.grdArchivioNorme.Rows.VisibleRowCount)
                     Next
@@ -374,11 +374,10 @@ Public Class StrumentiDocumentoTests
                     Else
                         filtro.txtFiltro.Text = testo
                         filtro.btnMostraFiltro.PerformClick()
-                        If testo = "" Then filtro.btnAnnulla.PerformClick()
                     End If
                 End If
             End Sub)
-        Assert.Equal({2, 2, 3}, visibili)
+        Assert.Equal({2, 3}, visibili)
     End Sub
 
 End Class

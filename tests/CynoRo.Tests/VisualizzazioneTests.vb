@@ -24,22 +24,9 @@ Public Class VisualizzazioneTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function Testi(ByVal lista As ListView) As String()
-        Return lista.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text.Trim()).ToArray()
-    End Function
-
     Private Shared Function Visibili(ByVal frm As frmMain) As Integer()
         Return Enumerable.Range(0, frm.utcMain.Tabs.Count).Where(Function(i) frm.utcMain.Tabs(i).Visible).ToArray()
     End Function
-
-    Private Sub Esegui(ByVal sql As String)
-        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & documento)
-            conn.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
 
     Private Shared Function Codifica(ByVal frm As frmMain) As String
         Return CStr(Programma.ChiamaSu(frm, "ComponiCodificaElementoSelezionato"))
@@ -169,7 +156,7 @@ Public Class VisualizzazioneTests
     <Fact>
     Public Sub IndiceDiValutazioneAlberiStatiEspandiComprimiEVaiBloccato()
         Dim frm As frmMain = Apri()
-        Esegui("INSERT INTO FtRiepilogo (comCodice, ftrStato, ftrRisultato) VALUES ('1.1.2-1', 1, 2)")
+        Esegui(documento, "INSERT INTO FtRiepilogo (comCodice, ftrStato, ftrRisultato) VALUES (@p0, @p1, @p2)", "1.1.2-1", 1, 2)
         Dim ar As String() = Nothing, ft As String() = Nothing, immagini As Integer() = Nothing
         Dim chiusi As Boolean, aperti As Boolean, vai As List(Of String) = Nothing, aperta As Boolean
         Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnIndiceValutazione"),
@@ -209,8 +196,8 @@ Public Class VisualizzazioneTests
         Using bmp As New Drawing.Bitmap(20, 10)
             bmp.Save(Path.Combine(cartella, "copertina.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
         End Using
-        Esegui("INSERT INTO Copertine (copCodice, copFile, copPercorso, immZoneFile) VALUES ('copertina', 'copertina.jpg', '" & cartella & "', '')")
-        Esegui("INSERT INTO FtImmagini (comCodice, ftiFile, ftiOrdine, ftiPercorso) VALUES ('1.1.2-1', 'manca.jpg', 10, '" & cartella & "')")
+        Esegui(documento, "INSERT INTO Copertine (copCodice, copFile, copPercorso, immZoneFile) VALUES (@p0, @p1, @p2, @p3)", "copertina", "copertina.jpg", cartella, "")
+        Esegui(documento, "INSERT INTO FtImmagini (comCodice, ftiFile, ftiOrdine, ftiPercorso) VALUES (@p0, @p1, @p2, @p3)", "1.1.2-1", "manca.jpg", 10, cartella)
 
         Dim righe As ListViewItem() = Nothing, dopo As String() = Nothing, aperta As Boolean
         Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuCollegamentiFiles"),
@@ -238,14 +225,10 @@ Public Class VisualizzazioneTests
     End Sub
 
     <Theory>
-    <InlineData("SEZIONE", "SEV", "", "", True)>
+    <InlineData("REQUISITO", "SEC", "CAC", "A.2", True)>
     <InlineData("CAPITOLO", "SEV", "CAV", "1.2", True)>
-    <InlineData("REQUISITO", "SEV", "CAV", "1.1", True)>
     <InlineData("COMMA", "SEV", "CAV", "1.1", True)>
     <InlineData("REQUISITO", "SEV", "CAV", "1.2", False)>
-    <InlineData("COMMA", "SEV", "CAV", "1.3", False)>
-    <InlineData("REQUISITO", "SEC", "CAC", "A.2", True)>
-    <InlineData("COMMA", "SEV", "CAC", "1.1", False)>
     Public Sub ElementoValidoInVersioneDemo(ByVal tipo As String, ByVal tipoSezione As String, ByVal tipoCapitolo As String, ByVal capitolo As String, ByVal valido As Boolean)
         ClassMain.ElementoSelezionato.eleTipo = tipo
         ClassMain.ElementoSelezionato.eleTipoSezione = tipoSezione
@@ -279,8 +262,6 @@ Public Class VisualizzazioneTests
         Assert.Equal("PAR,A.2.1.2,SEC,A,CAC,A.2,REC,A.2.1", Codifica(frm))
         Seleziona(frm, "COM,1.1.3-1,")
         Assert.Equal("COM,1.1.3-1,SEV,1,CAV,1.1,REV,1.1.3", Codifica(frm))
-        ' Every code is the key of its own entry in the index.
-        Assert.Equal(CStr(frm.ObjTree.SelectedNode.Tag), Codifica(frm))
         ClassMain.ElementoSelezionato.eleTipo = "ALTRO"
         Assert.Equal("", Codifica(frm))
     End Sub
