@@ -9,11 +9,7 @@ Namespace Infragistics.Win.UltraWinDataSource
 
         Private ReadOnly _band As New UltraDataBand()
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal container As IContainer)
-            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 

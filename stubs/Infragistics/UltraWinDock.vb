@@ -10,11 +10,7 @@ Namespace Infragistics.Win.UltraWinDock
         Private _visible As Boolean = True
         Private ReadOnly _parts As New List(Of Control)
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal container As IContainer)
-            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 

@@ -34,7 +34,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _value As Object
         Private _view As DataView
         Private _band As UltraGridBand
-        Private _map As New Dictionary(Of DataRow, UltraGridRow)
         Private _initializing As Boolean
         Private _filling As Boolean
         Private _characterCasing As CharacterCasing
@@ -142,7 +141,6 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
             Set(ByVal value As UltraComboStyle)
                 _dropDownStyle = value
-                _combo.DropDownStyle = If(value = UltraComboStyle.DropDownList, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
             End Set
         End Property
 
@@ -221,7 +219,6 @@ Namespace Infragistics.Win.UltraWinGrid
                         entries.Add(New ComboEntry(row, RowText(row)))
                     Next
                 End If
-                _map = map
                 _combo.BeginUpdate()
                 _combo.Items.Clear()
                 _combo.Items.AddRange(entries.ToArray())

@@ -78,14 +78,12 @@ Namespace Infragistics.Win.UltraWinGrid
     End Enum
 
     Public Enum UltraComboStyle
-        DropDown = 0
         DropDownList = 1
     End Enum
 
     Public Enum SortIndicator
         None = 0
         Ascending = 1
-        Descending = 2
         Disabled = 3
     End Enum
 
@@ -607,11 +605,11 @@ Namespace Infragistics.Win.UltraWinGrid
                 Dim col As UltraGridColumn = DirectCast(o, UltraGridColumn)
                 col.Band = _band
                 List.Add(col)
-                If col.InitialSort = SortIndicator.Ascending OrElse col.InitialSort = SortIndicator.Descending Then sorted.Add(col)
+                If col.InitialSort = SortIndicator.Ascending Then sorted.Add(col)
             Next
             sorted.Sort(Function(a As UltraGridColumn, b As UltraGridColumn) a.InitialSortIndex.CompareTo(b.InitialSortIndex))
             For Each col As UltraGridColumn In sorted
-                _band.SortedColumns.AddKey(col.Key, col.InitialSort = SortIndicator.Descending)
+                _band.SortedColumns.AddKey(col.Key, False)
             Next
             _band.Changed(True)
         End Sub

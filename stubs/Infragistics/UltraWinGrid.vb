@@ -1,5 +1,5 @@
 ' Stand-in for the Infragistics WinForms grid (UltraWinGrid.UltraGrid), built on a Windows Forms DataGridView.
-' It binds a DataView, DataTable or DataSet + DataMember, shows the columns of the data as the designer bands lay
+' It binds a DataView, DataTable or DataSet (its first table), shows the columns of the data as the designer bands lay
 ' them out (hidden, caption, order, width), keeps its rows live over the bound list in sorted order, filters them
 ' by the band's column filters, fills unbound columns through InitializeRow, and raises AfterRowActivate,
 ' AfterSelectChange and DoubleClickRow. Edits (only allowed where AllowUpdate is not False) go into the DataRow.
@@ -15,7 +15,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Private ReadOnly _rows As RowsCollection
         Private ReadOnly _selected As Selected
         Private _dataSource As Object
-        Private _dataMember As String = ""
         Private _view As DataView
         Private _band As UltraGridBand
         Private _initializing As Boolean
@@ -74,23 +73,13 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
-        ' DataView, DataTable, or DataSet with DataMember. Setting it again re-reads the data.
+        ' DataView, DataTable, or DataSet (its first table). Setting it again re-reads the data.
         Public Property DataSource() As Object
             Get
                 Return _dataSource
             End Get
             Set(ByVal value As Object)
                 _dataSource = value
-                Rebind()
-            End Set
-        End Property
-
-        Public Property DataMember() As String
-            Get
-                Return _dataMember
-            End Get
-            Set(ByVal value As String)
-                _dataMember = If(value, "")
                 Rebind()
             End Set
         End Property
@@ -169,7 +158,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private Sub Rebind()
             If _initializing Then Return
-            Dim view As DataView = ResolveView(_dataSource, _dataMember)
+            Dim view As DataView = ResolveView(_dataSource, "")
             If view IsNot _view Then
                 If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf View_ListChanged
                 _view = view

@@ -247,40 +247,6 @@ Namespace Infragistics.Win.UltraWinTabControl
             MyBase.OnLostFocus(e)
             Invalidate()
         End Sub
-
-        Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
-            If keyData = Keys.Left OrElse keyData = Keys.Right Then Return True
-            Return MyBase.IsInputKey(keyData)
-        End Function
-
-        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
-            MyBase.OnKeyDown(e)
-            If e.KeyCode = Keys.Left OrElse e.KeyCode = Keys.Right Then
-                MoveSelection(e.KeyCode = Keys.Right)
-                e.Handled = True
-            End If
-        End Sub
-
-        ' Ctrl+Tab and Ctrl+Shift+Tab move between the visible tabs while the focus is anywhere inside.
-        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-            If (keyData And Keys.KeyCode) = Keys.Tab AndAlso (keyData And Keys.Control) = Keys.Control Then
-                MoveSelection((keyData And Keys.Shift) <> Keys.Shift)
-                Return True
-            End If
-            Return MyBase.ProcessCmdKey(msg, keyData)
-        End Function
-
-        Private Sub MoveSelection(ByVal forward As Boolean)
-            If _tabs.Count = 0 Then Exit Sub
-            Dim start As Integer = If(_selected Is Nothing, 0, _tabs.IndexOf(_selected))
-            For n As Integer = 1 To _tabs.Count
-                Dim i As Integer = ((start + If(forward, n, -n)) Mod _tabs.Count + _tabs.Count) Mod _tabs.Count
-                If _tabs(i).Visible Then
-                    SelectTab(_tabs(i))
-                    Exit Sub
-                End If
-            Next
-        End Sub
     End Class
 
     ' Container of the controls shown under one tab.

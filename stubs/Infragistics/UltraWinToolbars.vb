@@ -15,8 +15,6 @@ Namespace Infragistics.Win.UltraWinToolbars
 
     Public Enum ToolDisplayStyle
         DefaultForToolType = 0
-        ImageOnlyOnToolbars = 1
-        TextOnlyAlways = 2
         ImageAndText = 3
     End Enum
 
@@ -38,13 +36,9 @@ Namespace Infragistics.Win.UltraWinToolbars
 
         Public Event ToolClick(ByVal sender As Object, ByVal e As ToolClickEventArgs)
 
-        Public Sub New()
+        Public Sub New(ByVal container As IContainer)
             _tools = New RootToolsCollection(Me)
             _toolbars = New UltraToolbarsCollection(Me)
-        End Sub
-
-        Public Sub New(ByVal container As IContainer)
-            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
@@ -104,14 +98,14 @@ Namespace Infragistics.Win.UltraWinToolbars
             RaiseEvent ToolClick(Me, New ToolClickEventArgs(tool))
         End Sub
 
-        ' Puts every toolbar on the container again, in a dock area of its DockedPosition (one is made when the
-        ' form has none), rows in DockedRow order.
+        ' Puts every toolbar on the container again, in the top dock area (one is made when the form has none),
+        ' rows in DockedRow order.
         Friend Sub BuildUI()
             If _initializing OrElse _container Is Nothing Then Exit Sub
             ClearUI()
             Dim ordered As List(Of UltraToolbar) = _toolbars.All.OrderBy(Function(t) t.DockedRow).ThenBy(Function(t) t.DockedColumn).ToList()
             For Each tb As UltraToolbar In ordered
-                Dim area As UltraToolbarsDockArea = FindArea(tb.DockedPosition)
+                Dim area As UltraToolbarsDockArea = FindArea()
                 Dim strip As ToolStrip
                 If tb.IsMainMenuBar Then
                     strip = New MenuStrip()
@@ -121,13 +115,7 @@ Namespace Infragistics.Win.UltraWinToolbars
                 End If
                 strip.Text = tb.Text
                 strip.Name = tb.Key
-                Select Case tb.DockedPosition
-                    Case DockedPosition.Left, DockedPosition.Right
-                        strip.Dock = DockStyle.Left
-                        strip.LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow
-                    Case Else
-                        strip.Dock = DockStyle.Top
-                End Select
+                strip.Dock = DockStyle.Top
                 For Each tool As ToolBase In tb.Tools.All
                     If tool.InstanceProps.IsFirstInGroup AndAlso strip.Items.Count > 0 Then strip.Items.Add(New ToolStripSeparator())
                     strip.Items.Add(CreateItem(tool, Not tb.IsMainMenuBar))
@@ -167,15 +155,14 @@ Namespace Infragistics.Win.UltraWinToolbars
             Next
         End Sub
 
-        Private Function FindArea(ByVal position As DockedPosition) As UltraToolbarsDockArea
+        Private Function FindArea() As UltraToolbarsDockArea
             For Each area As UltraToolbarsDockArea In DockAreas
-                If area.DockedPosition = position AndAlso area.Parent Is _container Then Return area
+                If area.DockedPosition = DockedPosition.Top AndAlso area.Parent Is _container Then Return area
             Next
             For Each area As UltraToolbarsDockArea In _ownAreas
-                If area.DockedPosition = position Then Return area
+                If area.DockedPosition = DockedPosition.Top Then Return area
             Next
             Dim made As New UltraToolbarsDockArea()
-            made.DockedPosition = position
             _ownAreas.Add(made)
             _container.Controls.Add(made)
             Return made
@@ -300,14 +287,13 @@ Namespace Infragistics.Win.UltraWinToolbars
             _key = key
         End Sub
 
-        Public ReadOnly Property Key() As String
+        Friend ReadOnly Property Key() As String
             Get
                 Return _key
             End Get
         End Property
 
         Public Property Text() As String
-        Public Property DockedPosition() As DockedPosition = DockedPosition.Top
         Public Property DockedRow() As Integer
         Public Property DockedColumn() As Integer
         ' Shown as the form's menu bar (a MenuStrip) instead of a toolbar.
@@ -356,10 +342,6 @@ Namespace Infragistics.Win.UltraWinToolbars
             _list.AddRange(tools)
         End Sub
 
-        Public Overridable Sub Add(ByVal tool As ToolBase)
-            _list.Add(tool)
-        End Sub
-
         Friend Function Find(ByVal key As String) As ToolBase
             For Each t As ToolBase In _list
                 If String.Equals(t.Key, key, StringComparison.Ordinal) Then Return t
@@ -386,11 +368,6 @@ Namespace Infragistics.Win.UltraWinToolbars
 
         Public Overrides Sub AddRange(ByVal tools As ToolBase())
             MyBase.AddRange(tools)
-            _manager.BuildUI()
-        End Sub
-
-        Public Overrides Sub Add(ByVal tool As ToolBase)
-            MyBase.Add(tool)
             _manager.BuildUI()
         End Sub
     End Class
@@ -470,8 +447,6 @@ Namespace Infragistics.Win.UltraWinToolbars
         Private _caption As String = ""
         Private _enabled As Boolean = True
         Private _visible As Boolean = True
-        Private _toolTipText As String = ""
-        Private _shortcut As Shortcut = Shortcut.None
         Private _displayStyle As ToolDisplayStyle = ToolDisplayStyle.DefaultForToolType
         Private ReadOnly _appearancesSmall As New ToolAppearances()
         Private ReadOnly _items As New List(Of ToolStripItem)
@@ -504,27 +479,6 @@ Namespace Infragistics.Win.UltraWinToolbars
             End Get
             Set(ByVal value As Boolean)
                 _visible = value
-                Refresh()
-            End Set
-        End Property
-
-        Public Property ToolTipText() As String
-            Get
-                Return _toolTipText
-            End Get
-            Set(ByVal value As String)
-                _toolTipText = If(value, "")
-                Refresh()
-            End Set
-        End Property
-
-        ' Key combination that clicks the tool from its menu item.
-        Public Property Shortcut() As Shortcut
-            Get
-                Return _shortcut
-            End Get
-            Set(ByVal value As Shortcut)
-                _shortcut = value
                 Refresh()
             End Set
         End Property
@@ -574,20 +528,12 @@ Namespace Infragistics.Win.UltraWinToolbars
             item.Available = _visible
             If _onToolbar(item) AndAlso Not TypeOf item Is ToolStripMenuItem Then
                 Select Case _displayStyle
-                    Case ToolDisplayStyle.TextOnlyAlways
-                        item.DisplayStyle = ToolStripItemDisplayStyle.Text
                     Case ToolDisplayStyle.ImageAndText
                         item.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
                     Case Else
                         item.DisplayStyle = If(image Is Nothing, ToolStripItemDisplayStyle.Text, ToolStripItemDisplayStyle.Image)
                 End Select
-                item.ToolTipText = If(_toolTipText <> "", _toolTipText, _caption.Replace("&", ""))
-            Else
-                item.ToolTipText = _toolTipText
-            End If
-            Dim menuItem As ToolStripMenuItem = TryCast(item, ToolStripMenuItem)
-            If menuItem IsNot Nothing AndAlso _shortcut <> Shortcut.None Then
-                menuItem.ShortcutKeys = CType(_shortcut, Keys)
+                item.ToolTipText = _caption.Replace("&", "")
             End If
         End Sub
     End Class

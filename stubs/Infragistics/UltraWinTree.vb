@@ -18,7 +18,7 @@ Namespace Infragistics.Win.UltraWinTree
         Private _nodeImages As ImageList
 
         Public Sub New()
-            _nodes = New TreeNodesCollection(Me, Nothing, MyBase.Nodes)
+            _nodes = New TreeNodesCollection(Nothing, MyBase.Nodes)
             _selectedNodes = New SelectedNodesCollection(Me)
             HideSelection = False
         End Sub
@@ -100,7 +100,7 @@ Namespace Infragistics.Win.UltraWinTree
 
         Public Sub New()
             _node.Tag = Me
-            _nodes = New TreeNodesCollection(Nothing, Me, _node.Nodes)
+            _nodes = New TreeNodesCollection(Me, _node.Nodes)
             _leftImages = New ImagesCollection(Me)
         End Sub
 
@@ -180,12 +180,10 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
 
     Public Class TreeNodesCollection
-        Private ReadOnly _tree As UltraTree
         Private ReadOnly _parent As UltraTreeNode
         Private ReadOnly _inner As TreeNodeCollection
 
-        Friend Sub New(ByVal tree As UltraTree, ByVal parent As UltraTreeNode, ByVal inner As TreeNodeCollection)
-            _tree = tree
+        Friend Sub New(ByVal parent As UltraTreeNode, ByVal inner As TreeNodeCollection)
             _parent = parent
             _inner = inner
         End Sub

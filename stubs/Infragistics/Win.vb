@@ -16,7 +16,6 @@ Namespace Infragistics.Win
 
     Public Enum UIElementBorderStyle
         [Default] = 0
-        None = 1
         Solid = 2
     End Enum
 

@@ -179,10 +179,6 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Public Overrides Function ToString() As String
-            Return _parameterName
-        End Function
-
         ' The value handed to SQLite: DBNull for none, otherwise converted to the declared type; a Yes/No value is
         ' stored as Jet stores it, -1 for True and 0 for False.
         Friend Function BoundValue() As Object
@@ -225,15 +221,6 @@ Namespace Global.System.Data.OleDb
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
             Return Add(New OleDbParameter(parameterName, value))
         End Function
-
-        Default Public Shadows Property Item(ByVal index As Integer) As OleDbParameter
-            Get
-                Return _items(index)
-            End Get
-            Set(ByVal value As OleDbParameter)
-                _items(index) = value
-            End Set
-        End Property
 
         Default Public Shadows Property Item(ByVal parameterName As String) As OleDbParameter
             Get
