@@ -1,4 +1,5 @@
--- Module database (DirMod/modulo.dsm), in the format the Jet stand-in reads (SQLite).
+-- Module database (DirMod/modulo.dsm), in the format the Jet stand-in reads (SQLite); with their
+-- SQL of differences, also the base of the older modules (modulo7.sql, modulo2.sql).
 -- Schema: the typed DataSet XModulo and the adapters of ComponentModuloDataLayer.2.vb.
 -- Types: INT is read back as Int32, YESNO as Boolean, INTEGER PRIMARY KEY numbers the
 -- ids the adapters leave out of their INSERT. Text compares without case, as Jet does.
@@ -80,58 +81,59 @@ INSERT INTO RequisitiValutativi (cvNumero, rvNumero, sezNumero, rvDescrizione, r
 ('1.2', '1.2.2', '1', 'Dispositivi di comando', '', 2, 'I comandi devono essere visibili, identificabili e posti fuori dalle zone pericolose.', 'Dispositivi di comando'),
 ('1.3', '1.3.7', '1', 'Rischi dovuti agli elementi mobili', '', 1, 'Gli elementi mobili della macchina devono essere progettati e costruiti per evitare i rischi di contatto che possono causare infortuni.', 'Rischi dovuti agli elementi mobili');
 
--- Commas: comTipo 'V' is evaluated (evaluation index, AR and FT tabs), 'N' is a note (those tabs hidden).
+-- Commas, coded <requirement>_<n> as the import of the previous version builds them:
+-- comTipo 'V' is evaluated (evaluation index, AR and FT tabs), 'N' is a note (those tabs hidden).
 INSERT INTO Commi (comCodice, cvNumero, rvNumero, sezNumero, comCheckSum, comDescrizione, comNoteUtente, comNumero, comOrdine, comSottoVersione, comTesto, comTipo, comTitolo, comVersione) VALUES
-('1.1.2-1', '1.1', '1.1.2', '1', '', 'Eliminazione o riduzione dei rischi', '', 1, 1, 1, 'Nella scelta delle soluzioni il fabbricante deve eliminare o ridurre i pericoli già nella fase di progetto, adottare le misure di protezione richieste per i rischi che non possono essere eliminati e informare gli utilizzatori dei rischi residui.', 'V', 'Eliminazione o riduzione dei rischi', 8),
-('1.1.2-2', '1.1', '1.1.2', '1', '', 'Impiego previsto e uso scorretto', '', 2, 2, 1, 'La macchina deve essere progettata in funzione dell''uso previsto e di ogni uso scorretto ragionevolmente prevedibile.', 'V', 'Impiego previsto e uso scorretto', 8),
-('1.1.2-3', '1.1', '1.1.2', '1', '', 'Nota sulla valutazione', '', 3, 3, 1, 'Questo comma è solo informativo: ricorda che la valutazione dei rischi va aggiornata a ogni modifica della macchina.', 'N', 'Nota sulla valutazione dei rischi', 8),
-('1.1.3-1', '1.1', '1.1.3', '1', '', 'Materiali e liquidi', '', 1, 1, 1, 'I materiali e i fluidi usati non devono causare rischi per la salute; in particolare occorre prevenire i rischi legati ai fluidi in pressione.', 'V', 'Materiali e liquidi', 8),
-('1.1.4-1', '1.1', '1.1.4', '1', '', 'Illuminazione incorporata', '', 1, 1, 1, 'Le zone interne che richiedono ispezioni o regolazioni frequenti devono avere un''illuminazione sufficiente.', 'V', 'Illuminazione incorporata', 8),
-('1.2.1-1', '1.2', '1.2.1', '1', '', 'Comportamento in caso di guasto', '', 1, 1, 1, 'Un guasto nel circuito di comando non deve provocare avvii improvvisi né impedire l''arresto della macchina.', 'V', 'Comportamento in caso di guasto', 8),
-('1.2.2-1', '1.2', '1.2.2', '1', '', 'Marcatura dei comandi', '', 1, 1, 1, 'I comandi devono essere chiaramente identificabili e, se necessario, marcati.', 'V', 'Marcatura dei comandi', 8),
-('1.3.7-1', '1.3', '1.3.7', '1', '', 'Protezione dagli elementi mobili', '', 1, 1, 1, 'Gli elementi mobili che possono causare infortuni devono essere protetti con ripari o con dispositivi di protezione.', 'V', 'Protezione dagli elementi mobili', 8);
+('1.1.2_1', '1.1', '1.1.2', '1', '', 'Eliminazione o riduzione dei rischi', '', 1, 1, 1, 'Nella scelta delle soluzioni il fabbricante deve eliminare o ridurre i pericoli già nella fase di progetto, adottare le misure di protezione richieste per i rischi che non possono essere eliminati e informare gli utilizzatori dei rischi residui.', 'V', 'Eliminazione o riduzione dei rischi', 8),
+('1.1.2_2', '1.1', '1.1.2', '1', '', 'Impiego previsto e uso scorretto', '', 2, 2, 1, 'La macchina deve essere progettata in funzione dell''uso previsto e di ogni uso scorretto ragionevolmente prevedibile.', 'V', 'Impiego previsto e uso scorretto', 8),
+('1.1.2_3', '1.1', '1.1.2', '1', '', 'Nota sulla valutazione', '', 3, 3, 1, 'Questo comma è solo informativo: ricorda che la valutazione dei rischi va aggiornata a ogni modifica della macchina.', 'N', 'Nota sulla valutazione dei rischi', 8),
+('1.1.3_1', '1.1', '1.1.3', '1', '', 'Materiali e liquidi', '', 1, 1, 1, 'I materiali e i fluidi usati non devono causare rischi per la salute; in particolare occorre prevenire i rischi legati ai fluidi in pressione.', 'V', 'Materiali e liquidi', 8),
+('1.1.4_1', '1.1', '1.1.4', '1', '', 'Illuminazione incorporata', '', 1, 1, 1, 'Le zone interne che richiedono ispezioni o regolazioni frequenti devono avere un''illuminazione sufficiente.', 'V', 'Illuminazione incorporata', 8),
+('1.2.1_1', '1.2', '1.2.1', '1', '', 'Comportamento in caso di guasto', '', 1, 1, 1, 'Un guasto nel circuito di comando non deve provocare avvii improvvisi né impedire l''arresto della macchina.', 'V', 'Comportamento in caso di guasto', 8),
+('1.2.2_1', '1.2', '1.2.2', '1', '', 'Marcatura dei comandi', '', 1, 1, 1, 'I comandi devono essere chiaramente identificabili e, se necessario, marcati.', 'V', 'Marcatura dei comandi', 8),
+('1.3.7_1', '1.3', '1.3.7', '1', '', 'Protezione dagli elementi mobili', '', 1, 1, 1, 'Gli elementi mobili che possono causare infortuni devono essere protetti con ripari o con dispositivi di protezione.', 'V', 'Protezione dagli elementi mobili', 8);
 
 -- Guided assessment. The first step of a comma has evOrdine 10; evTipo 'S' is a yes/no question,
 -- any other value a question with multiple answers (ElementiMultipli, RisposteMultiple).
 -- evRisultatoSi/No: 0 no result, 1 compliant, 2 not compliant, 3 not applicable;
 -- evDestinazioneSi/No: evId of the next step, 0 ends. Written here as plain values.
 INSERT INTO ElementiValutativi (evId, comCodice, evCommentoNo, evCommentoSi, evDescrizione, evDestinazioneNo, evDestinazioneSi, evNoteUtente, evOrdine, evRisultatoNo, evRisultatoSi, evTesto, evTipo, evTitolo) VALUES
-(1, '1.1.2-1', 'La valutazione dei rischi non è stata eseguita.', '', 'Valutazione dei rischi', 0, 2, '', 10, 2, 0, 'È stata svolta e documentata la valutazione dei rischi della macchina?', 'S', 'Valutazione dei rischi'),
-(2, '1.1.2-1', 'Le misure di protezione adottate non sono sufficienti:', 'Misure di protezione adottate:', 'Misure di protezione', 3, 3, '', 20, 0, 0, 'Quali misure di protezione sono state adottate per i rischi non eliminati in fase di progetto?', 'M', 'Misure di protezione'),
-(3, '1.1.2-1', 'Gli utilizzatori non sono informati dei rischi che permangono.', 'Gli utilizzatori risultano informati dei rischi residui.', 'Rischi non eliminati', 0, 0, '', 30, 2, 1, 'I rischi residui risultano indicati nelle istruzioni e sulla macchina?', 'S', 'Rischi non eliminati'),
-(4, '1.1.3-1', 'Sono presenti materiali o fluidi nocivi senza misure di protezione.', 'I materiali e i fluidi non causano rischi.', 'Materiali e liquidi', 0, 0, '', 10, 2, 1, 'I materiali e i fluidi impiegati non presentano rischi per la salute o sono adeguatamente protetti?', 'S', 'Materiali e liquidi'),
-(5, '1.1.4-1', 'L''illuminazione incorporata non è necessaria.', 'L''illuminazione incorporata è adeguata.', 'Illuminazione', 0, 0, '', 10, 3, 1, 'Le zone operative e di regolazione sono illuminate a sufficienza?', 'S', 'Illuminazione'),
-(6, '1.3.7-1', 'Gli elementi mobili non sono protetti.', 'Gli elementi mobili sono protetti.', 'Protezione degli elementi mobili', 0, 0, '', 10, 2, 1, 'Gli elementi mobili pericolosi sono protetti con ripari o dispositivi di protezione?', 'S', 'Elementi mobili');
+(1, '1.1.2_1', 'La valutazione dei rischi non è stata eseguita.', '', 'Valutazione dei rischi', 0, 2, '', 10, 2, 0, 'È stata svolta e documentata la valutazione dei rischi della macchina?', 'S', 'Valutazione dei rischi'),
+(2, '1.1.2_1', 'Le misure di protezione adottate non sono sufficienti:', 'Misure di protezione adottate:', 'Misure di protezione', 3, 3, '', 20, 0, 0, 'Quali misure di protezione sono state adottate per i rischi non eliminati in fase di progetto?', 'M', 'Misure di protezione'),
+(3, '1.1.2_1', 'Gli utilizzatori non sono informati dei rischi che permangono.', 'Gli utilizzatori risultano informati dei rischi residui.', 'Rischi non eliminati', 0, 0, '', 30, 2, 1, 'I rischi residui risultano indicati nelle istruzioni e sulla macchina?', 'S', 'Rischi non eliminati'),
+(4, '1.1.3_1', 'Sono presenti materiali o fluidi nocivi senza misure di protezione.', 'I materiali e i fluidi non causano rischi.', 'Materiali e liquidi', 0, 0, '', 10, 2, 1, 'I materiali e i fluidi impiegati non presentano rischi per la salute o sono adeguatamente protetti?', 'S', 'Materiali e liquidi'),
+(5, '1.1.4_1', 'L''illuminazione incorporata non è necessaria.', 'L''illuminazione incorporata è adeguata.', 'Illuminazione', 0, 0, '', 10, 3, 1, 'Le zone operative e di regolazione sono illuminate a sufficienza?', 'S', 'Illuminazione'),
+(6, '1.3.7_1', 'Gli elementi mobili non sono protetti.', 'Gli elementi mobili sono protetti.', 'Protezione degli elementi mobili', 0, 0, '', 10, 2, 1, 'Gli elementi mobili pericolosi sono protetti con ripari o dispositivi di protezione?', 'S', 'Elementi mobili');
 
 -- emRisultati: the accepted sets of answers (rmId, ascending, comma separated), one set per space.
 INSERT INTO ElementiMultipli (emId, comCodice, evId, emDescrizione, emNoteUtente, emOrdine, emRisultati, emTitolo) VALUES
-(1, '1.1.2-1', 2, 'Ripari montati sulla macchina', '', 1, '1 2 1,2', 'Ripari'),
-(2, '1.1.2-1', 2, 'Segnali e informazioni per l''operatore', '', 2, '4,5', 'Segnalazioni');
+(1, '1.1.2_1', 2, 'Ripari montati sulla macchina', '', 1, '1 2 1,2', 'Ripari'),
+(2, '1.1.2_1', 2, 'Segnali e informazioni per l''operatore', '', 2, '4,5', 'Segnalazioni');
 
 INSERT INTO RisposteMultiple (rmId, comCodice, emId, evId, rmDescrizione, rmNoteUtente, rmOrdine, rmTitolo) VALUES
-(1, '1.1.2-1', 1, 2, 'Schermi fissi sulle zone di pericolo', '', 1, 'Schermi fissi'),
-(2, '1.1.2-1', 1, 2, 'Ripari mobili con dispositivo di interblocco', '', 2, 'Ripari mobili interbloccati'),
-(3, '1.1.2-1', 1, 2, 'Nessun riparo installato', '', 3, 'Nessun riparo'),
-(4, '1.1.2-1', 2, 2, 'Pittogrammi di avvertimento applicati sulla macchina', '', 1, 'Pittogrammi di avvertimento'),
-(5, '1.1.2-1', 2, 2, 'I rischi residui riportati nelle istruzioni per l''uso', '', 2, 'Libretto d''uso');
+(1, '1.1.2_1', 1, 2, 'Schermi fissi sulle zone di pericolo', '', 1, 'Schermi fissi'),
+(2, '1.1.2_1', 1, 2, 'Ripari mobili con dispositivo di interblocco', '', 2, 'Ripari mobili interbloccati'),
+(3, '1.1.2_1', 1, 2, 'Nessun riparo installato', '', 3, 'Nessun riparo'),
+(4, '1.1.2_1', 2, 2, 'Pittogrammi di avvertimento applicati sulla macchina', '', 1, 'Pittogrammi di avvertimento'),
+(5, '1.1.2_1', 2, 2, 'I rischi residui riportati nelle istruzioni per l''uso', '', 2, 'Libretto d''uso');
 
 INSERT INTO AiutiValutativi (avId, comCodice, avDescrizioneA, avDescrizioneB, avDescrizioneC, avTipo, avTitolo) VALUES
-(1, '1.1.2-1', 'Seguire l''ordine: progettazione sicura, protezioni, informazioni.', 'Annotare ogni scelta nella valutazione dei rischi.', 'Verificare che le misure non creino nuovi pericoli.', 'T', 'Come valutare il comma'),
-(2, '1.3.7-1', 'Scegliere ripari fissi dove non serve accedere spesso.', 'Scegliere ripari interbloccati dove l''accesso è frequente.', 'Verificare le distanze di sicurezza.', 'T', 'Scelta dei ripari');
+(1, '1.1.2_1', 'Seguire l''ordine: progettazione sicura, protezioni, informazioni.', 'Annotare ogni scelta nella valutazione dei rischi.', 'Verificare che le misure non creino nuovi pericoli.', 'T', 'Come valutare il comma'),
+(2, '1.3.7_1', 'Scegliere ripari fissi dove non serve accedere spesso.', 'Scegliere ripari interbloccati dove l''accesso è frequente.', 'Verificare le distanze di sicurezza.', 'T', 'Scelta dei ripari');
 
 INSERT INTO AiutiCompilativi (acId, comCodice, acDescrizioneA, acDescrizioneB, acDescrizioneC, acTipo, acTitolo) VALUES
-(1, '1.1.2-1', 'Elencare i pericoli individuati.', 'Indicare le misure adottate per ciascun pericolo.', 'Elencare i rischi residui e le avvertenze relative.', 'T', 'Contenuto del fascicolo per il comma'),
-(2, '1.3.7-1', 'Indicare il tipo di riparo.', 'Indicare il tipo di interblocco.', 'Allegare i disegni dei ripari.', 'T', 'Documentazione dei ripari');
+(1, '1.1.2_1', 'Elencare i pericoli individuati.', 'Indicare le misure adottate per ciascun pericolo.', 'Elencare i rischi residui e le avvertenze relative.', 'T', 'Contenuto del fascicolo per il comma'),
+(2, '1.3.7_1', 'Indicare il tipo di riparo.', 'Indicare il tipo di interblocco.', 'Allegare i disegni dei ripari.', 'T', 'Documentazione dei ripari');
 
 INSERT INTO Esempi (esId, comCodice, esDescrizioneA, esDescrizioneB, esDescrizioneC, esTipo, esTitolo, esOrdine) VALUES
-(1, '1.1.2-1', 'Schiacciamento tra stampo e matrice.', 'Riparo mobile interbloccato sul fronte della macchina.', 'Valutazione dei rischi n. 1 del 15/03/2024.', 'T', 'Pressa: zona stampo', 1),
-(2, '1.1.2-1', 'Trascinamento nella trasmissione a cinghia.', 'Schermo fisso avvitato.', 'Disegno carter n. 12.', 'T', 'Trasmissione a cinghia', 2),
-(3, '1.3.7-1', 'Contatto con il mandrino in rotazione.', 'Schermo mobile con microinterruttore.', 'Schema elettrico, foglio 4.', 'T', 'Tornio: mandrino', 1);
+(1, '1.1.2_1', 'Schiacciamento tra stampo e matrice.', 'Riparo mobile interbloccato sul fronte della macchina.', 'Valutazione dei rischi n. 1 del 15/03/2024.', 'T', 'Pressa: zona stampo', 1),
+(2, '1.1.2_1', 'Trascinamento nella trasmissione a cinghia.', 'Schermo fisso avvitato.', 'Disegno carter n. 12.', 'T', 'Trasmissione a cinghia', 2),
+(3, '1.3.7_1', 'Contatto con il mandrino in rotazione.', 'Schermo mobile con microinterruttore.', 'Schema elettrico, foglio 4.', 'T', 'Tornio: mandrino', 1);
 
 INSERT INTO Allegati (alId, comCodice, alCollocazione, alContenuto, alDenominazione, alIdentificativo, alNumero, alOrdine) VALUES
-(1, '1.1.2-1', 'Archivio tecnico', 'Valutazione dei rischi della macchina', 'Valutazione dei rischi', 'VR-001', '1', 1),
-(2, '1.1.2-1', 'Archivio tecnico', 'Libretto d''uso che elenca i rischi residui', 'Libretto di istruzioni', 'MI-001', '2', 2),
-(3, '1.3.7-1', 'Ufficio tecnico', 'Disegni costruttivi dei ripari', 'Disegni costruttivi dei ripari', 'DIS-012', '3', 1);
+(1, '1.1.2_1', 'Archivio tecnico', 'Valutazione dei rischi della macchina', 'Valutazione dei rischi', 'VR-001', '1', 1),
+(2, '1.1.2_1', 'Archivio tecnico', 'Libretto d''uso che elenca i rischi residui', 'Libretto di istruzioni', 'MI-001', '2', 2),
+(3, '1.3.7_1', 'Ufficio tecnico', 'Disegni costruttivi dei ripari', 'Disegni costruttivi dei ripari', 'DIS-012', '3', 1);
 
 -- Norms: norTipoNorma 'U' is a directive, 'L' a national provision, others (A, B, C) a standard.
 INSERT INTO Norme (norUnicei, norEn, norIso, norNumero, norRevisione, norAnno, norCorrispondenza, norDescrizione, norTipoNorma, norTitolo, norOrdinamentoUno, norOrdinamentoDue, norOrdinamentoTre) VALUES
@@ -167,7 +169,7 @@ INSERT INTO NormeParagrafi_RequisitiCompilativi (norUnicei, norEn, norIso, norNu
 
 -- Module variables: PAR_SILPL lists the commas whose risk analysis offers the SIL/PL graph;
 -- the XB... rows are the WordprocessingML fragments the print jobs (FrmStampa*) join together.
-INSERT INTO Variabili (varVariabile, varValore) VALUES ('PAR_SILPL', '1.1.2-1,1.2.1-1,1.3.7-1');
+INSERT INTO Variabili (varVariabile, varValore) VALUES ('PAR_SILPL', '1.1.2_1,1.2.1_1,1.3.7_1');
 INSERT INTO Variabili (varVariabile, varValore) VALUES
 ('XBAC_Coda', '</w:body></w:wordDocument>'),
 ('XBAC_Copertina_Immagine', '<w:p><w:r><w:rPr><w:rFonts w:ascii="Arial" w:h-ansi="Arial"/><w:b/></w:rPr><w:t>Copertina</w:t></w:r></w:p><w:p><w:r><w:t>#COPTIPO#</w:t></w:r></w:p><w:p><w:r><w:t>#COPIMPIANTO#</w:t></w:r></w:p><w:p><w:r><w:t>#COPCOSTRUTTORE#</w:t></w:r></w:p><w:p>#COPIMMAGINE#</w:p><w:p><w:r><w:br w:type="page"/></w:r></w:p>'),

@@ -4,7 +4,7 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>The risk analysis tabs of a comma: summary, guided assessment, evaluation rows, comments, images, aids, risk items.</summary>
 Public Class AnalisiRischiTests
 
-    Private Const Comma As String = "1.1.2-1"
+    Private Const Comma As String = "1.1.2_1"
 
     Private documento As String
 

@@ -7,8 +7,9 @@ Public Class AvvioTests
 
         Assert.Equal(Path.Combine(ClassMain.AppDefault.pathApp, "DirMod"), ClassMain.AppDefault.pathModuliValutativi.Replace("\", Path.DirectorySeparatorChar))
         Assert.Equal("Demo", ClassMain.AppRegistrazione.regModalita)
-        Assert.Equal(1, ClassMain.Moduli.Count)
+        Assert.Equal(3, ClassMain.Moduli.Count)
         Assert.Equal("VF5", ClassMain.ModuloValido.software)
+        Assert.Equal(8, ClassMain.ModuloValido.versione)
         Assert.True(frm.Visible)
         Assert.NotNull(frm.UltraToolbarsManagerMain.Tools("mnuNuovo"))
         Assert.Equal("fascicolo", frm.utcMain.Tabs(6).Key)

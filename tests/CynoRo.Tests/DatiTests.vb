@@ -21,7 +21,7 @@ Public Class DatiTests
         ClassMain.caricaModuloValutativo()
         Assert.Equal(0, ClassMain.AppErrore.numero)
         Dim sezione = ClassMain.dlModulo.dsModulo.Sezioni.FindBysezNumero("A")
-        Dim comma = ClassMain.dlModulo.dsModulo.Commi.FindBycomCodice("1.1.2-1")
+        Dim comma = ClassMain.dlModulo.dsModulo.Commi.FindBycomCodice("1.1.2_1")
         Assert.NotEqual("Fascicolo tecnico della macchina", sezione.sezTitolo)
 
         ClassMain.DecryptaModuloValutativo(ClassMain.dlModulo)
@@ -44,15 +44,15 @@ Public Class DatiTests
             da.Fill(ds)
         Next
         For Each da In New Common.DbDataAdapter() {dl.daFtRiepilogoComCodice, dl.daFtValutazioneComCodice, dl.daFtAllegatiComCodice, dl.daFtImmaginiComCodice}
-            da.SelectCommand.Parameters("comCodice").Value = "1.1.2-1"
+            da.SelectCommand.Parameters("comCodice").Value = "1.1.2_1"
             da.Fill(ds)
         Next
         Assert.Contains(ds.DatiModulo.Rows.Cast(Of XSalvataggio.DatiModuloRow)(), Function(r) r.dmTipo = "MODULOSALVATAGGIO" AndAlso r.dmSoftware = "VF5" AndAlso r.dmVersione = ClassMain.ModuloValido.versione)
         Assert.Equal(0, ds.FtValutazione.Count)
 
         ' Each row gets the id the file gave it, through the program's RowUpdated handler.
-        Dim prima = AggiungiValutazione(dl, "1.1.2-1", "Prima")
-        Dim seconda = AggiungiValutazione(dl, "1.1.2-1", "Seconda")
+        Dim prima = AggiungiValutazione(dl, "1.1.2_1", "Prima")
+        Dim seconda = AggiungiValutazione(dl, "1.1.2_1", "Seconda")
         Dim intestazione = ds.Intestazioni.NewIntestazioniRow()
         intestazione.intCodice = "intestazione"
         intestazione.intAzienda = "Officine Rossi"
@@ -72,7 +72,7 @@ Public Class DatiTests
 
         Programma.Apri(frm, documento)
         ds.FtValutazione.Clear()
-        dl.daFtValutazioneComCodice.SelectCommand.Parameters("comCodice").Value = "1.1.2-1"
+        dl.daFtValutazioneComCodice.SelectCommand.Parameters("comCodice").Value = "1.1.2_1"
         dl.daFtValutazioneComCodice.Fill(ds.FtValutazione)
         dl.daIntestazioni.Fill(ds.Intestazioni)
 
@@ -88,8 +88,8 @@ Public Class DatiTests
         Dim dl As ComponentSalvataggioDataLayer = ClassMain.dlSalvataggio
         Dim ds As XSalvataggio = dl.dsSalvataggio
         ds.FtValutazione.Clear()
-        Dim tenuta = AggiungiValutazione(dl, "1.1.2-1", "Da cambiare")
-        Dim tolta = AggiungiValutazione(dl, "1.1.2-1", "Da togliere")
+        Dim tenuta = AggiungiValutazione(dl, "1.1.2_1", "Da cambiare")
+        Dim tolta = AggiungiValutazione(dl, "1.1.2_1", "Da togliere")
 
         tenuta.ftvCO = "Cambiata"
         tolta.Delete()

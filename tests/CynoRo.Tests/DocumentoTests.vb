@@ -150,7 +150,7 @@ Public Class DocumentoTests
     <InlineData("dmLingua", "'EN'", 8, "le impostazioni internazionali non corrispondono")>
     <InlineData("dmSchema", "2", 9, "la versione dello schema non è compatibile")>
     <InlineData("dmVersione", "9", 0, "creato con una versione più recente")>
-    <InlineData("dmVersione", "7", 0, "versione del motore di valutazione non installata")>
+    <InlineData("dmVersione", "6", 0, "versione del motore di valutazione non installata")>
     Public Sub AperturaRifiutaUnDocumentoDiAltroSoftwareLinguaSchemaOVersione(ByVal campo As String, ByVal valore As String, ByVal errore As Integer, ByVal messaggio As String)
         Programma.Avvia()
         Dim documento As String = Path.Combine(Programma.CartellaTemporanea(), "altro.vf5")

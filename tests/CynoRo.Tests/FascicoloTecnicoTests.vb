@@ -5,7 +5,7 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>The technical file tabs of a comma: summary, evaluation rows, attachments, images, aids, examples.</summary>
 Public Class FascicoloTecnicoTests
 
-    Private Const Comma As String = "1.1.2-1"
+    Private Const Comma As String = "1.1.2_1"
     Private Const Marcatore As String = "#DSVF3F"
 
     Private documento As String

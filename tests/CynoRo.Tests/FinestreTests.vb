@@ -132,7 +132,7 @@ Public Class FinestreTests
     Public Sub OgniSchedaMostraLaSuaPaginaETornareAlFascicoloRiportaAlRiepilogo()
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
-        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2-1,")
+        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2_1,")
         Application.DoEvents()
         frm.utcMain.Tabs("fascicolo").Selected = True
         frm.utcFascicoloTecnico.Tabs("valutazione").Selected = True

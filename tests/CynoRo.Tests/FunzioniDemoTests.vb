@@ -26,10 +26,10 @@ Public Class FunzioniDemoTests
         Dim documento As String = Programma.NuovoDocumento(frm)
         Esegui(documento, "INSERT INTO Revisioni (revNumero, revData, revNote, revPreparato, revVerificato, revApprovato, revOrdine) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1)", "R1", "01/02/2024", "Prima <emissione> & note", "Rossi", "Bianchi", "Verdi")
         Esegui(documento, "INSERT INTO Norme (norRiferimento, norTitolo, norTipo, norOrdine) VALUES (@p0, @p1, @p2, 1)", "EN ISO 12100", "Sicurezza del macchinario", "A")
-        Esegui(documento, "INSERT INTO FtValutazione (comCodice, ftvEC, ftvMA, ftvCO, ftvOrdine) VALUES (@p0, @p1, @p2, @p3, 1)", "1.1.2-1", "Elemento FT", "Manuale FT", "Commento FT")
-        Esegui(documento, "INSERT INTO ArValutazione (comCodice, arvNC, arvCO, arvNA, arvOrdine) VALUES (@p0, @p1, @p2, @p3, 1)", "1.1.2-1", "Non conformita AR", "Conforme AR", "NA AR")
+        Esegui(documento, "INSERT INTO FtValutazione (comCodice, ftvEC, ftvMA, ftvCO, ftvOrdine) VALUES (@p0, @p1, @p2, @p3, 1)", "1.1.2_1", "Elemento FT", "Manuale FT", "Commento FT")
+        Esegui(documento, "INSERT INTO ArValutazione (comCodice, arvNC, arvCO, arvNA, arvOrdine) VALUES (@p0, @p1, @p2, @p3, 1)", "1.1.2_1", "Non conformita AR", "Conforme AR", "NA AR")
         ' A risk item and a to-do row as their edit forms write them: every column filled.
-        InserisciRigaCompleta(documento, "ArCriticita", "comCodice", "1.1.2-1", "arcPericolo", "Pericolo di schiacciamento", "arcCommenti", "Commento criticita")
+        InserisciRigaCompleta(documento, "ArCriticita", "comCodice", "1.1.2_1", "arcPericolo", "Pericolo di schiacciamento", "arcCommenti", "Commento criticita")
         InserisciRigaCompleta(documento, "ToDo", "tdlDescrizione", "Verificare le protezioni", "tdlAssegnatoA", "Neri")
 
         Dim attesi As New Dictionary(Of String, String()) From {
@@ -64,8 +64,8 @@ Public Class FunzioniDemoTests
         File.WriteAllText(Path.Combine(immagini, "pitt.png"), "pitt")
         Esegui(documento, "INSERT INTO Copertine (copCodice, copAzienda, copTitolo, copFile, copPercorso, immZoneFile, testoStMisRi, testoStPittIstr) VALUES ('copertina', 'Ditta', 'Pressa', @p0, @p1, '', '', '')", "foto.png", immagini)
         ' The same name from another folder is renamed; the same file named twice is copied once.
-        Esegui(documento, "INSERT INTO ArImmagini (comCodice, ariDidascalia, ariFile, ariPercorso, ariOrdine) VALUES ('1.1.2-1', 'a', @p0, @p1, 1)", "foto.png", altre)
-        Esegui(documento, "INSERT INTO FtImmagini (comCodice, ftiDidascalia, ftiFile, ftiPercorso, ftiOrdine) VALUES ('1.1.2-1', 'b', @p0, @p1, 1)", "foto.png", immagini)
+        Esegui(documento, "INSERT INTO ArImmagini (comCodice, ariDidascalia, ariFile, ariPercorso, ariOrdine) VALUES ('1.1.2_1', 'a', @p0, @p1, 1)", "foto.png", altre)
+        Esegui(documento, "INSERT INTO FtImmagini (comCodice, ftiDidascalia, ftiFile, ftiPercorso, ftiOrdine) VALUES ('1.1.2_1', 'b', @p0, @p1, 1)", "foto.png", immagini)
         Esegui(documento, "INSERT INTO Pittogrammi (ptCodice, ptDescrizione, ptOrdine, ptLink, ptNoteUtente) VALUES ('P1', 'Pitt', 1, @p0, '')", Path.Combine(immagini, "pitt.png"))
         Dim destinazione As String = Programma.CartellaTemporanea()
 
@@ -100,155 +100,116 @@ Public Class FunzioniDemoTests
     Public Sub ConversioneRendeUnDocumentoVersione7UnDocumentoCorrenteCheSiApre()
         Dim frm As frmMain = Programma.Avvia()
         Dim cartella As String = Programma.CartellaTemporanea()
-        ' The module of version 7 the document was made with, installed beside the current one.
-        Dim modulo7 As String = Path.Combine(cartella, "modulo7.dsm")
-        File.Copy(ClassMain.ModuloValido.percorsomodulovalutativo, modulo7)
-        File.Copy(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, Path.ChangeExtension(modulo7, ".dss"))
-        Esegui(modulo7, "UPDATE DatiModulo SET dmVersione = @p0", 7)
-        Dim datiModulo7 As Object = Programma.Chiama("GetDatiModulo", modulo7, Path.ChangeExtension(modulo7, ".dss"))
-        ClassMain.Moduli.Add(datiModulo7)
-        Try
-            ' A version-7 document: the template without the tables and columns the conversion adds.
-            Dim vecchio As String = Path.Combine(cartella, "vecchio.vf4")
-            File.Copy(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, vecchio)
-            For Each tabella As String In {"Modelli", "Operazioni", "Pittogrammi", "FasiVita", "GestioneZone", "MisRischio"}
-                Esegui(vecchio, "DROP TABLE " & tabella)
-            Next
-            For Each colonna As String In {"immZoneFile", "testoStMisRi", "testoStPittIstr"}
-                Esegui(vecchio, "ALTER TABLE Copertine DROP COLUMN " & colonna)
-            Next
-            For Each colonna As String In {"arcModelli", "arcRid1", "arcRid1Imm", "arcRid2", "arcRid2Imm", "arcRid3", "arcRid3Imm", "arcPitt", "arcOperazioni", "arcIstrPitt"}
-                Esegui(vecchio, "ALTER TABLE ArCriticita DROP COLUMN " & colonna)
-            Next
-            Esegui(vecchio, "UPDATE DatiModulo SET dmVersione = @p0, dmSoftware = @p1", 7, "VF4")
-            InserisciRigaCompleta(vecchio, "Copertine", "copCodice", "copertina", "copTitolo", "Pressa piegatrice")
-            InserisciRigaCompleta(vecchio, "Intestazioni", "intCodice", "intestazione", "intAzienda", "Officine Test")
-            InserisciRigaCompleta(vecchio, "Revisioni", "revNote", "Prima emissione")
-            InserisciRigaCompleta(vecchio, "Norme", "norRiferimento", "EN ISO 12100")
-            InserisciRigaCompleta(vecchio, "Direttive", "dirRiferimento", "2006/42/CE")
-            InserisciRigaCompleta(vecchio, "Disposizioni", "disRiferimento", "D.Lgs. 17/2010")
-            InserisciRigaCompleta(vecchio, "DocumentiAllegati", "dalDescrizione", "Schema elettrico")
-            InserisciRigaCompleta(vecchio, "ToDo", "tdlDescrizione", "Verificare le protezioni")
-            InserisciRigaCompleta(vecchio, "ElementiCompilativi", "ecCodice", "DenImpianto", "ecValore", "Pressa 200t")
-            InserisciRigaCompleta(vecchio, "FtRiepilogo", "comCodice", "1.1.2-1", "ftrRisultato", 2)
-            InserisciRigaCompleta(vecchio, "FtValutazione", "comCodice", "1.1.2-1", "ftvEC", "Elemento FT")
-            InserisciRigaCompleta(vecchio, "FtAllegati", "comCodice", "1.1.2-1", "ftaDenominazione", "Manuale")
-            InserisciRigaCompleta(vecchio, "FtImmagini", "comCodice", "1.1.2-1", "ftiDidascalia", "Vista FT")
-            InserisciRigaCompleta(vecchio, "ArRiepilogo", "comCodice", "1.1.2-1", "arrRisultato", 3)
-            InserisciRigaCompleta(vecchio, "ArValutazione", "comCodice", "1.1.2-1", "arvNC", "Non conformita AR")
-            InserisciRigaCompleta(vecchio, "ArImmagini", "comCodice", "1.1.2-1", "ariDidascalia", "Vista AR")
-            InserisciRigaCompleta(vecchio, "ArValutazioneAssistita", "comCodice", "1.1.2-1", "araNC", "Assistita")
-            InserisciRigaCompleta(vecchio, "ArCriticita", "comCodice", "1.1.2-1", "arcPericolo", "Schiacciamento")
-            InserisciRigaCompleta(vecchio, "ArCriticitaTipologia", "comCodice", "1.1.2-1", "actTipo", 2)
-            Dim nuovo As String = Path.Combine(cartella, "nuovo.vf5")
+        ' A version-7 document: the empty document of the version-7 module installed beside the program.
+        Dim vecchio As String = Path.Combine(cartella, "vecchio.vf4")
+        File.Copy(ClassMain.Moduli.Cast(Of ClassMain.StrModuliValutativi)().Single(Function(m) m.versione = 7).percorsomodulosalvataggiovuoto, vecchio)
+        InserisciRigaCompleta(vecchio, "Copertine", "copCodice", "copertina", "copTitolo", "Pressa piegatrice")
+        InserisciRigaCompleta(vecchio, "Intestazioni", "intCodice", "intestazione", "intAzienda", "Officine Test")
+        InserisciRigaCompleta(vecchio, "Revisioni", "revNote", "Prima emissione")
+        InserisciRigaCompleta(vecchio, "Norme", "norRiferimento", "EN ISO 12100")
+        InserisciRigaCompleta(vecchio, "Direttive", "dirRiferimento", "2006/42/CE")
+        InserisciRigaCompleta(vecchio, "Disposizioni", "disRiferimento", "D.Lgs. 17/2010")
+        InserisciRigaCompleta(vecchio, "DocumentiAllegati", "dalDescrizione", "Schema elettrico")
+        InserisciRigaCompleta(vecchio, "ToDo", "tdlDescrizione", "Verificare le protezioni")
+        InserisciRigaCompleta(vecchio, "ElementiCompilativi", "ecCodice", "DenImpianto", "ecValore", "Pressa 200t")
+        InserisciRigaCompleta(vecchio, "FtRiepilogo", "comCodice", "1.1.2_1", "ftrRisultato", 2)
+        InserisciRigaCompleta(vecchio, "FtValutazione", "comCodice", "1.1.2_1", "ftvEC", "Elemento FT")
+        InserisciRigaCompleta(vecchio, "FtAllegati", "comCodice", "1.1.2_1", "ftaDenominazione", "Manuale")
+        InserisciRigaCompleta(vecchio, "FtImmagini", "comCodice", "1.1.2_1", "ftiDidascalia", "Vista FT")
+        InserisciRigaCompleta(vecchio, "ArRiepilogo", "comCodice", "1.1.2_1", "arrRisultato", 3)
+        InserisciRigaCompleta(vecchio, "ArValutazione", "comCodice", "1.1.2_1", "arvNC", "Non conformita AR")
+        InserisciRigaCompleta(vecchio, "ArImmagini", "comCodice", "1.1.2_1", "ariDidascalia", "Vista AR")
+        InserisciRigaCompleta(vecchio, "ArValutazioneAssistita", "comCodice", "1.1.2_1", "araNC", "Assistita")
+        InserisciRigaCompleta(vecchio, "ArCriticita", "comCodice", "1.1.2_1", "arcPericolo", "Schiacciamento")
+        InserisciRigaCompleta(vecchio, "ArCriticitaTipologia", "comCodice", "1.1.2_1", "actTipo", 2)
+        Dim nuovo As String = Path.Combine(cartella, "nuovo.vf5")
 
-            Dim log As String = ""
-            Dim visti = Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraConvertiDocumento"),
-                                              Sub(f)
-                                                  Dim c As FrmConvertiDocumento = CType(f, FrmConvertiDocumento)
-                                                  c.txtFileOrigine.Text = vecchio
-                                                  c.txtFileDestinazione.Text = nuovo
-                                                  c.btnAvanti.PerformClick()
-                                                  c.btnAvanti.PerformClick()
-                                                  c.btnAvviaOperazione.PerformClick()
-                                                  log = c.txtLog.Text
-                                                  c.btnFine.PerformClick()
-                                              End Sub)
+        Dim log As String = Converti(frm, vecchio, nuovo)
 
-            Assert.Contains("Processo di Conversione del documento terminato.", log)
-            Assert.False(File.Exists(Path.Combine(cartella, "vecchio_appo.vf5")))
-            ' Table by table, each row reaches the new document.
-            Dim attesi As New Dictionary(Of String, String) From {
-                {"copTitolo FROM Copertine", "Pressa piegatrice"}, {"intAzienda FROM Intestazioni", "Officine Test"},
-                {"revNote FROM Revisioni", "Prima emissione"}, {"norRiferimento FROM Norme", "EN ISO 12100"},
-                {"dirRiferimento FROM Direttive", "2006/42/CE"}, {"disRiferimento FROM Disposizioni", "D.Lgs. 17/2010"},
-                {"dalDescrizione FROM DocumentiAllegati", "Schema elettrico"}, {"tdlDescrizione FROM ToDo", "Verificare le protezioni"},
-                {"ecValore FROM ElementiCompilativi", "Pressa 200t"}, {"ftrRisultato FROM FtRiepilogo", "2"},
-                {"ftvEC FROM FtValutazione", "Elemento FT"}, {"ftaDenominazione FROM FtAllegati", "Manuale"},
-                {"ftiDidascalia FROM FtImmagini", "Vista FT"}, {"arrRisultato FROM ArRiepilogo", "3"},
-                {"arvNC FROM ArValutazione", "Non conformita AR"}, {"ariDidascalia FROM ArImmagini", "Vista AR"},
-                {"araNC FROM ArValutazioneAssistita", "Assistita"}, {"arcPericolo FROM ArCriticita", "Schiacciamento"},
-                {"actTipo FROM ArCriticitaTipologia", "2"}}
-            For Each coppia In attesi
-                Assert.Equal(coppia.Key & " = " & coppia.Value, coppia.Key & " = " & Leggi(nuovo, "SELECT " & coppia.Key))
-            Next
+        Assert.Contains("Processo di Conversione del documento terminato.", log)
+        Assert.False(File.Exists(Path.Combine(cartella, "vecchio_appo.vf5")))
+        ' Table by table, each row reaches the new document.
+        Dim attesi As New Dictionary(Of String, String) From {
+            {"copTitolo FROM Copertine", "Pressa piegatrice"}, {"intAzienda FROM Intestazioni", "Officine Test"},
+            {"revNote FROM Revisioni", "Prima emissione"}, {"norRiferimento FROM Norme", "EN ISO 12100"},
+            {"dirRiferimento FROM Direttive", "2006/42/CE"}, {"disRiferimento FROM Disposizioni", "D.Lgs. 17/2010"},
+            {"dalDescrizione FROM DocumentiAllegati", "Schema elettrico"}, {"tdlDescrizione FROM ToDo", "Verificare le protezioni"},
+            {"ecValore FROM ElementiCompilativi", "Pressa 200t"}, {"ftrRisultato FROM FtRiepilogo", "2"},
+            {"ftvEC FROM FtValutazione", "Elemento FT"}, {"ftaDenominazione FROM FtAllegati", "Manuale"},
+            {"ftiDidascalia FROM FtImmagini", "Vista FT"}, {"arrRisultato FROM ArRiepilogo", "3"},
+            {"arvNC FROM ArValutazione", "Non conformita AR"}, {"ariDidascalia FROM ArImmagini", "Vista AR"},
+            {"araNC FROM ArValutazioneAssistita", "Assistita"}, {"arcPericolo FROM ArCriticita", "Schiacciamento"},
+            {"actTipo FROM ArCriticitaTipologia", "2"}}
+        For Each coppia In attesi
+            Assert.Equal(coppia.Key & " = " & coppia.Value, coppia.Key & " = " & Leggi(nuovo, "SELECT " & coppia.Key))
+        Next
 
-            visti = Programma.ConDialoghi(Sub() Programma.Apri(frm, nuovo))
-            Assert.Empty(visti)
-            Assert.Equal(nuovo, ClassMain.AppStato.filesalvataggio)
-        Finally
-            ClassMain.Moduli.Remove(datiModulo7)
-        End Try
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Apri(frm, nuovo))
+        Assert.Empty(visti)
+        Assert.Equal(nuovo, ClassMain.AppStato.filesalvataggio)
     End Sub
 
     <Fact>
     Public Sub ImportazioneLeggeLeEsportazioniDellaVersionePrecedenteInUnNuovoDocumento()
         Dim frm As frmMain = Programma.Avvia()
         Dim cartella As String = Programma.CartellaTemporanea()
-        ' The module of version 2, with the schemas that map the exports' pages and fields to codes.
-        Dim modulo2 As String = Path.Combine(cartella, "modulo2.dsm")
-        File.Copy(ClassMain.ModuloValido.percorsomodulovalutativo, modulo2)
-        File.Copy(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, Path.ChangeExtension(modulo2, ".dss"))
-        Esegui(modulo2, "UPDATE DatiModulo SET dmVersione = @p0", 2)
-        Esegui(Path.ChangeExtension(modulo2, ".dss"), "UPDATE DatiModulo SET dmVersione = @p0", 2)
-        Dim schemi As New Dictionary(Of String, String) From {
-            {"VPFTAR_ElementiCompilativi", "od110-01" & vbTab & "denominazione" & vbTab & "DenImpianto"},
-            {"VPFT_CommiValutazione", "df11030-01" & vbTab & "1.1.2-1"},
-            {"VPFT_Allegati", "al11030-01" & vbTab & "1.1.2-1" & vbTab & "1"},
-            {"VPAR_CommentiCommi", "rs11300-010" & vbTab & "1.1.2" & vbTab & "1"},
-            {"VPAR_ElementiMultipli", "rs11300-010" & vbTab & "m1" & vbTab & "1.1.2-1" & vbTab & "1" & vbTab & "1" & vbTab & "0"},
-            {"VPAR_ElementiValutativi", "rs11300-010" & vbTab & "v1" & vbTab & "1.1.2-1" & vbTab & "1"},
-            {"VPAR_NoteBranotix", "nv11030" & vbTab & "1.1.2" & vbTab & "1"},
-            {"VPAR_RisposteMultiple", "1.1.2-1" & vbTab & "1" & vbTab & "0" & vbTab & "" & vbTab & "1" & vbTab & "0" & vbTab & "0"}}
-        For Each voce In schemi
-            Esegui(modulo2, "INSERT INTO Variabili (varVariabile, varValore) VALUES (@p0, @p1)", voce.Key, voce.Value)
-        Next
-        Dim datiModulo2 As Object = Programma.Chiama("GetDatiModulo", modulo2, Path.ChangeExtension(modulo2, ".dss"))
-        ClassMain.Moduli.Add(datiModulo2)
-        Try
-            ' The exports: one "page <tab> field <tab> value" line each; a line with no known page
-            ' goes on the line before it.
-            Dim fascicolo As String = Path.Combine(cartella, "macchina.ftx")
-            File.WriteAllText(fascicolo, String.Join(vbCrLf, {
-                "od110-01" & vbTab & "denominazione" & vbTab & "Pressa importata",
-                "df11030-01" & vbTab & "conforme" & vbTab & "Ripari fissi",
-                "df11030-01" & vbTab & "commento" & vbTab & "Prima riga",
-                "seconda riga",
-                "df11030-01" & vbTab & "app" & vbTab & "Applicabile",
-                "al11030-01-01" & vbTab & "allden" & vbTab & "Manuale d'uso",
-                "al11030-01-01" & vbTab & "allide" & vbTab & "MU-01"}))
-            Dim analisi As String = Path.Combine(cartella, "macchina.arx")
-            File.WriteAllText(analisi, String.Join(vbCrLf, {
-                "od110-01" & vbTab & "denominazione" & vbTab & "Pressa da analisi",
-                "rs11300-010" & vbTab & "conf-01" & vbTab & "",
-                "nv11030" & vbTab & "conforme" & vbTab & ""}))
-            Dim nuovo As String = Path.Combine(cartella, "importato.vf5")
+        ' The exports: one "page <tab> field <tab> value" line each; a line with no known page
+        ' goes on the line before it. The pages and fields are those of the version-2 module's schemas.
+        Dim fascicolo As String = Path.Combine(cartella, "macchina.ftx")
+        File.WriteAllText(fascicolo, String.Join(vbCrLf, {
+            "od110-01" & vbTab & "denominazione" & vbTab & "Pressa importata",
+            "df11030-01" & vbTab & "conforme" & vbTab & "Ripari fissi",
+            "df11030-01" & vbTab & "commento" & vbTab & "Prima riga",
+            "seconda riga",
+            "df11030-01" & vbTab & "app" & vbTab & "Applicabile",
+            "al11030-01-01" & vbTab & "allden" & vbTab & "Manuale d'uso",
+            "al11030-01-01" & vbTab & "allide" & vbTab & "MU-01"}))
+        ' Comma 1 answered and commented, comma 2 not applicable by hand, a note on comma 1.
+        Dim analisi As String = Path.Combine(cartella, "macchina.arx")
+        File.WriteAllText(analisi, String.Join(vbCrLf, {
+            "od110-01" & vbTab & "denominazione" & vbTab & "Pressa da analisi",
+            "rs11300-010" & vbTab & "v1" & vbTab & "100",
+            "rs11300-010" & vbTab & "conf-010" & vbTab & "Ripari conformi",
+            "rs11300-010" & vbTab & "v2" & vbTab & "003",
+            "rs11300-010" & vbTab & "v3" & vbTab & "000",
+            "nv11030" & vbTab & "conforme" & vbTab & "Nota dell'utente"}))
+        Dim importato As String = Path.Combine(cartella, "importato.vf5")
 
-            Dim log As String = ""
-            Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraImportaVersionePrecedente"),
-                                  Sub(f)
-                                      Dim i As FrmImportaVersionePrecedente = CType(f, FrmImportaVersionePrecedente)
-                                      i.txtFileAnalisi.Text = analisi
-                                      i.txtFileFascicolo.Text = fascicolo
-                                      i.txtFileSalvataggio.Text = nuovo
-                                      i.rdbSezioneUnoDaFascicolo.Checked = True
-                                      For passo As Integer = 1 To 4
-                                          i.btnAvanti.PerformClick()
-                                      Next
-                                      i.btnAvviaOperazione.PerformClick()
-                                      log = i.txtLog.Text
-                                      i.btnFine.PerformClick()
-                                  End Sub)
+        Dim log As String = ""
+        Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraImportaVersionePrecedente"),
+                              Sub(f)
+                                  Dim i As FrmImportaVersionePrecedente = CType(f, FrmImportaVersionePrecedente)
+                                  i.txtFileAnalisi.Text = analisi
+                                  i.txtFileFascicolo.Text = fascicolo
+                                  i.txtFileSalvataggio.Text = importato
+                                  i.rdbSezioneUnoDaFascicolo.Checked = True
+                                  For passo As Integer = 1 To 4
+                                      i.btnAvanti.PerformClick()
+                                  Next
+                                  i.btnAvviaOperazione.PerformClick()
+                                  log = i.txtLog.Text
+                                  i.btnFine.PerformClick()
+                              End Sub)
 
-            Assert.True(File.Exists(nuovo), log)
-            Assert.Equal("2", Leggi(nuovo, "SELECT max(dmVersione) FROM DatiModulo WHERE dmTipo = 'MODULOSALVATAGGIO'"))
-            Assert.Equal("Pressa importata", Leggi(nuovo, "SELECT ecValore FROM ElementiCompilativi WHERE ecCodice = 'DenImpianto'"))
-            Assert.Equal("Ripari fissi|Prima riga" & vbCrLf & "seconda riga", Leggi(nuovo, "SELECT ftvEC || '|' || ftvCO FROM FtValutazione WHERE comCodice = '1.1.2-1'"))
-            Assert.Equal("4", Leggi(nuovo, "SELECT ftrRisultato FROM FtRiepilogo WHERE comCodice = '1.1.2-1'"))
-            Assert.Equal("1|Manuale d'uso|MU-01", Leggi(nuovo, "SELECT ftaNumero || '|' || ftaDenominazione || '|' || ftaIdentificativo FROM FtAllegati"))
-        Finally
-            ClassMain.Moduli.Remove(datiModulo2)
-        End Try
+        Assert.True(File.Exists(importato), log)
+        Assert.Equal("2", Leggi(importato, "SELECT max(dmVersione) FROM DatiModulo WHERE dmTipo = 'MODULOSALVATAGGIO'"))
+        Assert.Equal("Pressa importata", Leggi(importato, "SELECT ecValore FROM ElementiCompilativi WHERE ecCodice = 'DenImpianto'"))
+        Assert.Equal("Ripari fissi|Prima riga" & vbCrLf & "seconda riga", Leggi(importato, "SELECT ftvEC || '|' || ftvCO FROM FtValutazione WHERE comCodice = '1.1.2_1'"))
+        Assert.Equal("4", Leggi(importato, "SELECT ftrRisultato FROM FtRiepilogo WHERE comCodice = '1.1.2_1'"))
+        Assert.Equal("1|Manuale d'uso|MU-01", Leggi(importato, "SELECT ftaNumero || '|' || ftaDenominazione || '|' || ftaIdentificativo FROM FtAllegati"))
+        Assert.Equal("1.1.2_1|2|Ripari conformi", Leggi(importato, "SELECT group_concat(comCodice || '|' || araRisultato || '|' || araCO) FROM ArValutazioneAssistita"))
+        Assert.Equal("1.1.2_1|Nota dell'utente", Leggi(importato, "SELECT group_concat(comCodice || '|' || arvCO) FROM ArValutazione"))
+        Assert.Equal("1.1.2_2|1", Leggi(importato, "SELECT group_concat(comCodice || '|' || arrRisultato) FROM ArRiepilogo"))
+
+        ' The imported document converts to the current version and opens with its rows.
+        Dim nuovo As String = Path.Combine(cartella, "nuovo.vf5")
+        Assert.Contains("Processo di Conversione del documento terminato.", Converti(frm, importato, nuovo))
+        Assert.Empty(Programma.ConDialoghi(Sub() Programma.Apri(frm, nuovo)))
+        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2_1,")
+        frm.utcMain.Tabs("analisi").Selected = True
+        frm.utcAnalisiRischi.Tabs("valutazione").Selected = True
+        Application.DoEvents()
+        Assert.Equal("Nota dell'utente", CStr(frm.grdValutazioneAr.Rows(0).Cells("arvCO").Value))
     End Sub
 
     <Fact>
@@ -288,6 +249,23 @@ Public Class FunzioniDemoTests
                                   log = d.txtLog.Text
                                   d.btnAnnulla.PerformClick()
                                   d.btnFine.PerformClick()
+                              End Sub)
+        Return log
+    End Function
+
+    ''' <summary>Runs the conversion wizard as the program opens it, from a file to a new one; returns its log.</summary>
+    Private Shared Function Converti(ByVal frm As frmMain, ByVal origine As String, ByVal destinazione As String) As String
+        Dim log As String = ""
+        Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraConvertiDocumento"),
+                              Sub(f)
+                                  Dim c As FrmConvertiDocumento = CType(f, FrmConvertiDocumento)
+                                  c.txtFileOrigine.Text = origine
+                                  c.txtFileDestinazione.Text = destinazione
+                                  c.btnAvanti.PerformClick()
+                                  c.btnAvanti.PerformClick()
+                                  c.btnAvviaOperazione.PerformClick()
+                                  log = c.txtLog.Text
+                                  c.btnFine.PerformClick()
                               End Sub)
         Return log
     End Function

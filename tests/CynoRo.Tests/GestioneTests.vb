@@ -333,9 +333,12 @@ Public Class GestioneTests
         Assert.Contains(righe, Function(r) r.StartsWith("Versione=5.0_" & Application.ProductVersion))
         Assert.Contains("Lingua=Italiano", righe)
         Assert.Contains("Licenza=Versione Demo", righe)
-        Assert.Equal(3, moduli.Count)
-        Assert.StartsWith("VF5-V", moduli(0))
-        Assert.Equal(moduli(0), moduli(2))
+        ' The module in use, a blank row, then each installed module.
+        Assert.Equal(5, moduli.Count)
+        Assert.StartsWith("VF5-V8-", moduli(0))
+        Assert.Contains(moduli(0), moduli.Skip(2))
+        Assert.Contains(moduli, Function(m) m.StartsWith("VF5-V7-"))
+        Assert.Contains(moduli, Function(m) m.StartsWith("VF5-V2-"))
     End Sub
 
     ' ---- Rules ----

@@ -86,7 +86,7 @@ Friend Module Programma
         Application.DoEvents()
     End Sub
 
-    ''' <summary>The tree node whose Tag begins with the given code (e.g. "COM,1.1.2-1,").</summary>
+    ''' <summary>The tree node whose Tag begins with the given code (e.g. "COM,1.1.2_1,").</summary>
     Friend Function Nodo(ByVal nodi As TreeNodeCollection, ByVal inizio As String) As TreeNode
         For Each n As TreeNode In nodi
             If n.Tag IsNot Nothing AndAlso n.Tag.ToString().StartsWith(inizio) Then Return n

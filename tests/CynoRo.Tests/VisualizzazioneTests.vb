@@ -76,13 +76,13 @@ Public Class VisualizzazioneTests
         DoppioClic(frm, frm.lsvCommi, 0)
         Assert.Equal({5, 6, 7, 8}, Visibili(frm))
         Assert.NotEqual("", frm.rtbComma.Text)
-        Assert.Equal("COM,1.1.2-1,SEV,1,CAV,1.1,REV,1.1.2", CStr(frm.ObjTree.SelectedNode.Tag))
+        Assert.Equal("COM,1.1.2_1,SEV,1,CAV,1.1,REV,1.1.2", CStr(frm.ObjTree.SelectedNode.Tag))
 
         Programma.Clicca(frm, "btnAvanti")
-        Assert.Equal("1.1.2-2", ClassMain.ElementoSelezionato.eleComma)
-        Assert.StartsWith("COM,1.1.2-2,", CStr(frm.ObjTree.SelectedNode.Tag))
+        Assert.Equal("1.1.2_2", ClassMain.ElementoSelezionato.eleComma)
+        Assert.StartsWith("COM,1.1.2_2,", CStr(frm.ObjTree.SelectedNode.Tag))
         Programma.Clicca(frm, "btnIndietro")
-        Assert.Equal("1.1.2-1", ClassMain.ElementoSelezionato.eleComma)
+        Assert.Equal("1.1.2_1", ClassMain.ElementoSelezionato.eleComma)
     End Sub
 
     <Fact>
@@ -94,7 +94,7 @@ Public Class VisualizzazioneTests
         Assert.Equal({"Capitolo A.1", "Capitolo A.2"}, Testi(frm.lsvCapitoli))
 
         ' Next from the last comma of chapter 1.1 reaches a comma of 1.2: refused the same way.
-        Seleziona(frm, "COM,1.1.4-1,")
+        Seleziona(frm, "COM,1.1.4_1,")
         visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnAvanti"))
         Assert.Contains(visti, Function(t) t.Contains("Funzione non disponibile in Versione Demo"))
         Assert.Same(frm.ObjTree.Nodes(0), frm.ObjTree.SelectedNode)
@@ -169,7 +169,7 @@ Public Class VisualizzazioneTests
     <Fact>
     Public Sub IndiceDiValutazioneAlberiStatiEspandiComprimiEVaiBloccato()
         Dim frm As frmMain = Apri()
-        Esegui("INSERT INTO FtRiepilogo (comCodice, ftrStato, ftrRisultato) VALUES ('1.1.2-1', 1, 2)")
+        Esegui("INSERT INTO FtRiepilogo (comCodice, ftrStato, ftrRisultato) VALUES ('1.1.2_1', 1, 2)")
         Dim ar As String() = Nothing, ft As String() = Nothing, immagini As Integer() = Nothing
         Dim chiusi As Boolean, aperti As Boolean, vai As List(Of String) = Nothing, aperta As Boolean
         Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnIndiceValutazione"),
@@ -210,7 +210,7 @@ Public Class VisualizzazioneTests
             bmp.Save(Path.Combine(cartella, "copertina.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
         End Using
         Esegui("INSERT INTO Copertine (copCodice, copFile, copPercorso, immZoneFile) VALUES ('copertina', 'copertina.jpg', '" & cartella & "', '')")
-        Esegui("INSERT INTO FtImmagini (comCodice, ftiFile, ftiOrdine, ftiPercorso) VALUES ('1.1.2-1', 'manca.jpg', 10, '" & cartella & "')")
+        Esegui("INSERT INTO FtImmagini (comCodice, ftiFile, ftiOrdine, ftiPercorso) VALUES ('1.1.2_1', 'manca.jpg', 10, '" & cartella & "')")
 
         Dim righe As ListViewItem() = Nothing, dopo As String() = Nothing, aperta As Boolean
         Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuCollegamentiFiles"),
@@ -263,9 +263,9 @@ Public Class VisualizzazioneTests
             Assert.Equal(i, CInt(ClassMain.IndiceElementiHT(codici(i))))
             Assert.NotNull(Programma.Nodo(frm.ObjTree.Nodes, codici(i)))
         Next
-        Dim comma = CType(ClassMain.IndiceElementi(codici.IndexOf("COM,1.1.2-1,SEV,1,CAV,1.1,REV,1.1.2")), ClassMain.StrIndiceElementi)
+        Dim comma = CType(ClassMain.IndiceElementi(codici.IndexOf("COM,1.1.2_1,SEV,1,CAV,1.1,REV,1.1.2")), ClassMain.StrIndiceElementi)
         Assert.Equal("REV,1.1.2,SEV,1,CAV,1.1", comma.codificaElementoPadre)
-        Assert.Equal("1.1.2-1", comma.codiceComma)
+        Assert.Equal("1.1.2_1", comma.codiceComma)
     End Sub
 
     <Fact>
@@ -277,8 +277,8 @@ Public Class VisualizzazioneTests
         Assert.Equal("REV,1.1.3,SEV,1,CAV,1.1", Codifica(frm))
         Seleziona(frm, "PAR,A.2.1.2,")
         Assert.Equal("PAR,A.2.1.2,SEC,A,CAC,A.2,REC,A.2.1", Codifica(frm))
-        Seleziona(frm, "COM,1.1.3-1,")
-        Assert.Equal("COM,1.1.3-1,SEV,1,CAV,1.1,REV,1.1.3", Codifica(frm))
+        Seleziona(frm, "COM,1.1.3_1,")
+        Assert.Equal("COM,1.1.3_1,SEV,1,CAV,1.1,REV,1.1.3", Codifica(frm))
         ' Every code is the key of its own entry in the index.
         Assert.Equal(CStr(frm.ObjTree.SelectedNode.Tag), Codifica(frm))
         ClassMain.ElementoSelezionato.eleTipo = "ALTRO"
@@ -293,7 +293,7 @@ Public Class VisualizzazioneTests
         Programma.Clicca(frm, "btnAvanti")
         Assert.Equal("PAR,A.1.2.1,SEC,A,CAC,A.1,REC,A.1.2", Codifica(frm))
         ' Back from the first comma of section 1 reaches the last paragraph of section A.
-        Seleziona(frm, "COM,1.1.2-1,")
+        Seleziona(frm, "COM,1.1.2_1,")
         Programma.Clicca(frm, "btnIndietro")
         Assert.Equal("PAR,A.2.1.2,SEC,A,CAC,A.2,REC,A.2.1", Codifica(frm))
         ' Nothing before the first paragraph: the selection stays.

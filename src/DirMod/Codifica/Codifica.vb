@@ -1,5 +1,6 @@
-' Build-time tool: stores the text of the module database in the form the program reads.
-' DirMod\modulo.dsm is first written in plain text from modulo.sql. This tool opens it through the
+' Build-time tool: stores the text of a module database in the form the program reads.
+' DirMod\<name>.dsm is first written in plain text from modulo.sql (and the module's SQL of
+' differences). This tool opens it through the
 ' program's own ComponentModuloDataLayer, runs the program's own ClassMain.DecryptaModuloValutativo
 ' over it (on text the routine is its own inverse), writes the changed text back with the module
 ' adapters, then opens the file again and checks that the program reads back the plain text.
