@@ -5,7 +5,7 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>The technical file tabs of a comma: summary, evaluation rows, attachments, images, aids, examples.</summary>
 Public Class FascicoloTecnicoTests
 
-    Private Const Comma As String = "1.1.2-1"
+    Private Const Comma As String = "1.1.2_1"
     Private Const Marcatore As String = "#DSVF3F"
 
     Private documento As String
@@ -51,7 +51,7 @@ Public Class FascicoloTecnicoTests
                                   Controllo(Of TextBox)(f, "txtCommento").Text = "Cambiato"
                                   Controllo(Of Button)(f, "btnOk").PerformClick()
                               End Sub)
-        Assert.Equal("Cambiato", Programma.Righe(documento, "SELECT ftvCO FROM FtValutazione WHERE ftvOrdine = 40").Rows(0)(0))
+        Assert.Equal("Cambiato", Programma.Righe(documento, "SELECT ftvCO FROM FtValutazione WHERE ftvOrdine = @p0", 40).Rows(0)(0))
 
         ' The second row in the grid is deleted after the question.
         frm.grdValutazioneFt.ActiveRow = frm.grdValutazioneFt.Rows(1)
