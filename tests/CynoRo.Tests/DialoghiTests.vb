@@ -21,10 +21,10 @@ Public Class DialoghiTests
                                   For Each si As CheckBox In f.Controls.Find("chkSi", True)
                                       si.Checked = True
                                   Next
-                                  CType(f.Controls.Find("btnAvanti", True)(0), Button).PerformClick()
+                                  Controllo(Of Button)(f, "btnAvanti").PerformClick()
                                   Application.DoEvents()
                                   risultato = f.DialogResult
-                                  indietro = f.Controls.Find("btnIndietro", True)(0).Enabled
+                                  indietro = Controllo(Of Control)(f, "btnIndietro").Enabled
                               End Sub)
 
         Assert.Equal(DialogResult.None, risultato)
@@ -50,7 +50,7 @@ Public Class DialoghiTests
                                   ' A window the click opens (the type editor) is left to close as Cancel.
                                   If cliccato Then Exit Sub
                                   cliccato = True
-                                  CType(f.Controls.Find(bottone, True)(0), Button).PerformClick()
+                                  Controllo(Of Button)(f, bottone).PerformClick()
                                   Application.DoEvents()
                                   risultato = f.DialogResult
                               End Sub)

@@ -123,10 +123,10 @@ Public Class StrumentiDocumentoTests
                 ElseIf f.GetType().Name = "MessageBoxForm" Then
                     Rispondi(f, "Yes")
                 Else
-                    Dim riferimento = CType(f.Controls.Find("txtRiferimento", True)(0), TextBox)
-                    Dim ordine = CType(f.Controls.Find("txtOrdine", True)(0), TextBox)
+                    Dim riferimento = Controllo(Of TextBox)(f, "txtRiferimento")
+                    Dim ordine = Controllo(Of TextBox)(f, "txtOrdine")
                     riferimento.Text = If(f.Text = "Nuovo", "Rif " & ordine.Text, riferimento.Text & " mod")
-                    CType(f.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                    Controllo(Of Button)(f, "btnOk").PerformClick()
                 End If
             End Sub)
         Assert.Equal(3, visti.Where(Function(t) t.Contains("Eliminare l'elemento selezionato?")).Count())
@@ -250,21 +250,21 @@ Public Class StrumentiDocumentoTests
                 If TypeOf f Is FrmQuadroNormativo Then
                     Programma.ChiamaSu(f, metodo)
                 ElseIf f.Name.StartsWith("FrmArchivio") Then
-                    Dim grd = CType(f.Controls.Find(griglia, True)(0), Infragistics.Win.UltraWinGrid.UltraGrid)
-                    Dim barra = CType(f.Controls.Find("tbarArchivio", True)(0), ToolBar)
+                    Dim grd = Controllo(Of Infragistics.Win.UltraWinGrid.UltraGrid)(f, griglia)
+                    Dim barra = Controllo(Of ToolBar)(f, "tbarArchivio")
                     elenco = grd.Rows.VisibleRowCount
                     Programma.Premi(barra, "btnFiltro")
                     filtrate = grd.Rows.VisibleRowCount
                     Programma.Premi(barra, "btnAnteprima")
-                    CType(f.Controls.Find("btnAggiungi", True)(0), Button).PerformClick()
+                    Controllo(Of Button)(f, "btnAggiungi").PerformClick()
                 ElseIf TypeOf f Is FrmFiltroNorme Then
                     CType(f, FrmFiltroNorme).txtFiltro.Text = filtro
                     CType(f, FrmFiltroNorme).btnMostraFiltro.PerformClick()
                 ElseIf TypeOf f Is FrmAnteprimaNorme Then
                     anteprima = CType(f, FrmAnteprimaNorme).rtbNormeDettaglio.Text
                 Else
-                    proposto = f.Text & "|" & f.Controls.Find("txtRiferimento", True)(0).Text
-                    CType(f.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                    proposto = f.Text & "|" & Controllo(Of Control)(f, "txtRiferimento").Text
+                    Controllo(Of Button)(f, "btnOk").PerformClick()
                 End If
             End Sub)
         Assert.Equal(righe, elenco)
@@ -300,10 +300,10 @@ Public Class StrumentiDocumentoTests
                 Dim visti = Programma.ConDialoghi(Sub() modifica.ShowDialog(),
                     Sub(f)
                         If f Is modifica Then
-                            Dim ordine = f.Controls.Find("txtOrdine", True)(0)
+                            Dim ordine = Controllo(Of Control)(f, "txtOrdine")
                             proposti.Add(ordine.Text)
                             ordine.Text = "trenta"
-                            CType(f.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                            Controllo(Of Button)(f, "btnOk").PerformClick()
                             aperte.Add(f.Visible)
                         End If
                     End Sub)
@@ -334,8 +334,8 @@ Public Class StrumentiDocumentoTests
                 domande.AddRange(Programma.ConDialoghi(Sub() modifica.ShowDialog(),
                     Sub(f)
                         If f Is modifica Then
-                            f.Controls.Find("txtRiferimento", True)(0).Text = "EN 60204-1"
-                            CType(f.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                            Controllo(Of Control)(f, "txtRiferimento").Text = "EN 60204-1"
+                            Controllo(Of Button)(f, "btnOk").PerformClick()
                             aperta = f.Visible
                         Else
                             Rispondi(f, "No")

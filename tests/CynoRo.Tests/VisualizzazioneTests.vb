@@ -203,9 +203,8 @@ Public Class VisualizzazioneTests
         Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuCollegamentiFiles"),
                                           Sub(f)
                                               If Not TypeOf f Is FrmCollegamentiFiles Then
-                                                  ' The question box is answered Yes, the result box OK.
-                                                  Dim si As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes")
-                                                  If si IsNot Nothing Then si.PerformClick()
+                                                  ' The question box is answered Yes.
+                                                  Si(f)
                                                   Return
                                               End If
                                               Dim c As FrmCollegamentiFiles = CType(f, FrmCollegamentiFiles)
