@@ -20,7 +20,7 @@ Public Class FrmConvertiDocumento
         Call ControllerWizard()
     End Sub
     Private Sub FrmConvertiDocumento_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Nothing sets the flag any more, so this check cancels no close.
+        ' Nothing sets the flag, so this check cancels no close.
         If flagannullachiusuraform = True Then
             e.Cancel = True
             flagannullachiusuraform = False

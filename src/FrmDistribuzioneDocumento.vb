@@ -23,7 +23,7 @@ Public Class FrmDistribuzioneDocumento
     '****************************************************************************************************************************
     Private statoDistribuzione As ClassMain.StrDistribuzione
     ''' <summary>
-    ''' Nothing sets it to True any more, so the Closing handler cancels no close for it.
+    ''' Nothing sets it to True, so the Closing handler cancels no close for it.
     ''' </summary>
     Private flagannullachiusuraform As Boolean = False
     Private ListaFiles As ArrayList
@@ -40,7 +40,7 @@ Public Class FrmDistribuzioneDocumento
     '**** CHIUSURA MODULO
     '****************************************************************************************************************************
     Private Sub FrmDistribuzioneDocumento_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' Nothing sets the flag any more, so this check cancels no close.
+        ' Nothing sets the flag, so this check cancels no close.
         If flagannullachiusuraform Then
             e.Cancel = True
             flagannullachiusuraform = False

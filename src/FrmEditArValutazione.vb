@@ -34,7 +34,7 @@ Public Class FrmEditArValutazione
 
     End Sub
     ''' <summary>
-    ''' Nothing sets the flag any more, so this check cancels no close.
+    ''' Nothing sets the flag, so this check cancels no close.
     ''' </summary>
     Private Sub FrmEditArValutazione_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 

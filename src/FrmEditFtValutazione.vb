@@ -33,7 +33,7 @@ Public Class FrmEditFtValutazione
     End Sub
 
     Private Sub FrmEditFtValutazione_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' Nothing sets the flag any more, so this check cancels no close.
+        ' Nothing sets the flag, so this check cancels no close.
         If flagannullachiusuraform = True Then
             ' annulla la chiusura
             e.Cancel = True

@@ -53,7 +53,7 @@ Public Class FrmFiltroNorme
     Private Sub FrmFiltroNorme_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If flagannullachiusuraform Then
             e.Cancel = True
-            ' Not reached: nothing sets the flag any more.
+            ' Not reached: nothing sets the flag.
             flagannullachiusuraform = False
         End If
     End Sub

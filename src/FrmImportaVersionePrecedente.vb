@@ -158,7 +158,7 @@ Public Class FrmImportaVersionePrecedente
 
     ''' <summary>
     ''' Annulla and Fine carry DialogResult Cancel in the designer and close the form. Nothing sets
-    ''' flagannullachiusuraform any more, so only a running import keeps the form open.
+    ''' flagannullachiusuraform, so only a running import keeps the form open.
     ''' </summary>
     Private Sub FrmImportaVersionePrecedente_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         'Controllo chiusura per procedura wizard
@@ -1279,16 +1279,13 @@ Public Class FrmImportaVersionePrecedente
                                                         If ClassMain.GetHKLMKey(ClassMain.DdSec(2008)) <> "1" Then 'Non crittografato
 
                                                             ' The same registry test guards
-                                                            ' DecryptaModuloValutativo above. When the value is
-                                                            ' not "1", the stored evRisultatoSi and
-                                                            ' evRisultatoNo are passed through DecryptNumerico
-                                                            ' with evId before comparing. Otherwise they are
-                                                            ' compared as stored. Both tests must stay in step.
-                                                            ' "si" is tested first, so it wins when both columns
-                                                            ' equal val.
-                                                            If ClassMain.DecryptNumerico(rElVal.evRisultatoSi, rElVal.evId) = val Then
+                                                            ' DecryptaModuloValutativo above, which has already
+                                                            ' decoded evRisultatoSi and evRisultatoNo, so they
+                                                            ' are compared as they are. "si" is tested first,
+                                                            ' so it wins when both columns equal val.
+                                                            If rElVal.evRisultatoSi = val Then
                                                                 StrRisElVal.ris = "si"
-                                                            ElseIf ClassMain.DecryptNumerico(rElVal.evRisultatoNo, rElVal.evId) = val Then
+                                                            ElseIf rElVal.evRisultatoNo = val Then
                                                                 StrRisElVal.ris = "no"
                                                             End If
 

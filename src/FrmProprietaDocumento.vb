@@ -98,7 +98,7 @@ Public Class FrmProprietaDocumento
     End Sub
 
     ''' <summary>
-    ''' Nothing sets the flag any more, so this check cancels no close.
+    ''' Nothing sets the flag, so this check cancels no close.
     ''' </summary>
     Private Sub FrmProprietaDocumento_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If flagannullachiusuraform = True Then

@@ -45,7 +45,7 @@ Public Class FrmSequenzaElementiCompilativi
 
     Private Sub FrmSequenzaElementiCompilativi_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
-        ' Nothing sets the flag any more, so every close, from Chiudi or the window's close box,
+        ' Nothing sets the flag, so every close, from Chiudi or the window's close box,
         ' goes on to save.
         If flagannullachiusuraform Then
             e.Cancel = True

@@ -29,7 +29,7 @@ Public Class FrmShowArCommento
     End Sub
 
     ''' <summary>
-    ''' Nothing sets the flag any more, so this check cancels no close.
+    ''' Nothing sets the flag, so this check cancels no close.
     ''' </summary>
     Private Sub FrmShowArCommento_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If flagannullachiusuraform = True Then

@@ -101,7 +101,7 @@ Partial Public Class FrmStampa
 
 
     Private Sub FrmStampa_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Nothing sets the flag any more, so this check cancels no close.
+        ' Nothing sets the flag, so this check cancels no close.
         If Me.flagannullachiusuraform Then
             e.Cancel = True
             Me.flagannullachiusuraform = False

@@ -50,7 +50,7 @@ Public Class FrmValutazioneAssistita
 
     Private valutazioneAssistita As StrValutazioneAssistita
     ''' <summary>
-    ''' Nothing sets it to True any more, so the Closing handler cancels no close. Code that closes
+    ''' Nothing sets it to True, so the Closing handler cancels no close. Code that closes
     ''' still clears it before calling Close.
     ''' </summary>
     Private flagannullachiusuraform As Boolean = False
@@ -93,7 +93,7 @@ Public Class FrmValutazioneAssistita
         (ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _
         Handles MyBase.Closing
 
-        ' Nothing sets the flag any more, so this check cancels no close.
+        ' Nothing sets the flag, so this check cancels no close.
         If flagannullachiusuraform Then
             e.Cancel = True
             flagannullachiusuraform = False

@@ -163,11 +163,12 @@ Public Class FunzioniDemoTests
             "df11030-01" & vbTab & "app" & vbTab & "Applicabile",
             "al11030-01-01" & vbTab & "allden" & vbTab & "Manuale d'uso",
             "al11030-01-01" & vbTab & "allide" & vbTab & "MU-01"}))
-        ' Comma 1 answered and commented, comma 2 not applicable by hand, a note on comma 1.
+        ' Comma 1 answered step by step (conforming, none, conforming) and commented, comma 2 not
+        ' applicable by hand, a note on comma 1.
         Dim analisi As String = Path.Combine(cartella, "macchina.arx")
         File.WriteAllText(analisi, String.Join(vbCrLf, {
             "od110-01" & vbTab & "denominazione" & vbTab & "Pressa da analisi",
-            "rs11300-010" & vbTab & "v1" & vbTab & "100",
+            "rs11300-010" & vbTab & "v1" & vbTab & "100", "000", "100",
             "rs11300-010" & vbTab & "conf-010" & vbTab & "Ripari conformi",
             "rs11300-010" & vbTab & "v2" & vbTab & "003",
             "rs11300-010" & vbTab & "v3" & vbTab & "000",
@@ -197,6 +198,9 @@ Public Class FunzioniDemoTests
         Assert.Equal("4", Leggi(importato, "SELECT ftrRisultato FROM FtRiepilogo WHERE comCodice = @p0", "1.1.2_1"))
         Assert.Equal("1|Manuale d'uso|MU-01", Leggi(importato, "SELECT ftaNumero || '|' || ftaDenominazione || '|' || ftaIdentificativo FROM FtAllegati"))
         Assert.Equal("1.1.2_1|2|Ripari conformi", Leggi(importato, "SELECT group_concat(comCodice || '|' || araRisultato || '|' || araCO) FROM ArValutazioneAssistita"))
+        ' Each answer is saved as the step's result it matches in the module (Sì 1, No 2): step 1
+        ' (Sì 0, No 2) has none for "100", step 2 (Sì 0) is Sì for "000", step 3 (Sì 1) is Sì for "100".
+        Assert.Equal("2|1,3|1", Leggi(importato, "SELECT group_concat(evId || '|' || vaeRisultato) FROM (SELECT * FROM ArVAElementi WHERE comCodice = @p0 ORDER BY evId)", "1.1.2_1"))
         Assert.Equal("1.1.2_1|Nota dell'utente", Leggi(importato, "SELECT group_concat(comCodice || '|' || arvCO) FROM ArValutazione"))
         Assert.Equal("1.1.2_2|1", Leggi(importato, "SELECT group_concat(comCodice || '|' || arrRisultato) FROM ArRiepilogo"))
 
