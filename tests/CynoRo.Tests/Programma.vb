@@ -11,6 +11,8 @@ Friend Module Programma
 
     Private inizializzato As Boolean
     Private finestra As frmMain
+    ' How many ConDialoghi calls run, one inside another's answer: only the innermost answers windows.
+    Private livello As Integer
 
     ''' <summary>Calls a member of ClassMain by name, private ones included.</summary>
     Friend Function Chiama(ByVal nome As String, ByVal ParamArray argomenti() As Object) As Object
@@ -95,6 +97,17 @@ Friend Module Programma
         Next
         Return Nothing
     End Function
+
+    ''' <summary>Selects a comma in the tree as a click does, then a main tab ("analisi", "fascicolo") and one of its inner tabs.</summary>
+    Friend Sub SelezionaComma(ByVal frm As frmMain, ByVal comma As String, Optional ByVal scheda As String = Nothing, Optional ByVal interna As String = Nothing)
+        frm.ObjTree.SelectedNode = Nodo(frm.ObjTree.Nodes, "COM," & comma & ",")
+        Application.DoEvents()
+        If scheda Is Nothing Then Return
+        frm.utcMain.Tabs(scheda).Selected = True
+        Dim interne = If(scheda = "analisi", frm.utcAnalisiRischi, frm.utcFascicoloTecnico)
+        If interna IsNot Nothing Then interne.Tabs(interna).Selected = True
+        Application.DoEvents()
+    End Sub
 
     ''' <summary>A click on the button of a tab tool bar that carries the tag: the tool bar raises ButtonClick.</summary>
     Friend Sub Premi(ByVal barra As ToolBar, ByVal tag As String)
@@ -181,6 +194,41 @@ Friend Module Programma
         If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
     End Sub
 
+    ''' <summary>A blank image file of the given size, JPEG or PNG by its extension, as a user's picture.</summary>
+    Friend Function Immagine(ByVal percorso As String, ByVal larghezza As Integer, ByVal altezza As Integer) As String
+        Using bmp As New Drawing.Bitmap(larghezza, altezza)
+            bmp.Save(percorso, If(percorso.EndsWith(".png"), Drawing.Imaging.ImageFormat.Png, Drawing.Imaging.ImageFormat.Jpeg))
+        End Using
+        Return percorso
+    End Function
+
+    ''' <summary>An executable script, as an external program of the preferences: each run adds a line with
+    ''' the parameters it was given to the file uscita.</summary>
+    Friend Function Script(ByVal percorso As String, ByVal uscita As String) As String
+        File.WriteAllText(percorso, "#!/bin/sh" & vbLf & "echo ""$@"" >> '" & uscita & "'" & vbLf)
+        Process.Start("chmod", "+x """ & percorso & """").WaitForExit()
+        Return percorso
+    End Function
+
+    ''' <summary>The lines that started scripts wrote to uscita, once there are as many as expected (ten seconds at most).</summary>
+    Friend Function Attendi(ByVal uscita As String, ByVal righe As Integer) As String()
+        Dim limite As Date = Date.Now.AddSeconds(10)
+        While (Not File.Exists(uscita) OrElse File.ReadAllLines(uscita).Length < righe) AndAlso Date.Now < limite
+            Threading.Thread.Sleep(100)
+        End While
+        Return File.ReadAllLines(uscita)
+    End Function
+
+    ''' <summary>Runs an action that changes the preferences in memory, then puts them back as they were.</summary>
+    Friend Sub ConPreferenze(ByVal azione As Action)
+        Dim preferenze As ClassMain.StrAppPreferenze = ClassMain.AppPreferenze
+        Try
+            azione()
+        Finally
+            ClassMain.AppPreferenze = preferenze
+        End Try
+    End Sub
+
     Friend Function CartellaTemporanea() As String
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "cynoro-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
@@ -190,7 +238,9 @@ Friend Module Programma
     ''' <summary>
     ''' Runs an action that opens modal windows (message boxes, the program's dialogs). Each window
     ''' that appears is handed to the answer, which fills it and closes it; without an answer it is
-    ''' closed as Cancel. Returns the titles and texts seen, message box texts included.
+    ''' closed as Cancel. Returns the titles and texts seen, message box texts included. A call made inside
+    ''' an answer answers the windows that open while it runs. What an answer throws (a failed Assert) is
+    ''' thrown again when the call returns.
     ''' </summary>
     Friend Function ConDialoghi(ByVal azione As Action, Optional ByVal risposta As Action(Of Form) = Nothing) As List(Of String)
         Dim visti As New List(Of String)
@@ -199,17 +249,25 @@ Friend Module Programma
             giaAperte.Add(f)
         Next
         Dim gestite As New List(Of Form)
+        Dim errore As Exception = Nothing
+        livello += 1
+        Dim mio As Integer = livello
         Dim timer As New Timer()
         timer.Interval = 150
         ' Each answer is posted to its window, so that a window opened from inside an answer is answered too.
         AddHandler timer.Tick, Sub()
+                                   If livello <> mio Then Return
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If giaAperte.Contains(f) OrElse gestite.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
                                        gestite.Add(f)
                                        visti.Add(TestoFinestra(f))
                                        Dim finestra As Form = f
                                        finestra.BeginInvoke(New MethodInvoker(Sub()
-                                                                                  If risposta IsNot Nothing Then risposta(finestra)
+                                                                                  Try
+                                                                                      If risposta IsNot Nothing Then risposta(finestra)
+                                                                                  Catch ex As Exception
+                                                                                      If errore Is Nothing Then errore = ex
+                                                                                  End Try
                                                                                   If finestra.Visible AndAlso Not finestra.IsDisposed AndAlso finestra.DialogResult = DialogResult.None Then
                                                                                       finestra.DialogResult = If(finestra.GetType().Name = "MessageBoxForm", DialogResult.OK, DialogResult.Cancel)
                                                                                   End If
@@ -222,8 +280,10 @@ Friend Module Programma
         Finally
             timer.Stop()
             timer.Dispose()
+            livello -= 1
         End Try
         Application.DoEvents()
+        If errore IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(errore).Throw()
         Return visti
     End Function
 
