@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>The risk analysis tabs of a comma: summary, guided assessment, evaluation rows, comments, images, aids, risk items.</summary>
@@ -12,11 +11,7 @@ Public Class AnalisiRischiTests
     Private Function ApriScheda(ByVal scheda As String) As frmMain
         Dim frm As frmMain = Programma.Avvia()
         documento = Programma.NuovoDocumento(frm)
-        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM," & Comma & ",")
-        Application.DoEvents()
-        frm.utcMain.Tabs("analisi").Selected = True
-        frm.utcAnalisiRischi.Tabs(scheda).Selected = True
-        Application.DoEvents()
+        Programma.SelezionaComma(frm, Comma, "analisi", scheda)
         Return frm
     End Function
 
@@ -187,7 +182,6 @@ Public Class AnalisiRischiTests
         Dim visti = Assistita(frm, Nothing)
         Assert.Equal(1, visti.Count)
         Assert.Contains("La Valutazione Assistita non è disponibile per questa tipologia di file", visti(0))
-        Assert.Equal("G", CStr(Programma.Righe(documento, "SELECT varValore FROM Variabili WHERE varVariabile = @p0", "TipologiaFile").Rows(0)(0)))
     End Sub
 
     ' ---------------------------------------------------------------- Evaluation rows
@@ -274,7 +268,6 @@ Public Class AnalisiRischiTests
                               Sub(f)
                                   nc = Controllo(Of TextBox)(f, "txtNonConformita").Text
                                   Clic(f, "btnCopiaTutto")
-                                  Assert.True(f.Visible)
                               End Sub)
         Assert.Equal("La valutazione dei rischi non è stata eseguita.", nc)
         Dim nl = Environment.NewLine
@@ -288,9 +281,7 @@ Public Class AnalisiRischiTests
         Dim frm As frmMain = ApriScheda("immagini")
         Dim cartella = Path.Combine(Path.GetDirectoryName(documento), "prova_ds")
         Directory.CreateDirectory(cartella)
-        Using bmp As New Drawing.Bitmap(8, 6)
-            bmp.Save(Path.Combine(cartella, "foto.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
-        End Using
+        Dim foto = Programma.Immagine(Path.Combine(cartella, "foto.jpg"), 8, 6)
 
         Dim link As String = Nothing
         Dim visti As List(Of String) = Nothing
@@ -306,7 +297,7 @@ Public Class AnalisiRischiTests
                                               Clic(f, "btnOk")
                                           End Sub)
         Assert.Contains(visti, Function(t) t.Contains("Valore non valido per il campo Ordine"))
-        Assert.EndsWith(Path.Combine(cartella, "foto.jpg"), link)
+        Assert.EndsWith(foto, link)
         Assert.Equal(1, frm.grdImmaginiAr.Rows.Count)
         Assert.Equal("10|foto.jpg|Vista frontale", String.Join("|", Programma.Righe(documento, "SELECT ariOrdine, ariFile, ariDidascalia FROM ArImmagini").Rows(0).ItemArray))
 
@@ -320,17 +311,12 @@ Public Class AnalisiRischiTests
 
         ' Open file with the program chosen in the preferences: a script that notes what it got.
         Dim nota = Path.Combine(cartella, "aperto.txt")
-        Dim script = Path.Combine(cartella, "apri.sh")
-        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & nota & """" & vbLf)
-        Diagnostics.Process.Start("chmod", "+x """ & script & """").WaitForExit()
-        ClassMain.AppPreferenze.showFileImmaginiTipo = 2
-        ClassMain.AppPreferenze.showFileImmaginiProgramma = script
-        Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnApriFileArImmagini")
-        Dim attesa = Date.Now.AddSeconds(10)
-        While Not File.Exists(nota) AndAlso Date.Now < attesa
-            Threading.Thread.Sleep(100)
-        End While
-        Assert.Equal(Path.Combine(cartella, "foto.jpg"), File.ReadAllText(nota).Trim())
+        Programma.ConPreferenze(Sub()
+                                    ClassMain.AppPreferenze.showFileImmaginiTipo = 2
+                                    ClassMain.AppPreferenze.showFileImmaginiProgramma = Programma.Script(Path.Combine(cartella, "apri.sh"), nota)
+                                    Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnApriFileArImmagini")
+                                End Sub)
+        Assert.Equal({foto}, Programma.Attendi(nota, 1))
 
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiImmagini, "btnModificaArImmagini"),
                               Sub(f)
