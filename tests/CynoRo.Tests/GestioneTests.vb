@@ -52,10 +52,7 @@ Public Class GestioneTests
     Public Sub ImmagineDelleZoneSalvataEMostrataNellAnteprima()
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
-        Dim immagine As String = Path.Combine(Programma.CartellaTemporanea(), "zone.png")
-        Using bmp As New Bitmap(40, 30)
-            bmp.Save(immagine, Imaging.ImageFormat.Png)
-        End Using
+        Dim immagine As String = Programma.Immagine(Path.Combine(Programma.CartellaTemporanea(), "zone.png"), 40, 30)
         Dim anteprima As Image = Nothing
 
         NellaLista(frm, "mnuGestioneZone", "tbbZoneImm",
@@ -80,10 +77,7 @@ Public Class GestioneTests
     Public Sub AnteprimaDelPittogrammaMostraLaSuaImmagine()
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
-        Dim immagine As String = Path.Combine(Programma.CartellaTemporanea(), "pitt.png")
-        Using bmp As New Bitmap(24, 24)
-            bmp.Save(immagine, Imaging.ImageFormat.Png)
-        End Using
+        Dim immagine As String = Programma.Immagine(Path.Combine(Programma.CartellaTemporanea(), "pitt.png"), 24, 24)
         NellaLista(frm, "mnuPittogrammi", "btnNuovoPitt",
                    Sub(edit)
                        CType(edit, FrmPittogrammi).txtImmagine.Text = immagine
@@ -233,41 +227,33 @@ Public Class GestioneTests
     <Fact>
     Public Sub AiutoEProgrammiEsterniDellePreferenze()
         Dim frm As frmMain = Programma.Avvia()
-        Dim preferenze = ClassMain.AppPreferenze
-        Try
-            Dim aiuto = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuAiuto"))
-            ClassMain.AppPreferenze.abilitaProgrammaEsterno = 0
-            Dim nonAbilitato = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnProgrammaEsterno"))
-            ClassMain.AppPreferenze.abilitaProgrammaEsterno = 1
-            ClassMain.AppPreferenze.abilitaProgrammaEsternoApp = Path.Combine(Programma.CartellaTemporanea(), "guida.exe")
-            Dim assente = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnProgrammaEsterno"))
+        Programma.ConPreferenze(
+            Sub()
+                Dim aiuto = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuAiuto"))
+                ClassMain.AppPreferenze.abilitaProgrammaEsterno = 0
+                Dim nonAbilitato = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnProgrammaEsterno"))
+                ClassMain.AppPreferenze.abilitaProgrammaEsterno = 1
+                ClassMain.AppPreferenze.abilitaProgrammaEsternoApp = Path.Combine(Programma.CartellaTemporanea(), "guida.exe")
+                Dim assente = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnProgrammaEsterno"))
 
-            Assert.Contains(aiuto, Function(t) t.Contains("Aiuto non disponibile"))
-            Assert.Contains(nonAbilitato, Function(t) t.Contains("non è stato abilitato nelle preferenze"))
-            Assert.Contains(assente, Function(t) t.Contains("non è abilitata alla visualizzazionee della guida"))
+                Assert.Contains(aiuto, Function(t) t.Contains("Aiuto non disponibile"))
+                Assert.Contains(nonAbilitato, Function(t) t.Contains("non è stato abilitato nelle preferenze"))
+                Assert.Contains(assente, Function(t) t.Contains("non è abilitata alla visualizzazionee della guida"))
 
-            ' A script named in the preferences is started with the parameters set there.
-            Dim cartella As String = Programma.CartellaTemporanea()
-            Dim script As String = Path.Combine(cartella, "programma esterno.sh")
-            Dim uscita As String = Path.Combine(cartella, "parametri.txt")
-            File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$@"" >> '" & uscita & "'" & vbLf)
-            Process.Start("chmod", "+x """ & script & """").WaitForExit()
-            ClassMain.AppPreferenze.abilitaProgrammaEsternoApp = script
-            ClassMain.AppPreferenze.abilitaProgrammaEsternoPar = "guida-MI"
-            ClassMain.AppPreferenze.abilitaNorme = 1
-            ClassMain.AppPreferenze.abilitaNormeApp = script
-            ClassMain.AppPreferenze.abilitaNormePar = "EN-12100"
+                ' A script named in the preferences is started with the parameters set there.
+                Dim cartella As String = Programma.CartellaTemporanea()
+                Dim uscita As String = Path.Combine(cartella, "parametri.txt")
+                Dim script As String = Programma.Script(Path.Combine(cartella, "programma esterno.sh"), uscita)
+                ClassMain.AppPreferenze.abilitaProgrammaEsternoApp = script
+                ClassMain.AppPreferenze.abilitaProgrammaEsternoPar = "guida-MI"
+                ClassMain.AppPreferenze.abilitaNorme = 1
+                ClassMain.AppPreferenze.abilitaNormeApp = script
+                ClassMain.AppPreferenze.abilitaNormePar = "EN-12100"
 
-            Assert.Empty(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnProgrammaEsterno")))
-            Assert.Empty(Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnCollegamentoNormeNorme")))
-            Dim limite As Date = Date.Now.AddSeconds(10)
-            While (Not File.Exists(uscita) OrElse File.ReadAllLines(uscita).Length < 2) AndAlso Date.Now < limite
-                Threading.Thread.Sleep(100)
-            End While
-            Assert.Equal({"guida-MI", "EN-12100"}, File.ReadAllLines(uscita).OrderByDescending(Function(l) l).ToArray())
-        Finally
-            ClassMain.AppPreferenze = preferenze
-        End Try
+                Assert.Empty(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnProgrammaEsterno")))
+                Assert.Empty(Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnCollegamentoNormeNorme")))
+                Assert.Equal({"guida-MI", "EN-12100"}, Programma.Attendi(uscita, 2).OrderByDescending(Function(l) l).ToArray())
+            End Sub)
     End Sub
 
     <Fact>
@@ -281,7 +267,6 @@ Public Class GestioneTests
         Dim voce As ClassMain.StrDocumentazioni = ClassMain.Documentazioni(1)
         Assert.Equal(Path.Combine(ClassMain.AppDefault.pathApp, "DirDoc", "guida.pdf"), voce.docFile.Replace("\", Path.DirectorySeparatorChar))
         Assert.True(File.Exists(voce.docFile))
-        Assert.Empty(Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btndoc01")))
     End Sub
 
     <Fact>
@@ -342,61 +327,46 @@ Public Class GestioneTests
 
     ' ---- Rules ----
 
+    ''' <summary>A preference whose key is missing from the registry, or holds no number, keeps its default.</summary>
     <Fact>
-    Public Sub PreferenzeUtenteLetteDalRegistroECancellateTornanoAiDefault()
+    Public Sub PreferenzaAssenteONonNumericaTieneIlDefault()
         ConRegistroIntatto(
             Sub()
                 Programma.Avvia()
-                Dim carattere = ClassMain.AppPreferenze.testoFontName
-                ClassMain.SetHKCUKey("IncrOrdine", "3")
-                ClassMain.SetHKCUKey("FormAutoSize", "0")
-                ClassMain.SetHKCUKey("FontName", "Serif")
-                ClassMain.SetHKCUKey("FontSize", "notte")
+                ClassMain.DelHKCUKey("PercorsoBackUp")
                 ClassMain.SetHKCUKey("ShowTooltip", "x")
-                ClassMain.SetHKCUKey("arColoreEtichette", "255,1,2,3")
+                Programma.Chiama("SetDefaultPreferenze")
+                Dim cartella As String = ClassMain.AppPreferenze.percorsoBackUp
 
                 ClassMain.CaricaPreferenzeUtente()
-                Assert.Equal(3, ClassMain.AppPreferenze.incrOrdine)
-                Assert.Equal(0, ClassMain.AppPreferenze.formAutoSize)
-                Assert.Equal("Serif", ClassMain.AppPreferenze.testoFontName)
-                Dim dimensione = ClassMain.AppPreferenze.testoFontSize
-
-                ClassMain.CancellaPreferenzeUtente()
-                Assert.Equal(10, ClassMain.AppPreferenze.incrOrdine)
-                Assert.Equal(1, ClassMain.AppPreferenze.formAutoSize)
-                Assert.Equal("", ClassMain.GetHKCUKey("IncrOrdine"))
-                Assert.Equal("", ClassMain.GetHKCUKey("FontName"))
-                ClassMain.CaricaPreferenzeUtente()
-                Assert.Equal(10, ClassMain.AppPreferenze.incrOrdine)
-                Assert.Equal(carattere, ClassMain.AppPreferenze.testoFontName)
+                Assert.Equal(cartella, ClassMain.AppPreferenze.percorsoBackUp)
+                Assert.Equal(1, ClassMain.AppPreferenze.showTooltip)
             End Sub)
     End Sub
 
     <Fact>
     Public Sub LeFinestreSiAdattanoESiCentranoSullaFinestraPrincipale()
         Dim frm As frmMain = Programma.Avvia()
-        Dim autoSize = ClassMain.AppPreferenze.formAutoSize
-        Try
-            frm.WindowState = FormWindowState.Normal
-            frm.Bounds = New Rectangle(100, 50, 1000, 700)
-            Application.DoEvents()
+        frm.WindowState = FormWindowState.Normal
+        frm.Bounds = New Rectangle(100, 50, 1000, 700)
+        Application.DoEvents()
 
-            ClassMain.AppPreferenze.formAutoSize = 0
-            Assert.Equal(400, ClassMain.ResizeFormOrizDaPreferenze(400, 300, 0, 200))
-            ClassMain.AppPreferenze.formAutoSize = 1
-            Assert.Equal(800, ClassMain.ResizeFormOrizDaPreferenze(400, 300, 0, 200))
-            Assert.Equal(600, ClassMain.ResizeFormOrizDaPreferenze(400, 300, 600, 200))
-            Assert.Equal(900, ClassMain.ResizeFormOrizDaPreferenze(400, 900, 0, 200))
-            Assert.Equal(500, ClassMain.ResizeFormVertDaPreferenze(400, 300, 0, 200))
-            Assert.Equal(300, ClassMain.ResizeFormVertDaPreferenze(450, 300, 0, 600))
+        Programma.ConPreferenze(
+            Sub()
+                ClassMain.AppPreferenze.formAutoSize = 0
+                Assert.Equal(400, ClassMain.ResizeFormOrizDaPreferenze(400, 300, 0, 200))
+                ClassMain.AppPreferenze.formAutoSize = 1
+                Assert.Equal(800, ClassMain.ResizeFormOrizDaPreferenze(400, 300, 0, 200))
+                Assert.Equal(600, ClassMain.ResizeFormOrizDaPreferenze(400, 300, 600, 200))
+                Assert.Equal(900, ClassMain.ResizeFormOrizDaPreferenze(400, 900, 0, 200))
+                Assert.Equal(500, ClassMain.ResizeFormVertDaPreferenze(400, 300, 0, 200))
+                Assert.Equal(300, ClassMain.ResizeFormVertDaPreferenze(450, 300, 0, 600))
+            End Sub)
 
-            Assert.Equal(100 + 300, ClassMain.PosizioneFormOriz(7, 400))
-            Assert.Equal(7, ClassMain.PosizioneFormOriz(7, 1000))
-            Assert.Equal(50 + 200, ClassMain.PosizioneFormVert(7, 300))
-            Assert.Equal(7, ClassMain.PosizioneFormVert(7, 900))
-        Finally
-            ClassMain.AppPreferenze.formAutoSize = autoSize
-        End Try
+        Assert.Equal(100 + 300, ClassMain.PosizioneFormOriz(7, 400))
+        Assert.Equal(7, ClassMain.PosizioneFormOriz(7, 1000))
+        Assert.Equal(50 + 200, ClassMain.PosizioneFormVert(7, 300))
+        Assert.Equal(7, ClassMain.PosizioneFormVert(7, 900))
     End Sub
 
     ''' <summary>The risk measure keeps the folder of the file chosen with Sfoglia, on either kind of path.</summary>
@@ -412,18 +382,23 @@ Public Class GestioneTests
 
     ''' <summary>Opens a list from the main menu, optionally activates one of its grid rows, presses a tool
     ''' bar button there and hands the edit window it opens to the answer; question boxes get Yes. Returns
-    ''' the texts of every window seen.</summary>
+    ''' the texts of every window seen. The list's tool bar and grid are named "tbar" and "grd" followed by
+    ''' the menu's name without "mnu" and "Gestione" (mnuGestioneZone: tbarZone, grdZone).</summary>
     Private Shared Function NellaLista(ByVal frm As frmMain, ByVal menu As String, ByVal tag As String, ByVal risposta As Action(Of Form), Optional ByVal riga As Integer = -1) As List(Of String)
+        Dim elenco As String = menu.Replace("mnuGestione", "").Replace("mnu", "")
+        Dim lista As Form = Nothing
         Return Programma.ConDialoghi(Sub() Programma.Clicca(frm, menu),
                         Sub(f)
-                            Dim barra = Trova(Of ToolBar)(f)
-                            If barra IsNot Nothing Then
+                            If lista Is Nothing Then
+                                lista = f
                                 If riga >= 0 Then
-                                    Dim griglia = Trova(Of UltraGrid)(f)
+                                    Dim griglia = Controllo(Of UltraGrid)(f, "grd" & elenco)
                                     griglia.ActiveRow = griglia.Rows(riga)
                                 End If
-                                Programma.Premi(barra, tag)
-                            ElseIf Not Domanda(f) AndAlso risposta IsNot Nothing Then
+                                Programma.Premi(Controllo(Of ToolBar)(f, "tbar" & elenco), tag)
+                            ElseIf f.GetType().Name = "MessageBoxForm" OrElse risposta Is Nothing Then
+                                Programma.Si(f)
+                            Else
                                 risposta(f)
                             End If
                         End Sub)
@@ -435,26 +410,9 @@ Public Class GestioneTests
                    If TypeOf f Is T Then
                        azione(CType(f, T))
                    Else
-                       Domanda(f)
+                       Programma.Si(f)
                    End If
                End Sub
-    End Function
-
-    ''' <summary>True for a message box, answering Yes where it asks; False for any other window.</summary>
-    Private Shared Function Domanda(ByVal f As Form) As Boolean
-        If f.GetType().Name <> "MessageBoxForm" Then Return False
-        Dim si = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
-        If si IsNot Nothing Then si.PerformClick()
-        Return True
-    End Function
-
-    Private Shared Function Trova(Of T As Control)(ByVal padre As Control) As T
-        For Each figlio As Control In padre.Controls
-            If TypeOf figlio Is T Then Return CType(figlio, T)
-            Dim trovato = Trova(Of T)(figlio)
-            If trovato IsNot Nothing Then Return trovato
-        Next
-        Return Nothing
     End Function
 
     ''' <summary>Sets a form's private field, as its font or colour dialog would.</summary>

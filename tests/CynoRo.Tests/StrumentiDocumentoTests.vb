@@ -5,26 +5,13 @@ Imports Mono.Data.Sqlite
 ''' to-do list, notes) and the archives of norms, directives and dispositions.</summary>
 Public Class StrumentiDocumentoTests
 
-    ''' <summary>A click on a message box button by its text (Yes, No).</summary>
-    Private Shared Sub Rispondi(ByVal messaggio As Form, ByVal bottone As String)
-        messaggio.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = bottone).PerformClick()
-    End Sub
-
-    Private Shared Function Immagine(ByVal cartella As String) As String
-        Dim percorso As String = Path.Combine(cartella, "logo.jpg")
-        Using bmp As New Drawing.Bitmap(40, 30)
-            bmp.Save(percorso, Drawing.Imaging.ImageFormat.Jpeg)
-        End Using
-        Return percorso
-    End Function
-
     ' ---- the jobs, from the main window ----
 
     <Fact>
     Public Sub CopertinaConImmagineSalvataEMostrataDopoRiapertura()
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
-        Dim logo As String = Immagine(Programma.CartellaTemporanea())
+        Dim logo As String = Programma.Immagine(Path.Combine(Programma.CartellaTemporanea(), "logo.jpg"), 40, 30)
         Dim anteprima As Drawing.Image = Nothing
         Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuCopertina"),
             Sub(f)
@@ -96,7 +83,7 @@ Public Class StrumentiDocumentoTests
                     e.txtNumero.Text = "R" & numero & " " & e.txtOrdine.Text
                     e.btnOk.PerformClick()
                 Else
-                    Rispondi(f, "Yes")
+                    Programma.Si(f)
                 End If
             End Sub)
         Assert.Contains(visti, Function(t) t.Contains("Eliminare l'elemento selezionato?"))
@@ -121,7 +108,7 @@ Public Class StrumentiDocumentoTests
                         Programma.Premi(barra, "btnElimina" & parte)
                     Next
                 ElseIf f.GetType().Name = "MessageBoxForm" Then
-                    Rispondi(f, "Yes")
+                    Programma.Si(f)
                 Else
                     Dim riferimento = Controllo(Of TextBox)(f, "txtRiferimento")
                     Dim ordine = Controllo(Of TextBox)(f, "txtOrdine")
@@ -163,7 +150,7 @@ Public Class StrumentiDocumentoTests
                     End If
                     e.btnOk.PerformClick()
                 Else
-                    Rispondi(f, "Yes")
+                    Programma.Si(f)
                 End If
             End Sub)
         Assert.Equal("Percorso Documento:" & Environment.NewLine & Path.Combine(cartella, "manuale.txt"), link)
@@ -192,7 +179,7 @@ Public Class StrumentiDocumentoTests
                     e.txtDescrizione.Text = If(f.Text = "Nuovo", "Compito " & e.txtOrdine.Text, e.txtDescrizione.Text & " mod")
                     e.btnOk.PerformClick()
                 Else
-                    Rispondi(f, "Yes")
+                    Programma.Si(f)
                 End If
             End Sub)
         Assert.Equal("20|Compito 20,30|Compito 30 mod", righeDopoElimina)
@@ -291,27 +278,25 @@ Public Class StrumentiDocumentoTests
         Next
         ClassMain.AppStato.revId = -1 : ClassMain.AppStato.norId = -1 : ClassMain.AppStato.dirId = -1
         ClassMain.AppStato.disId = -1 : ClassMain.AppStato.dalId = -1 : ClassMain.AppStato.tdlId = -1
-        Dim incremento As Integer = ClassMain.AppPreferenze.incrOrdine
-        ClassMain.AppPreferenze.incrOrdine = 5
         Dim proposti As New List(Of String), aperte As New List(Of Boolean)
-        Try
-            For Each modifica As Form In New Form() {New FrmEditTabellaRevisioni(), New FrmEditQuadroNormativo(), New FrmEditQuadroDirettive(),
-                                                     New FrmEditQuadroDisposizioni(), New FrmEditDocumentiAllegati(), New FrmEditToDo()}
-                Dim visti = Programma.ConDialoghi(Sub() modifica.ShowDialog(),
-                    Sub(f)
-                        If f Is modifica Then
-                            Dim ordine = Controllo(Of Control)(f, "txtOrdine")
-                            proposti.Add(ordine.Text)
-                            ordine.Text = "trenta"
-                            Controllo(Of Button)(f, "btnOk").PerformClick()
-                            aperte.Add(f.Visible)
-                        End If
-                    End Sub)
-                Assert.Equal({"Valore non valido per il campo Ordine"}, visti.Skip(1).Select(Function(t) t.Substring(t.IndexOf(": ") + 2)))
-            Next
-        Finally
-            ClassMain.AppPreferenze.incrOrdine = incremento
-        End Try
+        Programma.ConPreferenze(
+            Sub()
+                ClassMain.AppPreferenze.incrOrdine = 5
+                For Each modifica As Form In New Form() {New FrmEditTabellaRevisioni(), New FrmEditQuadroNormativo(), New FrmEditQuadroDirettive(),
+                                                         New FrmEditQuadroDisposizioni(), New FrmEditDocumentiAllegati(), New FrmEditToDo()}
+                    Dim visti = Programma.ConDialoghi(Sub() modifica.ShowDialog(),
+                        Sub(f)
+                            If f Is modifica Then
+                                Dim ordine = Controllo(Of Control)(f, "txtOrdine")
+                                proposti.Add(ordine.Text)
+                                ordine.Text = "trenta"
+                                Controllo(Of Button)(f, "btnOk").PerformClick()
+                                aperte.Add(f.Visible)
+                            End If
+                        End Sub)
+                    Assert.Equal({"Valore non valido per il campo Ordine"}, visti.Skip(1).Select(Function(t) t.Substring(t.IndexOf(": ") + 2)))
+                Next
+            End Sub)
         Assert.Equal(Enumerable.Repeat("35", 6), proposti)
         Assert.Equal(Enumerable.Repeat(True, 6), aperte)
         Assert.Equal(0L, Programma.Valore(documento, "SELECT (SELECT count(*) FROM Revisioni) + (SELECT count(*) FROM Norme) + (SELECT count(*) FROM ToDo)"))
@@ -338,7 +323,7 @@ Public Class StrumentiDocumentoTests
                             Controllo(Of Button)(f, "btnOk").PerformClick()
                             aperta = f.Visible
                         Else
-                            Rispondi(f, "No")
+                            f.DialogResult = DialogResult.No
                         End If
                     End Sub).Skip(1))
                 Assert.Equal(passo = "doppio", aperta)
