@@ -12,8 +12,7 @@ Public Class DialoghiTests
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
         ' The comma the guided assessment works on.
-        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2_1,")
-        Application.DoEvents()
+        Programma.SelezionaComma(frm, "1.1.2_1")
         Dim risultato As DialogResult = DialogResult.Abort
         Dim indietro As Boolean
         Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, mostra),
@@ -39,7 +38,7 @@ Public Class DialoghiTests
     Public Sub UnPulsanteCheNonChiudeLasciaApertaLaFinestra(ByVal mostra As String, ByVal bottone As String)
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
-        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2_1,")
+        Programma.SelezionaComma(frm, "1.1.2_1")
         ClassMain.AppStato.filtroArchivioNormeTesto = ""
         ' The norms filter opens from the norms archive, the others from the main window.
         Dim da As Object = If(mostra = "FiltroArchivio", New FrmArchivioNorme(), frm)

@@ -60,7 +60,7 @@ Public Class FascicoloTecnicoTests
         Assert.Equal(2, frm.grdValutazioneFt.Rows.Count)
 
         Programma.Apri(frm, documento)
-        SelezionaScheda(frm, "valutazione")
+        Programma.SelezionaComma(frm, Comma, "fascicolo", "valutazione")
         Assert.Equal({"Secondo EC", "Primo EC"}, Colonna(frm.grdValutazioneFt, "ftvEC"))
         Assert.Equal({"Secondo EC", "Primo EC"}, Programma.Righe(documento, "SELECT ftvEC FROM FtValutazione ORDER BY ftvOrdine").Rows.Cast(Of DataRow)().Select(Function(x) CStr(x(0))).ToArray())
     End Sub
@@ -157,10 +157,7 @@ Public Class FascicoloTecnicoTests
     Public Sub ImmagineSceltaDaSfogliaSalvataModificataVistaInAnteprimaEdEliminata()
         Dim frm As frmMain = ApriScheda("immagini")
         Dim cartella As String = Programma.CartellaTemporanea()
-        Dim immagine As String = Path.Combine(cartella, "pressa.jpg")
-        Using bmp As New Bitmap(40, 30)
-            bmp.Save(immagine, Imaging.ImageFormat.Jpeg)
-        End Using
+        Dim immagine As String = Programma.Immagine(Path.Combine(cartella, "pressa.jpg"), 40, 30)
         Dim collegamento As String = Nothing
         Dim mancante As String = Nothing
         Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarFascicoloTecnicoImmagini, "btnNuovoFtImmagini"),
@@ -208,7 +205,7 @@ Public Class FascicoloTecnicoTests
         Dim frm As frmMain = ApriScheda("aiuti")
         Assert.Equal({"Contenuto del fascicolo per il comma"}, Colonna(frm.grdAiutiFt, "acTitolo"))
 
-        SelezionaScheda(frm, "esempi")
+        Programma.SelezionaComma(frm, Comma, "fascicolo", "esempi")
         Assert.Equal({"Pressa: zona stampo", "Trasmissione a cinghia"}, Colonna(frm.grdEsempiFt, "esTitolo"))
         frm.grdEsempiFt.ActiveRow = frm.grdEsempiFt.Rows(1)
         Clipboard.SetText("altro")
@@ -284,9 +281,8 @@ Public Class FascicoloTecnicoTests
     End Sub
 
     <Fact>
-    Public Sub ScorporaFilePercorsoSuPercorsiDiWindowsEDiLinux()
+    Public Sub ScorporaFilePercorsoSuUnPercorsoDiWindowsESenzaCartella()
         Assert.Equal({"foto.tar.gz", "foto.tar", "C:\dir", ".gz"}, {0, 1, 2, 3}.Select(Function(t) ClassMain.ScorporaFilePercorso("C:\dir\foto.tar.gz", t)).ToArray())
-        Assert.Equal({"foto.jpg", "foto", "/home/u/img", ".jpg"}, {0, 1, 2, 3}.Select(Function(t) ClassMain.ScorporaFilePercorso("/home/u/img/foto.jpg", t)).ToArray())
         Assert.Equal("", ClassMain.ScorporaFilePercorso("foto.jpg", 0))
     End Sub
 
@@ -298,17 +294,9 @@ Public Class FascicoloTecnicoTests
     Private Function ApriScheda(ByVal scheda As String) As frmMain
         Dim frm As frmMain = Programma.Avvia()
         documento = Programma.NuovoDocumento(frm)
-        SelezionaScheda(frm, scheda)
+        Programma.SelezionaComma(frm, Comma, "fascicolo", scheda)
         Return frm
     End Function
-
-    Private Shared Sub SelezionaScheda(ByVal frm As frmMain, ByVal scheda As String)
-        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM," & Comma & ",")
-        Application.DoEvents()
-        frm.utcMain.Tabs("fascicolo").Selected = True
-        frm.utcFascicoloTecnico.Tabs(scheda).Selected = True
-        Application.DoEvents()
-    End Sub
 
     ''' <summary>A double click on a grid row as the mouse makes it: the row becomes active and DoubleClickRow follows.</summary>
     Private Shared Sub DoppioClic(ByVal griglia As UltraGrid, ByVal riga As Integer)

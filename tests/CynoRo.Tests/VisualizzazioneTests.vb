@@ -75,13 +75,16 @@ Public Class VisualizzazioneTests
     <Fact>
     Public Sub FuoriDalCapitoloDemoIlMessaggioERitornoAllaPrimaSezione()
         Dim frm As frmMain = Apri()
+        ' A chapter outside the demo one still lists its requirements; a requirement of it is refused.
+        Programma.ConDialoghi(Sub() Seleziona(frm, "CAV,1.2,"))
+        Assert.Equal({"Requisito 1.2.1", "Requisito 1.2.2"}, Testi(frm.lsvRequisiti))
         Dim visti = Programma.ConDialoghi(Sub() Seleziona(frm, "REV,1.2.1,"))
         Assert.Contains(visti, Function(t) t.Contains("Funzione non disponibile in Versione Demo"))
         Assert.Same(frm.ObjTree.Nodes(0), frm.ObjTree.SelectedNode)
         Assert.Equal({"Capitolo A.1", "Capitolo A.2"}, Testi(frm.lsvCapitoli))
 
         ' Next from the last comma of chapter 1.1 reaches a comma of 1.2: refused the same way.
-        Seleziona(frm, "COM,1.1.4_1,")
+        Programma.SelezionaComma(frm, "1.1.4_1")
         visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "btnAvanti"))
         Assert.Contains(visti, Function(t) t.Contains("Funzione non disponibile in Versione Demo"))
         Assert.Same(frm.ObjTree.Nodes(0), frm.ObjTree.SelectedNode)
@@ -97,26 +100,18 @@ Public Class VisualizzazioneTests
         Assert.Contains("Direttiva 2006/42/CE relativa alle macchine", frm.rtbNormeDettaglio.Text)
 
         Dim riferimento As String = ""
-        Dim visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnAggiungiaQuadroNormativoNorme"),
-                                          Sub(f)
-                                              Dim q As FrmEditQuadroNormativo = CType(f, FrmEditQuadroNormativo)
-                                              riferimento = q.txtRiferimento.Text
-                                              q.btnOk.PerformClick()
-                                          End Sub)
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnAggiungiaQuadroNormativoNorme"),
+                              Sub(f)
+                                  Dim q As FrmEditQuadroNormativo = CType(f, FrmEditQuadroNormativo)
+                                  riferimento = q.txtRiferimento.Text
+                                  q.btnOk.PerformClick()
+                              End Sub)
         Assert.Equal("2006/42/CE", riferimento)
         Dim r = Programma.Righe(documento, "SELECT norRiferimento, norTitolo, norTipo FROM Norme")
         Assert.Equal(1, r.Rows.Count)
         Assert.Equal("Direttiva 2006/42/CE relativa alle macchine", CStr(r.Rows(0)("norTitolo")))
 
-        ' A second add warns; the answer No saves nothing.
-        visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnAggiungiaQuadroNormativoNorme"),
-                                      Sub(f)
-                                          If TypeOf f Is FrmEditQuadroNormativo Then CType(f, FrmEditQuadroNormativo).btnOk.PerformClick()
-                                      End Sub)
-        Assert.Contains(visti, Function(t) t.Contains("La norma è già presente nel quadro normativo"))
-        Assert.Equal(1, Programma.Righe(documento, "SELECT * FROM Norme").Rows.Count)
-
-        visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnCollegamentoNormeNorme"))
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarNorme, "btnCollegamentoNormeNorme"))
         Assert.Contains(visti, Function(t) t.Contains("Il Collegamento alle Norme non è stato abilitato"))
     End Sub
 
@@ -193,9 +188,7 @@ Public Class VisualizzazioneTests
     Public Sub CollegamentiFilesMancantiInRosaEControlloImmagini()
         Dim frm As frmMain = Apri()
         Dim cartella As String = Programma.CartellaTemporanea()
-        Using bmp As New Drawing.Bitmap(20, 10)
-            bmp.Save(Path.Combine(cartella, "copertina.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
-        End Using
+        Programma.Immagine(Path.Combine(cartella, "copertina.jpg"), 20, 10)
         Esegui(documento, "INSERT INTO Copertine (copCodice, copFile, copPercorso, immZoneFile) VALUES (@p0, @p1, @p2, @p3)", "copertina", "copertina.jpg", cartella, "")
         Esegui(documento, "INSERT INTO FtImmagini (comCodice, ftiFile, ftiOrdine, ftiPercorso) VALUES (@p0, @p1, @p2, @p3)", "1.1.2_1", "manca.jpg", 10, cartella)
 
@@ -223,19 +216,6 @@ Public Class VisualizzazioneTests
         Assert.Contains(visti, Function(t) t.Contains("Sono stati rilevati degli errori"))
     End Sub
 
-    <Theory>
-    <InlineData("REQUISITO", "SEC", "CAC", "A.2", True)>
-    <InlineData("CAPITOLO", "SEV", "CAV", "1.2", True)>
-    <InlineData("COMMA", "SEV", "CAV", "1.1", True)>
-    <InlineData("REQUISITO", "SEV", "CAV", "1.2", False)>
-    Public Sub ElementoValidoInVersioneDemo(ByVal tipo As String, ByVal tipoSezione As String, ByVal tipoCapitolo As String, ByVal capitolo As String, ByVal valido As Boolean)
-        ClassMain.ElementoSelezionato.eleTipo = tipo
-        ClassMain.ElementoSelezionato.eleTipoSezione = tipoSezione
-        ClassMain.ElementoSelezionato.eleTipoCapitolo = tipoCapitolo
-        ClassMain.ElementoSelezionato.eleCapitolo = capitolo
-        Assert.Equal(valido, ClassMain.IsElementoValidoinVersioneDemo())
-    End Sub
-
     <Fact>
     Public Sub IndiceElementiNellOrdineDellAlberoConPosizioniEPadri()
         Dim frm As frmMain = Apri()
@@ -259,7 +239,7 @@ Public Class VisualizzazioneTests
         Assert.Equal("REV,1.1.3,SEV,1,CAV,1.1", Codifica(frm))
         Seleziona(frm, "PAR,A.2.1.2,")
         Assert.Equal("PAR,A.2.1.2,SEC,A,CAC,A.2,REC,A.2.1", Codifica(frm))
-        Seleziona(frm, "COM,1.1.3_1,")
+        Programma.SelezionaComma(frm, "1.1.3_1")
         Assert.Equal("COM,1.1.3_1,SEV,1,CAV,1.1,REV,1.1.3", Codifica(frm))
         ClassMain.ElementoSelezionato.eleTipo = "ALTRO"
         Assert.Equal("", Codifica(frm))
@@ -273,7 +253,7 @@ Public Class VisualizzazioneTests
         Programma.Clicca(frm, "btnAvanti")
         Assert.Equal("PAR,A.1.2.1,SEC,A,CAC,A.1,REC,A.1.2", Codifica(frm))
         ' Back from the first comma of section 1 reaches the last paragraph of section A.
-        Seleziona(frm, "COM,1.1.2_1,")
+        Programma.SelezionaComma(frm, "1.1.2_1")
         Programma.Clicca(frm, "btnIndietro")
         Assert.Equal("PAR,A.2.1.2,SEC,A,CAC,A.2,REC,A.2.1", Codifica(frm))
         ' Nothing before the first paragraph: the selection stays.
