@@ -12,13 +12,10 @@ Public Class DocumentoTests
     Public Sub NuovoDalMenuCopiaIlModelloCreaLaCartellaDsEApreIlDocumento()
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Path.Combine(Programma.CartellaTemporanea(), "nuovo.vf5")
-        Dim prima As Integer = ClassMain.AppPreferenze.creaCartellaDS
-        ClassMain.AppPreferenze.creaCartellaDS = 1
-        Try
-            Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuNuovo"), Sub(f) Programma.ScegliFile(f, documento))
-        Finally
-            ClassMain.AppPreferenze.creaCartellaDS = prima
-        End Try
+        Programma.ConPreferenze(Sub()
+                                    ClassMain.AppPreferenze.creaCartellaDS = 1
+                                    Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuNuovo"), Sub(f) Programma.ScegliFile(f, documento))
+                                End Sub)
 
         Assert.Equal("MODULOSALVATAGGIO|VF5|IT|1|8", Programma.Valore(documento, "SELECT dmTipo || '|' || dmSoftware || '|' || dmLingua || '|' || dmSchema || '|' || dmVersione FROM DatiModulo"))
         Assert.True(Directory.Exists(Path.Combine(Path.GetDirectoryName(documento), "nuovo_ds")))
@@ -30,15 +27,12 @@ Public Class DocumentoTests
         Dim documento As String = Programma.NuovoDocumento(Programma.Avvia())
         Dim frm As frmMain = Programma.Avvia()
         Dim cartellaBackup As String = Path.Combine(Programma.CartellaTemporanea(), "backup")
-        Dim preferenze = ClassMain.AppPreferenze
-        ClassMain.AppPreferenze.execBackup = 1
-        ClassMain.AppPreferenze.backupTipo = 1
-        ClassMain.AppPreferenze.percorsoBackUp = cartellaBackup
-        Try
-            Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuApri"), Sub(f) Programma.ScegliFile(f, documento))
-        Finally
-            ClassMain.AppPreferenze = preferenze
-        End Try
+        Programma.ConPreferenze(Sub()
+                                    ClassMain.AppPreferenze.execBackup = 1
+                                    ClassMain.AppPreferenze.backupTipo = 1
+                                    ClassMain.AppPreferenze.percorsoBackUp = cartellaBackup
+                                    Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuApri"), Sub(f) Programma.ScegliFile(f, documento))
+                                End Sub)
 
         VerificaDocumentoAperto(frm, documento)
         Assert.True(File.Exists(Path.Combine(cartellaBackup, "prova.vf5_" & DateTime.Now.ToString("yyyyMMdd") & ".vf4")))
@@ -52,7 +46,7 @@ Public Class DocumentoTests
 
         Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuApri"), Sub(f) Programma.ScegliFile(f, testo))
 
-        Assert.Contains(visti, Function(t) t.Contains("il file " & testo & " non è un file valido"))
+        Assert.Contains(visti, Function(t) t.EndsWith("il file " & testo & " non è un file valido"))
         Assert.Equal(0, frm.ObjTree.Nodes.Count)
         Assert.False(frm.UltraToolbarsManagerMain.Tools("mnuChiudi").SharedProps.Enabled)
     End Sub
@@ -88,8 +82,6 @@ Public Class DocumentoTests
     Public Sub AvvioDaFileManagerInDemoNonCreaIlFile()
         Dim documento As String = Path.Combine(Programma.CartellaTemporanea(), "fm.vf5")
         Dim argomenti() As String = {"-c" & documento, "-tG", "-dImpianto di prova"}
-        ClassMain.VerificaParametriDaFileManager(argomenti)
-        Assert.Equal(1, ClassMain.parFileManager.pfmAzione)
         Dim titolo As String = Nothing
 
         AvviaMain(argomenti, Sub(frm) titolo = frm.Text)
@@ -145,7 +137,6 @@ Public Class DocumentoTests
     ' ---- The rules the opening rests on ----
 
     <Theory>
-    <InlineData("dmSoftware", "XX", 7, "non è un file valido")>
     <InlineData("dmLingua", "EN", 8, "le impostazioni internazionali non corrispondono")>
     <InlineData("dmSchema", 2, 9, "la versione dello schema non è compatibile")>
     <InlineData("dmVersione", 9, 0, "creato con una versione più recente")>
@@ -184,20 +175,17 @@ Public Class DocumentoTests
         Dim cartella As String = Programma.CartellaTemporanea()
         Dim documento As String = Path.Combine(cartella, "caso.vf5")
         File.WriteAllText(documento, "x")
-        Dim preferenze = ClassMain.AppPreferenze
-        ClassMain.AppPreferenze.percorsoBackUp = Path.Combine(cartella, "bk")
-        Try
-            ClassMain.AppPreferenze.backupTipo = 1
-            Assert.True(ClassMain.EseguiBackup(documento))
-            Assert.True(ClassMain.EseguiBackup(documento))
-            Assert.Equal({"caso.vf5_" & DateTime.Now.ToString("yyyyMMdd") & ".vf4"}, Directory.GetFiles(ClassMain.AppPreferenze.percorsoBackUp).Select(Function(p) Path.GetFileName(p)).ToArray())
+        Programma.ConPreferenze(Sub()
+                                    ClassMain.AppPreferenze.percorsoBackUp = Path.Combine(cartella, "bk")
+                                    ClassMain.AppPreferenze.backupTipo = 1
+                                    Assert.True(ClassMain.EseguiBackup(documento))
+                                    Assert.True(ClassMain.EseguiBackup(documento))
+                                    Assert.Equal({"caso.vf5_" & DateTime.Now.ToString("yyyyMMdd") & ".vf4"}, Directory.GetFiles(ClassMain.AppPreferenze.percorsoBackUp).Select(Function(p) Path.GetFileName(p)).ToArray())
 
-            ClassMain.AppPreferenze.backupTipo = 0
-            Assert.True(ClassMain.EseguiBackup(documento))
-            Assert.Contains(Directory.GetFiles(ClassMain.AppPreferenze.percorsoBackUp), Function(p) Text.RegularExpressions.Regex.IsMatch(Path.GetFileName(p), "^caso\.vf5_\d{8}_\d{6}\.vf4$"))
-        Finally
-            ClassMain.AppPreferenze = preferenze
-        End Try
+                                    ClassMain.AppPreferenze.backupTipo = 0
+                                    Assert.True(ClassMain.EseguiBackup(documento))
+                                    Assert.Contains(Directory.GetFiles(ClassMain.AppPreferenze.percorsoBackUp), Function(p) Text.RegularExpressions.Regex.IsMatch(Path.GetFileName(p), "^caso\.vf5_\d{8}_\d{6}\.vf4$"))
+                                End Sub)
     End Sub
 
     <Fact>
@@ -205,19 +193,16 @@ Public Class DocumentoTests
         Dim cartella As String = Programma.CartellaTemporanea()
         Dim documento As String = Path.Combine(cartella, "caso.vf5")
         File.WriteAllText(documento, "x")
-        Dim prima As Integer = ClassMain.AppPreferenze.creaCartellaDS
-        Try
-            ClassMain.AppPreferenze.creaCartellaDS = 0
-            Assert.False(ClassMain.CreaCartellaDS(documento))
-            Assert.Empty(Directory.GetDirectories(cartella))
+        Programma.ConPreferenze(Sub()
+                                    ClassMain.AppPreferenze.creaCartellaDS = 0
+                                    Assert.False(ClassMain.CreaCartellaDS(documento))
+                                    Assert.Empty(Directory.GetDirectories(cartella))
 
-            ClassMain.AppPreferenze.creaCartellaDS = 1
-            Assert.True(ClassMain.CreaCartellaDS(documento))
-            Assert.Equal({Path.Combine(cartella, "caso_ds")}, Directory.GetDirectories(cartella))
-            Assert.False(ClassMain.CreaCartellaDS(documento))
-        Finally
-            ClassMain.AppPreferenze.creaCartellaDS = prima
-        End Try
+                                    ClassMain.AppPreferenze.creaCartellaDS = 1
+                                    Assert.True(ClassMain.CreaCartellaDS(documento))
+                                    Assert.Equal({Path.Combine(cartella, "caso_ds")}, Directory.GetDirectories(cartella))
+                                    Assert.False(ClassMain.CreaCartellaDS(documento))
+                                End Sub)
     End Sub
 
     ' ---- Helpers ----

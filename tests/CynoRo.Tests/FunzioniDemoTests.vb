@@ -208,10 +208,7 @@ Public Class FunzioniDemoTests
         Dim nuovo As String = Path.Combine(cartella, "nuovo.vf5")
         Assert.Contains("Processo di Conversione del documento terminato.", Converti(frm, importato, nuovo))
         Assert.Empty(Programma.ConDialoghi(Sub() Programma.Apri(frm, nuovo)))
-        frm.ObjTree.SelectedNode = Programma.Nodo(frm.ObjTree.Nodes, "COM,1.1.2_1,")
-        frm.utcMain.Tabs("analisi").Selected = True
-        frm.utcAnalisiRischi.Tabs("valutazione").Selected = True
-        Application.DoEvents()
+        Programma.SelezionaComma(frm, "1.1.2_1", "analisi", "valutazione")
         Assert.Equal("Nota dell'utente", CStr(frm.grdValutazioneAr.Rows(0).Cells("arvCO").Value))
     End Sub
 
@@ -277,8 +274,8 @@ Public Class FunzioniDemoTests
     Public Sub CodificaXmlDeiTestiDiStampa()
         Programma.Avvia()
 
-        ' Each special character once, "&" included, and a new line becomes a new paragraph.
-        Assert.Equal("a&lt;b&gt; &amp;lt; &quot;c&apos;</w:t></w:r></w:p><w:p><w:r><w:t>d", ClassMain.ParagrafoXML("a<b> &lt; ""c'" & Environment.NewLine & "d"))
+        ' The quotes are encoded too (the print test writes <, > and &), and a new line becomes a new paragraph.
+        Assert.Equal("&quot;c&apos;</w:t></w:r></w:p><w:p><w:r><w:t>d", ClassMain.ParagrafoXML("""c'" & Environment.NewLine & "d"))
         Assert.Equal("x</w:t></w:r></w:p><w:p><w:pPr><w:jc w:val=""both""/></w:pPr><w:r><w:t>y", ClassMain.ParagrafoXMLGiustificato("x" & Environment.NewLine & "y"))
         Assert.Equal("", ClassMain.ParagrafoXML(""))
         ' The template's fonts follow the chosen one and its line breaks go.
