@@ -1,5 +1,10 @@
 Imports System.IO
 Partial Public Class ClassMain
+    Private Shared Sub ChiudiChiave(ByVal chiave As Microsoft.Win32.RegistryKey)
+        If Not chiave Is Nothing Then
+            chiave.Close()
+        End If
+    End Sub
     ''' <summary>
     ''' Writes a string value under
     ''' HKCU\SOFTWARE\&lt;registroNodoAzienda&gt;\&lt;registroNodoSoftware&gt; and creates both
@@ -15,12 +20,12 @@ Partial Public Class ClassMain
             ' opens it, so repeated calls are harmless.
             regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE", True)
             If Not regkey Is Nothing Then
-                regkey.CreateSubKey(AppPreImpostazioni.registroNodoAzienda)
+                ChiudiChiave(regkey.CreateSubKey(AppPreImpostazioni.registroNodoAzienda))
                 regkey.Close()
             End If
             regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\" & AppPreImpostazioni.registroNodoAzienda, True)
             If Not regkey Is Nothing Then
-                regkey.CreateSubKey(AppPreImpostazioni.registroNodoSoftware)
+                ChiudiChiave(regkey.CreateSubKey(AppPreImpostazioni.registroNodoSoftware))
                 regkey.Close()
             End If
             regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\" & AppPreImpostazioni.registroNodoAzienda & "\" & AppPreImpostazioni.registroNodoSoftware, True)
@@ -45,12 +50,12 @@ Partial Public Class ClassMain
             If modo = 0 Then
                 regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE", True)
                 If Not regkey Is Nothing Then
-                    regkey.CreateSubKey(AppPreImpostazioni.registroNodoAzienda)
+                    ChiudiChiave(regkey.CreateSubKey(AppPreImpostazioni.registroNodoAzienda))
                     regkey.Close()
                 End If
                 regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\" & AppPreImpostazioni.registroNodoAzienda, True)
                 If Not regkey Is Nothing Then
-                    regkey.CreateSubKey(AppPreImpostazioni.registroNodoSoftware)
+                    ChiudiChiave(regkey.CreateSubKey(AppPreImpostazioni.registroNodoSoftware))
                     regkey.Close()
                 End If
                 regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\" & AppPreImpostazioni.registroNodoAzienda & "\" & AppPreImpostazioni.registroNodoSoftware, True)
@@ -66,12 +71,12 @@ Partial Public Class ClassMain
                 ' the catch ends the method, but the HKCU value written above is already stored.
                 regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
                 If Not regkey Is Nothing Then
-                    regkey.CreateSubKey(AppPreImpostazioni.registroNodoAzienda)
+                    ChiudiChiave(regkey.CreateSubKey(AppPreImpostazioni.registroNodoAzienda))
                     regkey.Close()
                 End If
                 regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\" & AppPreImpostazioni.registroNodoAzienda, True)
                 If Not regkey Is Nothing Then
-                    regkey.CreateSubKey(AppPreImpostazioni.registroNodoSoftware)
+                    ChiudiChiave(regkey.CreateSubKey(AppPreImpostazioni.registroNodoSoftware))
                     regkey.Close()
                 End If
                 regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\" & AppPreImpostazioni.registroNodoAzienda & "\" & AppPreImpostazioni.registroNodoSoftware, True)
@@ -456,10 +461,9 @@ Partial Public Class ClassMain
                     ret = True
             End Select
 
-            ' ret reflects only whether the type was recognised; the result of SetClipboard is not
-            ' used.
+            ' ret is True only when the type was recognised and SetClipboard succeeded.
             If ret Then
-                SetClipboard(testo)
+                ret = SetClipboard(testo)
             End If
         Catch ex As Exception
             ret = False
