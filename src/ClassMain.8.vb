@@ -699,10 +699,15 @@ Partial Public Class ClassMain
 
     Public Shared Sub ResizeImage(ByVal MaxWidth As Integer, ByVal MaxHeight As Integer, ByVal FileName As String, ByVal NewFileName As String)
         Dim nuovaImmagine As System.Drawing.Bitmap
-        Dim immagineOriginale As System.Drawing.Bitmap = CType(System.Drawing.Image.FromFile(FileName).Clone(), System.Drawing.Bitmap)
-        Dim dimensione As System.Drawing.Size = GetDimensions(MaxWidth, MaxHeight, immagineOriginale)
-        nuovaImmagine = New System.Drawing.Bitmap(CType(immagineOriginale, System.Drawing.Image), dimensione)
-        nuovaImmagine.Save(NewFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+        Using immagineFile As System.Drawing.Image = System.Drawing.Image.FromFile(FileName)
+            Using immagineOriginale As System.Drawing.Bitmap = CType(immagineFile.Clone(), System.Drawing.Bitmap)
+                Dim dimensione As System.Drawing.Size = GetDimensions(MaxWidth, MaxHeight, immagineOriginale)
+                nuovaImmagine = New System.Drawing.Bitmap(CType(immagineOriginale, System.Drawing.Image), dimensione)
+                Using nuovaImmagine
+                    nuovaImmagine.Save(NewFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
+            End Using
+        End Using
     End Sub
 
 #End Region
