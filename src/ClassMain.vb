@@ -307,15 +307,20 @@ Partial Public Class ClassMain
 
         ' perImg is a file name relative to the application folder. When the file exists, it
         ' replaces the splash background and the splash stays for perTim whole seconds.
+        Dim immaginePersonalizzata As Image = Nothing
         If AppPersonalizzazioni.perImg <> "" AndAlso System.IO.File.Exists(AppDefault.pathApp & "\" & AppPersonalizzazioni.perImg) Then
-            splash.BackgroundImage = Image.FromFile(AppDefault.pathApp & "\" & AppPersonalizzazioni.perImg)
+            immaginePersonalizzata = Image.FromFile(AppDefault.pathApp & "\" & AppPersonalizzazioni.perImg)
+            splash.BackgroundImage = immaginePersonalizzata
             tempoInizio = Now
-            While DateTime.Now.Subtract(tempoInizio).Seconds < AppPersonalizzazioni.perTim
+            While DateTime.Now.Subtract(tempoInizio).TotalSeconds < AppPersonalizzazioni.perTim
                 Application.DoEvents()
             End While
         End If
 
         splash.Close()
+        If immaginePersonalizzata IsNot Nothing Then
+            immaginePersonalizzata.Dispose()
+        End If
 
         ' The main form is built only after the splash is closed. refMainForm is set before the
         ' helpers below run, so they and the Resize and Posizione functions can read it.
