@@ -42,7 +42,11 @@ Public Class FrmAnteprimaImmagini
             End If
 
             'visualizza l'immagine
-            If mPercorsoRealeImmagine <> "" Then pbxAnteprima.Image = Image.FromFile(mPercorsoRealeImmagine)
+            If mPercorsoRealeImmagine <> "" Then
+                Using imgFile As Image = Image.FromFile(mPercorsoRealeImmagine)
+                    pbxAnteprima.Image = New Bitmap(imgFile)
+                End Using
+            End If
         Catch ex As Exception
             'non visualizza alcuna immagine
         End Try
