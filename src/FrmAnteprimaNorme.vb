@@ -13,7 +13,7 @@ Public Class FrmAnteprimaNorme
         Try
 
             Me.Width = ResizeFormOrizDaPreferenze(Me.Width, Me.MinimumSize.Width, Me.MaximumSize.Width, 200)
-            Me.Height = ResizeFormVertDaPreferenze(Me.Height, Me.MinimumSize.Height, Me.MinimumSize.Height, 200)
+            Me.Height = ResizeFormVertDaPreferenze(Me.Height, Me.MinimumSize.Height, Me.MaximumSize.Height, 200)
             Me.Left = PosizioneFormOriz(Me.Left, Me.Width)
             Me.Top = PosizioneFormVert(Me.Top, Me.Height)
 

@@ -365,4 +365,21 @@ Public Class StrumentiDocumentoTests
         Assert.Equal({2, 3}, visibili)
     End Sub
 
+    ''' <summary>With "adapt the windows" on, the norm preview takes the main window's height less 200.</summary>
+    <Fact>
+    Public Sub AnteprimaNormaAltaComeLaFinestraPrincipale()
+        Dim frm As frmMain = Programma.Avvia()
+        frm.WindowState = FormWindowState.Normal
+        frm.Bounds = New Drawing.Rectangle(0, 0, 1000, 900)
+        Application.DoEvents()
+        Dim altezza As Integer
+        Dim anteprima As New FrmAnteprimaNorme()
+        Programma.ConPreferenze(
+            Sub()
+                ClassMain.AppPreferenze.formAutoSize = 1
+                Programma.ConDialoghi(Sub() anteprima.ShowDialog(), Sub(f) altezza = f.Height)
+            End Sub)
+        Assert.Equal(700, altezza)
+    End Sub
+
 End Class
