@@ -204,6 +204,7 @@ Public Class FrmArchivioDirettive
             Dim formFiltroArchivio As CynoRo.FrmFiltroNorme
             formFiltroArchivio = New CynoRo.FrmFiltroNorme()
             formFiltroArchivio.ShowDialog()
+            formFiltroArchivio.Dispose()
 
             ' Riassegno all'Appstato.filtroArchiviDirettivesTesto il contenuto dell'Appstato.filtroArchivio_Testo
             CynoRo.ClassMain.AppStato.filtroArchivioDirettiveTesto = CynoRo.ClassMain.AppStato.filtroArchivioTesto
@@ -231,7 +232,13 @@ Public Class FrmArchivioDirettive
         Try
             ' Runs only when at least one row survives the filter.
             If grdArchivioDirettive.Rows.VisibleRowCount > 0 Then
-                Dim rigaActive As Infragistics.Win.UltraWinGrid.UltraGridRow = grdArchivioDirettive.Rows.FirstVisibleCardRow
+                Dim rigaActive As Infragistics.Win.UltraWinGrid.UltraGridRow = Nothing
+                For Each rigaVisibile As Infragistics.Win.UltraWinGrid.UltraGridRow In grdArchivioDirettive.Rows
+                    If Not rigaVisibile.HiddenResolved Then
+                        rigaActive = rigaVisibile
+                        Exit For
+                    End If
+                Next
                 grdArchivioDirettive.ActiveRow = rigaActive
                 rigaActive.Selected = True
             End If
@@ -246,7 +253,7 @@ Public Class FrmArchivioDirettive
         Try
 
             ' Annullo The Filter Condition
-            grdArchivioDirettive.Rows.ColumnFilters.ClearAllFilters()
+            grdArchivioDirettive.DisplayLayout.Bands(0).ColumnFilters.ClearAllFilters()
             'Seleziono la prima riga
             SelezionePrimaRiga()
         Catch ex As Exception
@@ -261,7 +268,7 @@ Public Class FrmArchivioDirettive
             ' Empty text keeps whatever filter is already applied.
             If testo <> "" Then
                 ' Sovrascrivo The Filter Condition
-                grdArchivioDirettive.Rows.ColumnFilters.ClearAllFilters()
+                grdArchivioDirettive.DisplayLayout.Bands(0).ColumnFilters.ClearAllFilters()
                 Dim nuovaFilter As New FilterCondition()
 
                 nuovaFilter.CompareValue = testo
@@ -312,6 +319,7 @@ Public Class FrmArchivioDirettive
             Dim fFormAnteprimaNorme As FrmAnteprimaNorme
             fFormAnteprimaNorme = New FrmAnteprimaNorme()
             fFormAnteprimaNorme.ShowDialog()
+            fFormAnteprimaNorme.Dispose()
 
         Catch ex As Exception
 

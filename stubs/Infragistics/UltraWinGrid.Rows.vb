@@ -6,6 +6,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
     ' Top-level rows of the grid in displayed (sorted) order, including the rows the filter hides.
     Public Class RowsCollection
+        Implements IEnumerable
         Private ReadOnly _grid As UltraGrid
 
         Friend Sub New(ByVal grid As UltraGrid)
@@ -24,6 +25,11 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
+        ' All the rows, in displayed order, as Item gives them.
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return _grid.ModelRows().ToArray().GetEnumerator()
+        End Function
+
         ' Rows that pass the column filters.
         Public ReadOnly Property VisibleRowCount() As Integer
             Get
@@ -32,16 +38,6 @@ Namespace Infragistics.Win.UltraWinGrid
                     If Not r.FilteredOut Then n += 1
                 Next
                 Return n
-            End Get
-        End Property
-
-        ' The first row that passes the column filters.
-        Public ReadOnly Property FirstVisibleCardRow() As UltraGridRow
-            Get
-                For Each r As UltraGridRow In _grid.ModelRows()
-                    If Not r.FilteredOut Then Return r
-                Next
-                Return Nothing
             End Get
         End Property
 
@@ -88,6 +84,14 @@ Namespace Infragistics.Win.UltraWinGrid
                     IsSelected = value
                 End If
             End Set
+        End Property
+
+        ' True when the row does not pass the column filters (so the grid does not show it).
+        Public ReadOnly Property HiddenResolved() As Boolean
+            Get
+                If Grid IsNot Nothing Then Grid.ModelRows()
+                Return FilteredOut
+            End Get
         End Property
 
         ' Fits the row height to its multi-line cells.
