@@ -153,6 +153,7 @@ Public Class FrmArchivioDisposizioni
             Dim frmFiltro As FrmFiltroNorme
             frmFiltro = New FrmFiltroNorme
             frmFiltro.ShowDialog()
+            frmFiltro.Dispose()
             ClassMain.AppStato.filtroArchivioDisposizioniTesto = ClassMain.AppStato.filtroArchivioTesto
             ' The action is compared without regard to case. OK applies the text, TUTTI clears all
             ' filters, and any other value leaves the grid as it was.
@@ -169,8 +170,13 @@ Public Class FrmArchivioDisposizioni
     Private Sub SelezionePrimaRiga()
         Try
             If Me.grdArchivioDisposizioni.Rows.VisibleRowCount > 0 Then
-                Dim rigaCorrente As UltraGridRow
-                rigaCorrente = Me.grdArchivioDisposizioni.Rows.FirstVisibleCardRow
+                Dim rigaCorrente As UltraGridRow = Nothing
+                For Each rigaVisibile As UltraGridRow In Me.grdArchivioDisposizioni.Rows
+                    If Not rigaVisibile.HiddenResolved Then
+                        rigaCorrente = rigaVisibile
+                        Exit For
+                    End If
+                Next
                 Me.grdArchivioDisposizioni.ActiveRow = rigaCorrente
                 rigaCorrente.Selected = True
             End If
@@ -180,7 +186,7 @@ Public Class FrmArchivioDisposizioni
 
     Private Sub AnnullaFiltro()
         Try
-            Me.grdArchivioDisposizioni.Rows.ColumnFilters.ClearAllFilters()
+            Me.grdArchivioDisposizioni.DisplayLayout.Bands(0).ColumnFilters.ClearAllFilters()
             SelezionePrimaRiga()
         Catch ex As Exception
         End Try
@@ -191,7 +197,7 @@ Public Class FrmArchivioDisposizioni
             ' Empty text leaves the current filter in place.
             If testo <> "" Then
                 ' Filters are cleared before adding, so conditions do not pile up across searches.
-                Me.grdArchivioDisposizioni.Rows.ColumnFilters.ClearAllFilters()
+                Me.grdArchivioDisposizioni.DisplayLayout.Bands(0).ColumnFilters.ClearAllFilters()
                 Dim cFiltro As FilterCondition
                 cFiltro = New FilterCondition
                 cFiltro.CompareValue = testo
@@ -223,6 +229,7 @@ Public Class FrmArchivioDisposizioni
             Dim frmAnt As FrmAnteprimaNorme
             frmAnt = New FrmAnteprimaNorme
             frmAnt.ShowDialog()
+            frmAnt.Dispose()
         Catch ex As Exception
         End Try
     End Sub
