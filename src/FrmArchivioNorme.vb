@@ -203,6 +203,7 @@ Public Class FrmArchivioNorme
             ClassMain.AppStato.filtroArchivioAzione = ""
             Dim filtroForm As New FrmFiltroNorme
             filtroForm.ShowDialog()
+            filtroForm.Dispose()
             'Applica filtro
             ClassMain.AppStato.filtroArchivioNormeTesto = ClassMain.AppStato.filtroArchivioTesto
             ' Mantiene descrizione del filtro precedentemente applicata
@@ -229,7 +230,12 @@ Public Class FrmArchivioNorme
         Try
             If Me.grdArchivioNorme.Rows.VisibleRowCount > 0 Then
                 Dim objRow As UltraGridRow
-                objRow = Me.grdArchivioNorme.Rows.FirstVisibleCardRow
+                For Each objRigaVisibile As UltraGridRow In Me.grdArchivioNorme.Rows
+                    If Not objRigaVisibile.HiddenResolved Then
+                        objRow = objRigaVisibile
+                        Exit For
+                    End If
+                Next
                 Me.grdArchivioNorme.ActiveRow = objRow
                 objRow.Selected = True
             End If
@@ -242,7 +248,7 @@ Public Class FrmArchivioNorme
     ' Cancella il filtro delle colonne del Grid
     Private Sub AnnullaFiltro()
         Try
-            Me.grdArchivioNorme.Rows.ColumnFilters.ClearAllFilters()
+            Me.grdArchivioNorme.DisplayLayout.Bands(0).ColumnFilters.ClearAllFilters()
             SelezionePrimaRiga()
         Catch ex As Exception
             ' Niente gestione errori in questo modulo
@@ -258,7 +264,7 @@ Public Class FrmArchivioNorme
 
             ' Empty text keeps the current filter; only TUTTI removes it.
             If testo <> "" Then
-                Me.grdArchivioNorme.Rows.ColumnFilters.ClearAllFilters()
+                Me.grdArchivioNorme.DisplayLayout.Bands(0).ColumnFilters.ClearAllFilters()
 
                 Dim fc As New Infragistics.Win.UltraWinGrid.FilterCondition()
 
@@ -309,6 +315,7 @@ Public Class FrmArchivioNorme
             Dim anteprimaFormNorme As New FrmAnteprimaNorme
 
             anteprimaFormNorme.ShowDialog()
+            anteprimaFormNorme.Dispose()
 
 
         Catch ex As Exception
