@@ -942,6 +942,7 @@ Public Class FrmConvertiDocumento
     Private Function ConversioneDocumento() As String
         Dim esitoConversione As String = ""
         Dim documentoappoggio As String
+        Dim fileOrigineUtente As String = statoConversione.conFileOrigine
         Try
             Call ScriviLog("Analisi Documento")
 
@@ -966,8 +967,7 @@ Public Class FrmConvertiDocumento
             System.IO.File.Copy(statoConversione.conFileOrigine, documentoappoggio, True)
             ' From here on conFileOrigine names the working copy. CaricaTabelle's schema changes,
             ' every later read and the delete at the end of this function act on the copy, never
-            ' on the file the user picked. The user's path comes back only when ControllerWizard
-            ' enters step 3 again and AssegnaParametriConversione reads the text box.
+            ' on the file the user picked. The user's path is put back when this function returns.
             statoConversione.conFileOrigine = documentoappoggio
             'Correggo i dati del Modulo di salvataggio da analizzare
             Call CaricaTabelle(statoConversione.conFileOrigine)
@@ -1772,6 +1772,16 @@ Public Class FrmConvertiDocumento
             ' Update, a DBNull read or a progress value beyond Maximum. The exception text itself
             ' is not logged.
             esitoConversione = "Si è verificato un errore non previsto durante il processo di Conversione"
+        Finally
+            ' The working copy is removed on every outcome, and the user's path is put back so a
+            ' later run starts again from the file the user picked.
+            If statoConversione.conFileOrigine <> fileOrigineUtente Then
+                Try
+                    If IO.File.Exists(statoConversione.conFileOrigine) Then IO.File.Delete(statoConversione.conFileOrigine)
+                Catch ex As Exception
+                End Try
+                statoConversione.conFileOrigine = fileOrigineUtente
+            End If
         End Try
 
         Return esitoConversione
@@ -1893,9 +1903,10 @@ Public Class FrmConvertiDocumento
     ''' ArCriticita columns.
     ''' </summary>
     Private Sub CaricaTabelle(ByVal filesalvataggio As String)
+        Dim cnn As OleDb.OleDbConnection = Nothing
         Try
             'Imposto la connessione con il JetEngine
-            Dim cnn As New OleDb.OleDbConnection(ClassMain.ImpostaCnnDB("Provider=Microsoft.Jet.OLEDB.4.0;" & _
+            cnn = New OleDb.OleDbConnection(ClassMain.ImpostaCnnDB("Provider=Microsoft.Jet.OLEDB.4.0;" & _
                                                                         "Data Source=" & filesalvataggio & ";" & _
                                                                         "Jet OLEDB:Database Password=" & ";"))
             Dim cmd As New OleDb.OleDbCommand
@@ -2017,9 +2028,11 @@ Public Class FrmConvertiDocumento
             If cmd.Connection.State = ConnectionState.Open Then cmd.Connection.Close()
 
         Catch ex As Exception
-            ' The error is only shown in a message box. ConversioneDocumento is not told and goes
-            ' on with whatever state the working copy reached.
+            ' The error is shown in a message box and passed on to ConversioneDocumento, which
+            ' ends the run with its own error message.
+            If Not IsNothing(cnn) AndAlso cnn.State = ConnectionState.Open Then cnn.Close()
             MsgBox("Si è verificato un errore non previsto durante il processo di Conversione")
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -2063,13 +2076,12 @@ Public Class FrmConvertiDocumento
                     While dr.Read
                         CaricaDatiModuloSalvataggio.lingua = dr.Item("dmLingua").ToString
                         CaricaDatiModuloSalvataggio.percorsomodulosalvataggio = filesalvataggio
-                        ' DirectCast needs dmSchema and dmVersione to come back as Integer. DBNull
-                        ' or another numeric type throws, and the Catch returns the initial
-                        ' values.
-                        CaricaDatiModuloSalvataggio.schema = DirectCast(dr.Item("dmSchema"), Integer)
+                        ' CInt accepts any numeric column width. DBNull throws, and the Catch
+                        ' returns the initial values.
+                        CaricaDatiModuloSalvataggio.schema = CInt(dr.Item("dmSchema"))
                         CaricaDatiModuloSalvataggio.software = dr.Item("dmSoftware").ToString
                         CaricaDatiModuloSalvataggio.tipo = dr.Item("dmTipo").ToString
-                        CaricaDatiModuloSalvataggio.versione = DirectCast(dr.Item("dmVersione"), Integer)
+                        CaricaDatiModuloSalvataggio.versione = CInt(dr.Item("dmVersione"))
                         ' The companion directory path is built only when both parts returned by
                         ' ScorporaFilePercorso are non-empty; otherwise it stays empty.
                         If ClassMain.ScorporaFilePercorso(filesalvataggio, 1) <> "" And ClassMain.ScorporaFilePercorso(filesalvataggio, 2) <> "" Then
