@@ -429,9 +429,9 @@ Public Class FrmDistribuzioneDocumento
                                             If statoDistribuzione.disRimuoviPercorsiOriginali Then
                                                 ' Full-path fields are rewritten only when original
                                                 ' paths are to be removed. They then point into
-                                                ' cartellaDS, using the source file name. Otherwise
+                                                ' cartellaDS, using the destination file name. Otherwise
                                                 ' they keep the source path.
-                                                copertina.immZoneFile = cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                copertina.immZoneFile = cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                             End If
                                         End If
                                     End If
@@ -459,7 +459,7 @@ Public Class FrmDistribuzioneDocumento
                                                 ElencoFile.fdPercorsoOrigineReale = ""
                                                 DistribuisciFile(ElencoFile, cartellaDSCOPIA, cartellaDS)
                                                 If statoDistribuzione.disRimuoviPercorsiOriginali Then
-                                                    strc.dsSalvataggio.Pittogrammi(codicerecord).ptlink = cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                    strc.dsSalvataggio.Pittogrammi(codicerecord).ptlink = cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                                 End If
                                             End If
                                         Next
@@ -488,7 +488,7 @@ Public Class FrmDistribuzioneDocumento
                                                     ElencoFile.fdPercorsoOrigineReale = ""
                                                     DistribuisciFile(ElencoFile, cartellaDSCOPIA, cartellaDS)
                                                     If statoDistribuzione.disRimuoviPercorsiOriginali Then
-                                                        strc.dsSalvataggio.ArCriticita(codicerecord).arcRid1Imm = cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                        strc.dsSalvataggio.ArCriticita(codicerecord).arcRid1Imm = cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                                     End If
                                                 End If
                                                 '** Attività Cardine - Immagine 2
@@ -503,7 +503,7 @@ Public Class FrmDistribuzioneDocumento
                                                     ElencoFile.fdPercorsoOrigineReale = ""
                                                     DistribuisciFile(ElencoFile, cartellaDSCOPIA, cartellaDS)
                                                     If statoDistribuzione.disRimuoviPercorsiOriginali Then
-                                                        strc.dsSalvataggio.ArCriticita(codicerecord).arcRid2Imm = cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                        strc.dsSalvataggio.ArCriticita(codicerecord).arcRid2Imm = cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                                     End If
                                                 End If
                                                 '** Attività Cardine - Immagine 3
@@ -518,7 +518,7 @@ Public Class FrmDistribuzioneDocumento
                                                     ElencoFile.fdPercorsoOrigineReale = ""
                                                     DistribuisciFile(ElencoFile, cartellaDSCOPIA, cartellaDS)
                                                     If statoDistribuzione.disRimuoviPercorsiOriginali Then
-                                                        strc.dsSalvataggio.ArCriticita(codicerecord).arcRid3Imm = cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                        strc.dsSalvataggio.ArCriticita(codicerecord).arcRid3Imm = cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                                     End If
                                                 End If
                                                 '** Attività Cardine - Pittogrammi
@@ -533,6 +533,7 @@ Public Class FrmDistribuzioneDocumento
                                                     ' first entry is "A # C:\p\x.png". Its '#' is at 3,
                                                     ' giving label "A" and path "C:\p\x.png".
                                                     Dim posizione As Int32 = InStr(pittogrammi, Chr(13), CompareMethod.Binary)
+                                                    If posizione = 0 Then posizione = Len(pittogrammi) + 2
                                                     Dim pittogrammistringa As String = pittogrammi
                                                     Dim pittogrammipathaggiornato As String = ""
                                                     While posizione <> 0
@@ -565,9 +566,9 @@ Public Class FrmDistribuzioneDocumento
                                                                 ' this loop can parse it again. It is written back
                                                                 ' after every entry, so the field holds the entries
                                                                 ' rebuilt so far.
-                                                                pittogrammipathaggiornato = pittogrammianalisi & " # " & cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                                pittogrammipathaggiornato = pittogrammianalisi & " # " & cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                                             Else
-                                                                pittogrammipathaggiornato = pittogrammipathaggiornato & " " & Environment.NewLine & pittogrammianalisi & " # " & cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                                pittogrammipathaggiornato = pittogrammipathaggiornato & " " & Environment.NewLine & pittogrammianalisi & " # " & cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                                             End If
                                                             strc.dsSalvataggio.ArCriticita(codicerecord).arcPitt = pittogrammipathaggiornato
                                                         End If
@@ -575,7 +576,7 @@ Public Class FrmDistribuzioneDocumento
                                                         ' last entry. It is handled here because the loop
                                                         ' condition ends before another pass would reach it.
                                                         posizione = InStr(pittogrammistringa, Chr(13), CompareMethod.Binary)
-                                                        If posizione = 0 Then
+                                                        If posizione = 0 And pittogrammistringa <> "" Then
                                                             suddivisioneuno = pittogrammistringa
                                                             posizionediv = InStr(suddivisioneuno, "#", CompareMethod.Binary)
                                                             pittogrammianalisi = Mid(suddivisioneuno, 1, posizionediv - 2)
@@ -592,9 +593,9 @@ Public Class FrmDistribuzioneDocumento
                                                             DistribuisciFile(ElencoFile, cartellaDSCOPIA, cartellaDS)
                                                             If statoDistribuzione.disRimuoviPercorsiOriginali Then
                                                                 If pittogrammipathaggiornato = "" Then
-                                                                    pittogrammipathaggiornato = pittogrammianalisi & " # " & cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                                    pittogrammipathaggiornato = pittogrammianalisi & " # " & cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                                                 Else
-                                                                    pittogrammipathaggiornato = pittogrammipathaggiornato & " " & Environment.NewLine & pittogrammianalisi & " # " & cartellaDS & "\" & ElencoFile.fdFileOrigine
+                                                                    pittogrammipathaggiornato = pittogrammipathaggiornato & " " & Environment.NewLine & pittogrammianalisi & " # " & cartellaDS & "\" & ElencoFile.fdFileDestinazione
                                                                 End If
                                                                 strc.dsSalvataggio.ArCriticita(codicerecord).arcPitt = pittogrammipathaggiornato
                                                             End If
@@ -1016,13 +1017,13 @@ Public Class FrmDistribuzioneDocumento
                     While dr.Read
                         moduliSalvataggio.lingua = dr("dmLingua").ToString
                         moduliSalvataggio.percorsomodulosalvataggio = filesalvataggio
-                        ' DirectCast needs an Int32 in the column. A different type or a null
-                        ' throws; the catch then resets every field and tipo ends empty, which the
-                        ' caller reports as an invalid file.
-                        moduliSalvataggio.schema = DirectCast(dr("dmSchema"), Int32)
+                        ' CInt accepts any numeric column width. A null throws; the catch then
+                        ' resets every field and tipo ends empty, which the caller reports as an
+                        ' invalid file.
+                        moduliSalvataggio.schema = CInt(dr("dmSchema"))
                         moduliSalvataggio.software = dr("dmSoftware").ToString
                         moduliSalvataggio.tipo = dr("dmTipo").ToString
-                        moduliSalvataggio.versione = DirectCast(dr("dmVersione"), Int32)
+                        moduliSalvataggio.versione = CInt(dr("dmVersione"))
                         If ClassMain.ScorporaFilePercorso(filesalvataggio, 1) <> "" And ClassMain.ScorporaFilePercorso(filesalvataggio, 2) <> "" Then
                             moduliSalvataggio.percorsodirectorydsmodulosalvataggio = ClassMain.ScorporaFilePercorso(filesalvataggio, 2) & "\" & ClassMain.ScorporaFilePercorso(filesalvataggio, 1) & "_ds"
                         End If

@@ -213,6 +213,43 @@ Public Class FunzioniDemoTests
     End Sub
 
     <Fact>
+    Public Sub DistribuzioneRiscriveIlPercorsoCompletoColNomeDelFileRinominato()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim immagini As String = Programma.CartellaTemporanea()
+        Dim altre As String = Programma.CartellaTemporanea()
+        File.WriteAllText(Path.Combine(immagini, "foto.png"), "uno")
+        File.WriteAllText(Path.Combine(altre, "foto.png"), "due")
+        Esegui(documento, "INSERT INTO Copertine (copCodice, copAzienda, copTitolo, copFile, copPercorso, immZoneFile, testoStMisRi, testoStPittIstr) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", "copertina", "Ditta", "Pressa", "foto.png", immagini, "", "", "")
+        Esegui(documento, "INSERT INTO Pittogrammi (ptCodice, ptDescrizione, ptOrdine, ptLink, ptNoteUtente) VALUES (@p0, @p1, @p2, @p3, @p4)", "P1", "Pitt", 1, Path.Combine(altre, "foto.png"), "")
+        Dim destinazione As String = Programma.CartellaTemporanea()
+
+        Dim log As String = Distribuisci(frm, documento, destinazione)
+
+        Dim copia As String = Path.Combine(destinazione, "prova.vf5")
+        Assert.True(File.Exists(copia), log)
+        Assert.Equal("due", File.ReadAllText(Path.Combine(destinazione, "prova_ds", "foto_1.png")))
+        Assert.Equal(destinazione & "\prova_ds\foto_1.png", Leggi(copia, "SELECT ptLink FROM Pittogrammi"))
+    End Sub
+
+    <Fact>
+    Public Sub DistribuzioneCopiaIlPittogrammaDiUnaMisuraConUnaSolaVoce()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim immagini As String = Programma.CartellaTemporanea()
+        File.WriteAllText(Path.Combine(immagini, "pitt.png"), "pitt")
+        InserisciRigaCompleta(documento, "ArCriticita", "comCodice", "1.1.2_1", "arcPitt", "P1 # " & Path.Combine(immagini, "pitt.png"))
+        Dim destinazione As String = Programma.CartellaTemporanea()
+
+        Dim log As String = Distribuisci(frm, documento, destinazione)
+
+        Dim copia As String = Path.Combine(destinazione, "prova.vf5")
+        Assert.True(File.Exists(copia), log)
+        Assert.Equal("pitt", File.ReadAllText(Path.Combine(destinazione, "prova_ds", "pitt.png")))
+        Assert.Equal("P1 # " & destinazione & "\prova_ds\pitt.png", Leggi(copia, "SELECT arcPitt FROM ArCriticita"))
+    End Sub
+
+    <Fact>
     Public Sub DocumentiRecentiElencaIFileApertiDalRegistroPerUltimoIlPiuVecchio()
         Dim frm As frmMain = Programma.Avvia()
         Dim primo As String = Programma.NuovoDocumento(frm)
