@@ -62,11 +62,13 @@ Public Class FrmDocumentiAllegati
             AppStato.dalId = -1
             Dim leForm As New FrmEditDocumentiAllegati
             leForm.ShowDialog()
+            leForm.Dispose()
             SelezionaRigaDocumentiAllegati(AppStato.dalId)
             ' 
             ' dimensiona la riga
             autoSizeRigaDocumentiAllegati()
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -91,10 +93,12 @@ Public Class FrmDocumentiAllegati
             '# mostra FrmEditDocumentiAllegati per la modifica della riga selezionata
             Dim leForm As New FrmEditDocumentiAllegati
             leForm.ShowDialog()
+            leForm.Dispose()
             '
             ' dimensiona la riga
             autoSizeRigaDocumentiAllegati()
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -131,9 +135,15 @@ Public Class FrmDocumentiAllegati
                 '
                 '# elimina il record dal dsSalvataggio
                 ' elimina la riga 
-                dlSalvataggio.dsSalvataggio.DocumentiAllegati.FindBydalId(AppStato.dalId).Delete()
+                Dim rigaDocumentoAllegato As DataRow = dlSalvataggio.dsSalvataggio.DocumentiAllegati.FindBydalId(AppStato.dalId)
+                rigaDocumentoAllegato.Delete()
                 ' salva 
-                dlSalvataggio.daDocumentiAllegati.Update(dlSalvataggio.dsSalvataggio.DocumentiAllegati)
+                Try
+                    dlSalvataggio.daDocumentiAllegati.Update(dlSalvataggio.dsSalvataggio.DocumentiAllegati)
+                Catch
+                    rigaDocumentoAllegato.RejectChanges()
+                    Throw
+                End Try
                 '
                 ' accetta le modifiche nel dataset
                 dlSalvataggio.dsSalvataggio.DocumentiAllegati.AcceptChanges()
@@ -142,8 +152,8 @@ Public Class FrmDocumentiAllegati
                 AppStato.dalId = 0
             End If
         Catch ex As Exception
-            ' Only deletion reports its errors, showing the full exception text. The other actions
-            ' here fail silently.
+            ' Every toolbar action reports its errors, showing the full exception text; row
+            ' selection and sizing fail silently.
             MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
@@ -173,6 +183,7 @@ Public Class FrmDocumentiAllegati
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -199,6 +210,7 @@ Public Class FrmDocumentiAllegati
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
