@@ -14,7 +14,7 @@ Partial Public Class FrmEditArCriticita
     Handles MyBase.Load
 
         Me.Width = ResizeFormOrizDaPreferenze(Me.Width, Me.MinimumSize.Width, Me.MaximumSize.Width, 300)
-        Me.Height = ResizeFormVertDaPreferenze(Me.Height, Me.MinimumSize.Height, Me.MinimumSize.Height, 0)
+        Me.Height = ResizeFormVertDaPreferenze(Me.Height, Me.MinimumSize.Height, Me.MaximumSize.Height, 0)
 
         Me.Left = PosizioneFormOriz(Me.Left, Me.Width)
         Me.Top = PosizioneFormVert(Me.Top, Me.Height)
@@ -70,7 +70,7 @@ Partial Public Class FrmEditArCriticita
             frm.ShowDialog()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -174,7 +174,7 @@ Partial Public Class FrmEditArCriticita
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '--------------------------------------------------------
@@ -214,7 +214,7 @@ Partial Public Class FrmEditArCriticita
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '--------------------------------------------------------
@@ -253,7 +253,7 @@ Partial Public Class FrmEditArCriticita
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '--------------------------------------------------------
