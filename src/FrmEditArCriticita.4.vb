@@ -572,7 +572,7 @@ Partial Public Class FrmEditArCriticita
         Try
             ' Fill runs before Clear, so if loading fails the combo keeps its previous items. A
             ' failure inside the loop, such as a DBNull description that CStr cannot convert,
-            ' leaves a partial list, because the Catch discards the exception.
+            ' leaves a partial list, and the Catch shows the exception message.
             ClassMain.dlSalvataggio.daFasiVita.Fill(ClassMain.dlSalvataggio.dsSalvataggio.FasiVita)
             cboFasiDiVita.Items.Clear()
             For i As Integer = 0 To ClassMain.dlSalvataggio.dsSalvataggio.FasiVita.Rows.Count - 1
@@ -590,7 +590,7 @@ Partial Public Class FrmEditArCriticita
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -613,7 +613,7 @@ Partial Public Class FrmEditArCriticita
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -671,7 +671,7 @@ Partial Public Class FrmEditArCriticita
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
