@@ -188,9 +188,14 @@ Partial Public Class FrmEditArCriticita
 
                 ClassMain.dlSalvataggio.dsSalvataggio.ArCriticita.AddArCriticitaRow(NuovoArCriticita)
                 ' Update sends every pending change in the ArCriticita table, not only this row.
-                ' If it throws, the added row stays in the table and the form stays open behind
+                ' If it throws, the added row is taken out again and the form stays open behind
                 ' the error message.
-                ClassMain.dlSalvataggio.daArCriticita.Update(ClassMain.dlSalvataggio.dsSalvataggio.ArCriticita)
+                Try
+                    ClassMain.dlSalvataggio.daArCriticita.Update(ClassMain.dlSalvataggio.dsSalvataggio.ArCriticita)
+                Catch
+                    NuovoArCriticita.RejectChanges()
+                    Throw
+                End Try
                 ClassMain.dlSalvataggio.dsSalvataggio.ArCriticita.AcceptChanges()
 
                 ' The id is copied back so the edit block below can run for the row just inserted.
@@ -440,9 +445,10 @@ Partial Public Class FrmEditArCriticita
 
     Private Sub btnSfoglia1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSfoglia1.Click
         Dim StrPercImm As String = ""
-        ' Cancelling the dialog returns an empty string, which clears both the path box and the
-        ' name box. Cancelling therefore removes the image.
+        ' Cancelling the dialog returns an empty string, which leaves the path box and the
+        ' name box as they are. Cancelling therefore keeps the image.
         StrPercImm = ApriFileImmagine1()
+        If (StrPercImm = "") Then Exit Sub
         txtImmagine1.Text = StrPercImm
         nomeImmagine1 = ClassMain.ScorporaFilePercorso(StrPercImm, 0)
         txtImmagine_1.Text = nomeImmagine1
@@ -452,7 +458,7 @@ Partial Public Class FrmEditArCriticita
         Dim strPercorsoIm As String = ""
 
         Try
-            Dim fileApriIm As New OpenFileDialog
+            Using fileApriIm As New OpenFileDialog
             fileApriIm.Title = "Seleziona immagine..."
             fileApriIm.Filter = "Tutti i files (*.*)|*.*"
             fileApriIm.FilterIndex = 0
@@ -467,6 +473,7 @@ Partial Public Class FrmEditArCriticita
             If (fileApriIm.ShowDialog = DialogResult.OK) Then
                 strPercorsoIm = fileApriIm.FileName
             End If
+            End Using
         Catch ex As Exception
             strPercorsoIm = ""
         End Try
@@ -478,7 +485,7 @@ Partial Public Class FrmEditArCriticita
         Dim strPercorsoIm As String = ""
 
         Try
-            Dim fileApriIm As New OpenFileDialog
+            Using fileApriIm As New OpenFileDialog
             fileApriIm.Title = "Seleziona immagine..."
             fileApriIm.Filter = "Tutti i files (*.*)|*.*"
             fileApriIm.FilterIndex = 0
@@ -491,6 +498,7 @@ Partial Public Class FrmEditArCriticita
             If (fileApriIm.ShowDialog = DialogResult.OK) Then
                 strPercorsoIm = fileApriIm.FileName
             End If
+            End Using
         Catch ex As Exception
             strPercorsoIm = ""
         End Try
@@ -502,7 +510,7 @@ Partial Public Class FrmEditArCriticita
         Dim strPercorsoIm As String = ""
 
         Try
-            Dim fileApriIm As New OpenFileDialog
+            Using fileApriIm As New OpenFileDialog
             fileApriIm.Title = "Seleziona immagine..."
             fileApriIm.Filter = "Tutti i files (*.*)|*.*"
             fileApriIm.FilterIndex = 0
@@ -515,6 +523,7 @@ Partial Public Class FrmEditArCriticita
             If (fileApriIm.ShowDialog = DialogResult.OK) Then
                 strPercorsoIm = fileApriIm.FileName
             End If
+            End Using
         Catch ex As Exception
             strPercorsoIm = ""
         End Try
@@ -524,8 +533,9 @@ Partial Public Class FrmEditArCriticita
 
     Private Sub btnSfoglia2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSfoglia2.Click
         Dim StrPercImm As String = ""
-        ' A cancel here also clears both boxes for the second image.
+        ' A cancel here also keeps both boxes for the second image.
         StrPercImm = ApriFileImmagine2()
+        If (StrPercImm = "") Then Exit Sub
         txtImmagine2.Text = StrPercImm
         nomeImmagine2 = ClassMain.ScorporaFilePercorso(StrPercImm, 0)
         txtImmagine_2.Text = nomeImmagine2
@@ -533,8 +543,9 @@ Partial Public Class FrmEditArCriticita
 
     Private Sub btnSfoglia3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSfoglia3.Click
         Dim StrPercImm As String = ""
-        ' A cancel here also clears both boxes for the third image.
+        ' A cancel here also keeps both boxes for the third image.
         StrPercImm = ApriFileImmagine3()
+        If (StrPercImm = "") Then Exit Sub
         txtImmagine3.Text = StrPercImm
         nomeImmagine3 = ClassMain.ScorporaFilePercorso(StrPercImm, 0)
         txtImmagine_3.Text = nomeImmagine3

@@ -483,6 +483,23 @@ Public Class AnalisiRischiTests
     End Sub
 
     <Fact>
+    Public Sub CriticitaSfogliaAnnullatoTieneLImmagineScelta()
+        Dim frm As frmMain = ApriScheda("criticita")
+        Dim immagine As String = Programma.Immagine(Path.Combine(Programma.CartellaTemporanea(), "riparo.jpg"), 40, 30)
+        Programma.ConDialoghi(Sub() Programma.Premi(frm.tbarAnalisiRischiCriticita, "btnNuovoArCriticita"),
+                              Sub(f)
+                                  ' Each image is chosen, then a second browse is cancelled.
+                                  For Each n In {"1", "2", "3"}
+                                      ClicSuScheda(f, "btnSfoglia" & n, Sub(d) Programma.ScegliFile(d, immagine))
+                                      ClicSuScheda(f, "btnSfoglia" & n, Nothing)
+                                  Next
+                                  Clic(f, "btnOk")
+                              End Sub)
+        Dim c = Programma.Righe(documento, "SELECT arcRid1Imm, arcRid2Imm, arcRid3Imm FROM ArCriticita WHERE comCodice = @p0", Comma).Rows(0)
+        Assert.Equal({immagine, immagine, immagine}, c.ItemArray.Select(Function(x) CStr(x)).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub TipologiaCriticitaSalvataEMostrata()
         Dim frm As frmMain = ApriScheda("criticita")
         Assert.Equal({"Tipologia:"}, Testi(frm.lsvCriticitaAr))
