@@ -84,7 +84,9 @@ Public Class FrmEditArImmagini
             ' An empty link means the file was not found. Load errors are ignored and the preview
             ' keeps its previous state.
             If Link <> "" Then
-                Me.pbxAnteprima.Image = Image.FromFile(Link)
+                Dim nuova As Image = Image.FromFile(Link)
+                ResetAnteprimaImmagine()
+                Me.pbxAnteprima.Image = nuova
             End If
         Catch ex As Exception
         End Try
@@ -93,7 +95,9 @@ Public Class FrmEditArImmagini
     Private Sub ResetAnteprimaImmagine()
         Try
             If Not Me.pbxAnteprima.Image Is Nothing Then
+                Dim vecchia As Image = Me.pbxAnteprima.Image
                 Me.pbxAnteprima.Image = Nothing
+                vecchia.Dispose()
             End If
         Catch ex As Exception
         End Try
@@ -118,8 +122,7 @@ Public Class FrmEditArImmagini
     Private Function ApriFileImmagine() As String
         Dim fn As String = ""
         Try
-            Dim myDialog As OpenFileDialog
-            myDialog = New OpenFileDialog
+            Using myDialog As New OpenFileDialog
 
             myDialog.Title = "Seleziona immagine..."
             myDialog.Filter = "Files jpg (*.jpg)|*.jpg|" & "Tutti i files (*.*)|*.*"
@@ -131,6 +134,7 @@ Public Class FrmEditArImmagini
             If myDialog.ShowDialog() = DialogResult.OK Then
                 fn = myDialog.FileName
             End If
+            End Using
 
         Catch ex As Exception
             fn = ""
@@ -216,7 +220,12 @@ Public Class FrmEditArImmagini
                 myRow.comCodice = ClassMain.ElementoSelezionato.eleComma
 
                 ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini.AddArImmaginiRow(myRow)
-                ClassMain.dlSalvataggio.daArImmagini.Update(ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini)
+                Try
+                    ClassMain.dlSalvataggio.daArImmagini.Update(ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini)
+                Catch
+                    myRow.RejectChanges()
+                    Throw
+                End Try
                 ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini.AcceptChanges()
                 ' Storing the new id means the edit block below also runs for this same row. The
                 ' row already holds the typed values, so nothing is reassigned before the second
