@@ -158,6 +158,7 @@ Public Class FrmEditArValutazione
             outValue = 1
 
         Catch ex As Exception
+            MessageBox.Show("Valore non valido per il campo Ordine", AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             outValue = 0
         End Try
 
@@ -168,7 +169,7 @@ Public Class FrmEditArValutazione
 
 #Region " Salvataggio dati "
     Private Sub SalvaDati()
-        Dim rwArValutazione As XSalvataggio.ArValutazioneRow
+        Dim rwArValutazione As XSalvataggio.ArValutazioneRow = Nothing
 
         Try
             '*** Insert ***
@@ -221,6 +222,9 @@ Public Class FrmEditArValutazione
 
         Catch ex As Exception
             ' On failure the dialog stays open with the error, and no field is cleared.
+            If Not rwArValutazione Is Nothing AndAlso rwArValutazione.RowState = System.Data.DataRowState.Added Then
+                rwArValutazione.RejectChanges()
+            End If
             MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
