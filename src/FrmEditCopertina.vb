@@ -102,7 +102,11 @@ Public Class FrmEditCopertina
             ' An empty result means the file could not be resolved. In that case the previous
             ' picture is left as it is, and load errors are ignored.
             If xPercorso <> "" Then
+                Dim vecchiaImmagine As Image = pbxAnteprima.Image
                 pbxAnteprima.Image = Image.FromFile(xPercorso)
+                If Not vecchiaImmagine Is Nothing Then
+                    vecchiaImmagine.Dispose()
+                End If
             End If
         Catch ex As Exception
 
@@ -112,7 +116,9 @@ Public Class FrmEditCopertina
     Private Sub ResetAnteprimaImmagine()
         Try
             If Not pbxAnteprima.Image Is Nothing Then
+                Dim vecchiaImmagine As Image = pbxAnteprima.Image
                 pbxAnteprima.Image = Nothing
+                vecchiaImmagine.Dispose()
             End If
         Catch ex As Exception
 
@@ -146,7 +152,7 @@ Public Class FrmEditCopertina
 
         Try
             'apre finestra apertura file (elenca solo files con estensioni specificate)
-            Dim objf As New OpenFileDialog
+            Using objf As New OpenFileDialog
             With objf
                 .Title = "Seleziona immagine..."
                 .Filter = "Files jpg (*.jpg)|*.jpg|Tutti i files (*.*)|*.*"
@@ -158,6 +164,7 @@ Public Class FrmEditCopertina
             If objf.ShowDialog = DialogResult.OK Then
                 xPercorso = objf.FileName
             End If
+            End Using
         Catch ex As Exception
             ' Any failure returns an empty string, which the caller treats as a cancelled choice.
             xPercorso = ""
@@ -232,7 +239,12 @@ Public Class FrmEditCopertina
                 ClassMain.dlSalvataggio.dsSalvataggio.Copertine.AddCopertineRow(dr)
 
                 'scrive nuova riga nella tabella del database
-                ClassMain.dlSalvataggio.daCopertine.Update(ClassMain.dlSalvataggio.dsSalvataggio.Copertine)
+                Try
+                    ClassMain.dlSalvataggio.daCopertine.Update(ClassMain.dlSalvataggio.dsSalvataggio.Copertine)
+                Catch
+                    dr.RejectChanges()
+                    Throw
+                End Try
                 ' AcceptChanges after Update marks the rows unchanged, so the next Update sends
                 ' only later edits.
                 ClassMain.dlSalvataggio.dsSalvataggio.Copertine.AcceptChanges()
@@ -266,6 +278,9 @@ Public Class FrmEditCopertina
                     If txtPittIstr.Text <> dt.testoStPittIstr Then
                         dt.testoStPittIstr = txtPittIstr.Text
                     End If
+                Else
+                    MessageBox.Show("Copertina non trovata: " & ClassMain.AppStato.copertina, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                    Exit Sub
                 End If
 
                 'scrive modifiche nel database
