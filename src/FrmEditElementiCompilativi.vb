@@ -81,15 +81,18 @@ Public Class FrmEditElementiCompilativi
 
     ''' <summary>
     ''' Writes the text to both the module row and the saved row, creating the saved row under
-    ''' ecCodice when none exists. Any exception leaves the form open without a message.
+    ''' ecCodice when none exists. Any exception restores the previous values, shows the error
+    ''' and leaves the form open.
     ''' </summary>
     Private Sub SalvaElementoCompilativo()
+        Dim rwModulo As XModulo.ElementiCompilativiRow = Nothing
+        Dim rwSalvataggio As XSalvataggio.ElementiCompilativiRow = Nothing
+        Dim noteUtentePrecedenti As Object = Nothing
         Try
-            Dim rwModulo As XModulo.ElementiCompilativiRow
-            Dim rwSalvataggio As XSalvataggio.ElementiCompilativiRow
 
             rwModulo = dlModulo.dsModulo.ElementiCompilativi.FindByecCodice(AppStato.ecCodice)
             If Not rwModulo Is Nothing Then
+                noteUtentePrecedenti = rwModulo("ecNoteUtente")
                 rwModulo.ecNoteUtente = txtElementoCompilativo.Text.ToString
             End If
             rwSalvataggio = dlSalvataggio.dsSalvataggio.ElementiCompilativi.FindByecCodice(AppStato.ecCodice)
@@ -110,6 +113,13 @@ Public Class FrmEditElementiCompilativi
             ' Reached only when the update succeeded, so a failed save keeps the dialog open.
             Close()
         Catch ex As Exception
+            If Not rwModulo Is Nothing AndAlso noteUtentePrecedenti IsNot Nothing Then
+                rwModulo("ecNoteUtente") = noteUtentePrecedenti
+            End If
+            If Not rwSalvataggio Is Nothing Then
+                rwSalvataggio.RejectChanges()
+            End If
+            MessageBox.Show(ex.Message, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
 
