@@ -157,7 +157,12 @@ Public Class FrmEditFtAllegati
                 End With
                 dlSalvataggio.dsSalvataggio.FtAllegati.AddFtAllegatiRow(myRowArchivio)
                 'salva DB
-                dlSalvataggio.daFtAllegati.Update(dlSalvataggio.dsSalvataggio.FtAllegati)
+                Try
+                    dlSalvataggio.daFtAllegati.Update(dlSalvataggio.dsSalvataggio.FtAllegati)
+                Catch exIns As Exception
+                    myRowArchivio.RejectChanges()
+                    Throw
+                End Try
                 dlSalvataggio.dsSalvataggio.FtAllegati.AcceptChanges()
 
                 'assegna l'ID restituito 
