@@ -123,6 +123,7 @@ Public Class FrmEditFtImmagini
             Dim linklettura As String = ClassMain.ComponiLinkReale(txtFile.Text, txtPercorso.Text, ClassMain.DatiFileSalvataggioVF.percorsodirectorydsmodulosalvataggio)
             ' An empty link means the file was not found, and any load error is ignored, so the
             ' preview stays blank in both cases.
+            ResetAnteprimaImmagine()
             If linklettura <> "" Then pbxAnteprima.Image = Drawing.Image.FromFile(linklettura)
 
         Catch ex As Exception
@@ -135,7 +136,11 @@ Public Class FrmEditFtImmagini
         'resetta anteprima immagine
 
         Try
-            If Not pbxAnteprima.Image Is Nothing Then pbxAnteprima.Image = Nothing
+            If Not pbxAnteprima.Image Is Nothing Then
+                Dim imgprecedente As Drawing.Image = pbxAnteprima.Image
+                pbxAnteprima.Image = Nothing
+                imgprecedente.Dispose()
+            End If
 
         Catch ex As Exception
 
@@ -173,7 +178,7 @@ Public Class FrmEditFtImmagini
         ApriFileImmagine = ""
         Try
             'crea e apri
-            Dim DialogOpenFileD As New System.Windows.Forms.OpenFileDialog
+            Using DialogOpenFileD As New System.Windows.Forms.OpenFileDialog
 
             'settaggio dialog
             'titolo
@@ -194,6 +199,7 @@ Public Class FrmEditFtImmagini
             If DialogOpenFileD.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 ApriFileImmagine = DialogOpenFileD.FileName
             End If
+            End Using
 
         Catch ex As Exception
             ' A failure returns the same empty string as a cancelled dialog, and the caller then
@@ -293,7 +299,12 @@ Public Class FrmEditFtImmagini
                 ' This code ties the picture to the currently selected item.
                 myrowFtImmagine.comCodice = ClassMain.ElementoSelezionato.eleComma
                 ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini.AddFtImmaginiRow(myrowFtImmagine)
-                ClassMain.dlSalvataggio.daFtImmagini.Update(ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini)
+                Try
+                    ClassMain.dlSalvataggio.daFtImmagini.Update(ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini)
+                Catch
+                    myrowFtImmagine.RejectChanges()
+                    Throw
+                End Try
                 ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini.AcceptChanges()
                 ' If the store hands back a positive id, the modify block below also runs for this
                 ' new row; every field already matches, so no field is reassigned.
