@@ -132,6 +132,7 @@ Public Class FrmEditFtValutazione
             outval = 1
 
         Catch ex As Exception
+            MessageBox.Show("Valore non valido per il campo Ordine", AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             outval = 0
         End Try
         Return outval
@@ -148,7 +149,13 @@ Public Class FrmEditFtValutazione
                 riga.ftvCO = txtCommento.Text
                 riga.comCodice = ElementoSelezionato.eleComma
                 dlSalvataggio.dsSalvataggio.FtValutazione.AddFtValutazioneRow(riga)
-                dlSalvataggio.daFtValutazione.Update(dlSalvataggio.dsSalvataggio.FtValutazione)
+                Try
+                    dlSalvataggio.daFtValutazione.Update(dlSalvataggio.dsSalvataggio.FtValutazione)
+                Catch
+                    ' la riga non salvata viene tolta dalla tabella
+                    riga.RejectChanges()
+                    Throw
+                End Try
                 ' Called after Update so the saved rows are marked unchanged and are not sent
                 ' again on the next Update.
                 dlSalvataggio.dsSalvataggio.FtValutazione.AcceptChanges()
