@@ -37,8 +37,8 @@ Public Class FrmEditImmZona
         'funzione di ricerca file immagine
         Dim percorso As String = ""
         percorso = ApriFileImmagine()
-        ' A cancelled or failed dialog returns "", which clears any path already typed.
-        txtImmagineZona.Text = percorso
+        ' A cancelled or failed dialog returns "", which leaves any path already typed.
+        If percorso <> "" Then txtImmagineZona.Text = percorso
     End Sub
 
     Private Function ApriFileImmagine() As String
@@ -46,7 +46,7 @@ Public Class FrmEditImmZona
 
         Try
 
-            Dim openFD As OpenFileDialog = New OpenFileDialog
+            Using openFD As OpenFileDialog = New OpenFileDialog
             openFD.Title = "Seleziona immagine..."
             openFD.Filter = "Files jpg (*.jpg)|*.jpg|Tutti i files (*.*)|*.*"
             openFD.FilterIndex = 0
@@ -57,6 +57,7 @@ Public Class FrmEditImmZona
             If openFD.ShowDialog = DialogResult.OK Then
                 sReturn = openFD.FileName
             End If
+            End Using
 
         Catch ex As Exception
             ' Errors from the dialog are not shown; they count as no selection.

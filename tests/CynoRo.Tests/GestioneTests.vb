@@ -74,6 +74,24 @@ Public Class GestioneTests
     End Sub
 
     <Fact>
+    Public Sub ImmagineDelleZoneRestaSeLaSceltaDelFileEAnnullata()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim immagine As String = Programma.Immagine(Path.Combine(Programma.CartellaTemporanea(), "zone.png"), 40, 30)
+
+        NellaLista(frm, "mnuGestioneZone", "tbbZoneImm",
+                   Sub(f)
+                       If TypeOf f Is FrmEditImmZona Then
+                           CType(f, FrmEditImmZona).txtImmagineZona.Text = immagine
+                           CType(f, FrmEditImmZona).btnSfoglia.PerformClick()
+                           CType(f, FrmEditImmZona).btnOk.PerformClick()
+                       End If
+                   End Sub)
+
+        Assert.Equal(immagine, Leggi(documento, "SELECT immZoneFile FROM Copertine WHERE copCodice = @p0", "copertina"))
+    End Sub
+
+    <Fact>
     Public Sub AnteprimaDelPittogrammaMostraLaSuaImmagine()
         Dim frm As frmMain = Programma.Avvia()
         Programma.NuovoDocumento(frm)
