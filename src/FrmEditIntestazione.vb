@@ -132,7 +132,9 @@ Public Class FrmEditIntestazione
         Try
 
             If Not pbxAnteprima.Image Is Nothing Then
+                Dim vecchiaimmagine As System.Drawing.Image = pbxAnteprima.Image
                 pbxAnteprima.Image = Nothing
+                vecchiaimmagine.Dispose()
             End If
 
         Catch ex As Exception
@@ -166,7 +168,7 @@ Public Class FrmEditIntestazione
         Dim pathfiledilogo As String = ""
         Try
 
-            Dim myOFD As New System.Windows.Forms.OpenFileDialog
+            Using myOFD As New System.Windows.Forms.OpenFileDialog
             'titolari della form
             myOFD.Title = "Seleziona immagine..."
             'filtro per chiudere solo immagini
@@ -183,6 +185,7 @@ Public Class FrmEditIntestazione
                 'Memorizza il percorso completo
                 pathfiledilogo = myOFD.FileName
             End If
+            End Using
 
         Catch ex As Exception
             ' A failure gives the same empty result as a cancel, so the caller cannot tell them
@@ -258,7 +261,12 @@ Public Class FrmEditIntestazione
                 'aggiunge il record
                 dlSalvataggio.dsSalvataggio.Intestazioni.AddIntestazioniRow(IntestazionefileA)
                 'Aggiorna il db
-                dlSalvataggio.daIntestazioni.Update(CType(dlSalvataggio.dsSalvataggio.Intestazioni, DataTable))
+                Try
+                    dlSalvataggio.daIntestazioni.Update(CType(dlSalvataggio.dsSalvataggio.Intestazioni, DataTable))
+                Catch
+                    dlSalvataggio.dsSalvataggio.Intestazioni.Rows.Remove(IntestazionefileA)
+                    Throw
+                End Try
                 ' Marks the rows as unchanged so a later Update does not send them again.
                 dlSalvataggio.dsSalvataggio.Intestazioni.AcceptChanges()
 

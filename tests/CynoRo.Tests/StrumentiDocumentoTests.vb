@@ -64,6 +64,26 @@ Public Class StrumentiDocumentoTests
     End Sub
 
     <Fact>
+    Public Sub IntestazioneSalvataDopoUnSalvataggioFallito()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim visti = Programma.ConDialoghi(Sub() Programma.Clicca(frm, "mnuIntestazione"),
+            Sub(f)
+                If TypeOf f Is FrmEditIntestazione Then
+                    Dim i = CType(f, FrmEditIntestazione)
+                    i.txtSocieta.Text = "Officine Rossi"
+                    Programma.Esegui(documento, "CREATE TRIGGER blocca BEFORE INSERT ON Intestazioni BEGIN SELECT RAISE(ABORT, 'documento non scrivibile'); END")
+                    i.btnOk.PerformClick()
+                    Programma.Esegui(documento, "DROP TRIGGER blocca")
+                    i.btnOk.PerformClick()
+                End If
+            End Sub)
+        Assert.Single(visti, Function(t) t.Contains("Exception"))
+        Assert.Contains(visti, Function(t) t.Contains("documento non scrivibile"))
+        Assert.Equal("Officine Rossi", Programma.Valore(documento, "SELECT group_concat(intAzienda) FROM Intestazioni"))
+    End Sub
+
+    <Fact>
     Public Sub TabellaRevisioniNuovaModificaElimina()
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
