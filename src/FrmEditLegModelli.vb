@@ -65,6 +65,9 @@ Public Class FrmEditLegModelli
                 cboModelli.Items.Add(item)
             Next
         Catch ex As Exception
+            MessageBox.Show("Impossibile caricare l'elenco dei modelli: " & ex.Message, _
+            ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, _
+            MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
 
