@@ -12,7 +12,7 @@ Public Class FrmEditLegPitt
             PopolaComboPitt()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -84,7 +84,7 @@ Public Class FrmEditLegPitt
             Next
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -150,7 +150,9 @@ Public Class FrmEditLegPitt
 
             If Me.pbxAnteprima.Image Is Nothing = False Then
 
+                Dim vecchia As Image = Me.pbxAnteprima.Image
                 Me.pbxAnteprima.Image = Nothing
+                vecchia.Dispose()
 
             End If
 
@@ -176,6 +178,7 @@ Public Class FrmEditLegPitt
 
             If partePath <> "" Then
                 ' Errors such as a missing file end in the Catch, and the preview stays empty.
+                ResetAnteprimaImmagine()
                 Me.pbxAnteprima.Image = Image.FromFile(partePath)
             End If
 
@@ -184,6 +187,10 @@ Public Class FrmEditLegPitt
         End Try
 
 
+    End Sub
+
+    Private Sub FrmEditLegPitt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ResetAnteprimaImmagine()
     End Sub
 
 End Class
