@@ -83,7 +83,7 @@ Public Class FrmEditTipologiaFile
             ClassMain.ImpostaTipologiaFile(tipo)
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
