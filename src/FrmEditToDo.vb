@@ -149,7 +149,14 @@ Public Class FrmEditToDo
                 row.tdlSupE = ""
                 '************************************************************************
                 ClassMain.dlSalvataggio.dsSalvataggio.ToDo.AddToDoRow(row)
-                ClassMain.dlSalvataggio.daToDo.Update(CType(ClassMain.dlSalvataggio.dsSalvataggio.ToDo, DataTable))
+                Try
+                    ClassMain.dlSalvataggio.daToDo.Update(CType(ClassMain.dlSalvataggio.dsSalvataggio.ToDo, DataTable))
+                Catch
+                    If row.RowState = DataRowState.Added Then
+                        ClassMain.dlSalvataggio.dsSalvataggio.ToDo.Rows.Remove(row)
+                    End If
+                    Throw
+                End Try
                 ' After Update, the rows are marked unchanged so the next Update does not send
                 ' them again.
                 ClassMain.dlSalvataggio.dsSalvataggio.ToDo.AcceptChanges()
