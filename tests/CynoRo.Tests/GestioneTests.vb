@@ -48,6 +48,25 @@ Public Class GestioneTests
         Assert.Equal("10|Cambiata", Leggi(documento, "SELECT " & colOrdine & " || '|' || " & colTesto & " FROM " & tabella))
     End Sub
 
+    ''' <summary>A new entry whose first save fails in the document is saved, once, when Ok is pressed again.</summary>
+    <Theory>
+    <InlineData("mnuFasiVita", "FasiVita", "FasiVita")>
+    Public Sub NuovoSalvatoUnaVoltaDopoUnSalvataggioFallito(ByVal menu As String, ByVal nome As String, ByVal tabella As String)
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim visti = NellaLista(frm, menu, "btnNuovo" & nome,
+                               Sub(edit)
+                                   Esegui(documento, "CREATE TRIGGER blocca BEFORE INSERT ON " & tabella & " BEGIN SELECT RAISE(ABORT, 'documento non scrivibile'); END")
+                                   Controllo(Of Button)(edit, "btnOk").PerformClick()
+                                   Esegui(documento, "DROP TRIGGER blocca")
+                                   Controllo(Of Button)(edit, "btnOk").PerformClick()
+                               End Sub)
+
+        Assert.Single(visti, Function(t) t.Contains("Exception"))
+        Assert.Contains(visti, Function(t) t.Contains("documento non scrivibile"))
+        Assert.Equal(1L, Valore(documento, "SELECT count(*) FROM " & tabella))
+    End Sub
+
     <Fact>
     Public Sub ImmagineDelleZoneSalvataEMostrataNellAnteprima()
         Dim frm As frmMain = Programma.Avvia()
