@@ -59,6 +59,7 @@ Public Class FrmGestioneFasiVita
 
             Dim frnNew As New FrmFasiVita
             frnNew.ShowDialog()
+            frnNew.Dispose()
 
             With Me.grdFasiVita
                 .DataSource = ClassMain.dlSalvataggio.dsSalvataggio.FasiVita
@@ -67,6 +68,12 @@ Public Class FrmGestioneFasiVita
             End With
 
         Catch ex As Exception
+            MessageBox.Show( _
+                    ex.ToString, _
+                    ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, _
+                    MessageBoxButtons.OK, _
+                    MessageBoxIcon.Error, _
+                    MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -88,6 +95,7 @@ Public Class FrmGestioneFasiVita
 
             Dim frnEdit As New FrmFasiVita
             frnEdit.ShowDialog()
+            frnEdit.Dispose()
 
             With Me.grdFasiVita
                 .DataSource = ClassMain.dlSalvataggio.dsSalvataggio.FasiVita
@@ -95,6 +103,12 @@ Public Class FrmGestioneFasiVita
             End With
 
         Catch ex As Exception
+            MessageBox.Show( _
+                    ex.ToString, _
+                    ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, _
+                    MessageBoxButtons.OK, _
+                    MessageBoxIcon.Error, _
+                    MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -126,11 +140,17 @@ Public Class FrmGestioneFasiVita
 
                 ' If no row has this id, the call raises an exception, which the Catch shows to
                 ' the user.
-                ClassMain.dlSalvataggio.dsSalvataggio.FasiVita.FindByfvId(ClassMain.AppStato.fvId).Delete()
+                Dim rigaFaseVita As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.FasiVita.FindByfvId(ClassMain.AppStato.fvId)
+                rigaFaseVita.Delete()
                 ' Delete only marks the row. Update sends that deletion to the database before
                 ' AcceptChanges. Reversing them would drop the row locally and never delete it in
                 ' the database.
-                ClassMain.dlSalvataggio.daFasiVita.Update(ClassMain.dlSalvataggio.dsSalvataggio.FasiVita)
+                Try
+                    ClassMain.dlSalvataggio.daFasiVita.Update(ClassMain.dlSalvataggio.dsSalvataggio.FasiVita)
+                Catch
+                    rigaFaseVita.RejectChanges()
+                    Throw
+                End Try
                 ClassMain.dlSalvataggio.dsSalvataggio.FasiVita.AcceptChanges()
 
                 ' Zero matches no row in SelezionaRigaFasiVita, so after a deletion nothing is
