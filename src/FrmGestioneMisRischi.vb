@@ -73,7 +73,7 @@ Public Class FrmGestioneMisRischi
             SelezionaRigaMisRischi(AppStato.mrId)
             autoSizeRigaMisRischi()
         Catch Ecc As Exception
-
+            MessageBox.Show(Ecc.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 #End Region
@@ -96,7 +96,7 @@ Public Class FrmGestioneMisRischi
             autoSizeRigaMisRischi()
 
         Catch Ecc As Exception
-
+            MessageBox.Show(Ecc.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 #End Region
@@ -120,10 +120,16 @@ Public Class FrmGestioneMisRischi
             If result = DialogResult.Yes Then
                 ' If no row has this id, FindBymrId returns Nothing and Delete throws; the Catch
                 ' below then shows the error.
-                dlSalvataggio.dsSalvataggio.MisRischio.FindBymrId(AppStato.mrId).Delete()
+                Dim rigaMisRischio As DataRow = dlSalvataggio.dsSalvataggio.MisRischio.FindBymrId(AppStato.mrId)
+                rigaMisRischio.Delete()
                 ' Update sends the pending delete to the database first; calling AcceptChanges
                 ' before it would drop the deleted row from the table without ever writing it.
-                dlSalvataggio.daMisRischio.Update(dlSalvataggio.dsSalvataggio.MisRischio)
+                Try
+                    dlSalvataggio.daMisRischio.Update(dlSalvataggio.dsSalvataggio.MisRischio)
+                Catch
+                    rigaMisRischio.RejectChanges()
+                    Throw
+                End Try
                 dlSalvataggio.dsSalvataggio.MisRischio.AcceptChanges()
                 AppStato.mrId = 0
             Else
