@@ -99,10 +99,16 @@ Public Class FrmGestioneModelli
             MessageBoxDefaultButton.Button2)
             If ris = DialogResult.Yes Then
                 ' Delete only marks the row, Update sends it to the database, then AcceptChanges
-                ' drops it locally; if Update throws, AcceptChanges is skipped and the error is
-                ' shown.
-                ClassMain.dlSalvataggio.dsSalvataggio.Modelli.FindBymoId(ClassMain.AppStato.moId).Delete()
-                ClassMain.dlSalvataggio.daModelli.Update(CType(ClassMain.dlSalvataggio.dsSalvataggio.Modelli, DataTable))
+                ' drops it locally; if Update throws, the row is restored, AcceptChanges is skipped
+                ' and the error is shown.
+                Dim rigaModello As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.Modelli.FindBymoId(ClassMain.AppStato.moId)
+                rigaModello.Delete()
+                Try
+                    ClassMain.dlSalvataggio.daModelli.Update(CType(ClassMain.dlSalvataggio.dsSalvataggio.Modelli, DataTable))
+                Catch
+                    rigaModello.RejectChanges()
+                    Throw
+                End Try
                 ClassMain.dlSalvataggio.dsSalvataggio.Modelli.AcceptChanges()
                 ' Zero means no model is current; SelezionaRigaModello ignores it.
                 ClassMain.AppStato.moId = 0
