@@ -60,8 +60,9 @@ Public Class FrmGestionePitt
             'inizializ o resetto variabili
             AppStato.ptId = -1
 
-            Dim frmPittogrammi As New FrmPittogrammi
-            frmPittogrammi.ShowDialog()
+            Using frmPittogrammi As New FrmPittogrammi
+                frmPittogrammi.ShowDialog()
+            End Using
 
             'Per ricaricare i dati nella Datagrid
             Me.grdPittogrammi.DataSource = dlSalvataggio.dsSalvataggio.Pittogrammi
@@ -73,6 +74,7 @@ Public Class FrmGestionePitt
 
         Catch ex As Exception
 
+            MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
 
@@ -91,8 +93,9 @@ Public Class FrmGestionePitt
                 Exit Sub
             End If
 
-            Dim frmPitt As New FrmPittogrammi
-            frmPitt.ShowDialog()
+            Using frmPitt As New FrmPittogrammi
+                frmPitt.ShowDialog()
+            End Using
 
             'Per ricaricare i dati nella Datagrid
             Me.grdPittogrammi.DataSource = dlSalvataggio.dsSalvataggio.Pittogrammi
@@ -100,6 +103,8 @@ Public Class FrmGestionePitt
             Call autoSizeRigaPitt()
 
         Catch ex As Exception
+
+            MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
 
@@ -127,8 +132,14 @@ Public Class FrmGestionePitt
                 ' AcceptChanges must follow it, because accepting first would drop the row before
                 ' it is written. If no row has this ptId, FindByptId returns Nothing and the error
                 ' message below is shown.
-                dlSalvataggio.dsSalvataggio.Pittogrammi.FindByptId(AppStato.ptId).Delete()
-                dlSalvataggio.daPittogrammi.Update(dlSalvataggio.dsSalvataggio.Pittogrammi)
+                Dim rigaPittogramma As DataRow = dlSalvataggio.dsSalvataggio.Pittogrammi.FindByptId(AppStato.ptId)
+                rigaPittogramma.Delete()
+                Try
+                    dlSalvataggio.daPittogrammi.Update(dlSalvataggio.dsSalvataggio.Pittogrammi)
+                Catch
+                    rigaPittogramma.RejectChanges()
+                    Throw
+                End Try
                 dlSalvataggio.dsSalvataggio.Pittogrammi.AcceptChanges()
                 ' Zero marks a deletion, so SelezionaRigaPitt selects no row.
                 AppStato.ptId = 0
@@ -209,10 +220,13 @@ Public Class FrmGestionePitt
                 Exit Sub
             End If
 
-            Dim frmAnteprimaImmagini As New FrmAnteprimaImmagini
-            frmAnteprimaImmagini.ShowDialog()
+            Using frmAnteprimaImmagini As New FrmAnteprimaImmagini
+                frmAnteprimaImmagini.ShowDialog()
+            End Using
 
         Catch ex As Exception
+
+            MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
     End Sub
