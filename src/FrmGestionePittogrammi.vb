@@ -52,6 +52,7 @@ Public Class FrmGestionePittogrammi
             AppStato.ptId = -1
             Dim FrmPittogrammi As New FrmPittogrammi
             FrmPittogrammi.ShowDialog()
+            FrmPittogrammi.Dispose()
             grdPittogrammi.DataSource = dlSalvataggio.dsSalvataggio.Pittogrammi
             SelezionaRigaPittogrammi(AppStato.ptId)
             autoSizeRigaPittogrammi()
@@ -90,6 +91,7 @@ Public Class FrmGestionePittogrammi
             End If
             Dim FrmPittogrammi As New FrmPittogrammi
             FrmPittogrammi.ShowDialog()
+            FrmPittogrammi.Dispose()
             grdPittogrammi.DataSource = dlSalvataggio.dsSalvataggio.Pittogrammi
             autoSizeRigaPittogrammi()
 
@@ -119,8 +121,14 @@ Public Class FrmGestionePittogrammi
                 ' Update must run before AcceptChanges, because AcceptChanges drops deleted rows
                 ' and Update would then have nothing to remove. If no row has this id, FindByptId
                 ' returns Nothing and the exception is shown below.
-                dlSalvataggio.dsSalvataggio.Pittogrammi.FindByptId(AppStato.ptId).Delete()
-                dlSalvataggio.daPittogrammi.Update(dlSalvataggio.dsSalvataggio.Pittogrammi)
+                Dim rigaPittogramma As DataRow = dlSalvataggio.dsSalvataggio.Pittogrammi.FindByptId(AppStato.ptId)
+                rigaPittogramma.Delete()
+                Try
+                    dlSalvataggio.daPittogrammi.Update(dlSalvataggio.dsSalvataggio.Pittogrammi)
+                Catch
+                    rigaPittogramma.RejectChanges()
+                    Throw
+                End Try
                 dlSalvataggio.dsSalvataggio.Pittogrammi.AcceptChanges()
                 ' Clears the shared id so a later dialog does not pick up the deleted entry.
                 AppStato.ptId = 0
