@@ -509,6 +509,10 @@ Public Class FrmImportaVersionePrecedente
 
             If erroribtempesecuzione <> "" Then
                 ScriviLog(erroribtempesecuzione)
+                'Cancella il file precedentemente creato per l'importazione
+                If File.Exists(statoImportazione.impFileDestinazione) Then
+                    File.Delete(statoImportazione.impFileDestinazione)
+                End If
 
                 'Setto l'interfaccia
                 StatoUIFermaImportazione()
@@ -1328,6 +1332,7 @@ Public Class FrmImportaVersionePrecedente
                                 If codcom = stValCom.codice Then
                                     If valutazioneNA Then
                                         stValCom.NonApplicabileManuale = True
+                                        stValCom.stato = 1
                                     Else
                                         stValCom.stato = 1
                                         ' risultato is 3 for non-conforming, 2 for conforming and

@@ -250,6 +250,37 @@ Public Class FunzioniDemoTests
     End Sub
 
     <Fact>
+    Public Sub ImportazioneScriveIlRiepilogoDelCommaNonApplicabileAMano()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim cartella As String = Programma.CartellaTemporanea()
+        ' Comma 2 is answered on one field only, marked not applicable by hand.
+        Dim analisi As String = Path.Combine(cartella, "macchina.arx")
+        File.WriteAllText(analisi, String.Join(vbCrLf, {
+            "od110-01" & vbTab & "denominazione" & vbTab & "Pressa da analisi",
+            "rs11300-010" & vbTab & "v2" & vbTab & "003",
+            "nv11030" & vbTab & "conforme" & vbTab & "Nota"}))
+        Dim importato As String = Path.Combine(cartella, "importato.vf5")
+
+        Dim log As String = ""
+        Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraImportaVersionePrecedente"),
+                              Sub(f)
+                                  Dim i As FrmImportaVersionePrecedente = CType(f, FrmImportaVersionePrecedente)
+                                  i.txtFileAnalisi.Text = analisi
+                                  i.txtFileSalvataggio.Text = importato
+                                  i.rdbSezioneUnoDaAnalsi.Checked = True
+                                  For passo As Integer = 1 To 4
+                                      i.btnAvanti.PerformClick()
+                                  Next
+                                  i.btnAvviaOperazione.PerformClick()
+                                  log = i.txtLog.Text
+                                  i.btnFine.PerformClick()
+                              End Sub)
+
+        Assert.Contains("Processo di Importazione terminato.", log)
+        Assert.Equal("1.1.2_2|1", Leggi(importato, "SELECT group_concat(comCodice || '|' || arrRisultato) FROM ArRiepilogo"))
+    End Sub
+
+    <Fact>
     Public Sub DocumentiRecentiElencaIFileApertiDalRegistroPerUltimoIlPiuVecchio()
         Dim frm As frmMain = Programma.Avvia()
         Dim primo As String = Programma.NuovoDocumento(frm)
