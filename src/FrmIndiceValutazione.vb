@@ -51,8 +51,8 @@ Public Class FrmIndiceValutazione
         Dim nodoFascicoloTecnico As Infragistics.Win.UltraWinTree.UltraTreeNode
         Dim strIndiceElemento As ClassMain.StrIndiceElementi
 
-        ' Any exception ends the whole loop silently, leaving both trees filled only up to the
-        ' failing item.
+        ' Any exception ends the whole loop and is shown to the user, leaving both trees filled
+        ' only up to the failing item.
         Try
             ' legge tutti gli elementi 
             For i = 0 To ClassMain.IndiceElementi.Count - 1
@@ -205,7 +205,7 @@ Public Class FrmIndiceValutazione
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
