@@ -285,12 +285,12 @@ Public Class FrmInformazioniDocumento
                         'legge i dati del record trovato
                         DatiModulo.lingua = datdoc.Item("dmLingua").ToString
                         DatiModulo.percorsomodulosalvataggio = filesalvataggio
-                        ' DirectCast needs the column to hold a boxed Integer. A DBNull or another
-                        ' numeric type throws, and the catch below blanks the whole result.
-                        DatiModulo.schema = DirectCast(datdoc.Item("dmSchema"), Integer)
+                        ' CInt accepts any numeric column width. A DBNull throws, and the catch
+                        ' below blanks the whole result.
+                        DatiModulo.schema = CInt(datdoc.Item("dmSchema"))
                         DatiModulo.software = datdoc.Item("dmSoftware").ToString
                         DatiModulo.tipo = datdoc.Item("dmTipo").ToString
-                        DatiModulo.versione = DirectCast(datdoc.Item("dmVersione"), Integer)
+                        DatiModulo.versione = CInt(datdoc.Item("dmVersione"))
                         ' The support directory path is set only when both parts returned by
                         ' ScorporaFilePercorso are non-empty. Otherwise it stays empty.
                         If ScorporaFilePercorso(filesalvataggio, 1) <> "" And ScorporaFilePercorso(filesalvataggio, 2) <> "" Then
@@ -299,8 +299,9 @@ Public Class FrmInformazioniDocumento
                     Loop
 
                 Catch err As Exception
-                    ' Every field is reset here so a partly read record is never returned. Any
-                    ' read failure therefore looks the same as a non-document file.
+                    ' Every field is reset here so a partly read record is never returned. The
+                    ' read failure is shown to the user before the empty record is returned.
+                    MessageBox.Show("Impossibile leggere il file: " & err.Message, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     DatiModulo.lingua = ""
                     DatiModulo.percorsomodulosalvataggio = ""
                     DatiModulo.percorsodirectorydsmodulosalvataggio = ""
