@@ -132,7 +132,12 @@ Public Class FrmMisRischio
 
                 ClassMain.dlSalvataggio.dsSalvataggio.MisRischio.AddMisRischioRow(riga)
 
-                ClassMain.dlSalvataggio.daMisRischio.Update(ClassMain.dlSalvataggio.dsSalvataggio.MisRischio)
+                Try
+                    ClassMain.dlSalvataggio.daMisRischio.Update(ClassMain.dlSalvataggio.dsSalvataggio.MisRischio)
+                Catch
+                    riga.RejectChanges()
+                    Throw
+                End Try
 
                 ' AcceptChanges after Update marks the rows unchanged so the next Update does not
                 ' send them again.
@@ -190,7 +195,7 @@ Public Class FrmMisRischio
 
         Try
 
-            Dim ofdFileUpload As New OpenFileDialog
+            Using ofdFileUpload As New OpenFileDialog
             ofdFileUpload.Title = "Seleziona immagine..."
             ofdFileUpload.Filter = "Tutti i files (*.*)|*.*"
             ofdFileUpload.FilterIndex = 0
@@ -201,6 +206,7 @@ Public Class FrmMisRischio
             If ofdFileUpload.ShowDialog() = DialogResult.OK Then
                 valRitorno = ofdFileUpload.FileName
             End If
+            End Using
 
         Catch ex As Exception
             valRitorno = ""
