@@ -95,6 +95,7 @@ Public Class FrmModelli
 
             ris = 1
         Catch ex As Exception
+            MessageBox.Show("Valore non valido per il campo Ordine", ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             ris = 0
         End Try
         Return ris
@@ -116,7 +117,12 @@ Public Class FrmModelli
                 ClassMain.dlSalvataggio.dsSalvataggio.Modelli.AddModelliRow(riga)
                 ' Update must come before AcceptChanges. Accepting first would clear the Added
                 ' state, and nothing would be written.
-                ClassMain.dlSalvataggio.daModelli.Update(ClassMain.dlSalvataggio.dsSalvataggio.Modelli)
+                Try
+                    ClassMain.dlSalvataggio.daModelli.Update(ClassMain.dlSalvataggio.dsSalvataggio.Modelli)
+                Catch
+                    riga.RejectChanges()
+                    Throw
+                End Try
                 ClassMain.dlSalvataggio.dsSalvataggio.Modelli.AcceptChanges()
                 'AGGIORNO IL MoId con quello assegnato dalla chiave primaria
                 ClassMain.AppStato.moId = riga.moId

@@ -50,6 +50,7 @@ Public Class GestioneTests
 
     ''' <summary>A new entry whose first save fails in the document is saved, once, when Ok is pressed again.</summary>
     <Theory>
+    <InlineData("mnuModelli", "Modelli", "Modelli")>
     <InlineData("mnuMisRischi", "MisRischi", "MisRischio")>
     <InlineData("mnuFasiVita", "FasiVita", "FasiVita")>
     Public Sub NuovoSalvatoUnaVoltaDopoUnSalvataggioFallito(ByVal menu As String, ByVal nome As String, ByVal tabella As String)
