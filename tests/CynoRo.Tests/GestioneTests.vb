@@ -53,6 +53,7 @@ Public Class GestioneTests
     <InlineData("mnuModelli", "Modelli", "Modelli")>
     <InlineData("mnuMisRischi", "MisRischi", "MisRischio")>
     <InlineData("mnuFasiVita", "FasiVita", "FasiVita")>
+    <InlineData("mnuOperazioni", "Operazioni", "Operazioni")>
     Public Sub NuovoSalvatoUnaVoltaDopoUnSalvataggioFallito(ByVal menu As String, ByVal nome As String, ByVal tabella As String)
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
