@@ -141,7 +141,12 @@ Public Class FrmPittogrammi
 
                 ClassMain.dlSalvataggio.dsSalvataggio.Pittogrammi.AddPittogrammiRow(rowTemp)
 
-                ClassMain.dlSalvataggio.daPittogrammi.Update(ClassMain.dlSalvataggio.dsSalvataggio.Pittogrammi)
+                Try
+                    ClassMain.dlSalvataggio.daPittogrammi.Update(ClassMain.dlSalvataggio.dsSalvataggio.Pittogrammi)
+                Catch
+                    rowTemp.RejectChanges()
+                    Throw
+                End Try
                 ClassMain.dlSalvataggio.dsSalvataggio.Pittogrammi.AcceptChanges()
 
                 ' Once ptId holds the new row's id, the edit block below also runs in this same
@@ -216,7 +221,7 @@ Public Class FrmPittogrammi
 
         Dim nomeFile As String = ""
         Try
-            Dim ofd As New OpenFileDialog()
+            Using ofd As New OpenFileDialog()
             ofd.Title = "Seleziona immagine..."
             ofd.Filter = "Files jpg (*.jpg)|*.jpg|Tutti i files (*.*)|*.*"
             ofd.FilterIndex = 0
@@ -228,6 +233,7 @@ Public Class FrmPittogrammi
             If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 nomeFile = ofd.FileName
             End If
+            End Using
 
 
         Catch exc As Exception

@@ -54,6 +54,7 @@ Public Class GestioneTests
     <InlineData("mnuMisRischi", "MisRischi", "MisRischio")>
     <InlineData("mnuFasiVita", "FasiVita", "FasiVita")>
     <InlineData("mnuOperazioni", "Operazioni", "Operazioni")>
+    <InlineData("mnuPittogrammi", "Pitt", "Pittogrammi")>
     Public Sub NuovoSalvatoUnaVoltaDopoUnSalvataggioFallito(ByVal menu As String, ByVal nome As String, ByVal tabella As String)
         Dim frm As frmMain = Programma.Avvia()
         Dim documento As String = Programma.NuovoDocumento(frm)
