@@ -77,6 +77,7 @@ Public Class FrmProprietaDocumento
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
     Private Sub FrmProprietaDocumento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -87,8 +88,9 @@ Public Class FrmProprietaDocumento
     End Sub
     Private Sub btnModificaTipologia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModificaTipologia.Click
         Try
-            Dim x As New FrmEditTipologiaFile
-            x.ShowDialog()
+            Using x As New FrmEditTipologiaFile
+                x.ShowDialog()
+            End Using
             Call MostraProprieta()
 
         Catch ex As Exception
