@@ -124,6 +124,7 @@ Public Class FrmQuadroNormativo
 
          Dim frmEditQuadroNormativo As New FrmEditQuadroNormativo()
          frmEditQuadroNormativo.ShowDialog()
+         frmEditQuadroNormativo.Dispose()
 
          ' Only a positive id selects a row, so a cancelled edit changes nothing here.
          Call SelezionaRigaQuadroNormativo(ClassMain.AppStato.norId)
@@ -146,6 +147,7 @@ Public Class FrmQuadroNormativo
 
          Dim frmEditQuadroDirettive As New FrmEditQuadroDirettive()
          frmEditQuadroDirettive.ShowDialog()
+         frmEditQuadroDirettive.Dispose()
 
          Call SelezionaRigaQuadroDirettive(ClassMain.AppStato.dirId)
          Call autoSizeRigaQuadroDirettive()
@@ -167,6 +169,7 @@ Public Class FrmQuadroNormativo
 
          Dim frmEditQuadroDisposizioni As New FrmEditQuadroDisposizioni()
          frmEditQuadroDisposizioni.ShowDialog()
+         frmEditQuadroDisposizioni.Dispose()
 
          Call SelezionaRigaQuadroDisposizioni(ClassMain.AppStato.disId)
          Call autoSizeRigaQuadroDisposizioni()
@@ -195,6 +198,7 @@ Public Class FrmQuadroNormativo
 
          Dim frmEditQuadroNormativo As New FrmEditQuadroNormativo()
          frmEditQuadroNormativo.ShowDialog()
+         frmEditQuadroNormativo.Dispose()
 
          ' The row is already active, so it is only resized to fit the edited text.
          Call autoSizeRigaQuadroNormativo()
@@ -219,6 +223,7 @@ Public Class FrmQuadroNormativo
 
          Dim frmEditQuadroDirettive As New FrmEditQuadroDirettive()
          frmEditQuadroDirettive.ShowDialog()
+         frmEditQuadroDirettive.Dispose()
 
          Call autoSizeRigaQuadroDirettive()
 
@@ -242,6 +247,7 @@ Public Class FrmQuadroNormativo
 
          Dim frmEditQuadroDisposizioni As New FrmEditQuadroDisposizioni()
          frmEditQuadroDisposizioni.ShowDialog()
+         frmEditQuadroDisposizioni.Dispose()
 
          Call autoSizeRigaQuadroDisposizioni()
 
@@ -271,10 +277,16 @@ Public Class FrmQuadroNormativo
          If Risposta = DialogResult.Yes Then
             ' FindBynorId returns Nothing when the id is not in the table. The Delete call then
             ' throws, and the message below shows the error.
-            ClassMain.dlSalvataggio.dsSalvataggio.Norme.FindBynorId(ClassMain.AppStato.norId).Delete()
+            Dim rigaNorma As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.Norme.FindBynorId(ClassMain.AppStato.norId)
+            rigaNorma.Delete()
             ' Update sends the pending delete to the database before AcceptChanges runs. In the
             ' other order, the row would be dropped locally without ever being deleted in storage.
-            ClassMain.dlSalvataggio.daNorme.Update(ClassMain.dlSalvataggio.dsSalvataggio.Norme)
+            Try
+               ClassMain.dlSalvataggio.daNorme.Update(ClassMain.dlSalvataggio.dsSalvataggio.Norme)
+            Catch
+               rigaNorma.RejectChanges()
+               Throw
+            End Try
             ClassMain.dlSalvataggio.dsSalvataggio.Norme.AcceptChanges()
             ' Resets the shared id so that no row is treated as current after the delete.
             ClassMain.AppStato.norId = 0
@@ -307,8 +319,14 @@ Public Class FrmQuadroNormativo
          btnOptionButtons = MessageBoxButtons.YesNo
          Risposta = MessageBox.Show(Me, "Eliminare l'elemento selezionato?", ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, btnOptionButtons, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
          If Risposta = DialogResult.Yes Then
-            ClassMain.dlSalvataggio.dsSalvataggio.Direttive.FindBydirId(ClassMain.AppStato.dirId).Delete()
-            ClassMain.dlSalvataggio.daDirettive.Update(ClassMain.dlSalvataggio.dsSalvataggio.Direttive)
+            Dim rigaDirettiva As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.Direttive.FindBydirId(ClassMain.AppStato.dirId)
+            rigaDirettiva.Delete()
+            Try
+               ClassMain.dlSalvataggio.daDirettive.Update(ClassMain.dlSalvataggio.dsSalvataggio.Direttive)
+            Catch
+               rigaDirettiva.RejectChanges()
+               Throw
+            End Try
             ClassMain.dlSalvataggio.dsSalvataggio.Direttive.AcceptChanges()
             ClassMain.AppStato.dirId = 0
          End If
@@ -340,8 +358,14 @@ Public Class FrmQuadroNormativo
          btnOptionButtons = MessageBoxButtons.YesNo
          Risposta = MessageBox.Show(Me, "Eliminare l'elemento selezionato?", ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, btnOptionButtons, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
          If Risposta = DialogResult.Yes Then
-            ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni.FindBydisId(ClassMain.AppStato.disId).Delete()
-            ClassMain.dlSalvataggio.daDisposizioni.Update(ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni)
+            Dim rigaDisposizione As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni.FindBydisId(ClassMain.AppStato.disId)
+            rigaDisposizione.Delete()
+            Try
+               ClassMain.dlSalvataggio.daDisposizioni.Update(ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni)
+            Catch
+               rigaDisposizione.RejectChanges()
+               Throw
+            End Try
             ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni.AcceptChanges()
             ClassMain.AppStato.disId = 0
          End If
@@ -366,6 +390,7 @@ Public Class FrmQuadroNormativo
 
          Dim frmArchivioNorme As New FrmArchivioNorme()
          frmArchivioNorme.ShowDialog()
+         frmArchivioNorme.Dispose()
 
          ' The edit form opens while the id is still -2. Whatever id it leaves behind is then
          ' passed to the row selection.
@@ -373,6 +398,7 @@ Public Class FrmQuadroNormativo
 
             Dim frmEditQuadroNormativo As New FrmEditQuadroNormativo()
             frmEditQuadroNormativo.ShowDialog()
+            frmEditQuadroNormativo.Dispose()
 
             Call SelezionaRigaQuadroNormativo(ClassMain.AppStato.norId)
             Call autoSizeRigaQuadroNormativo()
@@ -396,11 +422,13 @@ Public Class FrmQuadroNormativo
 
          Dim frmArchivioDirettive As New FrmArchivioDirettive()
          frmArchivioDirettive.ShowDialog()
+         frmArchivioDirettive.Dispose()
 
          If ClassMain.AppStato.dirId = -2 Then
 
             Dim frmEditQuadroDirettive As New FrmEditQuadroDirettive()
             frmEditQuadroDirettive.ShowDialog()
+            frmEditQuadroDirettive.Dispose()
 
             Call SelezionaRigaQuadroDirettive(ClassMain.AppStato.dirId)
             Call autoSizeRigaQuadroDirettive()
@@ -424,11 +452,13 @@ Public Class FrmQuadroNormativo
 
          Dim frmArchivioDisposizioni As New FrmArchivioDisposizioni()
          frmArchivioDisposizioni.ShowDialog()
+         frmArchivioDisposizioni.Dispose()
 
          If ClassMain.AppStato.disId = -2 Then
 
             Dim frmEditQuadroDisposizioni As New FrmEditQuadroDisposizioni()
             frmEditQuadroDisposizioni.ShowDialog()
+            frmEditQuadroDisposizioni.Dispose()
 
             Call SelezionaRigaQuadroDisposizioni(ClassMain.AppStato.disId)
             Call autoSizeRigaQuadroDisposizioni()
