@@ -9,6 +9,7 @@ Public Class FrmSequenzaElementiCompilativi
     Private posizioneSeq As Integer = -1 'posizione corrente del paragrafo che si sta compilando, si aggiorna alla pressione dei pulsanti Avanti e Indietro
     Private flagannullachiusuraform As Boolean = False
     Private flagprimofocus As Boolean = True
+    Private flagerroresalvataggio As Boolean = False
 
 
 #Region " Codice generato da Progettazione Windows Form "
@@ -56,6 +57,9 @@ Public Class FrmSequenzaElementiCompilativi
             ' Every close that is not cancelled saves the current answer. Avanti and Indietro save
             ' on their own and do not close the dialog.
             SalvaElementoCompilativo()
+            If flagerroresalvataggio AndAlso MessageBox.Show("Il salvataggio non è riuscito. Chiudere comunque?", AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.No Then
+                e.Cancel = True
+            End If
 
         End If
 
@@ -194,6 +198,7 @@ Public Class FrmSequenzaElementiCompilativi
 
     Private Sub SalvaElementoCompilativo()
 
+        flagerroresalvataggio = False
         Try
             Dim rwStrSequenzaElementiCompilativi As StrSequenzaElementiCompilativi = CType(SequenzaElementiCompilativi(posizioneSeq), StrSequenzaElementiCompilativi)
 
@@ -223,7 +228,13 @@ Public Class FrmSequenzaElementiCompilativi
 
             ' AcceptChanges runs only after Update succeeds. If Update throws, the rows stay
             ' marked as modified or added, so a later save can send them again.
-            dlSalvataggio.daElementiCompilativi.Update(dlSalvataggio.dsSalvataggio.ElementiCompilativi)
+            Try
+                dlSalvataggio.daElementiCompilativi.Update(dlSalvataggio.dsSalvataggio.ElementiCompilativi)
+            Catch exUpd As Exception
+                flagerroresalvataggio = True
+                MessageBox.Show("Il salvataggio non è riuscito: " & exUpd.Message, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
 
             ' se arrivo qui senza errori posso accettare le modifiche al dataset voltatile
             dlSalvataggio.dsSalvataggio.ElementiCompilativi.AcceptChanges()
@@ -241,6 +252,7 @@ Public Class FrmSequenzaElementiCompilativi
             ' Saving comes before the position changes, so the text is stored under the element it
             ' was typed for.
             SalvaElementoCompilativo()
+            If flagerroresalvataggio Then Exit Sub
             If Me.posizioneSeq < SequenzaElementiCompilativi.Count - 1 Then
                 Me.posizioneSeq = Me.posizioneSeq + 1
             End If
@@ -257,6 +269,7 @@ Public Class FrmSequenzaElementiCompilativi
         Try
             ' Same order as Avanti: save first, then move.
             SalvaElementoCompilativo()
+            If flagerroresalvataggio Then Exit Sub
             If Me.posizioneSeq >= 1 Then
                 Me.posizioneSeq = Me.posizioneSeq - 1
             End If
