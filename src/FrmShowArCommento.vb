@@ -75,8 +75,12 @@ Public Class FrmShowArCommento
             st.cliTesto03 = Replace(txtNonApplicabilita.Text, Me.tipoCopiaIncolla, " " + Me.tipoCopiaIncolla)
 
             flagc = SetCD(st)
+            If Not flagc Then
+                MessageBox.Show("Impossibile copiare negli appunti.", AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+            End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 End Class
