@@ -591,8 +591,11 @@ Partial Public Class FrmStampa
 
             ' StreamWriter(path) writes UTF-8 without a byte order mark.
             Dim writer As New StreamWriter(statoStampa.staFile)
-            writer.Write(sb.ToString)
-            writer.Close()
+            Try
+                writer.Write(sb.ToString)
+            Finally
+                writer.Close()
+            End Try
             writer = Nothing
 
 
