@@ -320,6 +320,7 @@ Partial Public Class FrmStampa
                         ScriviLog(eleElementoCorrente.stampaTipo & " " & eleElementoCorrente.stampaNumero)
 
                         strStErrLoc = XBARFT_SezioneValutativa(eleElementoCorrente.stampaTipo & " " & eleElementoCorrente.stampaNumero, eleElementoCorrente.stampaTitolo)
+                        If strStErrLoc <> "" Or statoStampa.staEsecuzioneStampaInCorsoAnnullata Then Return strStErrLoc
 
                         ScriviLog("Sintesi delle Applicabilità")
                         strStErrLoc = XBARFT_SintesiApplicabilitaTesta()
