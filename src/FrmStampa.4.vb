@@ -311,6 +311,9 @@ Partial Public Class FrmStampa
             Else
                 StampaAnalisiDiCriticita = XBAC_Copertina_NoImmagine(drCopertina)
             End If
+            If StampaAnalisiDiCriticita Like "" = False Or statoStampa.staEsecuzioneStampaInCorsoAnnullata = True Then
+                Return StampaAnalisiDiCriticita
+            End If
 
             '	Pagina 2
             'Immagine divisione zone
