@@ -68,6 +68,9 @@ Partial Public Class FrmStampa
                 ' copertinaDR is Nothing here, so XBAC_Copertina_NoImmagine receives a null row.
                 risultato = Me.XBAC_Copertina_NoImmagine(copertinaDR)
             End If
+            If risultato <> "" Or statoStampa.staEsecuzioneStampaInCorsoAnnullata Then
+                Return risultato
+            End If
 
             '----------------------------
             ' 2 Ambito
