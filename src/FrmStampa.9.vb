@@ -93,7 +93,7 @@ Partial Public Class FrmStampa
                 ' FF9900, and any other name, including an empty one, falls back to "auto". The
                 ' same mapping is repeated for the residual class, so a new colour must be added
                 ' to both.
-                Select Case UCase(dr.arcClasseClColoreIn)
+                Select Case If(dr Is Nothing, "", UCase(dr.arcClasseClColoreIn))
                     Case "GIALLO"
                         clInColor = "FFFF00"
                     Case "ARANCIO"
@@ -102,7 +102,7 @@ Partial Public Class FrmStampa
                         clInColor = "auto"
                 End Select
 
-                Select Case UCase(dr.arcClasseClColoreOut)
+                Select Case If(dr Is Nothing, "", UCase(dr.arcClasseClColoreOut))
                     Case "GIALLO"
                         clOutColor = "FFFF00"
                     Case "ARANCIO"
@@ -451,6 +451,7 @@ Partial Public Class FrmStampa
                     ' The trailing #MISINF_# marker is put back into the text, so the first
                     ' pictogram line can be inserted after the instructions.
                     misInf = dr.arcIstrPitt & vbCrLf & "#MISINF_#"
+                    pitt = dr.arcPitt
                 End If
 
                 dests = dests.Replace("#SN_#", ClassMain.ParagrafoXML(Progr))
@@ -467,8 +468,8 @@ Partial Public Class FrmStampa
                 ' left, so the loop processes the remaining text as the last line and then stops
                 ' by setting Posx to -1. Text with no carriage return at all is handled as a
                 ' single line.
-                Posx = InStr(dr.arcPitt, Chr(13), CompareMethod.Binary)
-                Desc = dr.arcPitt
+                Posx = InStr(pitt, Chr(13), CompareMethod.Binary)
+                Desc = pitt
                 While Posx >= 0
                     If Posx = 0 Then
                         pit1 = Desc
@@ -489,16 +490,19 @@ Partial Public Class FrmStampa
                     If PosInd > 0 Then
                         pitDesc = Mid(pit1, 1, PosInd - 1)
                         pit2 = Mid(pit1, PosInd + 3, Len(pit1))
-                    End If
 
-                    ' Each pass replaces the marker with a paragraph that ends in a new marker, so
-                    ' pictogram lines pile up in order. The image is then placed where
-                    ' #PITTIMMAGINE# was.
-                    misInf = pitDesc & vbTab & "#PITTIMMAGINE#" & vbCrLf & "#MISINF_#"
-                    dests = dests.Replace("#SN_#", ClassMain.ParagrafoXML(Progr))
-                    dests = dests.Replace("#MISINF_#", ClassMain.ParagrafoXMLGiustificato(misInf))
-                    Dim msg As String = ""
-                    dests = dests.Replace("#PITTIMMAGINE#", ClassMain.ImmagineXML("", pit2, 400, 800, "centrato", msg))
+                        ' Each line with a separator replaces the marker with a paragraph that ends
+                        ' in a new marker, so pictogram lines pile up in order. The image is then
+                        ' placed where #PITTIMMAGINE# was.
+                        misInf = pitDesc & vbTab & "#PITTIMMAGINE#" & vbCrLf & "#MISINF_#"
+                        dests = dests.Replace("#SN_#", ClassMain.ParagrafoXML(Progr))
+                        dests = dests.Replace("#MISINF_#", ClassMain.ParagrafoXMLGiustificato(misInf))
+                        Dim msg As String = ""
+                        dests = dests.Replace("#PITTIMMAGINE#", ClassMain.ImmagineXML("", pit2, 400, 800, "centrato", msg))
+                        If msg <> "" Then
+                            ScriviLog(msg)
+                        End If
+                    End If
                 End While
 
                 ' Removes the last marker left by the loop, so no placeholder text reaches the
