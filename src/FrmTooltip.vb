@@ -49,6 +49,7 @@ Public Class FrmTooltip
                 MessageBox.Show("Aiuto non disponibile", ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
             End If
         Catch exc As Exception
+            MessageBox.Show(exc.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
 
         End Try
     End Sub
@@ -60,12 +61,13 @@ Public Class FrmTooltip
                 myPsi.Arguments = ""
                 ' Shell execute opens the file with its associated program.
                 myPsi.UseShellExecute = True
-                myPsi.WorkingDirectory = ClassMain.RacchiudiDoppiApici(ClassMain.ScorporaFilePercorso(ClassMain.AppDefault.pathApp & "\" & ClassMain.AppPreImpostazioni.fileTutorial, 2))
+                myPsi.WorkingDirectory = ClassMain.ScorporaFilePercorso(ClassMain.AppDefault.pathApp & "\" & ClassMain.AppPreImpostazioni.fileTutorial, 2)
                 System.Diagnostics.Process.Start(myPsi)
             Else
                 MessageBox.Show("Tutorial non disponibile", ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
             End If
         Catch exc As Exception
+            MessageBox.Show(exc.Message, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
 
         End Try
     End Sub
