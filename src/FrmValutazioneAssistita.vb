@@ -253,7 +253,7 @@ Public Class FrmValutazioneAssistita
 
     ''' <summary>
     ''' Each table is cleared and then filled for the selected item only; later deletes and saves
-    ''' rely on that. An error stops the loading at that table and is swallowed.
+    ''' rely on that. An error stops the loading at that table, is reported, and closes the form.
     ''' </summary>
     Private Sub CaricaDatiVAComma()
 
@@ -288,7 +288,11 @@ Public Class FrmValutazioneAssistita
                 .Fill(ClassMain.dlSalvataggio.dsSalvataggio.ArVASequenza)
 
         Catch ex As Exception
-            Dim c As Integer = 0
+            MessageBox.Show(Me, "Errore durante il caricamento dei dati della Valutazione Assistita." & _
+                System.Environment.NewLine & ex.Message, _
+                ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, _
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         End Try
 
     End Sub
@@ -296,8 +300,8 @@ Public Class FrmValutazioneAssistita
     ''' For each table, deletions are sent first, then updates, then inserts. This way a key removed
     ''' and re-added in the same session, as TrasferimentoDatiSequenza does with vasNumero, is
     ''' deleted in the database before the new row is inserted. Any exception stops the work at that
-    ''' point and is swallowed, so later tables are not written and the callers still close the
-    ''' form.
+    ''' point and is reported and rethrown, so later tables are not written and the callers keep the
+    ''' form open.
     ''' </summary>
     Private Sub SalvaDatiVAComma()
 
@@ -415,7 +419,11 @@ Public Class FrmValutazioneAssistita
             End If
 
         Catch ex As Exception
-            Dim c As Integer = 0
+            MessageBox.Show(Me, "Errore durante il salvataggio dei dati della Valutazione Assistita." & _
+                System.Environment.NewLine & ex.Message, _
+                ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, _
+                MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
 
     End Sub
@@ -727,7 +735,11 @@ Public Class FrmValutazioneAssistita
                                            commentoTotaleNA)
         TrasferimentoDatiSequenza()
         TrasferisciDatiRisposteMultiple()
-        SalvaDatiVAComma()
+        Try
+            SalvaDatiVAComma()
+        Catch ex As Exception
+            Exit Sub
+        End Try
         flagannullachiusuraform = False
         Me.Close()
 
