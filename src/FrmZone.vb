@@ -65,14 +65,16 @@ Public Class FrmZone
             ' SelezionaRigaZona selects a row only when gzId is above 0, so if the dialog leaves
             ' -1 no row becomes active.
             AppStato.gzId = -1
-            Dim frmGestioneZone As FrmGestioneZone = New FrmGestioneZone()
-            frmGestioneZone.ShowDialog()
+            Using frmGestioneZone As FrmGestioneZone = New FrmGestioneZone()
+                frmGestioneZone.ShowDialog()
+            End Using
             ' Reassigning the data source after the dialog closes makes the grid show what the
             ' dialog wrote to GestioneZone.
             grdZone.DataSource = dlSalvataggio.dsSalvataggio.GestioneZone
             SelezionaRigaZona(AppStato.gzId)
             autoSizeRigaZona()
         Catch ex As Exception
+            MessageBox.Show(ex.ToString(), AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -101,11 +103,13 @@ Public Class FrmZone
                 Exit Sub
             End If
 
-            Dim frmGestioneZone As FrmGestioneZone = New FrmGestioneZone()
-            frmGestioneZone.ShowDialog()
+            Using frmGestioneZone As FrmGestioneZone = New FrmGestioneZone()
+                frmGestioneZone.ShowDialog()
+            End Using
             grdZone.DataSource = dlSalvataggio.dsSalvataggio.GestioneZone
             autoSizeRigaZona()
         Catch ex As Exception
+            MessageBox.Show(ex.ToString(), AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -130,8 +134,14 @@ Public Class FrmZone
                 ' AcceptChanges then drops it from the table. Calling AcceptChanges before Update
                 ' would remove the row without ever sending the delete. If no row has this id,
                 ' FindBygzId returns Nothing and the error goes to the message box below.
-                dlSalvataggio.dsSalvataggio.GestioneZone.FindBygzId(AppStato.gzId).Delete()
-                dlSalvataggio.daGestioneZone.Update(dlSalvataggio.dsSalvataggio.GestioneZone)
+                Dim rigaZona As DataRow = dlSalvataggio.dsSalvataggio.GestioneZone.FindBygzId(AppStato.gzId)
+                rigaZona.Delete()
+                Try
+                    dlSalvataggio.daGestioneZone.Update(dlSalvataggio.dsSalvataggio.GestioneZone)
+                Catch
+                    rigaZona.RejectChanges()
+                    Throw
+                End Try
                 dlSalvataggio.dsSalvataggio.GestioneZone.AcceptChanges()
                 ' Resetting to 0 stops AppStato.gzId pointing at the row just removed.
                 AppStato.gzId = 0
@@ -206,7 +216,9 @@ Public Class FrmZone
     Private Sub ResetAnteprimaImmagine()
         Try
             If pbxAnteprima.Image IsNot Nothing Then
+                Dim vecchiaImmagine As Image = pbxAnteprima.Image
                 pbxAnteprima.Image = Nothing
+                vecchiaImmagine.Dispose()
             End If
         Catch ex As Exception
         End Try
@@ -229,7 +241,13 @@ Public Class FrmZone
             End If
 
             If nomeFile <> "" Then
-                pbxAnteprima.Image = Image.FromFile(nomeFile)
+                Dim vecchiaImmagine As Image = pbxAnteprima.Image
+                Using immFile As Image = Image.FromFile(nomeFile)
+                    pbxAnteprima.Image = New Bitmap(immFile)
+                End Using
+                If vecchiaImmagine IsNot Nothing Then
+                    vecchiaImmagine.Dispose()
+                End If
             End If
         Catch ex As Exception
         End Try
