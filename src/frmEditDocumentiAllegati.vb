@@ -111,7 +111,7 @@ Partial Public Class FrmEditDocumentiAllegati
 
         Try
 
-            Dim opFileDialog As New OpenFileDialog()
+            Using opFileDialog As New OpenFileDialog()
             opFileDialog.Title = "Seleziona documento..."
             opFileDialog.Filter = "Tutti i files (*.*)|*.*"
             opFileDialog.FilterIndex = 0
@@ -122,6 +122,7 @@ Partial Public Class FrmEditDocumentiAllegati
             If opFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 nomefiledocumento = opFileDialog.FileName()
             End If
+            End Using
 
         Catch ex As Exception
             nomefiledocumento = ""
@@ -212,6 +213,7 @@ Partial Public Class FrmEditDocumentiAllegati
 
         Catch ex As Exception
             resoconto = 0
+            MessageBox.Show("Valore non valido per il campo Ordine", AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
         Return resoconto
@@ -244,7 +246,12 @@ Partial Public Class FrmEditDocumentiAllegati
 
             dlSalvataggio.dsSalvataggio.DocumentiAllegati.AddDocumentiAllegatiRow(DRDocumentiAllegati)
 
-            dlSalvataggio.daDocumentiAllegati.Update(dlSalvataggio.dsSalvataggio.DocumentiAllegati)
+            Try
+                dlSalvataggio.daDocumentiAllegati.Update(dlSalvataggio.dsSalvataggio.DocumentiAllegati)
+            Catch
+                DRDocumentiAllegati.RejectChanges()
+                Throw
+            End Try
             dlSalvataggio.dsSalvataggio.DocumentiAllegati.AcceptChanges()
 
             ' Read after Update and AcceptChanges so the key comes from the saved row.
