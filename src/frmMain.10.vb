@@ -343,6 +343,7 @@ Partial Public Class frmMain
             ' ShowDialog blocks, so the summary is rebuilt only after the dialog closes, whatever
             ' result it returns. Any exception is swallowed and leaves the list as it was.
             frmEditArRiepilogoD.ShowDialog()
+            frmEditArRiepilogoD.Dispose()
 
             'mostra Riepilogo
             MostraRiepilogoAr()
@@ -383,6 +384,7 @@ Partial Public Class frmMain
             End If
 
         Catch eccezione As System.Exception
+            MessageBox.Show(eccezione.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
     End Sub
@@ -405,10 +407,11 @@ Partial Public Class frmMain
             'carica dati
             ClassMain.dlSalvataggio.daArValutazioneComCodice.SelectCommand.Parameters("comCodice").Value = ClassMain.ElementoSelezionato.eleComma
             ' The table was cleared just before, so after Fill it holds only rows for the selected
-            ' comCodice. Any error is swallowed and can leave the table empty.
+            ' comCodice. Any error is reported and can leave the table empty.
             ClassMain.dlSalvataggio.daArValutazioneComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.ArValutazione)
 
         Catch eccezione As System.Exception
+            MessageBox.Show(eccezione.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
     End Sub
@@ -447,6 +450,7 @@ Partial Public Class frmMain
 
             Dim frmEditArValutazioneD As New FrmEditArValutazione
             frmEditArValutazioneD.ShowDialog()
+            frmEditArValutazioneD.Dispose()
 
             'seleziona ultima riga inserita
             SelezionaRigaValutazioneAr(ClassMain.AppStato.arvId)
@@ -472,6 +476,7 @@ Partial Public Class frmMain
 
             Dim frmEditArValutazioneD As New FrmEditArValutazione
             frmEditArValutazioneD.ShowDialog()
+            frmEditArValutazioneD.Dispose()
 
             autoSizeRigaValutazioneAr()
 
@@ -619,6 +624,7 @@ Partial Public Class frmMain
             ClassMain.dlSalvataggio.daArValutazioneAssistitaComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.ArValutazioneAssistita)
 
         Catch eccezione As System.Exception
+            MessageBox.Show(eccezione.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
     End Sub
@@ -681,6 +687,7 @@ Partial Public Class frmMain
             ClassMain.dlSalvataggio.daArImmaginiComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini)
 
         Catch eccezione As System.Exception
+            MessageBox.Show(eccezione.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
     End Sub
@@ -722,6 +729,7 @@ Partial Public Class frmMain
 
             Dim frmEditArImmaginiD As New FrmEditArImmagini
             frmEditArImmaginiD.ShowDialog()
+            frmEditArImmaginiD.Dispose()
 
             'seleziona ultima riga inserita
             SelezionaRigaImmaginiAr(ClassMain.AppStato.ariId)
@@ -810,6 +818,7 @@ Partial Public Class frmMain
 
             Dim frmAnteprimaImmaginiD As New FrmAnteprimaImmagini
             frmAnteprimaImmaginiD.ShowDialog()
+            frmAnteprimaImmaginiD.Dispose()
 
         Catch eccezione As System.Exception
 
