@@ -132,6 +132,7 @@ Partial Public Class frmMain
             ClassMain.dlSalvataggio.daArCriticitaComCodice.SelectCommand.Parameters("comCodice").Value = ClassMain.ElementoSelezionato.eleComma
             ClassMain.dlSalvataggio.daArCriticitaComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.ArCriticita)
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -250,7 +251,7 @@ Partial Public Class frmMain
                 ClassMain.AppStato.arcId = 0
             End If
         Catch ex As Exception
-            ' Unlike the other handlers, failures here are reported to the user rather than
+            ' Unlike most other handlers, failures here are reported to the user rather than
             ' ignored.
             MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
@@ -265,6 +266,7 @@ Partial Public Class frmMain
             MostraCriticitaAr()
         Catch ex As Exception
             Dim i As Integer = 0
+            MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -393,6 +395,8 @@ Partial Public Class frmMain
             ClassMain.dlSalvataggio.daFtRiepilogoComCodice.SelectCommand.Parameters("comCodice").Value = ClassMain.ElementoSelezionato.eleComma
             ClassMain.dlSalvataggio.daFtRiepilogoComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.FtRiepilogo)
         Catch ex As Exception
+            ' No document open (as at start): there is no store to read, nothing to report.
+            If ClassMain.AppStato.filesalvataggio <> "" Then MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -501,6 +505,7 @@ Partial Public Class frmMain
             ClassMain.dlSalvataggio.daFtValutazioneComCodice.SelectCommand.Parameters("comCodice").Value = ClassMain.ElementoSelezionato.eleComma
             ClassMain.dlSalvataggio.daFtValutazioneComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.FtValutazione)
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
