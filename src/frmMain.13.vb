@@ -285,6 +285,7 @@ Partial Public Class frmMain
             Dim frmTmp As New FrmEditElementiCompilativi
 
             frmTmp.ShowDialog()
+            frmTmp.Dispose()
 
             ' Only the edited row can change height here. The sequence dialog can reorder every
             ' row, so that path resizes all of them.
@@ -387,6 +388,7 @@ Partial Public Class frmMain
 
         Dim oElementoIndiceValutaizone As New FrmIndiceValutazione
         oElementoIndiceValutaizone.ShowDialog()
+        oElementoIndiceValutaizone.Dispose()
 
         If ClassMain.AppStato.elementoSelezionatoIndicediValutazione <> "" Then
             EffettuaMovimento(ClassMain.AppStato.elementoSelezionatoIndicediValutazione)
