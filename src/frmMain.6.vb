@@ -39,7 +39,7 @@ Partial Public Class frmMain
         ' Reloaded before the lookup so FindBycopCodice sees the stored rows, not what an earlier
         ' opening left in memory. AppStato.copertina is "copertina" only when that row exists,
         ' otherwise empty.
-        CaricaDatiCopertine()
+        If Not CaricaDatiCopertine() Then Exit Sub
         objRowCopertine = dlSalvataggio.dsSalvataggio.Copertine.FindBycopCodice("copertina")
         If objRowCopertine IsNot Nothing Then
             AppStato.copertina = "copertina"
@@ -71,7 +71,7 @@ Partial Public Class frmMain
         objForm.ShowDialog()
     End Sub
     Private Sub MostraQuadroNormativo()
-        CaricaDatiQuadroNormativo()
+        If Not CaricaDatiQuadroNormativo() Then Exit Sub
         Dim objForm As New FrmQuadroNormativo
         objForm.ShowDialog()
     End Sub
@@ -120,17 +120,21 @@ Partial Public Class frmMain
     End Sub
     ''' <summary>
     ''' Clear before Fill keeps the table an exact copy of the store rather than old rows plus new
-    ''' ones. Errors are swallowed. If Fill fails, the table is left cleared or partly filled and
-    ''' the caller carries on. The other Carica methods follow the same pattern.
+    ''' ones. If Fill fails, the error is shown and False returned, so the caller opens no dialog.
+    ''' The other Carica methods swallow errors: the table is left cleared or partly filled and
+    ''' the caller carries on.
     ''' </summary>
-    Private Sub CaricaDatiCopertine()
+    Private Function CaricaDatiCopertine() As Boolean
         Try
             dlSalvataggio.dsSalvataggio.Copertine.Clear()
 
             dlSalvataggio.daCopertine.Fill(dlSalvataggio.dsSalvataggio.Copertine)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
     Private Sub CaricaDatiIntestazioni()
         Try
             dlSalvataggio.dsSalvataggio.Intestazioni.Clear()
@@ -149,9 +153,9 @@ Partial Public Class frmMain
     End Sub
     ''' <summary>
     ''' All three tables share one Try. A failure on Norme skips Direttive and Disposizioni, which
-    ''' keep their previous contents.
+    ''' keep their previous contents; the error is shown and False returned.
     ''' </summary>
-    Private Sub CaricaDatiQuadroNormativo()
+    Private Function CaricaDatiQuadroNormativo() As Boolean
         Try
             dlSalvataggio.dsSalvataggio.Norme.Clear()
 
@@ -165,8 +169,11 @@ Partial Public Class frmMain
 
             dlSalvataggio.daDisposizioni.Fill(dlSalvataggio.dsSalvataggio.Disposizioni)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
     Private Sub CaricaDatiDocumentiAllegati()
         Try
             dlSalvataggio.dsSalvataggio.DocumentiAllegati.Clear()
