@@ -514,7 +514,8 @@ Partial Public Class frmMain
             ClassMain.dlSalvataggio.daArValutazioneAssistitaComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.ArValutazioneAssistita)
 
         Catch ex As Exception
-
+            ' No document open (as at start): there is no store to read, nothing to report.
+            If ClassMain.AppStato.filesalvataggio <> "" Then MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 #End Region
