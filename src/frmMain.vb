@@ -245,7 +245,7 @@ Partial Public Class frmMain
     ''' and a failure is reported as a value rather than as an exception.
     ''' </summary>
     Private Declare Function DwmEnableComposition Lib "dwmapi" ( _
-        ByVal uCompositionAction As Long) As Long
+        ByVal uCompositionAction As Integer) As Integer
 
     ''' <summary>
     ''' The function writes its answer through pfEnabled, and any nonzero value in it means
@@ -253,7 +253,7 @@ Partial Public Class frmMain
     ''' failure the variable may still hold whatever the caller put there.
     ''' </summary>
     Private Declare Function DwmIsCompositionEnabled Lib "dwmapi" ( _
-        ByRef pfEnabled As Long) As Long
+        ByRef pfEnabled As Long) As Integer
 
 #End Region
 
