@@ -76,12 +76,14 @@ Public Class FrmToDo
             Dim frmEdit As FrmEditToDo
             frmEdit = New FrmEditToDo()
             frmEdit.ShowDialog()
+            frmEdit.Dispose()
 
             SelezionaRigaTodo(ClassMain.AppStato.tdlId)
 
             Call autoSizeRigaToDo()
 
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
 
@@ -102,10 +104,12 @@ Public Class FrmToDo
             Dim frmEdit As FrmEditToDo
             frmEdit = New FrmEditToDo()
             frmEdit.ShowDialog()
+            frmEdit.Dispose()
 
             Call autoSizeRigaToDo()
 
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.ToString, ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
 
@@ -131,10 +135,16 @@ Public Class FrmToDo
 
             If result = DialogResult.Yes Then
 
-                ClassMain.dlSalvataggio.dsSalvataggio.ToDo.FindBytdlId(ClassMain.AppStato.tdlId).Delete()
+                Dim rigaToDo As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.ToDo.FindBytdlId(ClassMain.AppStato.tdlId)
+                rigaToDo.Delete()
                 ' Update writes the deletion to the database, then AcceptChanges clears the row
                 ' state. Reversing the two would lose the delete.
-                ClassMain.dlSalvataggio.daToDo.Update(ClassMain.dlSalvataggio.dsSalvataggio.ToDo)
+                Try
+                    ClassMain.dlSalvataggio.daToDo.Update(ClassMain.dlSalvataggio.dsSalvataggio.ToDo)
+                Catch
+                    rigaToDo.RejectChanges()
+                    Throw
+                End Try
                 ClassMain.dlSalvataggio.dsSalvataggio.ToDo.AcceptChanges()
                 ClassMain.AppStato.tdlId = 0
 
