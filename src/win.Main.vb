@@ -57,6 +57,9 @@ Partial Public Class frmMain
             ClassMain.dlSalvataggio.daFtAllegatiComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.FtAllegati)
             '---------------------------------------------------------------
         Catch ex As Exception
+            MessageBox.Show(ex.ToString(), _
+                ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, _
+                MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
@@ -259,6 +262,9 @@ Partial Public Class frmMain
             ClassMain.dlSalvataggio.daFtImmaginiComCodice.Fill(ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini)
             '---------------------------------------------------------------
         Catch ex As Exception
+            MessageBox.Show(ex.ToString(), _
+                ClassMain.AppPreImpostazioni.nomeApplicazioneVisualizzazione, _
+                MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
 
