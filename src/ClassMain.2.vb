@@ -390,18 +390,17 @@ Partial Public Class ClassMain
 
                         dati.percorsomodulosalvataggiovuoto = filesalvataggio
 
-                        ' DirectCast needs the column value to be a boxed Int32. A DBNull or any
-                        ' other numeric type throws, the catch blanks the result, and the module
-                        ' is skipped.
-                        dati.schema = DirectCast(readerModulo("dmSchema"), Int32)
+                        ' CInt accepts any numeric column width. A DBNull throws, the catch blanks
+                        ' the result, and the module is skipped.
+                        dati.schema = CInt(readerModulo("dmSchema"))
 
                         dati.software = readerModulo("dmSoftware").ToString
 
                         dati.tipo = readerModulo("dmTipo").ToString
 
-                        dati.versione = DirectCast(readerModulo("dmVersione"), Int32)
+                        dati.versione = CInt(readerModulo("dmVersione"))
 
-                        dati.sottoversione = DirectCast(readerModulo("dmSottoversione"), Int32)
+                        dati.sottoversione = CInt(readerModulo("dmSottoversione"))
 
                         dati.note = readerModulo("dmNote").ToString
 
@@ -688,13 +687,13 @@ Partial Public Class ClassMain
 
                         datifilesalvataggio.percorsomodulosalvataggio = filesalvataggio
 
-                        datifilesalvataggio.schema = DirectCast(readerSalvataggio("dmSchema"), Int32)
+                        datifilesalvataggio.schema = CInt(readerSalvataggio("dmSchema"))
 
                         datifilesalvataggio.software = readerSalvataggio("dmSoftware").ToString
 
                         datifilesalvataggio.tipo = readerSalvataggio("dmTipo").ToString
 
-                        datifilesalvataggio.versione = DirectCast(readerSalvataggio("dmVersione"), Int32)
+                        datifilesalvataggio.versione = CInt(readerSalvataggio("dmVersione"))
 
                         ' The folder path is left empty unless both parts returned by
                         ' ScorporaFilePercorso are non-empty. If part 2 is "C:\Prj" and part 1 is
