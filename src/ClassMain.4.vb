@@ -933,7 +933,7 @@ Partial Public Class ClassMain
             Dim regKey0 As RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
 
             If Not regKey0 Is Nothing Then
-                regKey0.CreateSubKey(AppPreImpostazioni.registroNodoAzienda)
+                ChiudiChiave(regKey0.CreateSubKey(AppPreImpostazioni.registroNodoAzienda))
                 regKey0.Close()
             End If
 
@@ -941,7 +941,7 @@ Partial Public Class ClassMain
             Dim regKey As RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\" + AppPreImpostazioni.registroNodoAzienda, True)
 
             If Not regKey Is Nothing Then
-                regKey.CreateSubKey(AppPreImpostazioni.registroNodoSoftware)
+                ChiudiChiave(regKey.CreateSubKey(AppPreImpostazioni.registroNodoSoftware))
                 regKey.Close()
             End If
 
