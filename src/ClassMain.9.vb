@@ -441,8 +441,11 @@ Partial Public Class ClassMain
         Dim result As Boolean = False
         Try
             ' Immagine
-            Dim bmp As Bitmap = DirectCast(Image.FromFile(FileName).Clone, Bitmap)
-            dimensione = GetDimensions(MaxWidth, MaxHeight, bmp)
+            Using immagine As Image = Image.FromFile(FileName)
+                Using bmp As Bitmap = DirectCast(immagine.Clone, Bitmap)
+                    dimensione = GetDimensions(MaxWidth, MaxHeight, bmp)
+                End Using
+            End Using
             result = True
         Catch ex As Exception
             result = False
@@ -454,7 +457,7 @@ Partial Public Class ClassMain
         Try
             ' The result is True only if the file loads as an image. Size limits are not checked
             ' here, and dimensione is not assigned.
-            Dim img As Image = Image.FromFile(FileName.Replace("\"c, IO.Path.DirectorySeparatorChar))
+            Image.FromFile(FileName.Replace("\"c, IO.Path.DirectorySeparatorChar)).Dispose()
             result = True
         Catch ex As Exception
             result = False
