@@ -97,8 +97,14 @@ Public Class FrmGestioneOperazioni
             If dialogEliminaOper = DialogResult.Yes Then
                 ' If the id is no longer in the table, FindByopId returns Nothing, and the error
                 ' is shown by the handler below.
-                dlSalvataggio.dsSalvataggio.Operazioni.FindByopId(AppStato.opId).Delete()
-                dlSalvataggio.daOperazioni.Update(dlSalvataggio.dsSalvataggio.Operazioni)
+                Dim rigaOperazione As DataRow = dlSalvataggio.dsSalvataggio.Operazioni.FindByopId(AppStato.opId)
+                rigaOperazione.Delete()
+                Try
+                    dlSalvataggio.daOperazioni.Update(dlSalvataggio.dsSalvataggio.Operazioni)
+                Catch
+                    rigaOperazione.RejectChanges()
+                    Throw
+                End Try
                 ' Reached only after Update succeeds; if the database call throws, AcceptChanges
                 ' is skipped.
                 dlSalvataggio.dsSalvataggio.Operazioni.AcceptChanges()
