@@ -81,9 +81,15 @@ Public Class FrmTabellaRevisioni
       If (dialog = DialogResult.Yes) Then
         ' Delete only marks the row; Update then sends the delete to the database; AcceptChanges
         ' runs last, because calling it first would drop the marked row before Update could send
-        ' it. If Update throws, the row stays marked as deleted and the error is shown below.
-        dlSalvataggio.dsSalvataggio.Revisioni.FindByrevId(AppStato.revId).Delete()
-        dlSalvataggio.daRevisioni.Update(dlSalvataggio.dsSalvataggio.Revisioni)
+        ' it. If Update throws, the row is restored and the error is shown below.
+        Dim rigaRevisione As DataRow = dlSalvataggio.dsSalvataggio.Revisioni.FindByrevId(AppStato.revId)
+        rigaRevisione.Delete()
+        Try
+          dlSalvataggio.daRevisioni.Update(dlSalvataggio.dsSalvataggio.Revisioni)
+        Catch
+          rigaRevisione.RejectChanges()
+          Throw
+        End Try
         dlSalvataggio.dsSalvataggio.Revisioni.AcceptChanges()
 
         ' 0 means no revision is current once the delete has been saved.
