@@ -100,7 +100,14 @@ Public Class FrmGestioneZone
                 row.gzCodice = txtCodice.Text
 
                 dlSalvataggio.dsSalvataggio.GestioneZone.AddGestioneZoneRow(row)
-                dlSalvataggio.daGestioneZone.Update(dlSalvataggio.dsSalvataggio.GestioneZone)
+                Try
+                    dlSalvataggio.daGestioneZone.Update(dlSalvataggio.dsSalvataggio.GestioneZone)
+                Catch
+                    If row.RowState = DataRowState.Added Then
+                        dlSalvataggio.dsSalvataggio.GestioneZone.Rows.Remove(row)
+                    End If
+                    Throw
+                End Try
                 dlSalvataggio.dsSalvataggio.GestioneZone.AcceptChanges()
 
                 ' The id is read only after Update has run. Because gzId is now positive, the edit
