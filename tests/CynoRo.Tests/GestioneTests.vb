@@ -48,6 +48,29 @@ Public Class GestioneTests
         Assert.Equal("10|Cambiata", Leggi(documento, "SELECT " & colOrdine & " || '|' || " & colTesto & " FROM " & tabella))
     End Sub
 
+    ''' <summary>A new entry whose first save fails in the document is saved, once, when Ok is pressed again.</summary>
+    <Theory>
+    <InlineData("mnuModelli", "Modelli", "Modelli")>
+    <InlineData("mnuMisRischi", "MisRischi", "MisRischio")>
+    <InlineData("mnuFasiVita", "FasiVita", "FasiVita")>
+    <InlineData("mnuOperazioni", "Operazioni", "Operazioni")>
+    <InlineData("mnuPittogrammi", "Pitt", "Pittogrammi")>
+    Public Sub NuovoSalvatoUnaVoltaDopoUnSalvataggioFallito(ByVal menu As String, ByVal nome As String, ByVal tabella As String)
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim visti = NellaLista(frm, menu, "btnNuovo" & nome,
+                               Sub(edit)
+                                   Esegui(documento, "CREATE TRIGGER blocca BEFORE INSERT ON " & tabella & " BEGIN SELECT RAISE(ABORT, 'documento non scrivibile'); END")
+                                   Controllo(Of Button)(edit, "btnOk").PerformClick()
+                                   Esegui(documento, "DROP TRIGGER blocca")
+                                   Controllo(Of Button)(edit, "btnOk").PerformClick()
+                               End Sub)
+
+        Assert.Single(visti, Function(t) t.Contains("Exception"))
+        Assert.Contains(visti, Function(t) t.Contains("documento non scrivibile"))
+        Assert.Equal(1L, Valore(documento, "SELECT count(*) FROM " & tabella))
+    End Sub
+
     <Fact>
     Public Sub ImmagineDelleZoneSalvataEMostrataNellAnteprima()
         Dim frm As frmMain = Programma.Avvia()
@@ -71,6 +94,24 @@ Public Class GestioneTests
         Assert.Equal(immagine, Leggi(documento, "SELECT immZoneFile FROM Copertine WHERE copCodice = @p0", "copertina"))
         Assert.NotNull(anteprima)
         Assert.Equal(40, anteprima.Width)
+    End Sub
+
+    <Fact>
+    Public Sub ImmagineDelleZoneRestaSeLaSceltaDelFileEAnnullata()
+        Dim frm As frmMain = Programma.Avvia()
+        Dim documento As String = Programma.NuovoDocumento(frm)
+        Dim immagine As String = Programma.Immagine(Path.Combine(Programma.CartellaTemporanea(), "zone.png"), 40, 30)
+
+        NellaLista(frm, "mnuGestioneZone", "tbbZoneImm",
+                   Sub(f)
+                       If TypeOf f Is FrmEditImmZona Then
+                           CType(f, FrmEditImmZona).txtImmagineZona.Text = immagine
+                           CType(f, FrmEditImmZona).btnSfoglia.PerformClick()
+                           CType(f, FrmEditImmZona).btnOk.PerformClick()
+                       End If
+                   End Sub)
+
+        Assert.Equal(immagine, Leggi(documento, "SELECT immZoneFile FROM Copertine WHERE copCodice = @p0", "copertina"))
     End Sub
 
     <Fact>
