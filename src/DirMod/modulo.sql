@@ -31,7 +31,7 @@ CREATE TABLE NormeParagrafi_RequisitiCompilativi (norUnicei TEXT COLLATE NOCASE,
 CREATE TABLE NormeParagrafi_RequisitiValutativi (norUnicei TEXT COLLATE NOCASE, norEn TEXT COLLATE NOCASE, norIso TEXT COLLATE NOCASE, norNumero TEXT COLLATE NOCASE, norRevisione TEXT COLLATE NOCASE, npParagrafo TEXT COLLATE NOCASE, sezNumero TEXT COLLATE NOCASE, cvNumero TEXT COLLATE NOCASE, rvNumero TEXT COLLATE NOCASE, PRIMARY KEY (cvNumero, norEn, norIso, norNumero, norRevisione, norUnicei, npParagrafo, rvNumero, sezNumero));
 CREATE TABLE Variabili (varVariabile TEXT COLLATE NOCASE PRIMARY KEY, varValore TEXT COLLATE NOCASE);
 
--- What the program compares at start-up (ClassMain.2.vb GetDatiModulo): software VF5, schema 1,
+-- What the program compares at start-up (ClassMain.ComponentiDati.vb GetDatiModulo): software VF5, schema 1,
 -- language IT; versione 8 or more, or documents made from it are sent to conversion.
 INSERT INTO DatiModulo (dmId, dmData, dmLingua, dmNote, dmSchema, dmSoftware, dmTipo, dmVersione, dmSottoversione) VALUES (1, '15/03/2024', 'IT', 'Modulo dimostrativo: requisiti essenziali di sicurezza delle macchine', 1, 'VF5', 'MODULO', 8, 1);
 

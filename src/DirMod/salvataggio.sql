@@ -44,6 +44,6 @@ CREATE TABLE FasiVita (fvId INTEGER PRIMARY KEY AUTOINCREMENT, fvDescrizione TEX
 CREATE TABLE GestioneZone (gzId INTEGER PRIMARY KEY AUTOINCREMENT, gzCodice TEXT COLLATE NOCASE, gzDescrizione TEXT COLLATE NOCASE, gzOrdine INT, gzNoteUtente TEXT COLLATE NOCASE);
 CREATE TABLE MisRischio (mrId INTEGER PRIMARY KEY AUTOINCREMENT, mrTipologia TEXT COLLATE NOCASE, mrOrdine INT, mrLink TEXT COLLATE NOCASE, mrNoteUtente TEXT COLLATE NOCASE);
 
--- The row CaricaDatiModuloSalvataggio compares when a document is opened (ClassMain.2.vb, ClassMain.4.vb):
+-- The row CaricaDatiModuloSalvataggio compares when a document is opened (ClassMain.ComponentiDati.vb, ClassMain.AperturaFile.vb):
 -- software VF5, schema 1, language IT, versione of the module (8, so no conversion is asked).
 INSERT INTO DatiModulo (dmId, dmData, dmLingua, dmNote, dmSchema, dmSoftware, dmTipo, dmVersione) VALUES (1, '15/03/2024', 'IT', '', 1, 'VF5', 'MODULOSALVATAGGIO', 8);
