@@ -1,6 +1,6 @@
 -- Module database (DirMod/modulo.dsm), in the format the Jet stand-in reads (SQLite); with their
 -- SQL of differences, also the base of the older modules (modulo7.sql, modulo2.sql).
--- Schema: the typed DataSet XModulo and the adapters of ComponentModuloDataLayer.2.vb.
+-- Schema: the typed DataSet XModulo and the adapters of ComponentModuloDataLayer.Inizializzazione.vb.
 -- Types: INT is read back as Int32, YESNO as Boolean, INTEGER PRIMARY KEY numbers the
 -- ids the adapters leave out of their INSERT. Text compares without case, as Jet does.
 -- The rows are written here in plain text; the build stores the text columns in the form
