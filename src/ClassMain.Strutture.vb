@@ -415,7 +415,7 @@ Partial Public Class ClassMain
         Dim Stato As Integer
         Dim Risultato As Integer
     End Structure
-    ' Result codes of a requirement's analysis (reqArRisultato), as decoded in FrmStampa.3.vb
+    ' Result codes of a requirement's analysis (reqArRisultato), as decoded in FrmStampa.StampaDocumento.vb
     ' and FrmIndiceValutazione.vb.
     Friend Enum IntRevisioneAnalisi
         ActRisultato_NonApplicabile = 1
