@@ -1,5 +1,5 @@
 ' Designer part of the main window: it creates every control that frmMain.vb declares and that the
-' handlers in frmMain.*.vb and win.Main.vb address (tabs by position and key, tool keys, button tags).
+' handlers in frmMain.*.vb address (tabs by position and key, tool keys, button tags).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
 
