@@ -684,7 +684,7 @@ Partial Public Class ClassMain
             Return dimensione
         End If
 
-        moltiplicatore = CSng(CSng(MaxWidth) / CSng(larghezza))
+        moltiplicatore = CSng(MaxWidth) / CSng(larghezza)
         If altezza * moltiplicatore <= MaxHeight Then
             altezza = CInt(altezza * moltiplicatore)
             dimensione = New System.Drawing.Size(MaxWidth, altezza)
@@ -698,12 +698,10 @@ Partial Public Class ClassMain
     End Function
 
     Public Shared Sub ResizeImage(ByVal MaxWidth As Integer, ByVal MaxHeight As Integer, ByVal FileName As String, ByVal NewFileName As String)
-        Dim nuovaImmagine As System.Drawing.Bitmap
         Using immagineFile As System.Drawing.Image = System.Drawing.Image.FromFile(FileName)
             Using immagineOriginale As System.Drawing.Bitmap = CType(immagineFile.Clone(), System.Drawing.Bitmap)
                 Dim dimensione As System.Drawing.Size = GetDimensions(MaxWidth, MaxHeight, immagineOriginale)
-                nuovaImmagine = New System.Drawing.Bitmap(CType(immagineOriginale, System.Drawing.Image), dimensione)
-                Using nuovaImmagine
+                Using nuovaImmagine As New System.Drawing.Bitmap(immagineOriginale, dimensione)
                     nuovaImmagine.Save(NewFileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                 End Using
             End Using

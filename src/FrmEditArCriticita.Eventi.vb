@@ -291,16 +291,16 @@ Partial Public Class FrmEditArCriticita
                 lsvPittogrammi.Clear()
                 ' The column is the list width less 22. (nWidth / 100) * 100 gives nWidth back;
                 ' for example, a width of 300 gives 278.
-                Dim nWidth As Integer = CType(lsvPittogrammi.Width - 22, Integer)
-                lsvPittogrammi.Columns.Add(CStr("Pittogrammi"), CType(((nWidth / 100) * 100), Integer), HorizontalAlignment.Left)
+                Dim nWidth As Integer = lsvPittogrammi.Width - 22
+                lsvPittogrammi.Columns.Add("Pittogrammi", CType(((nWidth / 100) * 100), Integer), HorizontalAlignment.Left)
             Else
                 ' Environment.NewLine contains no regex metacharacters, so this splits on it
                 ' literally. A trailing newline adds an empty last item.
                 lista = Regex.Split(testo, System.Environment.NewLine)
 
                 lsvPittogrammi.Clear()
-                Dim nWidth As Integer = CType(lsvPittogrammi.Width - 22, Integer)
-                lsvPittogrammi.Columns.Add(CStr("Pittogrammi"), CType(((nWidth / 100) * 100), Integer), HorizontalAlignment.Left)
+                Dim nWidth As Integer = lsvPittogrammi.Width - 22
+                lsvPittogrammi.Columns.Add("Pittogrammi", CType(((nWidth / 100) * 100), Integer), HorizontalAlignment.Left)
 
                 Dim voce As ListViewItem
                 Dim i As Integer

@@ -262,7 +262,7 @@ Public Class FrmEditIntestazione
                 dlSalvataggio.dsSalvataggio.Intestazioni.AddIntestazioniRow(IntestazionefileA)
                 'Aggiorna il db
                 Try
-                    dlSalvataggio.daIntestazioni.Update(CType(dlSalvataggio.dsSalvataggio.Intestazioni, DataTable))
+                    dlSalvataggio.daIntestazioni.Update(dlSalvataggio.dsSalvataggio.Intestazioni)
                 Catch
                     dlSalvataggio.dsSalvataggio.Intestazioni.Rows.Remove(IntestazionefileA)
                     Throw
@@ -301,7 +301,7 @@ Public Class FrmEditIntestazione
                     End If
                 End If
                 'Aggiorna il db
-                dlSalvataggio.daIntestazioni.Update(CType(dlSalvataggio.dsSalvataggio.Intestazioni, DataTable))
+                dlSalvataggio.daIntestazioni.Update(dlSalvataggio.dsSalvataggio.Intestazioni)
                 dlSalvataggio.dsSalvataggio.Intestazioni.AcceptChanges()
             End If
 

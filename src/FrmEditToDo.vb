@@ -150,7 +150,7 @@ Public Class FrmEditToDo
                 '************************************************************************
                 ClassMain.dlSalvataggio.dsSalvataggio.ToDo.AddToDoRow(row)
                 Try
-                    ClassMain.dlSalvataggio.daToDo.Update(CType(ClassMain.dlSalvataggio.dsSalvataggio.ToDo, DataTable))
+                    ClassMain.dlSalvataggio.daToDo.Update(ClassMain.dlSalvataggio.dsSalvataggio.ToDo)
                 Catch
                     If row.RowState = DataRowState.Added Then
                         ClassMain.dlSalvataggio.dsSalvataggio.ToDo.Rows.Remove(row)
@@ -214,7 +214,7 @@ Public Class FrmEditToDo
                     '************************************************************************
                 End If
 
-                ClassMain.dlSalvataggio.daToDo.Update(CType(ClassMain.dlSalvataggio.dsSalvataggio.ToDo, DataTable))
+                ClassMain.dlSalvataggio.daToDo.Update(ClassMain.dlSalvataggio.dsSalvataggio.ToDo)
                 ClassMain.dlSalvataggio.dsSalvataggio.ToDo.AcceptChanges()
             End If
             ' Reached only when saving succeeded; on an error the form stays open with the typed

@@ -104,7 +104,7 @@ Public Class FrmGestioneModelli
                 Dim rigaModello As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.Modelli.FindBymoId(ClassMain.AppStato.moId)
                 rigaModello.Delete()
                 Try
-                    ClassMain.dlSalvataggio.daModelli.Update(CType(ClassMain.dlSalvataggio.dsSalvataggio.Modelli, DataTable))
+                    ClassMain.dlSalvataggio.daModelli.Update(ClassMain.dlSalvataggio.dsSalvataggio.Modelli)
                 Catch
                     rigaModello.RejectChanges()
                     Throw
