@@ -1461,7 +1461,7 @@ Public Class FrmImportaVersionePrecedente
                                 Dim arRiepilogoNew As XSalvataggio.ArRiepilogoRow = daSalvataggio.dsSalvataggio.ArRiepilogo.NewArRiepilogoRow
                                 arRiepilogoNew.comCodice = stValCom.codice
                                 arRiepilogoNew.arrStato = 0
-                                arRiepilogoNew.arrRisultato = 1
+                                arRiepilogoNew.arrRisultato = IntRevisioneAnalisi.ActRisultato_NonApplicabile
                                 arRiepilogoNew.arrEsclusioneVA = 0
                                 arRiepilogoNew.arrForzatura = 0
                                 daSalvataggio.dsSalvataggio.ArRiepilogo.AddArRiepilogoRow(arRiepilogoNew)

@@ -85,13 +85,13 @@ Public Class FrmIndiceValutazione
                     ' nothing. For example, "Pressa" with status 1 and result 2 reads "Pressa
                     ' (Valutato) (Conforme)" with icons 1 and 4.
                     Select Case strIndiceElemento.reqArRisultato
-                        Case 1
+                        Case IntRevisioneAnalisi.ActRisultato_NonApplicabile
                             nodoAnalisideiRischi.Text = nodoAnalisideiRischi.Text & " (Non Applicabile)"
                             nodoAnalisideiRischi.LeftImages.Add(Me.ImageListStatoRisultato.Images(3))
-                        Case 2
+                        Case IntRevisioneAnalisi.ActRisultato_Conforme
                             nodoAnalisideiRischi.Text = nodoAnalisideiRischi.Text & " (Conforme)"
                             nodoAnalisideiRischi.LeftImages.Add(Me.ImageListStatoRisultato.Images(4))
-                        Case 3
+                        Case IntRevisioneAnalisi.ActRisultato_NonConforme
                             nodoAnalisideiRischi.Text = nodoAnalisideiRischi.Text & " (Non Conforme)"
                             nodoAnalisideiRischi.LeftImages.Add(Me.ImageListStatoRisultato.Images(5))
                     End Select

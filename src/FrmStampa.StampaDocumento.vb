@@ -337,11 +337,11 @@ Partial Public Class FrmStampa
                                     ' or FT, leaves the result blank.
                                     Case "AR"
                                         Select Case eleElementoSotto.reqArRisultato
-                                            Case 1
+                                            Case IntRevisioneAnalisi.ActRisultato_NonApplicabile
                                                 strSintesiApplicabilita = "Non Applicabile"
-                                            Case 2
+                                            Case IntRevisioneAnalisi.ActRisultato_Conforme
                                                 strSintesiApplicabilita = "Conforme"
-                                            Case 3
+                                            Case IntRevisioneAnalisi.ActRisultato_NonConforme
                                                 strSintesiApplicabilita = "Non Conforme"
                                             Case Else
                                                 strSintesiApplicabilita = ""
@@ -471,11 +471,11 @@ Partial Public Class FrmStampa
                                 Select Case statoStampa.staTipo
                                     Case "AR"
                                         Select Case eleChildRequisito.arrRisultato
-                                            Case 1
+                                            Case IntRevisioneAnalisi.ActRisultato_NonApplicabile
                                                 strRisultato = "Non Applicabile"
-                                            Case 2
+                                            Case IntRevisioneAnalisi.ActRisultato_Conforme
                                                 strRisultato = "Conforme"
-                                            Case 3
+                                            Case IntRevisioneAnalisi.ActRisultato_NonConforme
                                                 strRisultato = "Non Conforme"
                                             Case Else
                                                 strRisultato = ""
