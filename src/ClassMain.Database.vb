@@ -161,6 +161,22 @@ Partial Public Class ClassMain
 
 #End Region
 
+#Region "Aggiornamento con ripristino"
+    ''' <summary>
+    ''' Sends the pending changes of tabella through adattatore. If the update throws, the change
+    ''' of riga is undone first (an added row leaves the table, a deleted row comes back), so a
+    ''' retry does not send it again; the error is then passed on to the caller.
+    ''' </summary>
+    Friend Shared Sub AggiornaORipristina(ByVal adattatore As System.Data.Common.DbDataAdapter, ByVal tabella As DataTable, ByVal riga As DataRow)
+        Try
+            adattatore.Update(tabella)
+        Catch
+            riga.RejectChanges()
+            Throw
+        End Try
+    End Sub
+#End Region
+
 #Region "ProgressBar"
 
     ''' <summary>

@@ -138,12 +138,7 @@ Public Class FrmDocumentiAllegati
                 Dim rigaDocumentoAllegato As DataRow = dlSalvataggio.dsSalvataggio.DocumentiAllegati.FindBydalId(AppStato.dalId)
                 rigaDocumentoAllegato.Delete()
                 ' salva 
-                Try
-                    dlSalvataggio.daDocumentiAllegati.Update(dlSalvataggio.dsSalvataggio.DocumentiAllegati)
-                Catch
-                    rigaDocumentoAllegato.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daDocumentiAllegati, dlSalvataggio.dsSalvataggio.DocumentiAllegati, rigaDocumentoAllegato)
                 '
                 ' accetta le modifiche nel dataset
                 dlSalvataggio.dsSalvataggio.DocumentiAllegati.AcceptChanges()

@@ -190,12 +190,7 @@ Partial Public Class FrmEditArCriticita
                 ' Update sends every pending change in the ArCriticita table, not only this row.
                 ' If it throws, the added row is taken out again and the form stays open behind
                 ' the error message.
-                Try
-                    ClassMain.dlSalvataggio.daArCriticita.Update(ClassMain.dlSalvataggio.dsSalvataggio.ArCriticita)
-                Catch
-                    NuovoArCriticita.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daArCriticita, ClassMain.dlSalvataggio.dsSalvataggio.ArCriticita, NuovoArCriticita)
                 ClassMain.dlSalvataggio.dsSalvataggio.ArCriticita.AcceptChanges()
 
                 ' The id is copied back so the edit block below can run for the row just inserted.

@@ -220,12 +220,7 @@ Public Class FrmEditArImmagini
                 myRow.comCodice = ClassMain.ElementoSelezionato.eleComma
 
                 ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini.AddArImmaginiRow(myRow)
-                Try
-                    ClassMain.dlSalvataggio.daArImmagini.Update(ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini)
-                Catch
-                    myRow.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daArImmagini, ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini, myRow)
                 ClassMain.dlSalvataggio.dsSalvataggio.ArImmagini.AcceptChanges()
                 ' Storing the new id means the edit block below also runs for this same row. The
                 ' row already holds the typed values, so nothing is reassigned before the second

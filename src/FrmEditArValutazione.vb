@@ -169,7 +169,7 @@ Public Class FrmEditArValutazione
 
 #Region " Salvataggio dati "
     Private Sub SalvaDati()
-        Dim rwArValutazione As XSalvataggio.ArValutazioneRow = Nothing
+        Dim rwArValutazione As XSalvataggio.ArValutazioneRow
 
         Try
             '*** Insert ***
@@ -184,7 +184,7 @@ Public Class FrmEditArValutazione
                 rwArValutazione.comCodice = ElementoSelezionato.eleComma
                 dlSalvataggio.dsSalvataggio.ArValutazione.AddArValutazioneRow(rwArValutazione)
                 'Update DataAdapters
-                dlSalvataggio.daArValutazione.Update(dlSalvataggio.dsSalvataggio.ArValutazione)
+                ClassMain.AggiornaORipristina(dlSalvataggio.daArValutazione, dlSalvataggio.dsSalvataggio.ArValutazione, rwArValutazione)
                 ' AcceptChanges marks the saved rows unchanged, so the next adapter Update does
                 ' not send them again.
                 dlSalvataggio.dsSalvataggio.ArValutazione.AcceptChanges()
@@ -222,9 +222,6 @@ Public Class FrmEditArValutazione
 
         Catch ex As Exception
             ' On failure the dialog stays open with the error, and no field is cleared.
-            If Not rwArValutazione Is Nothing AndAlso rwArValutazione.RowState = System.Data.DataRowState.Added Then
-                rwArValutazione.RejectChanges()
-            End If
             MessageBox.Show(ex.ToString, AppPreImpostazioni.nomeApplicazioneVisualizzazione, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 

@@ -239,12 +239,7 @@ Public Class FrmEditCopertina
                 ClassMain.dlSalvataggio.dsSalvataggio.Copertine.AddCopertineRow(dr)
 
                 'scrive nuova riga nella tabella del database
-                Try
-                    ClassMain.dlSalvataggio.daCopertine.Update(ClassMain.dlSalvataggio.dsSalvataggio.Copertine)
-                Catch
-                    dr.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daCopertine, ClassMain.dlSalvataggio.dsSalvataggio.Copertine, dr)
                 ' AcceptChanges after Update marks the rows unchanged, so the next Update sends
                 ' only later edits.
                 ClassMain.dlSalvataggio.dsSalvataggio.Copertine.AcceptChanges()

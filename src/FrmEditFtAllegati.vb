@@ -157,12 +157,7 @@ Public Class FrmEditFtAllegati
                 End With
                 dlSalvataggio.dsSalvataggio.FtAllegati.AddFtAllegatiRow(myRowArchivio)
                 'salva DB
-                Try
-                    dlSalvataggio.daFtAllegati.Update(dlSalvataggio.dsSalvataggio.FtAllegati)
-                Catch exIns As Exception
-                    myRowArchivio.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daFtAllegati, dlSalvataggio.dsSalvataggio.FtAllegati, myRowArchivio)
                 dlSalvataggio.dsSalvataggio.FtAllegati.AcceptChanges()
 
                 'assegna l'ID restituito 

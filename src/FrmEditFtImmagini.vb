@@ -299,12 +299,7 @@ Public Class FrmEditFtImmagini
                 ' This code ties the picture to the currently selected item.
                 myrowFtImmagine.comCodice = ClassMain.ElementoSelezionato.eleComma
                 ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini.AddFtImmaginiRow(myrowFtImmagine)
-                Try
-                    ClassMain.dlSalvataggio.daFtImmagini.Update(ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini)
-                Catch
-                    myrowFtImmagine.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daFtImmagini, ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini, myrowFtImmagine)
                 ClassMain.dlSalvataggio.dsSalvataggio.FtImmagini.AcceptChanges()
                 ' If the store hands back a positive id, the modify block below also runs for this
                 ' new row; every field already matches, so no field is reassigned.

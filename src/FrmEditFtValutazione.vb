@@ -149,13 +149,7 @@ Public Class FrmEditFtValutazione
                 riga.ftvCO = txtCommento.Text
                 riga.comCodice = ElementoSelezionato.eleComma
                 dlSalvataggio.dsSalvataggio.FtValutazione.AddFtValutazioneRow(riga)
-                Try
-                    dlSalvataggio.daFtValutazione.Update(dlSalvataggio.dsSalvataggio.FtValutazione)
-                Catch
-                    ' la riga non salvata viene tolta dalla tabella
-                    riga.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daFtValutazione, dlSalvataggio.dsSalvataggio.FtValutazione, riga)
                 ' Called after Update so the saved rows are marked unchanged and are not sent
                 ' again on the next Update.
                 dlSalvataggio.dsSalvataggio.FtValutazione.AcceptChanges()

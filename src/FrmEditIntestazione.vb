@@ -261,12 +261,7 @@ Public Class FrmEditIntestazione
                 'aggiunge il record
                 dlSalvataggio.dsSalvataggio.Intestazioni.AddIntestazioniRow(IntestazionefileA)
                 'Aggiorna il db
-                Try
-                    dlSalvataggio.daIntestazioni.Update(dlSalvataggio.dsSalvataggio.Intestazioni)
-                Catch
-                    dlSalvataggio.dsSalvataggio.Intestazioni.Rows.Remove(IntestazionefileA)
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daIntestazioni, dlSalvataggio.dsSalvataggio.Intestazioni, IntestazionefileA)
                 ' Marks the rows as unchanged so a later Update does not send them again.
                 dlSalvataggio.dsSalvataggio.Intestazioni.AcceptChanges()
 

@@ -135,12 +135,7 @@ Public Class FrmEditQuadroDirettive
                 ' The row is written to the store first and only then marked unchanged. If Update
                 ' throws, the new row is taken out of the table, AcceptChanges is skipped, the error
                 ' is shown and the form stays open.
-                Try
-                    ClassMain.dlSalvataggio.daDirettive.Update(ClassMain.dlSalvataggio.dsSalvataggio.Direttive)
-                Catch
-                    newRow.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daDirettive, ClassMain.dlSalvataggio.dsSalvataggio.Direttive, newRow)
                 ClassMain.dlSalvataggio.dsSalvataggio.Direttive.AcceptChanges()
 
                 ' Storing the new id makes the edit block below also run on this row whenever the

@@ -129,13 +129,7 @@ Public Class FrmEditQuadroNormativo
                 dr.norTitolo = Me.txtTitolo.Text
                 dr.norTipo = Me.txtTipo.Text
                 ClassMain.dlSalvataggio.dsSalvataggio.Norme.AddNormeRow(dr)
-                Try
-                    ClassMain.dlSalvataggio.daNorme.Update(ClassMain.dlSalvataggio.dsSalvataggio.Norme)
-                Catch
-                    ' An added row that was not saved is taken out of the table again.
-                    dr.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daNorme, ClassMain.dlSalvataggio.dsSalvataggio.Norme, dr)
                 ClassMain.dlSalvataggio.dsSalvataggio.Norme.AcceptChanges()
                 ClassMain.AppStato.norId = dr.norId
             End If

@@ -196,14 +196,7 @@ Public Class FrmEditTabellaRevisioni
                 rigaTipoQuadroNormativoNew.revApprovato = txtApprovato.Text
 
                 ClassMain.dlSalvataggio.dsSalvataggio.Revisioni.AddRevisioniRow(rigaTipoQuadroNormativoNew)
-                Try
-                    ClassMain.dlSalvataggio.daRevisioni.Update(ClassMain.dlSalvataggio.dsSalvataggio.Revisioni)
-                Catch
-                    If rigaTipoQuadroNormativoNew.RowState = DataRowState.Added Then
-                        ClassMain.dlSalvataggio.dsSalvataggio.Revisioni.Rows.Remove(rigaTipoQuadroNormativoNew)
-                    End If
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daRevisioni, ClassMain.dlSalvataggio.dsSalvataggio.Revisioni, rigaTipoQuadroNormativoNew)
                 ' AcceptChanges marks the saved rows unchanged, so the next Update does not send
                 ' them again.
                 ClassMain.dlSalvataggio.dsSalvataggio.Revisioni.AcceptChanges()

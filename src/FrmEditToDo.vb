@@ -149,14 +149,7 @@ Public Class FrmEditToDo
                 row.tdlSupE = ""
                 '************************************************************************
                 ClassMain.dlSalvataggio.dsSalvataggio.ToDo.AddToDoRow(row)
-                Try
-                    ClassMain.dlSalvataggio.daToDo.Update(ClassMain.dlSalvataggio.dsSalvataggio.ToDo)
-                Catch
-                    If row.RowState = DataRowState.Added Then
-                        ClassMain.dlSalvataggio.dsSalvataggio.ToDo.Rows.Remove(row)
-                    End If
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daToDo, ClassMain.dlSalvataggio.dsSalvataggio.ToDo, row)
                 ' After Update, the rows are marked unchanged so the next Update does not send
                 ' them again.
                 ClassMain.dlSalvataggio.dsSalvataggio.ToDo.AcceptChanges()

@@ -181,15 +181,7 @@ Public Class FrmFasiVita
                 drFasiVita.fvNoteUtente = txtNote.Text
                 ClassMain.dlSalvataggio.dsSalvataggio.FasiVita.AddFasiVitaRow(drFasiVita)
                 ' aggiornamento del DB e del dataset
-                Try
-                    ClassMain.dlSalvataggio.daFasiVita.Update(ClassMain.dlSalvataggio.dsSalvataggio.FasiVita)
-                Catch
-                    ' la riga non accettata dal DB viene tolta dal dataset
-                    If drFasiVita.RowState = DataRowState.Added Then
-                        drFasiVita.Delete()
-                    End If
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daFasiVita, ClassMain.dlSalvataggio.dsSalvataggio.FasiVita, drFasiVita)
                 ClassMain.dlSalvataggio.dsSalvataggio.FasiVita.AcceptChanges()
                 ' Setting fvId here makes the edit block below run too: it finds the row just
                 ' added and, with no field changed, calls Update again before Close.

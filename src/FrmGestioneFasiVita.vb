@@ -145,12 +145,7 @@ Public Class FrmGestioneFasiVita
                 ' Delete only marks the row. Update sends that deletion to the database before
                 ' AcceptChanges. Reversing them would drop the row locally and never delete it in
                 ' the database.
-                Try
-                    ClassMain.dlSalvataggio.daFasiVita.Update(ClassMain.dlSalvataggio.dsSalvataggio.FasiVita)
-                Catch
-                    rigaFaseVita.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daFasiVita, ClassMain.dlSalvataggio.dsSalvataggio.FasiVita, rigaFaseVita)
                 ClassMain.dlSalvataggio.dsSalvataggio.FasiVita.AcceptChanges()
 
                 ' Zero matches no row in SelezionaRigaFasiVita, so after a deletion nothing is

@@ -124,12 +124,7 @@ Public Class FrmGestioneMisRischi
                 rigaMisRischio.Delete()
                 ' Update sends the pending delete to the database first; calling AcceptChanges
                 ' before it would drop the deleted row from the table without ever writing it.
-                Try
-                    dlSalvataggio.daMisRischio.Update(dlSalvataggio.dsSalvataggio.MisRischio)
-                Catch
-                    rigaMisRischio.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daMisRischio, dlSalvataggio.dsSalvataggio.MisRischio, rigaMisRischio)
                 dlSalvataggio.dsSalvataggio.MisRischio.AcceptChanges()
                 AppStato.mrId = 0
             Else

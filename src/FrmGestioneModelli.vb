@@ -103,12 +103,7 @@ Public Class FrmGestioneModelli
                 ' and the error is shown.
                 Dim rigaModello As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.Modelli.FindBymoId(ClassMain.AppStato.moId)
                 rigaModello.Delete()
-                Try
-                    ClassMain.dlSalvataggio.daModelli.Update(ClassMain.dlSalvataggio.dsSalvataggio.Modelli)
-                Catch
-                    rigaModello.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daModelli, ClassMain.dlSalvataggio.dsSalvataggio.Modelli, rigaModello)
                 ClassMain.dlSalvataggio.dsSalvataggio.Modelli.AcceptChanges()
                 ' Zero means no model is current; SelezionaRigaModello ignores it.
                 ClassMain.AppStato.moId = 0

@@ -99,12 +99,7 @@ Public Class FrmGestioneOperazioni
                 ' is shown by the handler below.
                 Dim rigaOperazione As DataRow = dlSalvataggio.dsSalvataggio.Operazioni.FindByopId(AppStato.opId)
                 rigaOperazione.Delete()
-                Try
-                    dlSalvataggio.daOperazioni.Update(dlSalvataggio.dsSalvataggio.Operazioni)
-                Catch
-                    rigaOperazione.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daOperazioni, dlSalvataggio.dsSalvataggio.Operazioni, rigaOperazione)
                 ' Reached only after Update succeeds; if the database call throws, AcceptChanges
                 ' is skipped.
                 dlSalvataggio.dsSalvataggio.Operazioni.AcceptChanges()

@@ -134,12 +134,7 @@ Public Class FrmGestionePitt
                 ' message below is shown.
                 Dim rigaPittogramma As DataRow = dlSalvataggio.dsSalvataggio.Pittogrammi.FindByptId(AppStato.ptId)
                 rigaPittogramma.Delete()
-                Try
-                    dlSalvataggio.daPittogrammi.Update(dlSalvataggio.dsSalvataggio.Pittogrammi)
-                Catch
-                    rigaPittogramma.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daPittogrammi, dlSalvataggio.dsSalvataggio.Pittogrammi, rigaPittogramma)
                 dlSalvataggio.dsSalvataggio.Pittogrammi.AcceptChanges()
                 ' Zero marks a deletion, so SelezionaRigaPitt selects no row.
                 AppStato.ptId = 0

@@ -123,12 +123,7 @@ Public Class FrmGestionePittogrammi
                 ' returns Nothing and the exception is shown below.
                 Dim rigaPittogramma As DataRow = dlSalvataggio.dsSalvataggio.Pittogrammi.FindByptId(AppStato.ptId)
                 rigaPittogramma.Delete()
-                Try
-                    dlSalvataggio.daPittogrammi.Update(dlSalvataggio.dsSalvataggio.Pittogrammi)
-                Catch
-                    rigaPittogramma.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daPittogrammi, dlSalvataggio.dsSalvataggio.Pittogrammi, rigaPittogramma)
                 dlSalvataggio.dsSalvataggio.Pittogrammi.AcceptChanges()
                 ' Clears the shared id so a later dialog does not pick up the deleted entry.
                 AppStato.ptId = 0

@@ -100,14 +100,7 @@ Public Class FrmGestioneZone
                 row.gzCodice = txtCodice.Text
 
                 dlSalvataggio.dsSalvataggio.GestioneZone.AddGestioneZoneRow(row)
-                Try
-                    dlSalvataggio.daGestioneZone.Update(dlSalvataggio.dsSalvataggio.GestioneZone)
-                Catch
-                    If row.RowState = DataRowState.Added Then
-                        dlSalvataggio.dsSalvataggio.GestioneZone.Rows.Remove(row)
-                    End If
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daGestioneZone, dlSalvataggio.dsSalvataggio.GestioneZone, row)
                 dlSalvataggio.dsSalvataggio.GestioneZone.AcceptChanges()
 
                 ' The id is read only after Update has run. Because gzId is now positive, the edit

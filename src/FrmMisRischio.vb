@@ -132,12 +132,7 @@ Public Class FrmMisRischio
 
                 ClassMain.dlSalvataggio.dsSalvataggio.MisRischio.AddMisRischioRow(riga)
 
-                Try
-                    ClassMain.dlSalvataggio.daMisRischio.Update(ClassMain.dlSalvataggio.dsSalvataggio.MisRischio)
-                Catch
-                    riga.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daMisRischio, ClassMain.dlSalvataggio.dsSalvataggio.MisRischio, riga)
 
                 ' AcceptChanges after Update marks the rows unchanged so the next Update does not
                 ' send them again.

@@ -117,12 +117,7 @@ Public Class FrmModelli
                 ClassMain.dlSalvataggio.dsSalvataggio.Modelli.AddModelliRow(riga)
                 ' Update must come before AcceptChanges. Accepting first would clear the Added
                 ' state, and nothing would be written.
-                Try
-                    ClassMain.dlSalvataggio.daModelli.Update(ClassMain.dlSalvataggio.dsSalvataggio.Modelli)
-                Catch
-                    riga.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daModelli, ClassMain.dlSalvataggio.dsSalvataggio.Modelli, riga)
                 ClassMain.dlSalvataggio.dsSalvataggio.Modelli.AcceptChanges()
                 'AGGIORNO IL MoId con quello assegnato dalla chiave primaria
                 ClassMain.AppStato.moId = riga.moId

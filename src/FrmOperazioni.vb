@@ -103,12 +103,7 @@ Public Class FrmOperazioni
                 nRow.opDescrizione = txtDescrizione.Text
                 nRow.opNoteUtente = txtNote.Text
                 ClassMain.dlSalvataggio.dsSalvataggio.Operazioni.AddOperazioniRow(nRow)
-                Try
-                    ClassMain.dlSalvataggio.daOperazioni.Update(ClassMain.dlSalvataggio.dsSalvataggio.Operazioni)
-                Catch
-                    nRow.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daOperazioni, ClassMain.dlSalvataggio.dsSalvataggio.Operazioni, nRow)
                 ClassMain.dlSalvataggio.dsSalvataggio.Operazioni.AcceptChanges()
                 ' Storing the new id makes the edit block below run on the same row, so it is
                 ' found and updated again.

@@ -141,12 +141,7 @@ Public Class FrmPittogrammi
 
                 ClassMain.dlSalvataggio.dsSalvataggio.Pittogrammi.AddPittogrammiRow(rowTemp)
 
-                Try
-                    ClassMain.dlSalvataggio.daPittogrammi.Update(ClassMain.dlSalvataggio.dsSalvataggio.Pittogrammi)
-                Catch
-                    rowTemp.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daPittogrammi, ClassMain.dlSalvataggio.dsSalvataggio.Pittogrammi, rowTemp)
                 ClassMain.dlSalvataggio.dsSalvataggio.Pittogrammi.AcceptChanges()
 
                 ' Once ptId holds the new row's id, the edit block below also runs in this same

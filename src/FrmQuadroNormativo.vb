@@ -281,12 +281,7 @@ Public Class FrmQuadroNormativo
             rigaNorma.Delete()
             ' Update sends the pending delete to the database before AcceptChanges runs. In the
             ' other order, the row would be dropped locally without ever being deleted in storage.
-            Try
-               ClassMain.dlSalvataggio.daNorme.Update(ClassMain.dlSalvataggio.dsSalvataggio.Norme)
-            Catch
-               rigaNorma.RejectChanges()
-               Throw
-            End Try
+            ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daNorme, ClassMain.dlSalvataggio.dsSalvataggio.Norme, rigaNorma)
             ClassMain.dlSalvataggio.dsSalvataggio.Norme.AcceptChanges()
             ' Resets the shared id so that no row is treated as current after the delete.
             ClassMain.AppStato.norId = 0
@@ -321,12 +316,7 @@ Public Class FrmQuadroNormativo
          If Risposta = DialogResult.Yes Then
             Dim rigaDirettiva As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.Direttive.FindBydirId(ClassMain.AppStato.dirId)
             rigaDirettiva.Delete()
-            Try
-               ClassMain.dlSalvataggio.daDirettive.Update(ClassMain.dlSalvataggio.dsSalvataggio.Direttive)
-            Catch
-               rigaDirettiva.RejectChanges()
-               Throw
-            End Try
+            ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daDirettive, ClassMain.dlSalvataggio.dsSalvataggio.Direttive, rigaDirettiva)
             ClassMain.dlSalvataggio.dsSalvataggio.Direttive.AcceptChanges()
             ClassMain.AppStato.dirId = 0
          End If
@@ -360,12 +350,7 @@ Public Class FrmQuadroNormativo
          If Risposta = DialogResult.Yes Then
             Dim rigaDisposizione As DataRow = ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni.FindBydisId(ClassMain.AppStato.disId)
             rigaDisposizione.Delete()
-            Try
-               ClassMain.dlSalvataggio.daDisposizioni.Update(ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni)
-            Catch
-               rigaDisposizione.RejectChanges()
-               Throw
-            End Try
+            ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daDisposizioni, ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni, rigaDisposizione)
             ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni.AcceptChanges()
             ClassMain.AppStato.disId = 0
          End If

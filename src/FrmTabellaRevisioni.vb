@@ -84,12 +84,7 @@ Public Class FrmTabellaRevisioni
         ' it. If Update throws, the row is restored and the error is shown below.
         Dim rigaRevisione As DataRow = dlSalvataggio.dsSalvataggio.Revisioni.FindByrevId(AppStato.revId)
         rigaRevisione.Delete()
-        Try
-          dlSalvataggio.daRevisioni.Update(dlSalvataggio.dsSalvataggio.Revisioni)
-        Catch
-          rigaRevisione.RejectChanges()
-          Throw
-        End Try
+        ClassMain.AggiornaORipristina(dlSalvataggio.daRevisioni, dlSalvataggio.dsSalvataggio.Revisioni, rigaRevisione)
         dlSalvataggio.dsSalvataggio.Revisioni.AcceptChanges()
 
         ' 0 means no revision is current once the delete has been saved.

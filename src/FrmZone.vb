@@ -136,12 +136,7 @@ Public Class FrmZone
                 ' FindBygzId returns Nothing and the error goes to the message box below.
                 Dim rigaZona As DataRow = dlSalvataggio.dsSalvataggio.GestioneZone.FindBygzId(AppStato.gzId)
                 rigaZona.Delete()
-                Try
-                    dlSalvataggio.daGestioneZone.Update(dlSalvataggio.dsSalvataggio.GestioneZone)
-                Catch
-                    rigaZona.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(dlSalvataggio.daGestioneZone, dlSalvataggio.dsSalvataggio.GestioneZone, rigaZona)
                 dlSalvataggio.dsSalvataggio.GestioneZone.AcceptChanges()
                 ' Resetting to 0 stops AppStato.gzId pointing at the row just removed.
                 AppStato.gzId = 0

@@ -246,12 +246,7 @@ Partial Public Class FrmEditDocumentiAllegati
 
             dlSalvataggio.dsSalvataggio.DocumentiAllegati.AddDocumentiAllegatiRow(DRDocumentiAllegati)
 
-            Try
-                dlSalvataggio.daDocumentiAllegati.Update(dlSalvataggio.dsSalvataggio.DocumentiAllegati)
-            Catch
-                DRDocumentiAllegati.RejectChanges()
-                Throw
-            End Try
+            ClassMain.AggiornaORipristina(dlSalvataggio.daDocumentiAllegati, dlSalvataggio.dsSalvataggio.DocumentiAllegati, DRDocumentiAllegati)
             dlSalvataggio.dsSalvataggio.DocumentiAllegati.AcceptChanges()
 
             ' Read after Update and AcceptChanges so the key comes from the saved row.

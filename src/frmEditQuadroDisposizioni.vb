@@ -203,14 +203,7 @@ Public Class FrmEditQuadroDisposizioni
                 ' The adapter writes to the data store before AcceptChanges marks the local
                 ' changes as saved.
                 ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni.AddDisposizioniRow(deliberaRow)
-                Try
-                    ClassMain.dlSalvataggio.daDisposizioni.Update(ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni)
-                Catch
-                    If deliberaRow.RowState = DataRowState.Added Then
-                        ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni.Rows.Remove(deliberaRow)
-                    End If
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daDisposizioni, ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni, deliberaRow)
                 ClassMain.dlSalvataggio.dsSalvataggio.Disposizioni.AcceptChanges()
 
                 'salva id in appstato

@@ -139,12 +139,7 @@ Public Class FrmToDo
                 rigaToDo.Delete()
                 ' Update writes the deletion to the database, then AcceptChanges clears the row
                 ' state. Reversing the two would lose the delete.
-                Try
-                    ClassMain.dlSalvataggio.daToDo.Update(ClassMain.dlSalvataggio.dsSalvataggio.ToDo)
-                Catch
-                    rigaToDo.RejectChanges()
-                    Throw
-                End Try
+                ClassMain.AggiornaORipristina(ClassMain.dlSalvataggio.daToDo, ClassMain.dlSalvataggio.dsSalvataggio.ToDo, rigaToDo)
                 ClassMain.dlSalvataggio.dsSalvataggio.ToDo.AcceptChanges()
                 ClassMain.AppStato.tdlId = 0
 
