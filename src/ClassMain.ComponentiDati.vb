@@ -781,7 +781,7 @@ Partial Public Class ClassMain
     ''' <summary>
     ''' Writes the current ModuloValido into the save file as its 'MODULOSALVATAGGIO' row, but only
     ''' when no such row exists yet. This keeps the row count at most one across repeated calls.
-    ''' Every exception is swallowed, so the caller gets no signal when the insert fails.
+    ''' A failed count or insert sets AppErrore 11.
     ''' </summary>
     Friend Shared Sub InserisciDatiModuloSalvataggio(ByVal filesalvataggio As String)
 
@@ -833,6 +833,9 @@ Partial Public Class ClassMain
                 End If
 
             Catch ex As Exception
+
+                AppErrore.numero = 11
+                AppErrore.descrizione = "Si è verificato un errore durante la scrittura dei dati del modulo nel file " + filesalvataggio
 
             Finally
 

@@ -342,7 +342,9 @@ Public Class FrmConvertiDocumento
             System.Windows.Forms.Application.DoEvents()
 
             'Inserisco i dati del modulo valido nel Modulo di Salvataggio di destinazione
+            ClassMain.ResetErrore()
             Call ClassMain.InserisciDatiModuloSalvataggio(statoConversione.conFileDestinazione)
+            If ClassMain.AppErrore.numero <> 0 Then Return ClassMain.AppErrore.descrizione
 
             'Effettuo il caricamento delle tabelle dei dataset per lavorare con esse
             Call ScriviLog("Caricamento Dati Files")
@@ -1009,7 +1011,9 @@ Public Class FrmConvertiDocumento
                 If esitoConversione <> "" Or statoConversione.conEsecuzioneConversioneInCorsoAnnullata = True Then Return esitoConversione
                 System.Windows.Forms.Application.DoEvents()
                 'Inserisco i dati del modulo valido nel Modulo di Salvataggio di destinazione
+                ClassMain.ResetErrore()
                 Call ClassMain.InserisciDatiModuloSalvataggio(statoConversione.conFileDestinazione)
+                If ClassMain.AppErrore.numero <> 0 Then Return ClassMain.AppErrore.descrizione
 
 
                 'Effettuo il caricamento delle tabelle dei dataset per lavorare con esse

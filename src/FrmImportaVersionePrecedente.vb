@@ -614,7 +614,9 @@ Public Class FrmImportaVersionePrecedente
                 Application.DoEvents()
 
                 'Inserimento dati tabella datimodulo versione precedente
+                ClassMain.ResetErrore()
                 InserisciDatiModuloSalvataggioVersionePrecedente(statoImportazione.impFileDestinazione, MVOrigine)
+                If ClassMain.AppErrore.numero <> 0 Then Return ClassMain.AppErrore.descrizione
 
                 ScriviLog("Caricamento Dati Files")
 
@@ -2110,7 +2112,7 @@ Public Class FrmImportaVersionePrecedente
             Try
                 cmdCerca.Connection.Open()
                 ' The row is inserted only when no MODULOSALVATAGGIO row exists in the copied
-                ' empty file. Any failure here is swallowed and the import goes on.
+                ' empty file. A failure sets AppErrore 11, which ends the import.
                 If CInt(cmdCerca.ExecuteScalar) = 0 Then
                     'Esecuzione secondo comando
                     If cmdInsert.Connection.State <> ConnectionState.Open Then
@@ -2120,6 +2122,8 @@ Public Class FrmImportaVersionePrecedente
                 End If
             Catch exD As Exception
                 'Nessun Dato Modulo Salvataggio
+                ClassMain.AppErrore.numero = 11
+                ClassMain.AppErrore.descrizione = "Si è verificato un errore durante la scrittura dei dati del modulo nel file " + filesalvataggio
             Finally
 
                 ' Both commands share cnnVerifica, so the second check finds it already closed.

@@ -1,4 +1,4 @@
-Imports System.Xml
+﻿Imports System.Xml
 
 ''' <summary>
 ''' The jobs behind the Demo check (print, distribute, convert, import previous version, recent
@@ -146,6 +146,11 @@ Public Class FunzioniDemoTests
         Dim visti = Programma.ConDialoghi(Sub() Programma.Apri(frm, nuovo))
         Assert.Empty(visti)
         Assert.Equal(nuovo, ClassMain.AppStato.filesalvataggio)
+
+        ' A new document whose module row cannot be read or written is reported, not taken for converted.
+        log = SenzaDatiModulo(ClassMain.ModuloValido.percorsomodulosalvataggiovuoto, Function() Converti(frm, vecchio, Path.Combine(cartella, "rifiutato.vf5")))
+        Assert.Contains("dati del modulo", log)
+        Assert.DoesNotContain("terminato", log)
     End Sub
 
     <Fact>
@@ -261,6 +266,20 @@ Public Class FunzioniDemoTests
             "nv11030" & vbTab & "conforme" & vbTab & "Nota"}))
         Dim importato As String = Path.Combine(cartella, "importato.vf5")
 
+        Dim log As String = ImportaAnalisi(frm, analisi, importato)
+
+        Assert.Contains("Processo di Importazione terminato.", log)
+        Assert.Equal("1.1.2_2|1", Leggi(importato, "SELECT group_concat(comCodice || '|' || arrRisultato) FROM ArRiepilogo"))
+
+        ' A new document whose module row cannot be read or written is reported, not taken for imported.
+        Dim vuoto As String = ClassMain.Moduli.Cast(Of ClassMain.StrModuliValutativi)().Single(Function(m) m.versione = 2).percorsomodulosalvataggiovuoto
+        log = SenzaDatiModulo(vuoto, Function() ImportaAnalisi(frm, analisi, Path.Combine(cartella, "rifiutato.vf5")))
+        Assert.Contains("dati del modulo", log)
+        Assert.DoesNotContain("terminato", log)
+    End Sub
+
+    ''' <summary>Runs the import wizard as the program opens it, on an analysis export alone; returns its log.</summary>
+    Private Shared Function ImportaAnalisi(ByVal frm As frmMain, ByVal analisi As String, ByVal importato As String) As String
         Dim log As String = ""
         Programma.ConDialoghi(Sub() Programma.ChiamaSu(frm, "MostraImportaVersionePrecedente"),
                               Sub(f)
@@ -273,12 +292,21 @@ Public Class FunzioniDemoTests
                                   Next
                                   i.btnAvviaOperazione.PerformClick()
                                   log = i.txtLog.Text
+                                  i.btnAnnulla.PerformClick()
                                   i.btnFine.PerformClick()
                               End Sub)
+        Return log
+    End Function
 
-        Assert.Contains("Processo di Importazione terminato.", log)
-        Assert.Equal("1.1.2_2|1", Leggi(importato, "SELECT group_concat(comCodice || '|' || arrRisultato) FROM ArRiepilogo"))
-    End Sub
+    ''' <summary>Runs a job while the given empty document has no DatiModulo table.</summary>
+    Private Shared Function SenzaDatiModulo(ByVal vuoto As String, ByVal lavoro As Func(Of String)) As String
+        Esegui(vuoto, "ALTER TABLE DatiModulo RENAME TO DatiModuloAssente")
+        Try
+            Return lavoro()
+        Finally
+            Esegui(vuoto, "ALTER TABLE DatiModuloAssente RENAME TO DatiModulo")
+        End Try
+    End Function
 
     <Fact>
     Public Sub DocumentiRecentiElencaIFileApertiDalRegistroPerUltimoIlPiuVecchio()
@@ -333,6 +361,7 @@ Public Class FunzioniDemoTests
                                   c.btnAvanti.PerformClick()
                                   c.btnAvviaOperazione.PerformClick()
                                   log = c.txtLog.Text
+                                  c.btnAnnulla.PerformClick()
                                   c.btnFine.PerformClick()
                               End Sub)
         Return log

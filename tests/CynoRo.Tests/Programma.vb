@@ -36,6 +36,8 @@ Friend Module Programma
 
     ''' <summary>The start of ClassMain.main up to Application.Run: a new main window, shown.</summary>
     Friend Function Avvia() As frmMain
+        ' A start begins with no error left by an earlier test's job.
+        ClassMain.ResetErrore()
         If finestra IsNot Nothing Then
             finestra.Dispose()
             finestra = Nothing
