@@ -1,4 +1,4 @@
-﻿Imports System.Xml
+Imports System.Xml
 
 ''' <summary>
 ''' The jobs behind the Demo check (print, distribute, convert, import previous version, recent
